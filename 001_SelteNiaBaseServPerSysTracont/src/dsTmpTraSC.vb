@@ -1,0 +1,207 @@
+Imports Bridator.Framework.Base.Serv_DefBase
+
+Partial Public Class dsTmpTraSC
+    Inherits DataSetBase
+
+    Partial Public Class X801AnagraDataTable
+        Inherits DataTableBase
+        Implements System.Collections.IEnumerable
+
+        ' DataColumn
+
+        ''' <summary>
+        ''' Rebinds every field from MyBase.Columns by name. It has to run after the columns exist
+        ''' in the collection. If the column set is later replaced, it has to run again, or the
+        ''' fields keep pointing at DataColumn objects that are no longer in this table.
+        ''' </summary>
+        Friend Sub InitVars()
+            ' The string indexer of DataColumnCollection returns Nothing for a name it does not
+            ' hold instead of throwing. A misspelt or missing column is therefore not caught here:
+            ' bridator field just stays Nothing and fails only where it is first used. Name lookup also
+            ' matches case-insensitively, so a column that differs only in case still binds.
+            dcX801_DB7602023TCO = MyBase.Columns("X801_DB7602023TCO")
+            ' The assignments do not depend on one another, so their order has no effect. They
+            ' follow the declaration list one for one, which keeps a skipped column easy to spot
+            ' by comparing the two lists.
+            dcX801_FLAG = MyBase.Columns("X801_FLAG")
+            dcX801_Chiave = MyBase.Columns("X801_Chiave")
+            dcX801_CodFis = MyBase.Columns("X801_CodFis")
+            dcX801_SubIns = MyBase.Columns("X801_SubIns")
+            dcX801_IniPer = MyBase.Columns("X801_IniPer")
+            dcX801_FinPer = MyBase.Columns("X801_FinPer")
+            dcX801_Simulazione = MyBase.Columns("X801_Simulazione")
+            dcX801_TipoDich = MyBase.Columns("X801_TipoDich")
+            dcX801_SocEnte = MyBase.Columns("X801_SocEnte")
+            dcX801_EntiPubblici = MyBase.Columns("X801_EntiPubblici")
+            dcX801_CodAnaEvol = MyBase.Columns("X801_CodAnaEvol")
+            dcX801_ParIva = MyBase.Columns("X801_ParIva")
+            dcX801_Denom1 = MyBase.Columns("X801_Denom1")
+            dcX801_Denom2 = MyBase.Columns("X801_Denom2")
+            dcX801_Filler01 = MyBase.Columns("X801_Filler01")
+            dcX801_Filler02 = MyBase.Columns("X801_Filler02")
+            dcX801_Filler03 = MyBase.Columns("X801_Filler03")
+            dcX801_Filler04 = MyBase.Columns("X801_Filler04")
+            dcX801_EMail = MyBase.Columns("X801_EMail")
+            dcX801_VarLeg = MyBase.Columns("X801_VarLeg")
+            dcX801_CodComLeg = MyBase.Columns("X801_CodComLeg")
+            dcX801_ComLeg = MyBase.Columns("X801_ComLeg")
+            dcX801_ProLeg = MyBase.Columns("X801_ProLeg")
+            dcX801_CapLeg = MyBase.Columns("X801_CapLeg")
+            dcX801_IndLeg = MyBase.Columns("X801_IndLeg")
+            dcX801_VarFis = MyBase.Columns("X801_VarFis")
+            dcX801_CodComFis = MyBase.Columns("X801_CodComFis")
+            dcX801_ComFis = MyBase.Columns("X801_ComFis")
+            dcX801_ProFis = MyBase.Columns("X801_ProFis")
+            dcX801_CapFis = MyBase.Columns("X801_CapFis")
+            dcX801_IndFis = MyBase.Columns("X801_IndFis")
+            dcX801_VarRisIrap = MyBase.Columns("X801_VarRisIrap")
+            dcX801_CodReg_Irap = MyBase.Columns("X801_CodReg_Irap")
+            dcX801_StatoPost = MyBase.Columns("X801_StatoPost")
+            dcX801_Stato = MyBase.Columns("X801_Stato")
+            dcX801_Natura = MyBase.Columns("X801_Natura")
+            dcX801_Situaz = MyBase.Columns("X801_Situaz")
+            dcX801_SituazCM = MyBase.Columns("X801_SituazCM")
+            dcX801_FisFus = MyBase.Columns("X801_FisFus")
+            dcX801_EventiEcc = MyBase.Columns("X801_EventiEcc")
+            dcX801_CanoneRAI = MyBase.Columns("X801_CanoneRAI")
+            dcX801_Onlus = MyBase.Columns("X801_Onlus")
+            dcX801_CodSetAtt = MyBase.Columns("X801_CodSetAtt")
+            dcX801_EnteAss = MyBase.Columns("X801_EnteAss")
+            dcX801_DatAppBil = MyBase.Columns("X801_DatAppBil")
+            dcX801_DatTermine = MyBase.Columns("X801_DatTermine")
+            dcX801_GrandiContr = MyBase.Columns("X801_GrandiContr")
+            dcX801_CodFisR = MyBase.Columns("X801_CodFisR")
+            dcX801_CognomeR = MyBase.Columns("X801_CognomeR")
+            dcX801_NomeR = MyBase.Columns("X801_NomeR")
+            dcX801_SessoR = MyBase.Columns("X801_SessoR")
+            dcX801_DatNasR = MyBase.Columns("X801_DatNasR")
+            dcX801_CodComNasR = MyBase.Columns("X801_CodComNasR")
+            dcX801_ComNasR = MyBase.Columns("X801_ComNasR")
+            dcX801_ProNasR = MyBase.Columns("X801_ProNasR")
+            dcX801_CodCarR = MyBase.Columns("X801_CodCarR")
+            dcX801_DatCarR = MyBase.Columns("X801_DatCarR")
+            dcX801_VarResR = MyBase.Columns("X801_VarResR")
+            ' Each filler pair sits right after the block it follows in the table. These two close
+            ' the representative's fields, before the IRAP columns.
+            dcX801_Filler05 = MyBase.Columns("X801_Filler05")
+            dcX801_Filler06 = MyBase.Columns("X801_Filler06")
+            dcX801_CodFisSocDic_IRAP = MyBase.Columns("X801_CodFisSocDic_IRAP")
+            dcX801_RipDatiIrap = MyBase.Columns("X801_RipDatiIrap")
+            dcX801_DatIniProc_IRAP = MyBase.Columns("X801_DatIniProc_IRAP")
+            dcX801_DatFinProc_IRAP = MyBase.Columns("X801_DatFinProc_IRAP")
+            dcX801_NoTerm_IRAP = MyBase.Columns("X801_NoTerm_IRAP")
+            dcX801_VarStuPar = MyBase.Columns("X801_VarStuPar")
+            dcX801_TipoSocCons = MyBase.Columns("X801_TipoSocCons")
+            dcX801_TipoSocTrasp = MyBase.Columns("X801_TipoSocTrasp")
+            dcX801_CompTrust = MyBase.Columns("X801_CompTrust")
+            ' First intermediary block, with no number suffix. The later blocks repeat these exact
+            ' names with 2, 3, 4 or 5 appended.
+            dcX801_VarResI = MyBase.Columns("X801_VarResI")
+            dcX801_CodFisInc = MyBase.Columns("X801_CodFisInc")
+            dcX801_CognomeInc = MyBase.Columns("X801_CognomeInc")
+            dcX801_NomeInc = MyBase.Columns("X801_NomeInc")
+            dcX801_SessoInc = MyBase.Columns("X801_SessoInc")
+            dcX801_DatNasInc = MyBase.Columns("X801_DatNasInc")
+            dcX801_CodComNasInc = MyBase.Columns("X801_CodComNasInc")
+            dcX801_ComNasInc = MyBase.Columns("X801_ComNasInc")
+            dcX801_ProNasInc = MyBase.Columns("X801_ProNasInc")
+            dcX801_TipoSoggInc = MyBase.Columns("X801_TipoSoggInc")
+            dcX801_CodComResInc = MyBase.Columns("X801_CodComResInc")
+            dcX801_ComResInc = MyBase.Columns("X801_ComResInc")
+            dcX801_ProResInc = MyBase.Columns("X801_ProResInc")
+            dcX801_CapResInc = MyBase.Columns("X801_CapResInc")
+            dcX801_IndResInc = MyBase.Columns("X801_IndResInc")
+            dcX801_Filler07 = MyBase.Columns("X801_Filler07")
+            dcX801_Filler08 = MyBase.Columns("X801_Filler08")
+            ' Second intermediary block. Each string has to match the column name in the table
+            ' exactly as the suffixed form of the first block's name, because no check here
+            ' confirms the match.
+            dcX801_VarResI2 = MyBase.Columns("X801_VarResI2")
+            dcX801_CodFisInc2 = MyBase.Columns("X801_CodFisInc2")
+            dcX801_CognomeInc2 = MyBase.Columns("X801_CognomeInc2")
+            dcX801_NomeInc2 = MyBase.Columns("X801_NomeInc2")
+            dcX801_SessoInc2 = MyBase.Columns("X801_SessoInc2")
+            dcX801_DatNasInc2 = MyBase.Columns("X801_DatNasInc2")
+            dcX801_CodComNasInc2 = MyBase.Columns("X801_CodComNasInc2")
+            dcX801_ComNasInc2 = MyBase.Columns("X801_ComNasInc2")
+            dcX801_ProNasInc2 = MyBase.Columns("X801_ProNasInc2")
+            dcX801_TipoSoggInc2 = MyBase.Columns("X801_TipoSoggInc2")
+            dcX801_CodComResInc2 = MyBase.Columns("X801_CodComResInc2")
+            dcX801_ComResInc2 = MyBase.Columns("X801_ComResInc2")
+            dcX801_ProResInc2 = MyBase.Columns("X801_ProResInc2")
+            dcX801_CapResInc2 = MyBase.Columns("X801_CapResInc2")
+            dcX801_IndResInc2 = MyBase.Columns("X801_IndResInc2")
+            dcX801_Filler09 = MyBase.Columns("X801_Filler09")
+            dcX801_Filler10 = MyBase.Columns("X801_Filler10")
+            dcX801_VarResI3 = MyBase.Columns("X801_VarResI3")
+            dcX801_CodFisInc3 = MyBase.Columns("X801_CodFisInc3")
+            dcX801_CognomeInc3 = MyBase.Columns("X801_CognomeInc3")
+            dcX801_NomeInc3 = MyBase.Columns("X801_NomeInc3")
+            dcX801_SessoInc3 = MyBase.Columns("X801_SessoInc3")
+            dcX801_DatNasInc3 = MyBase.Columns("X801_DatNasInc3")
+            dcX801_CodComNasInc3 = MyBase.Columns("X801_CodComNasInc3")
+            dcX801_ComNasInc3 = MyBase.Columns("X801_ComNasInc3")
+            dcX801_ProNasInc3 = MyBase.Columns("X801_ProNasInc3")
+            dcX801_TipoSoggInc3 = MyBase.Columns("X801_TipoSoggInc3")
+            dcX801_CodComResInc3 = MyBase.Columns("X801_CodComResInc3")
+            dcX801_ComResInc3 = MyBase.Columns("X801_ComResInc3")
+            dcX801_ProResInc3 = MyBase.Columns("X801_ProResInc3")
+            dcX801_CapResInc3 = MyBase.Columns("X801_CapResInc3")
+            dcX801_IndResInc3 = MyBase.Columns("X801_IndResInc3")
+            dcX801_Filler11 = MyBase.Columns("X801_Filler11")
+            dcX801_Filler12 = MyBase.Columns("X801_Filler12")
+            dcX801_VarResI4 = MyBase.Columns("X801_VarResI4")
+            dcX801_CodFisInc4 = MyBase.Columns("X801_CodFisInc4")
+            dcX801_CognomeInc4 = MyBase.Columns("X801_CognomeInc4")
+            dcX801_NomeInc4 = MyBase.Columns("X801_NomeInc4")
+            dcX801_SessoInc4 = MyBase.Columns("X801_SessoInc4")
+            dcX801_DatNasInc4 = MyBase.Columns("X801_DatNasInc4")
+            dcX801_CodComNasInc4 = MyBase.Columns("X801_CodComNasInc4")
+            dcX801_ComNasInc4 = MyBase.Columns("X801_ComNasInc4")
+            dcX801_ProNasInc4 = MyBase.Columns("X801_ProNasInc4")
+            dcX801_TipoSoggInc4 = MyBase.Columns("X801_TipoSoggInc4")
+            dcX801_CodComResInc4 = MyBase.Columns("X801_CodComResInc4")
+            dcX801_ComResInc4 = MyBase.Columns("X801_ComResInc4")
+            dcX801_ProResInc4 = MyBase.Columns("X801_ProResInc4")
+            dcX801_CapResInc4 = MyBase.Columns("X801_CapResInc4")
+            dcX801_IndResInc4 = MyBase.Columns("X801_IndResInc4")
+            dcX801_Filler13 = MyBase.Columns("X801_Filler13")
+            dcX801_Filler14 = MyBase.Columns("X801_Filler14")
+            dcX801_VarResI5 = MyBase.Columns("X801_VarResI5")
+            dcX801_CodFisInc5 = MyBase.Columns("X801_CodFisInc5")
+            dcX801_CognomeInc5 = MyBase.Columns("X801_CognomeInc5")
+            dcX801_NomeInc5 = MyBase.Columns("X801_NomeInc5")
+            dcX801_SessoInc5 = MyBase.Columns("X801_SessoInc5")
+            dcX801_DatNasInc5 = MyBase.Columns("X801_DatNasInc5")
+            dcX801_CodComNasInc5 = MyBase.Columns("X801_CodComNasInc5")
+            dcX801_ComNasInc5 = MyBase.Columns("X801_ComNasInc5")
+            dcX801_ProNasInc5 = MyBase.Columns("X801_ProNasInc5")
+            dcX801_TipoSoggInc5 = MyBase.Columns("X801_TipoSoggInc5")
+            dcX801_CodComResInc5 = MyBase.Columns("X801_CodComResInc5")
+            dcX801_ComResInc5 = MyBase.Columns("X801_ComResInc5")
+            dcX801_ProResInc5 = MyBase.Columns("X801_ProResInc5")
+            dcX801_CapResInc5 = MyBase.Columns("X801_CapResInc5")
+            dcX801_IndResInc5 = MyBase.Columns("X801_IndResInc5")
+            ' These two fillers close the fifth intermediary block. The columns after them are
+            ' outside the repeated blocks.
+            dcX801_Filler15 = MyBase.Columns("X801_Filler15")
+            dcX801_Filler16 = MyBase.Columns("X801_Filler16")
+            dcX801_IntErroriCont = MyBase.Columns("X801_IntErroriCont")
+            dcX801_IntErroriContIRAP = MyBase.Columns("X801_IntErroriContIRAP")
+            dcX801_IntErroriContCNM = MyBase.Columns("X801_IntErroriContCNM")
+            ' The phone columns are bound apart from the blocks they relate to. TelefonoR pairs by
+            ' name with the representative's R columns. TelefonoInc pairs with the unnumbered
+            ' intermediary block, and TelefonoInc2 to TelefonoInc5 pair with the numbered ones. A
+            ' sixth intermediary would need a new block above and a new phone column here.
+            dcX801_TelefonoS = MyBase.Columns("X801_TelefonoS")
+            dcX801_Fax = MyBase.Columns("X801_Fax")
+            dcX801_TelefonoR = MyBase.Columns("X801_TelefonoR")
+            dcX801_TelefonoInc = MyBase.Columns("X801_TelefonoInc")
+            dcX801_TelefonoInc2 = MyBase.Columns("X801_TelefonoInc2")
+            dcX801_TelefonoInc3 = MyBase.Columns("X801_TelefonoInc3")
+            dcX801_TelefonoInc4 = MyBase.Columns("X801_TelefonoInc4")
+            dcX801_TelefonoInc5 = MyBase.Columns("X801_TelefonoInc5")
+        End Sub
+    End Class
+
+End Class
