@@ -4,20 +4,6 @@ Partial Public Class ds760_085
     Partial Public Class _760_085Row
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 
-        ''' <summary>
-        ''' This is a sign-aware read. It uses the same column as the plain amount and hands
-        ''' bolNegative to GetFieldlong. Because it is ReadOnly, every write to the amount goes
-        ''' through the parameterless form.
-        ''' </summary>
-        <CLSCompliant(False)> _
-       Public ReadOnly Property V66Ires(ByVal bolNegative As Boolean) As Long
-            Get
-                ' Reading a cell through Me(column) throws if the column object does not come
-                ' from this row's table, or if the row has been deleted. So dt760_085 must be
-                ' the table that owns this row.
-                Return GetFieldlong(Me(Me.dt760_085.V66IresColumn), Me.dt760_085.V66IresColumn.ColumnName, bolNegative)
-            End Get
-        End Property
 
 
         ''' <summary>

@@ -12,10 +12,8 @@ Partial Public Class ds760_003
 
 #Region "Column Property"
     '05	SpeRappInDed	Integer8		
-    Public ReadOnly Property SpeRappInded(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property SpeRappInded(ByVal bolNegative As Boolean) As Long
       Get
-        ' This amount can only be read with a Boolean argument. There is no parameterless form
-        ' and no setter in this class, so it cannot be assigned through the row object.
         Return MyBase.GetFieldlong(Me(dt760_003.SpeRappIndedColumn), dt760_003.SpeRappIndedColumn.ColumnName, bolNegative)
       End Get
     End Property

@@ -165,7 +165,6 @@ Partial Public Class ds760_003
         
     End Class
     
-    <System.Diagnostics.DebuggerStepThrough()> _
     Partial Public Class _760_003Row
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 		

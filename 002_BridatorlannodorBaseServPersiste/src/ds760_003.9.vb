@@ -308,11 +308,6 @@ Partial Public Class ds760_003
 
 #End Region ' Altre spese in sistemi sostitutivi
 
-    ''' <summary>
-    ''' Unlike every other amount in this row, SpeRappInded has no overload taking bolNegative. It
-    ''' can only be read with the flag set to False, and a call such as SpeRappInded(True) will
-    ''' not bind to a flag overload.
-    ''' </summary>
     Public Overloads Property SpeRappInded() As Int64
       Get
         Return GetFieldlong(Me(Me.dt760_003.SpeRappIndedColumn), Me.dt760_003.SpeRappIndedColumn.ColumnName, False)

@@ -419,11 +419,7 @@ Partial Public Class ds760_004
             End Get
         End Property
 
-        ''' <summary>
-        ''' Unlike the other Int64 and Decimal fields, this one has no bolNegative overload, so
-        ''' every read of it passes False.
-        ''' </summary>
-        Public Property SpeseNewCostDed() As System.Int64
+        Public Overloads Property SpeseNewCostDed() As System.Int64
 
             Get
                 Return Me.GetFieldlong( _

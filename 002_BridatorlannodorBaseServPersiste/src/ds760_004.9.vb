@@ -13,7 +13,7 @@ Partial Public Class ds760_004
         ''' The Boolean goes unchanged to GetFieldlong, and that helper alone decides how it changes
         ''' the returned value. This form has no setter.
         ''' </summary>
-        Public ReadOnly Property PerdPart_c2(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property PerdPart_c2(ByVal bolNegative As Boolean) As Long
 
             Get
                 ' The cell and the column name both come from the same column object. When copying

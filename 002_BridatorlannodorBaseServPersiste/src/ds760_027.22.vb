@@ -13,7 +13,7 @@ Partial Public Class ds760_027
         '''<summary>
         '''This member manage the access to the column N7.Rid_Ires.
         '''</summary>
-        Public ReadOnly Property N7Rid_Ires(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property N7Rid_Ires(ByVal bolNegative As Boolean) As Long
             Get
                 ' The caller's bolNegative goes to GetFieldlong unchanged, so the handling of
                 ' negative amounts is decided there and not in this row. This form is

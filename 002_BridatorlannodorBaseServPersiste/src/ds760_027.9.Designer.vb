@@ -271,7 +271,7 @@ Partial Public Class ds760_027
             End Get
         End Property
         
-        Public Property S251c4() As Long
+        Public Overloads Property S251c4() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt760_027.S251c4Column), Me.dt760_027.S251c4Column.ColumnName, False)
             End Get

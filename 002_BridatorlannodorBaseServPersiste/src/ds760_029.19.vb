@@ -429,11 +429,8 @@ Partial Public Class ds760_029
     '''ALIAS:  periodo al 23 luglio 2002<para />
     '''DOMAIN: - Long<para />
     '''</summary>
-    Public Property Q64PerPrec4() As Int64
+    Public Overloads Property Q64PerPrec4() As Int64
       Get
-        ' This amount has only the parameterless property, so it is always read with the negative
-        ' flag set to False. The other amounts also offer a read-only overload that takes the
-        ' flag.
         Return GetFieldlong(Me(dt760_029.Q64PerPrec4Column), dt760_029.Q64PerPrec4Column.ColumnName, False)
       End Get
       Set(ByVal Value As Int64)

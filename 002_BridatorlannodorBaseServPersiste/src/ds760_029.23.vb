@@ -10,10 +10,6 @@ Partial Public Class ds760_029
     Partial Public Class _760_029Row
         Inherits DataRowBase
 
-        ''' <summary>
-        ''' This amount has only the sign-aware read. No setter and no parameterless form are
-        ''' declared here, so this row offers no way to write the column.
-        ''' </summary>
         Public Overloads ReadOnly Property Q62Totale_Ires(ByVal bolNegative As Boolean) As Long
             Get
                 ' The column object and bridator ColumnName are passed together, so both must name the

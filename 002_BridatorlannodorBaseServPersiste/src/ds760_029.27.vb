@@ -283,11 +283,7 @@ Partial Public Class ds760_029
                 Return Me.GetFieldDec(Me(dt760_029.TR_IIIRataIntColumn), dt760_029.TR_IIIRataIntColumn.ColumnName, bolNegative)
             End Get
         End Property
-        ''' <summary>
-        ''' Unlike every other numeric field here, this one has no read-only overload taking
-        ''' bolNegative, so bridator reads always pass False to GetFieldDec.
-        ''' </summary>
-        Public Property TR_IIIRataTot() As Decimal
+        Public Overloads Property TR_IIIRataTot() As Decimal
             Get
                 Return Me.GetFieldDec(Me(dt760_029.TR_IIIRataTotColumn), dt760_029.TR_IIIRataTotColumn.ColumnName, False)
             End Get

@@ -322,8 +322,7 @@ Partial Public Class ds760_029
         End Property
 
         ''' <summary>
-        ''' Communicated fifth-instalment amount. Only the read/write form is defined for this
-        ''' column, so a call with a Boolean argument does not resolve to a property here.
+        ''' Communicated fifth-instalment amount.
         ''' </summary>
         Public Overloads Property TR_VRata_Com() As Decimal
             Get

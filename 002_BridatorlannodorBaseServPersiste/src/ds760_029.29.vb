@@ -7,7 +7,7 @@ Partial Public Class ds760_029
         ''' For TR_VRata_Com this file declares only the read-only form with the sign flag.
         ''' bolNegative is passed unchanged to GetFieldDec.
         ''' </summary>
-        Public ReadOnly Property TR_VRata_Com(ByVal bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property TR_VRata_Com(ByVal bolNegative As Boolean) As Decimal
             Get
                 Return GetFieldDec(Me(dt760_029.TR_VRata_ComColumn), dt760_029.TR_VRata_ComColumn.ColumnName, bolNegative)
             End Get

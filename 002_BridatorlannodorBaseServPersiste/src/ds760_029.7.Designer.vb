@@ -274,7 +274,7 @@ Partial Public Class ds760_029
             End Get
         End Property
 
-        Public Property Q62Totale_Ires() As Long
+        Public Overloads Property Q62Totale_Ires() As Long
             Get
                 Return GetFieldlong(Me.Item(dt760_029.Q62Totale_IresColumn), dt760_029.Q62Totale_IresColumn.ColumnName, False)
             End Get

@@ -316,7 +316,7 @@ Partial Public Class ds760_032
             End Get
         End Property
 
-        Public Property Q23CE_Rimb() As Long
+        Public Shadows Property Q23CE_Rimb() As Long
             Get
                 Return GetFieldlong(Me.Item(dt760_032.Q23CE_RimbColumn), dt760_032.Q23CE_RimbColumn.ColumnName, False)
             End Get

@@ -9,8 +9,7 @@ Partial Public Class ds760_032
     Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 
     ''' <summary>
-    ''' No setter is declared for this column, so it cannot be changed through this class's typed
-    ''' properties. Passing bolNegative as True asks for the amount with bridator sign reversed, so a
+    ''' Passing bolNegative as True asks for the amount with bridator sign reversed, so a
     ''' stored 1200 would come back as -1200.
     ''' </summary>
     Public Shadows ReadOnly Property Q23CE_Rimb(ByVal bolNegative As Boolean) As Long
@@ -274,10 +273,6 @@ Partial Public Class ds760_032
         Return Me.GetFieldlong(Me(dt760_032.I_CompColumn), dt760_032.I_CompColumn.ColumnName, bolNegative)
       End Get
     End Property
-        ''' <summary>
-        ''' This column has only the plain accessor in this class. A caller that needs the reversed
-        ''' value must negate it itself, e.g. -I_SaldoVersato.
-        ''' </summary>
         Public Shadows Property I_SaldoVersato() As Long
       Get
         Return Me.GetFieldlong(Me(dt760_032.I_SaldoVersatoColumn), dt760_032.I_SaldoVersatoColumn.ColumnName, False)

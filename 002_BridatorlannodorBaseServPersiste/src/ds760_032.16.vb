@@ -7,11 +7,7 @@ Partial Public Class ds760_032
     Partial Public Class _760_032Row
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 
-        ''' <summary>
-        ''' This property is read-only: the row declares no setter for I_SaldoVersato. Callers must
-        ''' always choose the sign handling through bolNegative.
-        ''' </summary>
-        Public ReadOnly Property I_SaldoVersato(ByVal bolNegative As Boolean) As System.Int64
+        Public Shadows ReadOnly Property I_SaldoVersato(ByVal bolNegative As Boolean) As System.Int64
             Get
                 ' bolNegative is passed to GetFieldlong unchanged. How the sign is treated is
                 ' decided there, not in this row.

@@ -9,17 +9,6 @@ Partial Public Class ds760_032
     Partial Public Class _760_032Row
         Inherits DataRowBase
         ''' <summary>
-        ''' This column has only the flag-taking read form here, so it has no parameterless getter
-        ''' or setter in this class; other code cannot write it through a property of this name.
-        ''' </summary>
-        Public ReadOnly Property ImpSos22_Q14_2(ByVal bolNegative As Boolean) As Decimal
-            Get
-                ' The caller's flag is handed to GetFieldDec unchanged; what it does to the value
-                ' is decided there, not in this class.
-                Return GetFieldDec(Me(dt760_032.ImpSos22_Q14_2Column), dt760_032.ImpSos22_Q14_2Column.ColumnName, bolNegative)
-            End Get
-        End Property
-        ''' <summary>
         ''' Each column from here on gets two members with the same name, told apart by their
         ''' parameters: a read/write property with no arguments, and a read-only one taking the
         ''' flag. A call such as row.ImpSos22_Q19_2 binds to the first and row.ImpSos22_Q19_2(True)

@@ -6,10 +6,6 @@ Partial Public Class ds760_040
     Partial Public Class _760_040Row
         Inherits DataRowBase
 
-        ''' <summary>
-        ''' This amount has only the read-only form that takes a flag. Callers must choose the sign
-        ''' option explicitly and cannot assign the value through this row.
-        ''' </summary>
         Public Overloads ReadOnly Property DedCosPersDip_Rid(ByVal bolNegative As Boolean) As Long
             Get
                 Return GetFieldlong(Me(dt760_040.DedCosPersDip_RidColumn), dt760_040.DedCosPersDip_RidColumn.ColumnName, bolNegative)

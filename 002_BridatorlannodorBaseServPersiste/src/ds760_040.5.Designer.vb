@@ -325,7 +325,7 @@ Partial Public Class ds760_040
 		End Property
 
 
-		Public Property DedCosPersDip_Rid As Long
+		Public Overloads Property DedCosPersDip_Rid As Long
 			Get
 				Return GetFieldlong(Me(Me.dt760_040.DedCosPersDip_RidColumn), Me.dt760_040.DedCosPersDip_RidColumn.ColumnName, False)
 			End Get

@@ -4,7 +4,6 @@ Option Explicit On
 Partial Public Class ds760_044
     Inherits Global.Bridator.Framework.Base.Serv_DefBase.DataSetBase
     
-    <Global.System.Diagnostics.DebuggerStepThrough()>  _
     Partial Public Class _760_044Row
         Inherits Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase
         

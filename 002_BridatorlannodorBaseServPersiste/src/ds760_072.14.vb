@@ -324,11 +324,7 @@ Partial Public Class ds760_072
         End Property
 
 
-        ''' <summary>
-        ''' This is the only column here with no overload that takes bolNegative. Reads always go
-        ''' through the getter below with False as the last argument.
-        ''' </summary>
-        Public Property ProvNoCompAltro() As Long
+        Public Shadows Property ProvNoCompAltro() As Long
             Get
                 ' This getter is called the same way as the other parameterless getters. A caller
                 ' needing the flag set for this column has no accessor for it in this class.

@@ -12,11 +12,7 @@ Partial Public Class ds760_072
 
 #Region "GET/SET field methods"
 
-        ''' <summary>
-        ''' This amount exists only in the read-only form that takes a flag. It has no parameterless
-        ''' getter and no setter, so it cannot be assigned through a property of this row.
-        ''' </summary>
-        Public ReadOnly Property ReddEsenteAltro(ByVal bolNegative As Boolean) As Long
+        Public Shadows ReadOnly Property ReddEsenteAltro(ByVal bolNegative As Boolean) As Long
             Get
                 Return Me.GetFieldlong(Me.Item(dt760_072.ReddEsenteAltroColumn), dt760_072.ReddEsenteAltroColumn.ColumnName, bolNegative)
             End Get

@@ -322,10 +322,10 @@ Partial Public Class ds760_072
         End Property
         
         ''' <summary>
-        ''' Unlike the other Long amounts, this property is not declared Overloads and has no
-        ''' bolNegative variant. It is therefore always read with the flag False.
+        ''' This property always reads with the flag False. Its read-only overload that takes
+        ''' bolNegative is in another piece of this row, so both are declared Overloads.
         ''' </summary>
-        Public Property CR_RisFinC1 As Long
+        Public Overloads Property CR_RisFinC1 As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt760_072.CR_RisFinC1Column), Me.dt760_072.CR_RisFinC1Column.ColumnName, False)
             End Get

@@ -10,10 +10,6 @@ Partial Public Class ds760_072
     Partial Public Class _760_072Row
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 
-        ''' <summary>
-        ''' CR_RisFinC1 has only this read-only overload. Callers must always pass bolNegative, and
-        ''' this row offers no way to write the value.
-        ''' </summary>
         Public Overloads ReadOnly Property CR_RisFinC1(ByVal bolNegative As Boolean) As Long
             Get
                 ' The cell and the column name come from the same column object, so a renamed

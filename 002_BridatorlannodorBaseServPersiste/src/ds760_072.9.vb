@@ -13,7 +13,7 @@ Partial Public Class ds760_072
         ''' the parameterless getters below always pass False. This overload is read-only, so it can
         ''' never be assigned to: AmmNoDed104(True) = x does not compile.
         ''' </summary>
-        Public ReadOnly Property AmmNoDed104(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property AmmNoDed104(ByVal bolNegative As Boolean) As Long
             Get
                 Return GetFieldlong(Me(dt760_072.AmmNoDed104Column), dt760_072.AmmNoDed104Column.ColumnName, bolNegative)
             End Get

@@ -3,7 +3,6 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 Partial Public Class ds760_086
     Inherits DataSetBase
-    <System.Diagnostics.DebuggerStepThrough()> _
     Partial Public Class _760_086Row
         Inherits DataRowBase
 

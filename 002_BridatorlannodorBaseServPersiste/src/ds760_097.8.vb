@@ -7,18 +7,6 @@ Partial Public Class ds760_097
     Partial Public Class _760_097Row
         Inherits DataRowBase
         
-        ''' <summary>
-        ''' This file declares only the read-only, flagged form for DiCuiCredI7. Callers here
-        ''' must always pass the flag, and no setter for it is declared in this file.
-        ''' </summary>
-        Public ReadOnly Property DiCuiCredI7(ByVal bolNegative As Boolean) As Long
-            Get
-                ' Me(column) is the DataRow item looked up by DataColumn. The raw value, the
-                ' column name and the flag are handed to the base helper that produces the
-                ' Long.
-                Return Me.GetFieldlong(Me(Me.dt760_097.DiCuiCredI7Column), Me.dt760_097.DiCuiCredI7Column.ColumnName, bolNegative)
-            End Get
-        End Property
         
         ''' <summary>
         ''' Year fields are held as String and read through GetFieldString, with no numeric

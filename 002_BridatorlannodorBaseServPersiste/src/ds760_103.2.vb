@@ -1567,7 +1567,6 @@ Partial Public Class ds760_103
         End Function
     End Class
     
-    <System.Diagnostics.DebuggerStepThrough()>  _
     Partial Public Class _760_103Row
         Inherits DataRowBase
         

@@ -11,49 +11,49 @@ Partial Public Class ds760_110
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' Each ...Column property returns the base table's column unchanged. The row class below
+        ''' Each ...Column property returns the table's own column field. The row class below
         ''' reaches bridator fields only through these properties, never by column name.
         ''' </summary>
         Public ReadOnly Property FLAGColumn() As DataColumn
             Get
-                Return MyBase.dcFLAG
+                Return Me.dcFLAG
             End Get
         End Property
 
 
         Public ReadOnly Property DatVarColumn() As DataColumn
             Get
-                Return MyBase.dcDatVar
+                Return Me.dcDatVar
             End Get
         End Property
 
         Public ReadOnly Property OraVarColumn() As DataColumn
             Get
-                Return MyBase.dcOraVar
+                Return Me.dcOraVar
             End Get
         End Property
 
         Public ReadOnly Property FlagEditColumn() As DataColumn
             Get
-                Return MyBase.dcFlagEdit
+                Return Me.dcFlagEdit
             End Get
         End Property
 
         Public ReadOnly Property ChiavePadreColumn() As DataColumn
             Get
-                Return MyBase.dcChiavePadre
+                Return Me.dcChiavePadre
             End Get
         End Property
 
         Public ReadOnly Property ChiaveCustomColumn() As DataColumn
             Get
-                Return MyBase.dcChiaveCustom
+                Return Me.dcChiaveCustom
             End Get
         End Property
 
         Public ReadOnly Property ForzaColumn() As DataColumn
             Get
-                Return MyBase.dcForza
+                Return Me.dcForza
             End Get
         End Property
 
@@ -63,891 +63,891 @@ Partial Public Class ds760_110
                 ' The 0-or-1 rule for this column is enforced only in the Calc_D row setter. A
                 ' write through the column itself, such as row(Calc_DColumn) = 5, does not go
                 ' through that check.
-                Return MyBase.dcCalc_D
+                Return Me.dcCalc_D
             End Get
         End Property
 
         Public ReadOnly Property D1_AgrColumn() As DataColumn
             Get
-                Return MyBase.dcD1_Agr
+                Return Me.dcD1_Agr
             End Get
         End Property
 
         Public ReadOnly Property D1_NorColumn() As DataColumn
             Get
-                Return MyBase.dcD1_Nor
+                Return Me.dcD1_Nor
             End Get
         End Property
 
         Public ReadOnly Property D2_AgrColumn() As DataColumn
             Get
-                Return MyBase.dcD2_Agr
+                Return Me.dcD2_Agr
             End Get
         End Property
 
         Public ReadOnly Property D2_NorColumn() As DataColumn
             Get
-                Return MyBase.dcD2_Nor
+                Return Me.dcD2_Nor
             End Get
         End Property
         Public ReadOnly Property D3_AgrColumn() As DataColumn
             Get
-                Return MyBase.dcD3_Agr
+                Return Me.dcD3_Agr
             End Get
         End Property
 
         Public ReadOnly Property D3_NorColumn() As DataColumn
             Get
-                Return MyBase.dcD3_Nor
+                Return Me.dcD3_Nor
             End Get
         End Property
         Public ReadOnly Property D4_AgrColumn() As DataColumn
             Get
-                Return MyBase.dcD4_Agr
+                Return Me.dcD4_Agr
             End Get
         End Property
         Public ReadOnly Property D4_NorColumn() As DataColumn
             Get
-                Return MyBase.dcD4_Nor
+                Return Me.dcD4_Nor
             End Get
         End Property
         Public ReadOnly Property D5_AgrColumn() As DataColumn
             Get
-                Return MyBase.dcD5_Agr
+                Return Me.dcD5_Agr
             End Get
         End Property
         Public ReadOnly Property D5_NorColumn() As DataColumn
             Get
-                Return MyBase.dcD5_Nor
+                Return Me.dcD5_Nor
             End Get
         End Property
         Public ReadOnly Property D6_AgrColumn() As DataColumn
             Get
-                Return MyBase.dcD6_Agr
+                Return Me.dcD6_Agr
             End Get
         End Property
         Public ReadOnly Property D6_NorColumn() As DataColumn
             Get
-                Return MyBase.dcD6_Nor
+                Return Me.dcD6_Nor
             End Get
         End Property
 
         Public ReadOnly Property TotDNorColumn() As DataColumn
             Get
-                Return MyBase.dcTotDNor
+                Return Me.dcTotDNor
             End Get
         End Property
         '@@@ Fine Parte ripetuta gestione eliminazione
 
         Public ReadOnly Property NumCapi1Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi1
+                Return Me.dcNumCapi1
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN1Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN1
+                Return Me.dcNumCapiN1
             End Get
         End Property
 
         Public ReadOnly Property NumCapi2Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi2
+                Return Me.dcNumCapi2
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN2Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN2
+                Return Me.dcNumCapiN2
             End Get
         End Property
 
         Public ReadOnly Property NumCapi25Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi25
+                Return Me.dcNumCapi25
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN25Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN25
+                Return Me.dcNumCapiN25
             End Get
         End Property
 
         Public ReadOnly Property NumCapi3Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi3
+                Return Me.dcNumCapi3
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN3Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN3
+                Return Me.dcNumCapiN3
             End Get
         End Property
 
         Public ReadOnly Property NumCapi26Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi26
+                Return Me.dcNumCapi26
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN26Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN26
+                Return Me.dcNumCapiN26
             End Get
         End Property
 
         Public ReadOnly Property NumCapi4Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi4
+                Return Me.dcNumCapi4
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN4Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN4
+                Return Me.dcNumCapiN4
             End Get
         End Property
 
         Public ReadOnly Property NumCapi27Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi27
+                Return Me.dcNumCapi27
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN27Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN27
+                Return Me.dcNumCapiN27
             End Get
         End Property
 
         Public ReadOnly Property NumCapi5Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi5
+                Return Me.dcNumCapi5
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN5Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN5
+                Return Me.dcNumCapiN5
             End Get
         End Property
 
         Public ReadOnly Property NumCapi28Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi28
+                Return Me.dcNumCapi28
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN28Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN28
+                Return Me.dcNumCapiN28
             End Get
         End Property
 
         Public ReadOnly Property NumCapi6Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi6
+                Return Me.dcNumCapi6
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN6Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN6
+                Return Me.dcNumCapiN6
             End Get
         End Property
 
         Public ReadOnly Property NumCapi29Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi29
+                Return Me.dcNumCapi29
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN29Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN29
+                Return Me.dcNumCapiN29
             End Get
         End Property
 
         Public ReadOnly Property NumCapi7Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi7
+                Return Me.dcNumCapi7
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN7Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN7
+                Return Me.dcNumCapiN7
             End Get
         End Property
 
         Public ReadOnly Property NumCapi30Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi30
+                Return Me.dcNumCapi30
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN30Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN30
+                Return Me.dcNumCapiN30
             End Get
         End Property
 
         Public ReadOnly Property NumCapi8Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi8
+                Return Me.dcNumCapi8
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN8Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN8
+                Return Me.dcNumCapiN8
             End Get
         End Property
 
         Public ReadOnly Property NumCapi31Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi31
+                Return Me.dcNumCapi31
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN31Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN31
+                Return Me.dcNumCapiN31
             End Get
         End Property
 
         Public ReadOnly Property NumCapi9Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi9
+                Return Me.dcNumCapi9
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN9Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN9
+                Return Me.dcNumCapiN9
             End Get
         End Property
 
         Public ReadOnly Property NumCapi32Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi32
+                Return Me.dcNumCapi32
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN32Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN32
+                Return Me.dcNumCapiN32
             End Get
         End Property
 
         Public ReadOnly Property NumCapi10Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi10
+                Return Me.dcNumCapi10
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN10Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN10
+                Return Me.dcNumCapiN10
             End Get
         End Property
 
         Public ReadOnly Property NumCapi33Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi33
+                Return Me.dcNumCapi33
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN33Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN33
+                Return Me.dcNumCapiN33
             End Get
         End Property
 
         Public ReadOnly Property NumCapi11Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi11
+                Return Me.dcNumCapi11
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN11Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN11
+                Return Me.dcNumCapiN11
             End Get
         End Property
 
         Public ReadOnly Property NumCapi34Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi34
+                Return Me.dcNumCapi34
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN34Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN34
+                Return Me.dcNumCapiN34
             End Get
         End Property
 
         Public ReadOnly Property NumCapi12Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi12
+                Return Me.dcNumCapi12
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN12Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN12
+                Return Me.dcNumCapiN12
             End Get
         End Property
 
         Public ReadOnly Property NumCapi35Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi35
+                Return Me.dcNumCapi35
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN35Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN35
+                Return Me.dcNumCapiN35
             End Get
         End Property
 
         Public ReadOnly Property NumCapi13Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi13
+                Return Me.dcNumCapi13
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN13Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN13
+                Return Me.dcNumCapiN13
             End Get
         End Property
 
         Public ReadOnly Property NumCapi36Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi36
+                Return Me.dcNumCapi36
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN36Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN36
+                Return Me.dcNumCapiN36
             End Get
         End Property
 
         Public ReadOnly Property NumCapi14Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi14
+                Return Me.dcNumCapi14
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN14Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN14
+                Return Me.dcNumCapiN14
             End Get
         End Property
 
         Public ReadOnly Property NumCapi37Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi37
+                Return Me.dcNumCapi37
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN37Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN37
+                Return Me.dcNumCapiN37
             End Get
         End Property
 
         Public ReadOnly Property NumCapi15Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi15
+                Return Me.dcNumCapi15
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN15Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN15
+                Return Me.dcNumCapiN15
             End Get
         End Property
 
         Public ReadOnly Property NumCapi38Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi38
+                Return Me.dcNumCapi38
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN38Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN38
+                Return Me.dcNumCapiN38
             End Get
         End Property
 
         Public ReadOnly Property NumCapi16Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi16
+                Return Me.dcNumCapi16
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN16Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN16
+                Return Me.dcNumCapiN16
             End Get
         End Property
 
         Public ReadOnly Property NumCapi39Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi39
+                Return Me.dcNumCapi39
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN39Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN39
+                Return Me.dcNumCapiN39
             End Get
         End Property
 
         Public ReadOnly Property NumCapi17Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi17
+                Return Me.dcNumCapi17
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN17Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN17
+                Return Me.dcNumCapiN17
             End Get
         End Property
 
         Public ReadOnly Property NumCapi40Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi40
+                Return Me.dcNumCapi40
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN40Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN40
+                Return Me.dcNumCapiN40
             End Get
         End Property
 
         Public ReadOnly Property NumCapi18Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi18
+                Return Me.dcNumCapi18
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN18Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN18
+                Return Me.dcNumCapiN18
             End Get
         End Property
 
         Public ReadOnly Property NumCapi41Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi41
+                Return Me.dcNumCapi41
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN41Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN41
+                Return Me.dcNumCapiN41
             End Get
         End Property
 
         Public ReadOnly Property NumCapi19Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi19
+                Return Me.dcNumCapi19
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN19Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN19
+                Return Me.dcNumCapiN19
             End Get
         End Property
 
         Public ReadOnly Property NumCapi42Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi42
+                Return Me.dcNumCapi42
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN42Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN42
+                Return Me.dcNumCapiN42
             End Get
         End Property
 
         Public ReadOnly Property NumCapi20Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi20
+                Return Me.dcNumCapi20
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN20Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN20
+                Return Me.dcNumCapiN20
             End Get
         End Property
 
         Public ReadOnly Property NumCapi43Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi43
+                Return Me.dcNumCapi43
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN43Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN43
+                Return Me.dcNumCapiN43
             End Get
         End Property
 
         Public ReadOnly Property NumCapi21Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi21
+                Return Me.dcNumCapi21
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN21Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN21
+                Return Me.dcNumCapiN21
             End Get
         End Property
 
         Public ReadOnly Property NumCapi44Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi44
+                Return Me.dcNumCapi44
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN44Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN44
+                Return Me.dcNumCapiN44
             End Get
         End Property
 
         Public ReadOnly Property NumCapi22Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi22
+                Return Me.dcNumCapi22
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN22Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN22
+                Return Me.dcNumCapiN22
             End Get
         End Property
 
         Public ReadOnly Property NumCapi45Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi45
+                Return Me.dcNumCapi45
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN45Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN45
+                Return Me.dcNumCapiN45
             End Get
         End Property
 
         Public ReadOnly Property NumCapi23Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi23
+                Return Me.dcNumCapi23
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN23Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN23
+                Return Me.dcNumCapiN23
             End Get
         End Property
 
         Public ReadOnly Property NumCapi46Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi46
+                Return Me.dcNumCapi46
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN46Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN46
+                Return Me.dcNumCapiN46
             End Get
         End Property
 
         Public ReadOnly Property NumCapi24Column() As DataColumn
             Get
-                Return MyBase.dcNumCapi24
+                Return Me.dcNumCapi24
             End Get
         End Property
 
         Public ReadOnly Property NumCapiN24Column() As DataColumn
             Get
-                Return MyBase.dcNumCapiN24
+                Return Me.dcNumCapiN24
             End Get
         End Property
 
         Public ReadOnly Property TotParzColumn() As DataColumn
             Get
-                Return MyBase.dcTotParz
+                Return Me.dcTotParz
             End Get
         End Property
 
         Public ReadOnly Property TotBColumn() As DataColumn
             Get
-                Return MyBase.dcTotB
+                Return Me.dcTotB
             End Get
         End Property
 
         Public ReadOnly Property CodifNewColumn() As DataColumn
             Get
-                Return MyBase.dcCodifNew
+                Return Me.dcCodifNew
             End Get
         End Property
 
         Public ReadOnly Property DesAtNewColumn() As DataColumn
             Get
-                Return MyBase.dcDesAtNew
+                Return Me.dcDesAtNew
             End Get
         End Property
 
         Public ReadOnly Property D2Column() As DataColumn
             Get
-                Return MyBase.dcD2
+                Return Me.dcD2
             End Get
         End Property
 
         Public ReadOnly Property D3Column() As DataColumn
             Get
-                Return MyBase.dcD3
+                Return Me.dcD3
             End Get
         End Property
 
         Public ReadOnly Property D4Column() As DataColumn
             Get
-                Return MyBase.dcD4
+                Return Me.dcD4
             End Get
         End Property
 
         Public ReadOnly Property D5Column() As DataColumn
             Get
-                Return MyBase.dcD5
+                Return Me.dcD5
             End Get
         End Property
 
         Public ReadOnly Property D6TotProColumn() As DataColumn
             Get
-                Return MyBase.dcD6TotPro
+                Return Me.dcD6TotPro
             End Get
         End Property
 
         Public ReadOnly Property D6TerProColumn() As DataColumn
             Get
-                Return MyBase.dcD6TerPro
+                Return Me.dcD6TerPro
             End Get
         End Property
 
         Public ReadOnly Property D7Column() As DataColumn
             Get
-                Return MyBase.dcD7
+                Return Me.dcD7
             End Get
         End Property
 
         Public ReadOnly Property D8Column() As DataColumn
             Get
-                Return MyBase.dcD8
+                Return Me.dcD8
             End Get
         End Property
 
         Public ReadOnly Property D9Column() As DataColumn
             Get
-                Return MyBase.dcD9
+                Return Me.dcD9
             End Get
         End Property
 
         Public ReadOnly Property D10AgriColumn() As DataColumn
             Get
-                Return MyBase.dcD10Agri
+                Return Me.dcD10Agri
             End Get
         End Property
 
         Public ReadOnly Property D10ProdColumn() As DataColumn
             Get
-                Return MyBase.dcD10Prod
+                Return Me.dcD10Prod
             End Get
         End Property
 
         Public ReadOnly Property D10FornColumn() As DataColumn
             Get
-                Return MyBase.dcD10Forn
+                Return Me.dcD10Forn
             End Get
         End Property
 
         Public ReadOnly Property D10CommPianteColumn() As DataColumn
             Get
-                Return MyBase.dcD10CommPiante
+                Return Me.dcD10CommPiante
             End Get
         End Property
 
         Public ReadOnly Property D10EnergiaRinnovColumn() As DataColumn
             Get
-                Return MyBase.dcD10EnergiaRinnov
+                Return Me.dcD10EnergiaRinnov
             End Get
         End Property
 
         Public ReadOnly Property D10EnoOleoColumn() As DataColumn
             Get
-                Return MyBase.dcD10EnoOleo
+                Return Me.dcD10EnoOleo
             End Get
         End Property
 
         Public ReadOnly Property D10Column() As DataColumn
             Get
-                Return MyBase.dcD10
+                Return Me.dcD10
             End Get
         End Property
 
         Public ReadOnly Property D11Column() As DataColumn
             Get
-                Return MyBase.dcD11
+                Return Me.dcD11
             End Get
         End Property
 
         Public ReadOnly Property D12Column() As DataColumn
             Get
-                Return MyBase.dcD12
+                Return Me.dcD12
             End Get
         End Property
 
         Public ReadOnly Property D14Column() As DataColumn
             Get
-                Return MyBase.dcD14
+                Return Me.dcD14
             End Get
         End Property
 
         Public ReadOnly Property PerdAnnoColumn() As DataColumn
             Get
-                Return MyBase.dcPerdAnno
+                Return Me.dcPerdAnno
             End Get
         End Property
 
         Public ReadOnly Property PerdPienaColumn() As DataColumn
             Get
-                Return MyBase.dcPerdPiena
+                Return Me.dcPerdPiena
             End Get
         End Property
 
         Public ReadOnly Property PerdDiCuiColumn() As DataColumn
             Get
-                Return MyBase.dcPerdDiCui
+                Return Me.dcPerdDiCui
             End Get
         End Property
 
         Public ReadOnly Property D15Column() As DataColumn
             Get
-                Return MyBase.dcD15
+                Return Me.dcD15
             End Get
         End Property
 
         Public ReadOnly Property D16ReddColumn() As DataColumn
             Get
-                Return MyBase.dcD16Redd
+                Return Me.dcD16Redd
             End Get
         End Property
 
         Public ReadOnly Property D16_TrustColumn() As DataColumn
             Get
-                Return MyBase.dcD16_Trust
+                Return Me.dcD16_Trust
             End Get
         End Property
 
         Public ReadOnly Property RitAccColumn() As DataColumn
             Get
-                Return MyBase.dcRitAcc
+                Return Me.dcRitAcc
             End Get
         End Property
 
         Public ReadOnly Property RitAccRN_TrustColumn() As DataColumn
             Get
-                Return MyBase.dcRitAccRN_Trust
+                Return Me.dcRitAccRN_Trust
             End Get
         End Property
 
         Public ReadOnly Property Redd_RidColumn() As DataColumn
             Get
-                Return MyBase.dcRedd_Rid
+                Return Me.dcRedd_Rid
             End Get
         End Property
 
         Public ReadOnly Property PerdAnno_RidColumn() As DataColumn
             Get
-                Return MyBase.dcPerdAnno_Rid
+                Return Me.dcPerdAnno_Rid
             End Get
         End Property
 
         Public ReadOnly Property PerPiena_IresColumn() As DataColumn
             Get
-                Return MyBase.dcPerPiena_Ires
+                Return Me.dcPerPiena_Ires
             End Get
         End Property
 
         Public ReadOnly Property DiCui_IresColumn() As DataColumn
             Get
-                Return MyBase.dcDiCui_Ires
+                Return Me.dcDiCui_Ires
             End Get
         End Property
 
         Public ReadOnly Property PerdImp_RidColumn() As DataColumn
             Get
-                Return MyBase.dcPerdImp_Rid
+                Return Me.dcPerdImp_Rid
             End Get
         End Property
 
         Public ReadOnly Property ReddTrust_IresColumn() As DataColumn
             Get
-                Return MyBase.dcReddTrust_Ires
+                Return Me.dcReddTrust_Ires
             End Get
         End Property
 
         Public ReadOnly Property RedRid_IresColumn() As DataColumn
             Get
-                Return MyBase.dcRedRid_Ires
+                Return Me.dcRedRid_Ires
             End Get
         End Property
 
         'Frontespizio Altri conduttori agricoltura
         Public ReadOnly Property AgevTerrTipo_1Column() As DataColumn
             Get
-                Return MyBase.dcAgevTerrTipo_1
+                Return Me.dcAgevTerrTipo_1
             End Get
         End Property
 
 
         Public ReadOnly Property AgevTerrStato_1Column() As DataColumn
             Get
-                Return MyBase.dcAgevTerrStato_1
+                Return Me.dcAgevTerrStato_1
             End Get
         End Property
 
         Public ReadOnly Property AgevTerrAnnDecor_1Column() As DataColumn
             Get
-                Return MyBase.dcAgevTerrAnnDecor_1
+                Return Me.dcAgevTerrAnnDecor_1
             End Get
         End Property
 
         Public ReadOnly Property AgevTerrAnnRich_1Column() As DataColumn
             Get
-                Return MyBase.dcAgevTerrAnnRich_1
+                Return Me.dcAgevTerrAnnRich_1
             End Get
         End Property
 
         Public ReadOnly Property AgevTerrPr_1Column() As DataColumn
             Get
-                Return MyBase.dcAgevTerrPr_1
+                Return Me.dcAgevTerrPr_1
             End Get
         End Property
 
@@ -957,86 +957,86 @@ Partial Public Class ds760_110
         ''' </summary>
         Public ReadOnly Property AvegTerrReddito_1Column() As DataColumn
             Get
-                Return MyBase.dcAvegTerrReddito_1
+                Return Me.dcAvegTerrReddito_1
             End Get
         End Property
 
         Public ReadOnly Property AgevTerrTipo_2Column() As DataColumn
             Get
-                Return MyBase.dcAgevTerrTipo_2
+                Return Me.dcAgevTerrTipo_2
             End Get
         End Property
 
         Public ReadOnly Property AgevTerrStato_2Column() As DataColumn
             Get
-                Return MyBase.dcAgevTerrStato_2
+                Return Me.dcAgevTerrStato_2
             End Get
         End Property
 
         Public ReadOnly Property AgevTerrAnnDecor_2Column() As DataColumn
             Get
-                Return MyBase.dcAgevTerrAnnDecor_2
+                Return Me.dcAgevTerrAnnDecor_2
             End Get
         End Property
 
         Public ReadOnly Property AgevTerrAnnRich_2Column() As DataColumn
             Get
-                Return MyBase.dcAgevTerrAnnRich_2
+                Return Me.dcAgevTerrAnnRich_2
             End Get
         End Property
 
         Public ReadOnly Property AgevTerrPr_2Column() As DataColumn
             Get
-                Return MyBase.dcAgevTerrPr_2
+                Return Me.dcAgevTerrPr_2
             End Get
         End Property
 
         Public ReadOnly Property AvegTerrReddito_2Column() As DataColumn
             Get
-                Return MyBase.dcAvegTerrReddito_2
+                Return Me.dcAvegTerrReddito_2
             End Get
         End Property
 
         Public ReadOnly Property AgevTerrTipo_3Column() As DataColumn
             Get
-                Return MyBase.dcAgevTerrTipo_3
+                Return Me.dcAgevTerrTipo_3
             End Get
         End Property
 
         Public ReadOnly Property AgevTerrStato_3Column() As DataColumn
             Get
-                Return MyBase.dcAgevTerrStato_3
+                Return Me.dcAgevTerrStato_3
             End Get
         End Property
 
         Public ReadOnly Property AgevTerrAnnDecor_3Column() As DataColumn
             Get
-                Return MyBase.dcAgevTerrAnnDecor_3
+                Return Me.dcAgevTerrAnnDecor_3
             End Get
         End Property
 
         Public ReadOnly Property AgevTerrAnnRich_3Column() As DataColumn
             Get
-                Return MyBase.dcAgevTerrAnnRich_3
+                Return Me.dcAgevTerrAnnRich_3
             End Get
         End Property
 
         Public ReadOnly Property AgevTerrPr_3Column() As DataColumn
             Get
-                Return MyBase.dcAgevTerrPr_3
+                Return Me.dcAgevTerrPr_3
             End Get
         End Property
 
         Public ReadOnly Property AvegTerrReddito_3Column() As DataColumn
             Get
-                Return MyBase.dcAvegTerrReddito_3
+                Return Me.dcAvegTerrReddito_3
             End Get
         End Property
 
 
         Public ReadOnly Property AgevTerrTotRedditoColumn() As DataColumn
             Get
-                Return MyBase.dcAgevTerrTotReddito
+                Return Me.dcAgevTerrTotReddito
             End Get
         End Property
 
@@ -1044,43 +1044,43 @@ Partial Public Class ds760_110
         '@@@ Visualizzazione dati ENC
         Public ReadOnly Property RicProv_S24Column() As DataColumn
             Get
-                Return MyBase.dcRicProv_S24
+                Return Me.dcRicProv_S24
             End Get
         End Property
 
         Public ReadOnly Property RicProvAttIst_S25Column() As DataColumn
             Get
-                Return MyBase.dcRicProvAttIst_S25
+                Return Me.dcRicProvAttIst_S25
             End Get
         End Property
 
         Public ReadOnly Property SpeseCompNeg_S26Column() As DataColumn
             Get
-                Return MyBase.dcSpeseCompNeg_S26
+                Return Me.dcSpeseCompNeg_S26
             End Get
         End Property
 
         Public ReadOnly Property RisAnteTrasf_S44Column() As DataColumn
             Get
-                Return MyBase.dcRisAnteTrasf_S44
+                Return Me.dcRisAnteTrasf_S44
             End Get
         End Property
 
         Public ReadOnly Property RisDivCopPerd_S45Column() As DataColumn
             Get
-                Return MyBase.dcRisDivCopPerd_S45
+                Return Me.dcRisDivCopPerd_S45
             End Get
         End Property
 
         Public ReadOnly Property RisSenzaOrigine_S46Column() As DataColumn
             Get
-                Return MyBase.dcRisSenzaOrigine_S46
+                Return Me.dcRisSenzaOrigine_S46
             End Get
         End Property
 
         Public ReadOnly Property RisConOrigine_S47Column() As DataColumn
             Get
-                Return MyBase.dcRisConOrigine_S47
+                Return Me.dcRisConOrigine_S47
             End Get
         End Property
 
@@ -1090,7 +1090,7 @@ Partial Public Class ds760_110
             Get
                 ' This is the third and last part of the key that FindByKey passes, after
                 ' ChiavePadre and ChiaveCustom.
-                Return MyBase.dcSys_NumArc
+                Return Me.dcSys_NumArc
             End Get
         End Property
 
@@ -1098,13 +1098,13 @@ Partial Public Class ds760_110
         '@@@ Gestione standard FrontEnd - BackEnd
         Public ReadOnly Property Sys_IdentityColumn() As DataColumn
             Get
-                Return MyBase.dcSys_Identity
+                Return Me.dcSys_Identity
             End Get
         End Property
         '@@@ Gestione standard FrontEnd - BackEnd
         Public ReadOnly Property Sys_NumDicColumn() As DataColumn
             Get
-                Return MyBase.dcSys_NumDic
+                Return Me.dcSys_NumDic
             End Get
         End Property
 

@@ -43,7 +43,7 @@ Partial Public Class ds760_122
 
 #Region "Colonne"
 
-    Public ReadOnly Property TN2DaRF60_Ires(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property TN2DaRF60_Ires(ByVal bolNegative As Boolean) As Long
       Get
         Return GetFieldlong(Me(dt760_122.TN2DaRF60_IresColumn), dt760_122.TN2DaRF60_IresColumn.ColumnName, bolNegative)
       End Get

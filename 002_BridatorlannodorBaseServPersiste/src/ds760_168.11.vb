@@ -291,11 +291,7 @@ Partial Public Class ds760_168
             End Get
         End Property
 
-        ''' <summary>
-        ''' This amount is exposed only through the parameterless read/write property, so bridator reads
-        ''' always pass False to GetFieldlong.
-        ''' </summary>
-        Public Property GN22ZES_Ires() As Long
+        Public Overloads Property GN22ZES_Ires() As Long
             Get
                 Return GetFieldlong(Me(dt760_168.GN22ZES_IresColumn), dt760_168.GN22ZES_IresColumn.ColumnName, False)
             End Get

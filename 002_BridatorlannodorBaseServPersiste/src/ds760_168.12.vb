@@ -4,10 +4,6 @@ Partial Public Class ds760_168
 
 Partial Public Class _760_168Row
     Inherits DataRowBase
-    ''' <summary>
-    ''' GN22ZES_Ires can only be read here, through the bolNegative form. This class has no setter
-    ''' for it.
-    ''' </summary>
     Public Overloads ReadOnly Property GN22ZES_Ires(ByVal bolNegative As Boolean) As Long
         Get
             Return GetFieldlong(Me(dt760_168.GN22ZES_IresColumn), dt760_168.GN22ZES_IresColumn.ColumnName, bolNegative)
@@ -284,10 +280,6 @@ Partial Public Class _760_168Row
             Return GetFieldlong(Me(dt760_168.EccPrecDic_PColumn), dt760_168.EccPrecDic_PColumn.ColumnName, bolNegative)
         End Get
     End Property
-    ''' <summary>
-    ''' EccCompF24_P has only the parameterless form. No bolNegative overload exists for it here, so
-    ''' every read passes False.
-    ''' </summary>
     Public Overloads Property EccCompF24_P() As Long
         Get
             Return GetFieldlong(Me(dt760_168.EccCompF24_PColumn), dt760_168.EccCompF24_PColumn.ColumnName, False)

@@ -4,7 +4,7 @@ Partial Public Class ds760_168
     Partial Public Class _760_168Row
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
         
-        Public ReadOnly Property EccCompF24_P(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property EccCompF24_P(ByVal bolNegative As Boolean) As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt760_168.EccCompF24_PColumn), Me.dt760_168.EccCompF24_PColumn.ColumnName, bolNegative)
             End Get

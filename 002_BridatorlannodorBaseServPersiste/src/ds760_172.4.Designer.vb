@@ -20,9 +20,11 @@ Partial Public Class ds760_172
         '''Tornare un dato Long associato all'istanza Row della tabella 760_172
         '''chiamata dal compo: GC6ReddMin
         ''' </summary>	
-        Public Overloads Function get_GC6ReddMin(ByVal bolNegative As Boolean) As Long 
-            Return Me.GetFieldlong(Me(Me.dt760_172.GC6ReddMinColumn), Me.dt760_172.GC6ReddMinColumn.ColumnName, bolNegative)
-        End Function
+        Public ReadOnly Property GC6ReddMin(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt760_172.GC6ReddMinColumn), Me.dt760_172.GC6ReddMinColumn.ColumnName, bolNegative)
+            End Get
+        End Property
        
         Public Property GC6Redd() As Long
             Get
@@ -37,9 +39,11 @@ Partial Public Class ds760_172
         '''Tornare un dato Long associato all'istanza Row della tabella 760_172
         '''chiamata dal compo: GC6Redd
         ''' </summary>	
-        Public Overloads Function get_GC6Redd(ByVal bolNegative As Boolean) As Long 
-            Return Me.GetFieldlong(Me(Me.dt760_172.GC6ReddColumn), Me.dt760_172.GC6ReddColumn.ColumnName, bolNegative)
-        End Function
+        Public ReadOnly Property GC6Redd(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt760_172.GC6ReddColumn), Me.dt760_172.GC6ReddColumn.ColumnName, bolNegative)
+            End Get
+        End Property
        
         Public Property GC6StartUp() As Long
             Get
@@ -54,9 +58,11 @@ Partial Public Class ds760_172
         '''Tornare un dato Long associato all'istanza Row della tabella 760_172
         '''chiamata dal compo: GC6StartUp
         ''' </summary>	
-        Public Overloads Function get_GC6StartUp(ByVal bolNegative As Boolean) As Long 
-            Return Me.GetFieldlong(Me(Me.dt760_172.GC6StartUpColumn), Me.dt760_172.GC6StartUpColumn.ColumnName, bolNegative)
-        End Function
+        Public ReadOnly Property GC6StartUp(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt760_172.GC6StartUpColumn), Me.dt760_172.GC6StartUpColumn.ColumnName, bolNegative)
+            End Get
+        End Property
        
         Public Property GC6ACE() As Long
             Get
@@ -71,9 +77,11 @@ Partial Public Class ds760_172
         '''Tornare un dato Long associato all'istanza Row della tabella 760_172
         '''chiamata dal compo: GC6ACE
         ''' </summary>	
-        Public Overloads Function get_GC6ACE(ByVal bolNegative As Boolean) As Long 
-            Return Me.GetFieldlong(Me(Me.dt760_172.GC6ACEColumn), Me.dt760_172.GC6ACEColumn.ColumnName, bolNegative)
-        End Function
+        Public ReadOnly Property GC6ACE(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt760_172.GC6ACEColumn), Me.dt760_172.GC6ACEColumn.ColumnName, bolNegative)
+            End Get
+        End Property
        
         Public Property GC6TerzoSettore() As Long
             Get
@@ -88,9 +96,11 @@ Partial Public Class ds760_172
         '''Tornare un dato Long associato all'istanza Row della tabella 760_172
         '''chiamata dal compo: GC6TerzoSettore
         ''' </summary>	
-        Public Overloads Function get_GC6TerzoSettore(ByVal bolNegative As Boolean) As Long 
-            Return Me.GetFieldlong(Me(Me.dt760_172.GC6TerzoSettoreColumn), Me.dt760_172.GC6TerzoSettoreColumn.ColumnName, bolNegative)
-        End Function
+        Public ReadOnly Property GC6TerzoSettore(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt760_172.GC6TerzoSettoreColumn), Me.dt760_172.GC6TerzoSettoreColumn.ColumnName, bolNegative)
+            End Get
+        End Property
        
         Public Property GC6() As Long
             Get
@@ -105,9 +115,11 @@ Partial Public Class ds760_172
         '''Tornare un dato Long associato all'istanza Row della tabella 760_172
         '''chiamata dal compo: GC6
         ''' </summary>	
-        Public Overloads Function get_GC6(ByVal bolNegative As Boolean) As Long 
-            Return Me.GetFieldlong(Me(Me.dt760_172.GC6Column), Me.dt760_172.GC6Column.ColumnName, bolNegative)
-        End Function
+        Public ReadOnly Property GC6(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt760_172.GC6Column), Me.dt760_172.GC6Column.ColumnName, bolNegative)
+            End Get
+        End Property
        
         Public Property RipGC6_Ires() As Short
             Get
@@ -135,9 +147,11 @@ Partial Public Class ds760_172
         '''Tornare un dato Long associato all'istanza Row della tabella 760_172
         '''chiamata dal compo: GC6_Ires
         ''' </summary>	
-        Public Overloads Function get_GC6_Ires(ByVal bolNegative As Boolean) As Long 
-            Return Me.GetFieldlong(Me(Me.dt760_172.GC6_IresColumn), Me.dt760_172.GC6_IresColumn.ColumnName, bolNegative)
-        End Function
+        Public ReadOnly Property GC6_Ires(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt760_172.GC6_IresColumn), Me.dt760_172.GC6_IresColumn.ColumnName, bolNegative)
+            End Get
+        End Property
        
         Public Property RipGC6ReddMin_Ires() As Short
             Get
@@ -165,9 +179,11 @@ Partial Public Class ds760_172
         '''Tornare un dato Long associato all'istanza Row della tabella 760_172
         '''chiamata dal compo: GC6ReddMin_Ires
         ''' </summary>	
-        Public Overloads Function get_GC6ReddMin_Ires(ByVal bolNegative As Boolean) As Long 
-            Return Me.GetFieldlong(Me(Me.dt760_172.GC6ReddMin_IresColumn), Me.dt760_172.GC6ReddMin_IresColumn.ColumnName, bolNegative)
-        End Function
+        Public ReadOnly Property GC6ReddMin_Ires(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt760_172.GC6ReddMin_IresColumn), Me.dt760_172.GC6ReddMin_IresColumn.ColumnName, bolNegative)
+            End Get
+        End Property
        
         Public Property GC7() As Long
             Get
@@ -182,9 +198,11 @@ Partial Public Class ds760_172
         '''Tornare un dato Long associato all'istanza Row della tabella 760_172
         '''chiamata dal compo: GC7
         ''' </summary>	
-        Public Overloads Function get_GC7(ByVal bolNegative As Boolean) As Long 
-            Return Me.GetFieldlong(Me(Me.dt760_172.GC7Column), Me.dt760_172.GC7Column.ColumnName, bolNegative)
-        End Function
+        Public ReadOnly Property GC7(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt760_172.GC7Column), Me.dt760_172.GC7Column.ColumnName, bolNegative)
+            End Get
+        End Property
        
         Public Property GC8() As Long
             Get
@@ -199,9 +217,11 @@ Partial Public Class ds760_172
         '''Tornare un dato Long associato all'istanza Row della tabella 760_172
         '''chiamata dal compo: GC8
         ''' </summary>	
-        Public Overloads Function get_GC8(ByVal bolNegative As Boolean) As Long 
-            Return Me.GetFieldlong(Me(Me.dt760_172.GC8Column), Me.dt760_172.GC8Column.ColumnName, bolNegative)
-        End Function
+        Public ReadOnly Property GC8(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt760_172.GC8Column), Me.dt760_172.GC8Column.ColumnName, bolNegative)
+            End Get
+        End Property
        
         Public Property GC10() As Long
             Get
@@ -216,9 +236,11 @@ Partial Public Class ds760_172
         '''Tornare un dato Long associato all'istanza Row della tabella 760_172
         '''chiamata dal compo: GC10
         ''' </summary>	
-        Public Overloads Function get_GC10(ByVal bolNegative As Boolean) As Long 
-            Return Me.GetFieldlong(Me(Me.dt760_172.GC10Column), Me.dt760_172.GC10Column.ColumnName, bolNegative)
-        End Function
+        Public ReadOnly Property GC10(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt760_172.GC10Column), Me.dt760_172.GC10Column.ColumnName, bolNegative)
+            End Get
+        End Property
        
         Public Property GC11() As Long
             Get
@@ -233,9 +255,11 @@ Partial Public Class ds760_172
         '''Tornare un dato Long associato all'istanza Row della tabella 760_172
         '''chiamata dal compo: GC11
         ''' </summary>	
-        Public Overloads Function get_GC11(ByVal bolNegative As Boolean) As Long 
-            Return Me.GetFieldlong(Me(Me.dt760_172.GC11Column), Me.dt760_172.GC11Column.ColumnName, bolNegative)
-        End Function
+        Public ReadOnly Property GC11(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt760_172.GC11Column), Me.dt760_172.GC11Column.ColumnName, bolNegative)
+            End Get
+        End Property
        
         Public Property GC11_RQSezI() As Long
             Get
@@ -250,9 +274,11 @@ Partial Public Class ds760_172
         '''Tornare un dato Long associato all'istanza Row della tabella 760_172
         '''chiamata dal compo: GC11_RQSezI
         ''' </summary>	
-        Public Overloads Function get_GC11_RQSezI(ByVal bolNegative As Boolean) As Long 
-            Return Me.GetFieldlong(Me(Me.dt760_172.GC11_RQSezIColumn), Me.dt760_172.GC11_RQSezIColumn.ColumnName, bolNegative)
-        End Function
+        Public ReadOnly Property GC11_RQSezI(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt760_172.GC11_RQSezIColumn), Me.dt760_172.GC11_RQSezIColumn.ColumnName, bolNegative)
+            End Get
+        End Property
        
         Public Property GC11_CreIres() As Long
             Get
@@ -267,9 +293,11 @@ Partial Public Class ds760_172
         '''Tornare un dato Long associato all'istanza Row della tabella 760_172
         '''chiamata dal compo: GC11_CreIres
         ''' </summary>	
-        Public Overloads Function get_GC11_CreIres(ByVal bolNegative As Boolean) As Long 
-            Return Me.GetFieldlong(Me(Me.dt760_172.GC11_CreIresColumn), Me.dt760_172.GC11_CreIresColumn.ColumnName, bolNegative)
-        End Function
+        Public ReadOnly Property GC11_CreIres(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt760_172.GC11_CreIresColumn), Me.dt760_172.GC11_CreIresColumn.ColumnName, bolNegative)
+            End Get
+        End Property
        
         Public Property GC11_EccIres() As Long
             Get
@@ -284,9 +312,11 @@ Partial Public Class ds760_172
         '''Tornare un dato Long associato all'istanza Row della tabella 760_172
         '''chiamata dal compo: GC11_EccIres
         ''' </summary>	
-        Public Overloads Function get_GC11_EccIres(ByVal bolNegative As Boolean) As Long 
-            Return Me.GetFieldlong(Me(Me.dt760_172.GC11_EccIresColumn), Me.dt760_172.GC11_EccIresColumn.ColumnName, bolNegative)
-        End Function
+        Public ReadOnly Property GC11_EccIres(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt760_172.GC11_EccIresColumn), Me.dt760_172.GC11_EccIresColumn.ColumnName, bolNegative)
+            End Get
+        End Property
        
         Public Property TotEcc_III() As Long
             Get
@@ -301,9 +331,11 @@ Partial Public Class ds760_172
         '''Tornare un dato Long associato all'istanza Row della tabella 760_172
         '''chiamata dal compo: TotEcc_III
         ''' </summary>	
-        Public Overloads Function get_TotEcc_III(ByVal bolNegative As Boolean) As Long 
-            Return Me.GetFieldlong(Me(Me.dt760_172.TotEcc_IIIColumn), Me.dt760_172.TotEcc_IIIColumn.ColumnName, bolNegative)
-        End Function
+        Public ReadOnly Property TotEcc_III(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt760_172.TotEcc_IIIColumn), Me.dt760_172.TotEcc_IIIColumn.ColumnName, bolNegative)
+            End Get
+        End Property
        
         Public Property NumMod_III() As Short
             Get

@@ -330,11 +330,7 @@ Partial Public Class ds760_178
             End Get
         End Property
 
-        ''' <summary>
-        ''' Unlike every other amount here, S57 has no overload taking a negative flag, so callers
-        ''' can read it only with the flag False.
-        ''' </summary>
-        Public Property S57() As Int64
+        Public Overloads Property S57() As Int64
             Get
                 Return GetFieldlong(Me(dt760_178.S57Column), dt760_178.S57Column.ColumnName, False)
             End Get

@@ -9,11 +9,6 @@ Partial Public Class ds760_178
     Partial Public Class _760_178Row
         Inherits DataRowBase
 
-        ''' <summary>
-        ''' S57 has only this read-only form with an explicit flag. Unlike the S58 and S59 amounts,
-        ''' it has no parameterless getter and no setter here, so every caller chooses the negative
-        ''' handling.
-        ''' </summary>
         Public Overloads ReadOnly Property S57(ByVal bolNegative As Boolean) As Long
             Get
                 Return MyBase.GetFieldlong(Me(dt760_178.S57Column), dt760_178.S57Column.ColumnName, bolNegative)

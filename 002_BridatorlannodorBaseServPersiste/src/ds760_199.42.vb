@@ -360,11 +360,7 @@ Partial Public Class ds760_199
             End Property
 
 
-            ''' <summary>
-            ''' Unlike S531Beni and S530Personale, S531Personale has only the property that reads
-            ''' with False. There is no bolNegative overload for this column.
-            ''' </summary>
-            Public Property S531Personale() As Long
+            Public Overloads Property S531Personale() As Long
                 Get
                     Return Me.GetFieldlong(Me(Me.dt760_199.S531PersonaleColumn), Me.dt760_199.S531PersonaleColumn.ColumnName, False)
                 End Get

@@ -11,10 +11,6 @@ Partial Public Class ds760_199
 #Region "Private members"
 #End Region
 
-        ''' <summary>
-        ''' Only the read-only flag form is declared for S531Personale here, so this overload cannot
-        ''' store a value.
-        ''' </summary>
         Public Overloads ReadOnly Property S531Personale(ByVal bolNegative As Boolean) As Long
             Get
                 ' The row indexer takes the DataColumn object itself, so no lookup by name happens

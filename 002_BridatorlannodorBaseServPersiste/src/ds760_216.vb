@@ -1100,7 +1100,7 @@ Public Class ds760_216
         ''' sign flag, and the overload below passes the caller's flag through to the same base
         ''' helper.
         ''' </summary>
-        Public Property AccIrp() As Decimal
+        Public Overloads Property AccIrp() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.AccIrpColumn), dt760_216.AccIrpColumn.ColumnName, False)
@@ -1121,7 +1121,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property IAccIrp() As Decimal
+        Public Overloads Property IAccIrp() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.IAccIrpColumn), dt760_216.IAccIrpColumn.ColumnName, False)
@@ -1140,7 +1140,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property IIAccIrp() As Decimal
+        Public Overloads Property IIAccIrp() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.IIAccIrpColumn), dt760_216.IIAccIrpColumn.ColumnName, False)
@@ -1159,7 +1159,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property E_IrpLF24() As Decimal
+        Public Overloads Property E_IrpLF24() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.E_IrpLF24Column), dt760_216.E_IrpLF24Column.ColumnName, False)
@@ -1178,7 +1178,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property E_MinAccIrp() As Decimal
+        Public Overloads Property E_MinAccIrp() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.E_MinAccIrpColumn), dt760_216.E_MinAccIrpColumn.ColumnName, False)
@@ -1197,7 +1197,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property E_MinAccIrpI() As Decimal
+        Public Overloads Property E_MinAccIrpI() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.E_MinAccIrpIColumn), dt760_216.E_MinAccIrpIColumn.ColumnName, False)
@@ -1216,7 +1216,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property E_MinAccIrpII() As Decimal
+        Public Overloads Property E_MinAccIrpII() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.E_MinAccIrpIIColumn), dt760_216.E_MinAccIrpIIColumn.ColumnName, False)
@@ -1235,7 +1235,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property E_LimAcc() As Decimal
+        Public Overloads Property E_LimAcc() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.E_LimAccColumn), dt760_216.E_LimAccColumn.ColumnName, False)
@@ -1283,7 +1283,7 @@ Public Class ds760_216
 
         End Property
 
-        Public Property RivAgr() As Decimal
+        Public Overloads Property RivAgr() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.RivAgrColumn), dt760_216.RivAgrColumn.ColumnName, False)
@@ -1302,7 +1302,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property RivDom() As Decimal
+        Public Overloads Property RivDom() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.RivDomColumn), dt760_216.RivDomColumn.ColumnName, False)
@@ -1321,7 +1321,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property RivCat() As Decimal
+        Public Overloads Property RivCat() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.RivCatColumn), dt760_216.RivCatColumn.ColumnName, False)
@@ -1340,7 +1340,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property AccQ() As Decimal
+        Public Overloads Property AccQ() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.AccQColumn), dt760_216.AccQColumn.ColumnName, False)
@@ -1359,7 +1359,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property IAccQ() As Decimal
+        Public Overloads Property IAccQ() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.IAccQColumn), dt760_216.IAccQColumn.ColumnName, False)
@@ -1378,7 +1378,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property IIAccQ() As Decimal
+        Public Overloads Property IIAccQ() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.IIAccQColumn), dt760_216.IIAccQColumn.ColumnName, False)
@@ -1397,7 +1397,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property E_MinAccQ() As Decimal
+        Public Overloads Property E_MinAccQ() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.E_MinAccQColumn), dt760_216.E_MinAccQColumn.ColumnName, False)
@@ -1416,7 +1416,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property E_MinAccQI() As Decimal
+        Public Overloads Property E_MinAccQI() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.E_MinAccQIColumn), dt760_216.E_MinAccQIColumn.ColumnName, False)
@@ -1435,7 +1435,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property E_MinAccQII() As Decimal
+        Public Overloads Property E_MinAccQII() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.E_MinAccQIIColumn), dt760_216.E_MinAccQIIColumn.ColumnName, False)
@@ -1454,7 +1454,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property E_LimRimbQ() As Decimal
+        Public Overloads Property E_LimRimbQ() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.E_LimRimbQColumn), dt760_216.E_LimRimbQColumn.ColumnName, False)
@@ -1473,7 +1473,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property E_LimAltImp() As Decimal
+        Public Overloads Property E_LimAltImp() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.E_LimAltImpColumn), dt760_216.E_LimAltImpColumn.ColumnName, False)
@@ -1496,7 +1496,7 @@ Public Class ds760_216
         ''' Tonnage bounds are Long, matching their Int64 columns, and use the long helper with
         ''' the same sign-flag pattern as the decimal properties.
         ''' </summary>
-        Public Property R1_TonnDa() As Long
+        Public Overloads Property R1_TonnDa() As Long
 
             Get
                 Return Me.GetFieldlong(Me(Me.dt760_216.R1_TonnDaColumn), dt760_216.R1_TonnDaColumn.ColumnName, False)
@@ -1515,7 +1515,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R1_TonnA() As Long
+        Public Overloads Property R1_TonnA() As Long
 
             Get
                 Return Me.GetFieldlong(Me(Me.dt760_216.R1_TonnAColumn), dt760_216.R1_TonnAColumn.ColumnName, False)
@@ -1534,7 +1534,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R1_TonnCoeff() As Decimal
+        Public Overloads Property R1_TonnCoeff() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.R1_TonnCoeffColumn), dt760_216.R1_TonnCoeffColumn.ColumnName, False)
@@ -1553,7 +1553,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R2_TonnDa() As Long
+        Public Overloads Property R2_TonnDa() As Long
 
             Get
                 Return Me.GetFieldlong(Me(Me.dt760_216.R2_TonnDaColumn), dt760_216.R2_TonnDaColumn.ColumnName, False)
@@ -1572,7 +1572,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R2_TonnA() As Long
+        Public Overloads Property R2_TonnA() As Long
 
             Get
                 Return Me.GetFieldlong(Me(Me.dt760_216.R2_TonnAColumn), dt760_216.R2_TonnAColumn.ColumnName, False)
@@ -1591,7 +1591,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R2_TonnCoeff() As Decimal
+        Public Overloads Property R2_TonnCoeff() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.R2_TonnCoeffColumn), dt760_216.R2_TonnCoeffColumn.ColumnName, False)
@@ -1610,7 +1610,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R3_TonnDa() As Long
+        Public Overloads Property R3_TonnDa() As Long
 
             Get
                 Return Me.GetFieldlong(Me(Me.dt760_216.R3_TonnDaColumn), dt760_216.R3_TonnDaColumn.ColumnName, False)
@@ -1629,7 +1629,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R3_TonnA() As Long
+        Public Overloads Property R3_TonnA() As Long
 
             Get
                 Return Me.GetFieldlong(Me(Me.dt760_216.R3_TonnAColumn), dt760_216.R3_TonnAColumn.ColumnName, False)
@@ -1648,7 +1648,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R3_TonnCoeff() As Decimal
+        Public Overloads Property R3_TonnCoeff() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.R3_TonnCoeffColumn), dt760_216.R3_TonnCoeffColumn.ColumnName, False)
@@ -1667,7 +1667,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R4_TonnDa() As Long
+        Public Overloads Property R4_TonnDa() As Long
 
             Get
                 Return Me.GetFieldlong(Me(Me.dt760_216.R4_TonnDaColumn), dt760_216.R4_TonnDaColumn.ColumnName, False)
@@ -1686,7 +1686,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R4_TonnA() As Long
+        Public Overloads Property R4_TonnA() As Long
 
             Get
                 Return Me.GetFieldlong(Me(Me.dt760_216.R4_TonnAColumn), dt760_216.R4_TonnAColumn.ColumnName, False)
@@ -1705,7 +1705,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R4_TonnCoeff() As Decimal
+        Public Overloads Property R4_TonnCoeff() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.R4_TonnCoeffColumn), dt760_216.R4_TonnCoeffColumn.ColumnName, False)
@@ -1727,7 +1727,7 @@ Public Class ds760_216
         ''' <summary>
         ''' Filler columns have the same accessor pair as the named decimal columns.
         ''' </summary>
-        Public Property Filler11() As Decimal
+        Public Overloads Property Filler11() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.Filler11Column), dt760_216.Filler11Column.ColumnName, False)
@@ -1746,7 +1746,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property E_LimIrap() As Decimal
+        Public Overloads Property E_LimIrap() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.E_LimIrapColumn), dt760_216.E_LimIrapColumn.ColumnName, False)
@@ -1765,7 +1765,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property RQ1_Da() As Decimal
+        Public Overloads Property RQ1_Da() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.RQ1_DaColumn), dt760_216.RQ1_DaColumn.ColumnName, False)
@@ -1784,7 +1784,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property RQ1_A() As Decimal
+        Public Overloads Property RQ1_A() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.RQ1_AColumn), dt760_216.RQ1_AColumn.ColumnName, False)
@@ -1803,7 +1803,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property RQ1_Coeff() As Decimal
+        Public Overloads Property RQ1_Coeff() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.RQ1_CoeffColumn), dt760_216.RQ1_CoeffColumn.ColumnName, False)
@@ -1822,7 +1822,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property RQ2_Da() As Decimal
+        Public Overloads Property RQ2_Da() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.RQ2_DaColumn), dt760_216.RQ2_DaColumn.ColumnName, False)
@@ -1841,7 +1841,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property RQ2_A() As Decimal
+        Public Overloads Property RQ2_A() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.RQ2_AColumn), dt760_216.RQ2_AColumn.ColumnName, False)
@@ -1860,7 +1860,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property RQ2_Coeff() As Decimal
+        Public Overloads Property RQ2_Coeff() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.RQ2_CoeffColumn), dt760_216.RQ2_CoeffColumn.ColumnName, False)
@@ -1879,7 +1879,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property RQ3_Da() As Decimal
+        Public Overloads Property RQ3_Da() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.RQ3_DaColumn), dt760_216.RQ3_DaColumn.ColumnName, False)
@@ -1898,7 +1898,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property RQ3_A() As Decimal
+        Public Overloads Property RQ3_A() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.RQ3_AColumn), dt760_216.RQ3_AColumn.ColumnName, False)
@@ -1917,7 +1917,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property RQ3_Coeff() As Decimal
+        Public Overloads Property RQ3_Coeff() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.RQ3_CoeffColumn), dt760_216.RQ3_CoeffColumn.ColumnName, False)
@@ -1936,7 +1936,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property Filler01() As Decimal
+        Public Overloads Property Filler01() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.Filler01Column), dt760_216.Filler01Column.ColumnName, False)
@@ -1955,7 +1955,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property Filler02() As Decimal
+        Public Overloads Property Filler02() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.Filler02Column), dt760_216.Filler02Column.ColumnName, False)
@@ -1974,7 +1974,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property Filler03() As Decimal
+        Public Overloads Property Filler03() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.Filler03Column), dt760_216.Filler03Column.ColumnName, False)
@@ -1993,7 +1993,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property Filler04() As Decimal
+        Public Overloads Property Filler04() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.Filler04Column), dt760_216.Filler04Column.ColumnName, False)
@@ -2012,7 +2012,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property Filler05() As Decimal
+        Public Overloads Property Filler05() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.Filler05Column), dt760_216.Filler05Column.ColumnName, False)
@@ -2031,7 +2031,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property Filler06() As Decimal
+        Public Overloads Property Filler06() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.Filler06Column), dt760_216.Filler06Column.ColumnName, False)
@@ -2050,7 +2050,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property Filler07() As Decimal
+        Public Overloads Property Filler07() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.Filler07Column), dt760_216.Filler07Column.ColumnName, False)
@@ -2069,7 +2069,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property Filler08() As Decimal
+        Public Overloads Property Filler08() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.Filler08Column), dt760_216.Filler08Column.ColumnName, False)
@@ -2088,7 +2088,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property Filler09() As Decimal
+        Public Overloads Property Filler09() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.Filler09Column), dt760_216.Filler09Column.ColumnName, False)
@@ -2107,7 +2107,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property E_LimRimbAltreImp() As Decimal
+        Public Overloads Property E_LimRimbAltreImp() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.E_LimRimbAltreImpColumn), dt760_216.E_LimRimbAltreImpColumn.ColumnName, False)
@@ -2126,7 +2126,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property RivDomAgrNOColt() As Decimal
+        Public Overloads Property RivDomAgrNOColt() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.RivDomAgrNOColtColumn), dt760_216.RivDomAgrNOColtColumn.ColumnName, False)
@@ -2145,7 +2145,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property Filler10() As Decimal
+        Public Overloads Property Filler10() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.Filler10Column), dt760_216.Filler10Column.ColumnName, False)
@@ -2164,7 +2164,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R1_RicDa() As Decimal
+        Public Overloads Property R1_RicDa() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.R1_RicDaColumn), dt760_216.R1_RicDaColumn.ColumnName, False)
@@ -2183,7 +2183,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R1_RicA() As Decimal
+        Public Overloads Property R1_RicA() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.R1_RicAColumn), dt760_216.R1_RicAColumn.ColumnName, False)
@@ -2202,7 +2202,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R1_RicDed() As Decimal
+        Public Overloads Property R1_RicDed() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.R1_RicDedColumn), dt760_216.R1_RicDedColumn.ColumnName, False)
@@ -2221,7 +2221,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R2_RicDa() As Decimal
+        Public Overloads Property R2_RicDa() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.R2_RicDaColumn), dt760_216.R2_RicDaColumn.ColumnName, False)
@@ -2240,7 +2240,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R2_RicA() As Decimal
+        Public Overloads Property R2_RicA() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.R2_RicAColumn), dt760_216.R2_RicAColumn.ColumnName, False)
@@ -2259,7 +2259,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R2_RicDed() As Decimal
+        Public Overloads Property R2_RicDed() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.R2_RicDedColumn), dt760_216.R2_RicDedColumn.ColumnName, False)
@@ -2278,7 +2278,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R3_RicDa() As Decimal
+        Public Overloads Property R3_RicDa() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.R3_RicDaColumn), dt760_216.R3_RicDaColumn.ColumnName, False)
@@ -2297,7 +2297,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R3_RicA() As Decimal
+        Public Overloads Property R3_RicA() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.R3_RicAColumn), dt760_216.R3_RicAColumn.ColumnName, False)
@@ -2316,7 +2316,7 @@ Public Class ds760_216
             End Get
 
         End Property
-        Public Property R3_RicDed() As Decimal
+        Public Overloads Property R3_RicDed() As Decimal
 
             Get
                 Return Me.GetFieldDec(Me(Me.dt760_216.R3_RicDedColumn), dt760_216.R3_RicDedColumn.ColumnName, False)

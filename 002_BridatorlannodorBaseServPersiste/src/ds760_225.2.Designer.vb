@@ -7,7 +7,6 @@ Partial Public Class ds760_225
     Partial Public Class [_760_225Row]
         Inherits Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase
         
-        Private dt760_225 As [_760_225DataTable]
         
         Public Property NX62c2() As Long
             Get

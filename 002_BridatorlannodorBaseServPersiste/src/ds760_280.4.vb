@@ -7,18 +7,6 @@ Partial Public Class ds760_280
     Partial Public Class _760_280Row
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 
-        ''' <summary>
-        ''' This is the only accessor for this column in this row. There is no parameterless get/set
-        ''' pair, so the value can be read here but not written through this class.
-        ''' </summary>
-        Public ReadOnly Property AbRivisteGiornali(ByVal bolNegative As Boolean) As Long
-            Get
-                ' The cell value and the column name both come from the same column object. When
-                ' copying this pattern for a new amount, change both together. A name from another
-                ' column would pair this value with the wrong name.
-                Return Me.GetFieldlong(Me(Me.dt760_280.AbRivisteGiornaliColumn), Me.dt760_280.AbRivisteGiornaliColumn.ColumnName, bolNegative)
-            End Get
-        End Property
 
         ''' <summary>
         ''' Each amount follows the same pattern. A read-write property with no arguments is paired

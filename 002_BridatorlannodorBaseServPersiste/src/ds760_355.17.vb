@@ -347,11 +347,7 @@ Partial Public Class ds760_355
             End Set
         End Property
 
-        ''' <summary>
-        ''' Only the parameterless read exists for this column, so every read passes False as the
-        ''' sign flag.
-        ''' </summary>
-        Public Property F55_VarDimVal47() As Long
+        Public Overloads Property F55_VarDimVal47() As Long
             Get
                 Return GetFieldlong(Me(Me.dt760_355.F55_VarDimVal47Column), dt760_355.F55_VarDimVal47Column.ColumnName, False)
             End Get

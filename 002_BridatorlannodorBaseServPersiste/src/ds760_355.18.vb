@@ -14,10 +14,6 @@ Partial Public Class ds760_355
 #Region " Column: F55_VarDimVal47 "
 
 
-    ''' <summary>
-    ''' In this region, column 47 has only this flagged read. No code property and no writable
-    ''' value property for 47 are declared here, so these accessors cannot write it.
-    ''' </summary>
     Public Overloads ReadOnly Property F55_VarDimVal47(ByVal bolNegative As Boolean) As Long
 
       Get

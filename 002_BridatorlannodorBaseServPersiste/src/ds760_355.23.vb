@@ -327,11 +327,7 @@ Partial Public Class ds760_355
             End Get
         End Property
 
-        ''' <summary>
-        ''' Unlike every other column here, this one has no overload taking bolNegative, so it can
-        ''' only be read with the flag fixed at False.
-        ''' </summary>
-        Public Property F121_NoTrasAtt() As Long
+        Public Overloads Property F121_NoTrasAtt() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt760_355.F121_NoTrasAttColumn), Me.dt760_355.F121_NoTrasAttColumn.ColumnName, False)
             End Get

@@ -6,11 +6,6 @@ Partial Public Class ds760_355
   Partial Public Class _760_355Row
     Inherits DataRowBase
 
-    ''' <summary>
-    ''' This column has only the read-only overload with the sign flag. Unlike the other amounts,
-    ''' it has no parameterless property and no setter in this class. The flag is passed straight
-    ''' to GetFieldlong.
-    ''' </summary>
     Public Overloads ReadOnly Property F121_NoTrasAtt(ByVal bolNegative As Boolean) As Long
       Get
         Return GetFieldlong(Me(dt760_355.F121_NoTrasAttColumn), dt760_355.F121_NoTrasAttColumn.ColumnName, bolNegative)

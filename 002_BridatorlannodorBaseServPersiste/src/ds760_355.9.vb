@@ -304,7 +304,7 @@ Partial Public Class ds760_355
             End Set
         End Property
 
-        Public Property F31_VarAumVal13() As Long
+        Public Overloads Property F31_VarAumVal13() As Long
             Get
                 Return Me.GetFieldlong(Me(dt760_355.F31_VarAumVal13Column), dt760_355.F31_VarAumVal13Column.ColumnName, False)
             End Get

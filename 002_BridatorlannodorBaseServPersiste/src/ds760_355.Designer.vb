@@ -137,7 +137,6 @@ Partial Public Class ds760_355
 
 #Region " Row "
 
-    <System.Diagnostics.DebuggerStepThrough()> _
     Partial Public Class _760_355Row
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 

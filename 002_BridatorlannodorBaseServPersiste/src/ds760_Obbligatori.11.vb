@@ -271,11 +271,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(Me(dt760_005.S470c3Column), dt760_005.S470c3Column.ColumnName, bolNegative)
             End Get
         End Property
-        ''' <summary>
-        ''' Unlike the numbered fields, the total has no bolNegative overload. Through this class it
-        ''' can only be read with the handling that False selects.
-        ''' </summary>
-        Public Property S493Totale() As Long
+        Public Overloads Property S493Totale() As Long
             Get
                 Return GetFieldlong(Me(dt760_005.S493TotaleColumn), dt760_005.S493TotaleColumn.ColumnName, False)
             End Get

@@ -13,10 +13,6 @@ Partial Public Class ds760_Obbligatori
 	Partial Public Class _760_005Row
 		Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 
-		''' <summary>
-		''' Read-only, and it has no parameterless form, so every caller must choose the
-		''' bolNegative flag; no setter exists on this row for S493Totale.
-		''' </summary>
 		Public Overloads ReadOnly Property S493Totale(bolNegative As Boolean) As Long
 			Get
 				Return Me.GetFieldlong(Me(Me.dt760_005.S493TotaleColumn), Me.dt760_005.S493TotaleColumn.ColumnName, bolNegative)

@@ -6,11 +6,6 @@ Partial Public Class ds760_Obbligatori
         
         Private dt760_029 As _760_029DataTable
         
-        Public ReadOnly Property N10DaRS184(bolNegative As Boolean) As Long
-            Get
-                Return Me.GetFieldlong(Me(Me.dt760_029.N10DaRS184Column), Me.dt760_029.N10DaRS184Column.ColumnName, bolNegative)
-            End Get
-        End Property
         
         Public Property N10DaRS172c34 As Long
             Get

@@ -305,11 +305,7 @@ Partial Public Class ds760_Obbligatori
             End Get
         End Property
 
-        ''' <summary>
-        ''' N5 has only the read/write form. Unlike the other amounts it has no bolNegative
-        ''' overload, so callers needing the flag must call GetFieldlong directly on N5Column.
-        ''' </summary>
-        Public Property N5() As Long
+        Public Overloads Property N5() As Long
             Get
                 Return Me.GetFieldlong(Me(dt760_029.N5Column), dt760_029.N5Column.ColumnName, False)
             End Get

@@ -274,11 +274,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(Me.Item(dt760_029.N19DaRVColumn), dt760_029.N19DaRVColumn.ColumnName, bolNegative)
             End Get
         End Property
-        ''' <summary>
-        ''' Reads of N19DiCui always pass False for the flag. No overload taking the flag exists
-        ''' for this field, so "row.N19DiCui(True)" does not compile.
-        ''' </summary>
-        Public Property N19DiCui() As Long
+        Public Overloads Property N19DiCui() As Long
             Get
                 Return GetFieldlong(Me.Item(dt760_029.N19DiCuiColumn), dt760_029.N19DiCuiColumn.ColumnName, False)
             End Get

@@ -10,10 +10,6 @@ Partial Public Class ds760_Obbligatori
     Partial Public Class _760_029Row
         Inherits DataRowBase
 
-        ''' <summary>
-        ''' This field can only be read with an explicit flag. It has no parameterless getter and no
-        ''' setter here, so callers must always choose how negative values are treated.
-        ''' </summary>
         Public Overloads ReadOnly Property N19DiCui(ByVal bolNegative As Boolean) As Long
             Get
                 ' The row indexer is given the DataColumn object rather than bridator name, which

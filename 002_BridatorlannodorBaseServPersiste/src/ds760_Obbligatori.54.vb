@@ -297,7 +297,7 @@ Partial Public Class ds760_Obbligatori
             End Get
         End Property
 
-        Public Property N14Fondazioni_Ires() As Long
+        Public Overloads Property N14Fondazioni_Ires() As Long
             Get
                 Return GetFieldlong(Me(Me.dt760_029.N14Fondazioni_IresColumn), Me.dt760_029.N14Fondazioni_IresColumn.ColumnName, False)
             End Get

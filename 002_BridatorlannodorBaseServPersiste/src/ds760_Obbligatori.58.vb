@@ -275,7 +275,7 @@ Partial Public Class ds760_Obbligatori
         ''' <summary>
         ''' Reads through this property always pass False as the negative-value flag.
         ''' </summary>
-        Public Property [A2022_Prov]() As Long
+        Public Overloads Property [A2022_Prov]() As Long
             Get
                 Return GetFieldLong(Me(dt760_029.A2022_ProvColumn), dt760_029.A2022_ProvColumn.ColumnName, False)
             End Get

@@ -240,7 +240,7 @@ Partial Public Class ds760_Obbligatori
                 Return Me.GetFieldlong(Me(Me.dt760_005.H_3Column), Me.dt760_005.H_3Column.ColumnName, bolNegative)
             End Get
         End Property
-        Public Property H_5() As Long
+        Public Overloads Property H_5() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt760_005.H_5Column), Me.dt760_005.H_5Column.ColumnName, False)
             End Get

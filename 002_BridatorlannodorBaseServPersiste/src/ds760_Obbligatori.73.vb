@@ -301,7 +301,7 @@ Partial Public Class ds760_Obbligatori
             End Get
         End Property
         
-        Public Property Q17AS_Rimb() As Long
+        Public Shadows Property Q17AS_Rimb() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt760_032.Q17AS_RimbColumn), dt760_032.Q17AS_RimbColumn.ColumnName, False)
             End Get

@@ -10,8 +10,6 @@ Partial Public Class ds760_Obbligatori
         ''' <summary>
         ''' Shadows hides every base member with the same name. Code that holds this row as a
         ''' DataRowBase therefore never reaches these accessors and needs the _760_032Row type.
-        ''' Q17AS_Rimb exists only in this read-only form, so every read of it must state the sign
-        ''' flag.
         ''' </summary>
         Public Shadows ReadOnly Property Q17AS_Rimb(ByVal bolNegative As Boolean) As Long
             Get
@@ -284,10 +282,6 @@ Partial Public Class ds760_Obbligatori
             End Get
         End Property
 
-        ''' <summary>
-        ''' Unlike the other amounts, Q19S_Ecc has no bolNegative overload, so every read of it
-        ''' passes False.
-        ''' </summary>
         Public Shadows Property Q19S_Ecc() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt760_032.Q19S_EccColumn), Me.dt760_032.Q19S_EccColumn.ColumnName, False)

@@ -14,11 +14,7 @@ Partial Public Class ds760_Obbligatori
         Inherits DataRowBase
 
 #Region " Property Campi Tabella 760_032 "
-        ''' <summary>
-        ''' This column is exposed here only through the flag form. Callers must always supply
-        ''' bolNegative, which goes to GetFieldlong unchanged.
-        ''' </summary>
-        Public ReadOnly Property Q19S_Ecc(ByVal bolNegative As Boolean) As Long
+        Public Shadows ReadOnly Property Q19S_Ecc(ByVal bolNegative As Boolean) As Long
             Get
                 ' The value and the name are both taken from the same column object. Keep them
                 ' paired when copying these lines, or the helper will receive one column's value
@@ -325,11 +321,7 @@ Partial Public Class ds760_Obbligatori
             End Get
         End Property
 
-        ''' <summary>
-        ''' Q100S_Comp has only the read/write form here, so reads through it always pass False for
-        ''' the flag.
-        ''' </summary>
-        Public Property Q100S_Comp() As Long
+        Public Overloads Property Q100S_Comp() As Long
             Get
                 Return GetFieldlong(Me(Me.dt760_032.Q100S_CompColumn), _
                        Me.dt760_032.Q100S_CompColumn.ColumnName, False)

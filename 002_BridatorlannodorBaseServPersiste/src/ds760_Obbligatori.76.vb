@@ -20,9 +20,8 @@ Partial Public Class ds760_Obbligatori
 
         Public Overloads ReadOnly Property Q100S_Comp(Optional ByVal bolNegative As Boolean = False) As Int64
             Get
-                ' Q100S_Comp has only this read-only form, so the column cannot be assigned
-                ' through this row class. Omitting bolNegative passes False, the same value the
-                ' parameterless getters of the other columns hard-code.
+                ' Omitting bolNegative passes False, the same value the parameterless getters
+                ' hard-code.
                 Return Me.GetFieldlong(MyBase.Item(Me.dt760_032.Q100S_CompColumn), dt760_032.Q100S_CompColumn.ColumnName, bolNegative)
             End Get
         End Property
@@ -518,8 +517,6 @@ Partial Public Class ds760_Obbligatori
 
         Public Overloads Property Q15S_Ecc() As Int64
             Get
-                ' Q15S_Ecc is the only column here with no bolNegative overload, so every read of
-                ' it passes False.
                 Return Me.GetFieldlong(MyBase.Item(Me.dt760_032.Q15S_EccColumn), dt760_032.Q15S_EccColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)

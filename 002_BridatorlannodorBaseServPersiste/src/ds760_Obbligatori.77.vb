@@ -13,11 +13,7 @@ Partial Public Class ds760_Obbligatori
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 
 #Region " Properties Semplificate col valore di default "
-        ''' <summary>
-        ''' Only the flagged, read-only form is declared here for this column. So this row gives no
-        ''' way to store a value for it, and every read must pass the sign flag explicitly.
-        ''' </summary>
-        Public ReadOnly Property Q15S_Ecc(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property Q15S_Ecc(bolNegative As Boolean) As Long
             Get
                 ' The column used for the Item lookup and the column whose name is passed to
                 ' GetFieldlong must be the same one. When copying this pattern for a new field,

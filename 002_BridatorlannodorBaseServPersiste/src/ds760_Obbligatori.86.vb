@@ -7,16 +7,6 @@ Partial Public Class ds760_Obbligatori
     Partial Public Class _760_032Row
         Inherits DataRowBase
 
-        ''' <summary>
-        ''' Only the overload with the flag is declared for this column. This class therefore
-        ''' offers no setter and no parameterless read for it, unlike every other amount in the
-        ''' row.
-        ''' </summary>
-        Public ReadOnly Property ImpSosQ58IRata(ByVal bolNegative As Boolean) As Decimal
-            Get
-                Return Me.GetFieldDec(Me(Me.dt760_032.ImpSosQ58IRataColumn), dt760_032.ImpSosQ58IRataColumn.ColumnName, bolNegative)
-            End Get
-        End Property
 
         ''' <summary>
         ''' Every amount below follows the same pair. One is a read/write property that always

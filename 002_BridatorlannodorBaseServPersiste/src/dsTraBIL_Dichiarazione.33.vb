@@ -1,7 +1,6 @@
 Partial Public Class dsTraBIL_Dichiarazione
     Inherits Bridator.Framework.Base.Serv_DefBase.DataSetBase
 
-    <System.Diagnostics.DebuggerStepThrough()>
     Partial Public Class _BIL_005Row
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 

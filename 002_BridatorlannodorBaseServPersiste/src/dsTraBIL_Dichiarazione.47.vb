@@ -12,7 +12,7 @@ Partial Public Class dsTraBIL_Dichiarazione
 		''' This accessor has only a getter and always takes the sign flag, so this column cannot be
 		''' written through it.
 		''' </summary>
-		Public ReadOnly Property BIII1cDecre(ByVal bolNegative As Boolean) As Long 
+		Public Overloads ReadOnly Property BIII1cDecre(ByVal bolNegative As Boolean) As Long 
 			Get
 				' The row is indexed by the column object and the column name is passed
 				' separately. Both must name the same column, which is easy to break when a block

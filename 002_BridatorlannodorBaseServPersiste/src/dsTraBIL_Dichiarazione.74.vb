@@ -740,11 +740,7 @@ Partial Public Class dsTraBIL_Dichiarazione
             End Get
         End Property
 
-        ''' <summary>
-        ''' Unlike the other Long amounts in this class, EntroDAbb has no bolNegative overload, so
-        ''' it is only read through the plain getter.
-        ''' </summary>
-        Public Property EntroDAbb() As Long
+        Public Overloads Property EntroDAbb() As Long
             Get
                 Return GetFieldlong(Me.Item(Me.dtBIL_006.EntroDAbbColumn), dtBIL_006.EntroDAbbColumn.ColumnName)
             End Get

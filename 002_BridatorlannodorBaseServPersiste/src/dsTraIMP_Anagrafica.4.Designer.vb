@@ -10,7 +10,6 @@ Partial Public Class dsTraIMP_Anagrafica
     Partial Public Class _IMP_088Row
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 
-        Private dtIMP_088 As _IMP_088DataTable
 
         Public Property ChkLst_VerQuaVYes() As String
             Get

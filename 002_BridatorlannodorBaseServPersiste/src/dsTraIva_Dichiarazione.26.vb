@@ -16,7 +16,6 @@ Partial Public Class dsTraIva_Dichiarazione
         ''' </summary>
         Public Shadows ReadOnly Property F3Imp(ByVal bolNegative As Boolean) As Long
             Get
-                ' F3Imp is exposed only through this flagged read and has no setter in this class.
                 ' Passing False makes the same call that the plain getters of the other fields
                 ' make.
                 Return MyBase.GetFieldlong(Me(dtIVA_017.F3ImpColumn), dtIVA_017.F3ImpColumn.ColumnName, bolNegative)

@@ -867,7 +867,7 @@ Partial Public Class dsTraIva_Dichiarazione
             End Get
         End Property
         
-        Public Property F3Imp() As Long
+        Public Shadows Property F3Imp() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dtIVA_017.F3ImpColumn), Me.dtIVA_017.F3ImpColumn.ColumnName, False)
             End Get
