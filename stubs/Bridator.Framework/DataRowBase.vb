@@ -48,11 +48,19 @@ Namespace Bridator.Framework.Base.Serv_DefBase
             Return ReadValue(cellValue, GetType(Long), bolNegative)
         End Function
 
-        Public Function GetFieldlong(Of T)(ByVal cellValue As T, ByVal columnName As String, Optional ByVal bolNegative As Boolean = False) As Long
+        Public Function GetFieldlong(Of T)(ByVal cellValue As Object, ByVal columnName As String, Optional ByVal bolNegative As Boolean = False) As Long
+            Return ReadValue(cellValue, GetType(Long), bolNegative)
+        End Function
+
+        Public Function GetFieldlong(ByVal cellValue As Object, ByVal bolNegative As Boolean) As Long
             Return ReadValue(cellValue, GetType(Long), bolNegative)
         End Function
 
         Public Function GetFieldlong(ByVal column As DataColumn, Optional ByVal bolNegative As Boolean = False) As Long
+            Return ReadValue(Me(column), GetType(Long), bolNegative)
+        End Function
+
+        Public Function GetFieldlong(ByVal column As DataColumn, ByVal columnName As String, Optional ByVal bolNegative As Boolean = False) As Long
             Return ReadValue(Me(column), GetType(Long), bolNegative)
         End Function
 
@@ -72,11 +80,11 @@ Namespace Bridator.Framework.Base.Serv_DefBase
             Return ReadValue(cellValue, GetType(Integer), False)
         End Function
 
-        Public Function GetFieldInt(Of T)(ByVal cellValue As T, ByVal columnName As String) As Integer
+        Public Function GetFieldInt(Of T)(ByVal cellValue As Object, ByVal columnName As String) As Integer
             Return ReadValue(cellValue, GetType(Integer), False)
         End Function
 
-        Public Function GetFieldInt(ByVal column As DataColumn) As Integer
+        Public Function GetFieldInt(ByVal column As DataColumn, Optional ByVal columnName As String = Nothing) As Integer
             Return ReadValue(Me(column), GetType(Integer), False)
         End Function
 
@@ -88,11 +96,11 @@ Namespace Bridator.Framework.Base.Serv_DefBase
             Return ReadValue(cellValue, GetType(Short), False)
         End Function
 
-        Public Function GetFieldShort(Of T)(ByVal cellValue As T, ByVal columnName As String) As Short
+        Public Function GetFieldShort(Of T)(ByVal cellValue As Object, ByVal columnName As String) As Short
             Return ReadValue(cellValue, GetType(Short), False)
         End Function
 
-        Public Function GetFieldShort(ByVal column As DataColumn) As Short
+        Public Function GetFieldShort(ByVal column As DataColumn, Optional ByVal columnName As String = Nothing) As Short
             Return ReadValue(Me(column), GetType(Short), False)
         End Function
 
@@ -120,7 +128,7 @@ Namespace Bridator.Framework.Base.Serv_DefBase
             Return ReadValue(cellValue, GetType(String), False)
         End Function
 
-        Public Function GetFieldString(Of T)(ByVal cellValue As T, ByVal columnName As String) As String
+        Public Function GetFieldString(Of T)(ByVal cellValue As Object, ByVal columnName As String) As String
             Return ReadValue(cellValue, GetType(String), False)
         End Function
 
@@ -128,7 +136,7 @@ Namespace Bridator.Framework.Base.Serv_DefBase
             Return Left(ReadValue(cellValue, GetType(String), False), length)
         End Function
 
-        Public Function GetFieldString(ByVal column As DataColumn) As String
+        Public Function GetFieldString(ByVal column As DataColumn, Optional ByVal columnName As String = Nothing) As String
             Return ReadValue(Me(column), GetType(String), False)
         End Function
 #End Region
