@@ -162,7 +162,7 @@ Partial Public Class ds760_001
             Set(ByVal Value As Short)
                 ' 99 is allowed alongside 0 to 2, so the codes do not form a contiguous range. A
                 ' simple range check would not be equivalent to this list.
-                If Not ("0|1|2|99".Contains(Value.ToString)) Then
+                If Not ("0|1|2|99".Split("|"c).Contains(Value.ToString)) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna EventiEcc della tabella 760_001", Value.ToString))
                 Else
                     SetField(Me(dt760_001.EventiEccColumn), Value, dt760_001.EventiEccColumn.ColumnName)

@@ -1892,10 +1892,10 @@ Public Class ds760_016
                 Return GetFieldShort(Me(dt760_016.EveEccColumn), dt760_016.EveEccColumn.ColumnName)
             End Get
             Set(ByVal Value As Int16)
-                ' The check is a substring test on the decimal text of Value against
-                ' "0|1|2|99". Values 0, 1, 2 and 99 pass, while 3 and 100 do not. As with
+                ' The check is an exact match of the decimal text of Value against the entries
+                ' of "0|1|2|99". Values 0, 1, 2 and 99 pass, while 3, 9 and 100 do not. As with
                 ' Calc_Z, allowed values are changed by editing this literal.
-                If Not "0|1|2|99".Contains(Value.ToString) Then
+                If Not "0|1|2|99".Split("|"c).Contains(Value.ToString) Then
                     ' A refused value only shows a modal message box. The field keeps bridator
                     ' previous value and no exception reaches the caller.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna EveEcc della tabella 760_016", Value.ToString))

@@ -1817,11 +1817,11 @@ Public Class ds760_019
                 Return GetFieldShort(MyBase.Item(dt760_019.EveEccColumn), dt760_019.EveEccColumn.ColumnName)
             End Get
             Set(ByVal Value As Int16)
-                ' The check is a substring test against the text "0|1|2|99", not an exact
-                ' match against a list. A value not found in that text only raises a message
+                ' The check is an exact match against the entries of "0|1|2|99". A value not
+                ' among them only raises a message
                 ' box. Nothing is stored, no exception is thrown and the caller is not told,
                 ' so the previous value stays in the row.
-                If Not "0|1|2|99".Contains(Value.ToString) Then
+                If Not "0|1|2|99".Split("|"c).Contains(Value.ToString) Then
                     ' This message box waits for the user to close it before the setter
                     ' returns. A batch of assignments with values outside the list pauses once
                     ' per value.

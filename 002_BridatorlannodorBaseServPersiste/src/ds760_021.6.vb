@@ -312,12 +312,10 @@ Partial Public Class ds760_021
             End Get
             Set(ByVal Value As String)
 
-                ' The allowed set is tested as a substring of the text "  |60", not as a list of
-                ' codes, and String.Contains compares ordinally and case-sensitively. So "60"
-                ' passes, but so do "6", "0", a single space and "|", while "61" fails. An empty
-                ' string always passes, since every string contains the empty string. A Nothing
-                ' value fails at Value.ToString before the test runs.
-                If Not ("  |60".Contains(Value.ToString)) Then
+                ' The value must equal one entry of "  |60", compared ordinally and
+                ' case-sensitively. So "60" and two spaces pass, while "6", "0", "|" and an empty
+                ' string fail. A Nothing value fails at Value.ToString before the test runs.
+                If Not ("  |60".Split("|"c).Contains(Value.ToString)) Then
                     ' A refused value only raises a modal message box and the setter returns. The
                     ' column keeps bridator previous value, no exception is thrown, and the caller
                     ' cannot tell that the write was dropped. MsgBox blocks until the user closes

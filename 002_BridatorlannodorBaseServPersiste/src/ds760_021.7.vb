@@ -11,11 +11,9 @@ Partial Public Class ds760_021
                 Return Me.GetFieldString(Me.Item(dt760_021.S22c1Column), dt760_021.S22c1Column.ColumnName)
             End Get
             Set(ByVal value As System.String)
-                ' The check is a substring test on the literal "  |60", not a split into choices.
-                ' Any value found inside it passes, such as "60", "6", "|" or an empty string, and
-                ' anything else is refused. A Nothing value makes value.ToString throw before the
-                ' test runs.
-                If Not "  |60".Contains(value.ToString) Then
+                ' The value must equal one entry of the literal "  |60"; anything else is
+                ' refused. A Nothing value makes value.ToString throw before the test runs.
+                If Not "  |60".Split("|"c).Contains(value.ToString) Then
                     ' A refused value only shows a modal message and leaves the stored field as it
                     ' was. No exception reaches the caller, so code setting this property cannot
                     ' tell that the write was dropped.
@@ -90,9 +88,9 @@ Partial Public Class ds760_021
                 Return Me.GetFieldString(Me.Item(dt760_021.S23c1Column), dt760_021.S23c1Column.ColumnName)
             End Get
             Set(ByVal value As System.String)
-                ' Same allowed literal and substring rule as S22c1, so the two literals must
+                ' Same allowed literal and rule as S22c1, so the two literals must
                 ' change together if the choices change.
-                If Not "  |60".Contains(value.ToString) Then
+                If Not "  |60".Split("|"c).Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna S23c1 della tabella 760_021", value.ToString))
                     Exit Property
                 End If

@@ -254,7 +254,7 @@ Partial Public Class ds760_027
             Set(ByVal value As Short)
                 ' The code is turned into text and looked up in the pipe-separated literal. The
                 ' literal is the only place the allowed set is written down.
-                If Not "0|2|6|7|8|9|11".Contains(value.ToString) Then
+                If Not "0|2|6|7|8|9|11".Split("|"c).Contains(value.ToString) Then
                     ' When a code is not allowed, a message box is shown and nothing is written.
                     ' The column keeps bridator earlier value, and the caller gets no exception or
                     ' return value telling it the assignment was dropped.

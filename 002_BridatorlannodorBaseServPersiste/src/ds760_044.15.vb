@@ -232,11 +232,10 @@ Partial Public Class ds760_044
                 Return GetFieldString(Me(dt760_044.AgevTerrTipo_1Column), dt760_044.AgevTerrTipo_1Column.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' The check is String.Contains on the pipe-separated text, so a value passes if it
-                ' appears anywhere inside that text, not only when it equals one whole entry. A
-                ' Nothing value throws NullReferenceException at ToString before any message is
+                ' The value passes only when it equals one whole entry of the pipe-separated text.
+                ' A Nothing value throws NullReferenceException at ToString before any message is
                 ' shown.
-                If Not "  |60".Contains(value.ToString()) Then
+                If Not "  |60".Split("|"c).Contains(value.ToString()) Then
                     ' A rejected value is never stored. The user gets a modal message box, the row
                     ' keeps bridator previous value and no exception reaches the caller. Code that sets
                     ' this property cannot tell from the call whether the write happened; it has

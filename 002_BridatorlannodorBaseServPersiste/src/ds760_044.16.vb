@@ -54,7 +54,7 @@ Partial Public Class ds760_044
             End Get
             Set
                 'Verifica della validita' di Value rispetto ai vincoli impostati per la colonna
-                If (Not ("  |60".Contains(Value.ToString))) Then
+                If (Not ("  |60".Split("|"c).Contains(Value.ToString))) Then
                     ' A rejected value raises no exception. The setter shows a modal message
                     ' box and returns, so the column keeps bridator previous value. Callers cannot
                     ' detect the rejection in code, and this path blocks until the box is
@@ -149,7 +149,7 @@ Partial Public Class ds760_044
             End Get
             Set
                 'Verifica della validita' di Value rispetto ai vincoli impostati per la colonna
-                If (Not ("  |60".Contains(Value.ToString))) Then
+                If (Not ("  |60".Split("|"c).Contains(Value.ToString))) Then
                     ' The rejected value is neither stored nor reported to the caller, only
                     ' shown to the user.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrTipo_3 della tabella 760_044", Value.ToString))

@@ -14,7 +14,7 @@ Partial Public Class ds760_072
                 Return Me.GetFieldString(Me(Me.dt760_072.AgevTerrTipo_3Column), Me.dt760_072.AgevTerrTipo_3Column.ColumnName)
             End Get
             Set
-                If ("  |60".Contains(Value.ToString) = false) Then
+                If ("  |60".Split("|"c).Contains(Value.ToString) = false) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrTipo_3 della tabella 760_072", Value.ToString))
                 Else
                     Me.SetField(Me(Me.dt760_072.AgevTerrTipo_3Column), Value, Me.dt760_072.AgevTerrTipo_3Column.ColumnName)

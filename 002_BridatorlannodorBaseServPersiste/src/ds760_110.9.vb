@@ -140,10 +140,9 @@ Partial Public Class ds760_110
         Return GetFieldString(Me(dt760_110.AgevTerrTipo_1Column), dt760_110.AgevTerrTipo_1Column.ColumnName)
       End Get
       Set(ByVal value As String)
-        ' String.Contains tests the whole text "  |60" as one string, not as a list of options.
-        ' Any substring of it passes, for example "", " ", "|", "6", "0" and "60". A Nothing value
+        ' The text "  |60" is split into its options, and only "  " and "60" pass. A Nothing value
         ' throws at value.ToString before any check or message runs.
-        If Not (("  |60").Contains(value.ToString)) Then
+        If Not (("  |60".Split("|"c)).Contains(value.ToString)) Then
           ' A rejected value only shows a modal message box. No exception reaches the caller, so
           ' code that sets this property cannot tell whether the write happened.
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrTipo_1 della tabella 760_110", value.ToString))
@@ -232,9 +231,9 @@ Partial Public Class ds760_110
         Return GetFieldString(Me(dt760_110.AgevTerrTipo_2Column), dt760_110.AgevTerrTipo_2Column.ColumnName)
       End Get
       Set(ByVal value As String)
-        ' Same substring check and message-box rejection as AgevTerrTipo_1. Keep the allowed text
+        ' Same check and message-box rejection as AgevTerrTipo_1. Keep the allowed text
         ' identical across the three entries.
-        If Not (("  |60").Contains(value.ToString)) Then
+        If Not (("  |60".Split("|"c)).Contains(value.ToString)) Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrTipo_2 della tabella 760_110", value.ToString))
           Return
         End If
@@ -302,8 +301,8 @@ Partial Public Class ds760_110
         Return GetFieldString(Me(dt760_110.AgevTerrTipo_3Column), dt760_110.AgevTerrTipo_3Column.ColumnName)
       End Get
       Set(ByVal value As String)
-        ' Same substring check and message-box rejection as AgevTerrTipo_1.
-        If Not (("  |60").Contains(value.ToString)) Then
+        ' Same check and message-box rejection as AgevTerrTipo_1.
+        If Not (("  |60".Split("|"c)).Contains(value.ToString)) Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrTipo_3 della tabella 760_110", value.ToString))
           Return
         End If

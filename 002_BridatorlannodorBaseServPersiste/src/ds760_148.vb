@@ -1494,7 +1494,7 @@ Public Class ds760_148
                 ' TipoSog accepts only the codes in this pipe-separated list. For any other
                 ' value a message box is shown and the setter returns without writing. The
                 ' column keeps bridator previous value and the caller gets no exception.
-                If Not "10|11|12|13".Contains(Value.ToString()) Then
+                If Not "10|11|12|13".Split("|"c).Contains(Value.ToString()) Then
                     ' MsgBox opens a modal dialog from the data layer. The assignment does not
                     ' return until the user closes it.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoSog della tabella 760_148", Value.ToString()))

@@ -877,7 +877,7 @@ Public Class ds760_203
             Set(ByVal Value As Short)
                 ' Aliquota is checked against "0|14|16" in the same way as Calcolo. A rejected
                 ' value only raises a message box, and the stored value is left as it was.
-                If Not "0|14|16".Contains(Value.ToString) Then
+                If Not "0|14|16".Split("|"c).Contains(Value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Aliquota della tabella 760_203", Value.ToString))
                 Else
                     SetField(Me(dt760_203.AliquotaColumn), Value, dt760_203.AliquotaColumn.ColumnName)

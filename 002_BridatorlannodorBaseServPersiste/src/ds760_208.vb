@@ -735,7 +735,7 @@ Public Class ds760_208
             Set(ByVal Value As Int16)
                 ' The value's text is searched for in "0|14|16". A failing value is reported by
                 ' message box and not stored, as for Calc_M.
-                If ("0|14|16").Contains(Value.ToString) = False Then
+                If ("0|14|16".Split("|"c)).Contains(Value.ToString) = False Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Aliquota della tabella 760_208", Value.ToString))
                 Else
                     MyBase.SetField(Me(dt760_208.AliquotaColumn), Value, dt760_208.AliquotaColumn.ColumnName)

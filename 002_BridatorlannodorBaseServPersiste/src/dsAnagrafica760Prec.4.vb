@@ -200,7 +200,7 @@ Partial Public Class dsAnagrafica760Prec
             Set(ByVal Value As Int16)
                 ' 99 is accepted alongside 0 to 2; values 3 to 98 are rejected and leave the
                 ' column unchanged.
-                If "0|1|2|99".Contains(Value.ToString) Then
+                If "0|1|2|99".Split("|"c).Contains(Value.ToString) Then
                     Me.SetField(Me(Me.dt760_001.EventiEccColumn), Value, Me.dt760_001.EventiEccColumn.ColumnName)
                 Else
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna EventiEcc della tabella 760_001", Value.ToString))
