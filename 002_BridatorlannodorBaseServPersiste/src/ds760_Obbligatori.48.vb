@@ -22,7 +22,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(dt760_029.Q47AIntPassDedColumn.ColumnName)
             End Get
             Set(ByVal value As Long)
-                SetField(dt760_029.Q47AIntPassDedColumn.ColumnName, value)
+                SetField(value, dt760_029.Q47AIntPassDedColumn.ColumnName)
             End Set
         End Property
 
@@ -42,7 +42,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(dt760_029.Q47AEccedenzaColumn.ColumnName)
             End Get
             Set(ByVal value As Long)
-                SetField(dt760_029.Q47AEccedenzaColumn.ColumnName, value)
+                SetField(value, dt760_029.Q47AEccedenzaColumn.ColumnName)
             End Set
         End Property
 
@@ -57,7 +57,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(dt760_029.Q62ReddRFColumn.ColumnName)
             End Get
             Set(ByVal value As Long)
-                SetField(dt760_029.Q62ReddRFColumn.ColumnName, value)
+                SetField(value, dt760_029.Q62ReddRFColumn.ColumnName)
             End Set
         End Property
 
@@ -72,7 +72,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(dt760_029.Q62FondiColumn.ColumnName)
             End Get
             Set(ByVal value As Long)
-                SetField(dt760_029.Q62FondiColumn.ColumnName, value)
+                SetField(value, dt760_029.Q62FondiColumn.ColumnName)
             End Set
         End Property
 
@@ -87,7 +87,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(dt760_029.Q62daRS175c1Column.ColumnName)
             End Get
             Set(ByVal value As Long)
-                SetField(dt760_029.Q62daRS175c1Column.ColumnName, value)
+                SetField(value, dt760_029.Q62daRS175c1Column.ColumnName)
             End Set
         End Property
 
@@ -102,7 +102,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(dt760_029.Q62daRS175c2Column.ColumnName)
             End Get
             Set(ByVal value As Long)
-                SetField(dt760_029.Q62daRS175c2Column.ColumnName, value)
+                SetField(value, dt760_029.Q62daRS175c2Column.ColumnName)
             End Set
         End Property
 
@@ -117,7 +117,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(dt760_029.Q62ReddColumn.ColumnName)
             End Get
             Set(ByVal value As Long)
-                SetField(dt760_029.Q62ReddColumn.ColumnName, value)
+                SetField(value, dt760_029.Q62ReddColumn.ColumnName)
             End Set
         End Property
 
@@ -132,7 +132,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(dt760_029.Q62ImpEstColumn.ColumnName)
             End Get
             Set(ByVal value As Long)
-                SetField(dt760_029.Q62ImpEstColumn.ColumnName, value)
+                SetField(value, dt760_029.Q62ImpEstColumn.ColumnName)
             End Set
         End Property
 
@@ -147,7 +147,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(dt760_029.Q62TotaleColumn.ColumnName)
             End Get
             Set(ByVal value As Long)
-                SetField(dt760_029.Q62TotaleColumn.ColumnName, value)
+                SetField(value, dt760_029.Q62TotaleColumn.ColumnName)
             End Set
         End Property
 
@@ -171,7 +171,7 @@ Partial Public Class ds760_Obbligatori
                 ' this string must be checked the same way so that bridator text does not match other
                 ' numbers.
                 If "0|1".Contains(value.ToString) Then
-                    SetField(dt760_029.Q62RipColumn.ColumnName, value)
+                    SetField(value, dt760_029.Q62RipColumn.ColumnName)
                 Else
                     ' A rejected value is not written, and the column keeps whatever it held
                     ' before. The setter raises no error, so a caller learns of the rejection only
@@ -187,7 +187,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(dt760_029.Q62PerdLimColumn.ColumnName)
             End Get
             Set(ByVal value As Long)
-                SetField(dt760_029.Q62PerdLimColumn.ColumnName, value)
+                SetField(value, dt760_029.Q62PerdLimColumn.ColumnName)
             End Set
         End Property
 
@@ -202,7 +202,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(dt760_029.Q62PerdPienaColumn.ColumnName)
             End Get
             Set(ByVal value As Long)
-                SetField(dt760_029.Q62PerdPienaColumn.ColumnName, value)
+                SetField(value, dt760_029.Q62PerdPienaColumn.ColumnName)
             End Set
         End Property
 
@@ -217,7 +217,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(dt760_029.Q62StartUpColumn.ColumnName)
             End Get
             Set(ByVal value As Long)
-                SetField(dt760_029.Q62StartUpColumn.ColumnName, value)
+                SetField(value, dt760_029.Q62StartUpColumn.ColumnName)
             End Set
         End Property
 
@@ -232,7 +232,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(dt760_029.Q62ACEColumn.ColumnName)
             End Get
             Set(ByVal value As Long)
-                SetField(dt760_029.Q62ACEColumn.ColumnName, value)
+                SetField(value, dt760_029.Q62ACEColumn.ColumnName)
             End Set
         End Property
 
@@ -247,7 +247,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(dt760_029.Q62TerzoSettoreColumn.ColumnName)
             End Get
             Set(ByVal value As Long)
-                SetField(dt760_029.Q62TerzoSettoreColumn.ColumnName, value)
+                SetField(value, dt760_029.Q62TerzoSettoreColumn.ColumnName)
             End Set
         End Property
 
@@ -262,7 +262,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(dt760_029.Q62ImponibileColumn.ColumnName)
             End Get
             Set(ByVal value As Long)
-                SetField(dt760_029.Q62ImponibileColumn.ColumnName, value)
+                SetField(value, dt760_029.Q62ImponibileColumn.ColumnName)
             End Set
         End Property
 
@@ -277,7 +277,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(dt760_029.Q62ImpostaColumn.ColumnName)
             End Get
             Set(ByVal value As Long)
-                SetField(dt760_029.Q62ImpostaColumn.ColumnName, value)
+                SetField(value, dt760_029.Q62ImpostaColumn.ColumnName)
             End Set
         End Property
 
@@ -292,7 +292,7 @@ Partial Public Class ds760_Obbligatori
                 Return GetFieldlong(dt760_029.Q62Startup2Column.ColumnName)
             End Get
             Set(ByVal value As Long)
-                SetField(dt760_029.Q62Startup2Column.ColumnName, value)
+                SetField(value, dt760_029.Q62Startup2Column.ColumnName)
             End Set
         End Property
 
