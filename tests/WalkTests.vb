@@ -20,7 +20,7 @@ Public Class WalkTests
     Private Shared ReadOnly ReadsNegated As String() = Names("ds760_072.760_072", "ProvDivImpAltri TotaleDetIntAtt DiffValCostProd AmmImmobImm AmmImmobMat CanoniLeasing RettFiscRF PlusvSoprAtt ProvSpeImm CompAmm OnFiscContr OnUtSoc SpeseUltPer VarRim SpeMan SvalAccMin RegForfSocAgr SpeseMezziTrasp")
 
     Private Shared ReadOnly Numbers As Integer() = {1, 2, 3, 4, 5, 6, 7, 8, 9, 0}
-    Private Shared ReadOnly Texts As String() = {"1", "0", "S", "N", "A", "X", "2", "3", "M", "F", "E", "P", "T", "C"}
+    Private Shared ReadOnly Texts As String() = {"1", "0", "S", "N", "A", "X", "2", "3", "M", "F", "E", "P", "T", "C", "10", "60"}
 
     <Fact>
     Public Sub EveryDataSetKeepsWhatItsRowsAreGiven()
