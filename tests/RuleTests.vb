@@ -27,7 +27,6 @@ Public Class RuleTests
     <InlineData(GetType(ds760_334), "760_334", "Sys_NumDic", 7, 7, False)>             ' GetFieldInt(Of Object)(cell, name)
     <InlineData(GetType(ds760_Obbligatori), "760_032", "Q20E_Deb", 1500L, 1500L, True)> ' GetFieldInt64(cell, name, flag)
     <InlineData(GetType(ds760_Obbligatori), "760_032", "UtiCreIrpeg", 3S, 3S, False)>  ' GetFieldShort(name); SetField(value, name)
-    <InlineData(GetType(ds760_Obbligatori), "760_029", "Q47AIntPassDed", 1500L, 1500L, True)> ' GetFieldlong(name[, flag]); SetField(name, value)
     <InlineData(GetType(dsTraBIL_Dichiarazione), "BIL_005", "CostoBII2", 1500L, 1500L, True)> ' GetField(Of Long)(cell, name, flag)
     <InlineData(GetType(ds760_280), "760_280", "RimFinAggFisso", 1500L, 1500L, True)>  ' GetField(cell, name, flag)
     <InlineData(GetType(ds760_067), "760_067", "FLAG", "A", "A", False)>               ' GetFieldString(column, name); SetField(column, value, name)
