@@ -16,8 +16,6 @@ Public Class WalkTests
     }
     ' bolNegative overloads that return a stored value as it is (ds760_005.13 says so at each one).
     Private Shared ReadOnly KeepsSign As String() = Names("ds760_005.760_005", "RH16_Z TotDiff_Z TotDiffTrust_Z ReddEsRF_Z ReddEsRF_ZTrust ReddEsRG_Z ReddEsRG_ZTrust ReddEsRH_Z ReddEsRH_ZTrust ReddEsFruito_Z ReddEsFruito_ZTrust TotAgev_Z TotAgev_ZTrust PerdRF_Z PerdRG_Z PerdRHOrd_Z PerdDiCuiPiena_Z")
-    ' Plain getters that read with bolNegative True (ds760_072.32: "the parameterless getter always passes True").
-    Private Shared ReadOnly ReadsNegated As String() = Names("ds760_072.760_072", "ProvDivImpAltri TotaleDetIntAtt DiffValCostProd AmmImmobImm AmmImmobMat CanoniLeasing RettFiscRF PlusvSoprAtt ProvSpeImm CompAmm OnFiscContr OnUtSoc SpeseUltPer VarRim SpeMan SvalAccMin RegForfSocAgr SpeseMezziTrasp")
 
     Private Shared ReadOnly Numbers As Integer() = {1, 2, 3, 4, 5, 6, 7, 8, 9, 0}
     Private Shared ReadOnly Texts As String() = {"1", "0", "S", "N", "A", "X", "2", "3", "M", "F", "E", "P", "T", "C", "10", "60"}
@@ -102,14 +100,13 @@ Public Class WalkTests
             failures.Add($"{where}: no value accepted ({refused} refused, {plain.PropertyType.Name})")
             Return
         End If
-        Dim negated = Matches(ReadsNegated, where)
-        Check(failures, where, $"wrote {written}, read", plain.GetValue(row, args), If(negated, Negate(written), written))
+        Check(failures, where, $"wrote {written}, read", plain.GetValue(row, args), written)
         If col Is Nothing Then Return
         Check(failures, where, $"wrote {written}, column {col.ColumnName} holds", row(col), written)
         ' The getters read this column: a second value put straight into the cell must come back.
         Dim other = OtherValue(written)
         row(col) = other
-        Check(failures, where, $"column holds {other}, read", plain.GetValue(row, args), If(negated, Negate(other), other))
+        Check(failures, where, $"column holds {other}, read", plain.GetValue(row, args), other)
         For Each flagged In group.Where(Function(p) IsFlag(p) AndAlso p.CanRead)
             Check(failures, where & "(False)", $"column holds {other}, read", flagged.GetValue(row, {False}), other)
             Check(failures, where & "(True)", $"column holds {other}, read", flagged.GetValue(row, {True}), If(Matches(KeepsSign, where), other, Negate(other)))

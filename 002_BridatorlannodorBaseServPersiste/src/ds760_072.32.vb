@@ -14,10 +14,9 @@ Partial Public Class ds760_072
     ''' </summary>
     Public Overloads Property ProvDivImpAltri() As [Decimal]
       Get
-        ' The parameterless getter always passes True, so it returns exactly what
-        ' ProvDivImpAltri(True) returns. Callers that need the other handling must use the
-        ' overload.
-        Return GetFieldDec(Me(dt760_072.ProvDivImpAltriColumn), dt760_072.ProvDivImpAltriColumn.ColumnName, True)
+        ' The parameterless getter passes False, so it returns the value as stored.
+        ' Callers that need the inverted reading must use the ProvDivImpAltri(True) overload.
+        Return GetFieldDec(Me(dt760_072.ProvDivImpAltriColumn), dt760_072.ProvDivImpAltriColumn.ColumnName, False)
       End Get
       Set(ByVal Value As [Decimal])
         ' The cell and the column name both come from the same column object, so they stay in step
@@ -37,7 +36,7 @@ Partial Public Class ds760_072
 
     Public Overloads Property TotaleDetIntAtt() As [Decimal]
       Get
-        Return GetFieldDec(Me(dt760_072.TotaleDetIntAttColumn), dt760_072.TotaleDetIntAttColumn.ColumnName, True)
+        Return GetFieldDec(Me(dt760_072.TotaleDetIntAttColumn), dt760_072.TotaleDetIntAttColumn.ColumnName, False)
       End Get
       Set(ByVal Value As [Decimal])
         SetField(Me(dt760_072.TotaleDetIntAttColumn), Value, dt760_072.TotaleDetIntAttColumn.ColumnName)
@@ -51,7 +50,7 @@ Partial Public Class ds760_072
 
     Public Overloads Property DiffValCostProd() As [Decimal]
       Get
-        Return GetFieldDec(Me(dt760_072.DiffValCostProdColumn), dt760_072.DiffValCostProdColumn.ColumnName, True)
+        Return GetFieldDec(Me(dt760_072.DiffValCostProdColumn), dt760_072.DiffValCostProdColumn.ColumnName, False)
       End Get
       Set(ByVal Value As [Decimal])
         SetField(Me(dt760_072.DiffValCostProdColumn), Value, dt760_072.DiffValCostProdColumn.ColumnName)
@@ -65,7 +64,7 @@ Partial Public Class ds760_072
 
     Public Overloads Property AmmImmobImm() As [Decimal]
       Get
-        Return GetFieldDec(Me(dt760_072.AmmImmobImmColumn), dt760_072.AmmImmobImmColumn.ColumnName, True)
+        Return GetFieldDec(Me(dt760_072.AmmImmobImmColumn), dt760_072.AmmImmobImmColumn.ColumnName, False)
       End Get
       Set(ByVal Value As [Decimal])
         SetField(Me(dt760_072.AmmImmobImmColumn), Value, dt760_072.AmmImmobImmColumn.ColumnName)
@@ -79,7 +78,7 @@ Partial Public Class ds760_072
 
     Public Overloads Property AmmImmobMat() As [Decimal]
       Get
-        Return GetFieldDec(Me(dt760_072.AmmImmobMatColumn), dt760_072.AmmImmobMatColumn.ColumnName, True)
+        Return GetFieldDec(Me(dt760_072.AmmImmobMatColumn), dt760_072.AmmImmobMatColumn.ColumnName, False)
       End Get
       Set(ByVal Value As [Decimal])
         SetField(Me(dt760_072.AmmImmobMatColumn), Value, dt760_072.AmmImmobMatColumn.ColumnName)
@@ -93,7 +92,7 @@ Partial Public Class ds760_072
 
     Public Overloads Property CanoniLeasing() As [Decimal]
       Get
-        Return GetFieldDec(Me(dt760_072.CanoniLeasingColumn), dt760_072.CanoniLeasingColumn.ColumnName, True)
+        Return GetFieldDec(Me(dt760_072.CanoniLeasingColumn), dt760_072.CanoniLeasingColumn.ColumnName, False)
       End Get
       Set(ByVal Value As [Decimal])
         SetField(Me(dt760_072.CanoniLeasingColumn), Value, dt760_072.CanoniLeasingColumn.ColumnName)
@@ -120,11 +119,11 @@ Partial Public Class ds760_072
 
     ''' <summary>
     ''' This Long figure follows the same pattern as the Decimal fields. Bridator parameterless getter
-    ''' fixes the flag to True, and a read-only overload takes the flag from the caller.
+    ''' fixes the flag to False, and a read-only overload takes the flag from the caller.
     ''' </summary>
     Public Overloads Property RettFiscRF() As Long
       Get
-        Return GetFieldlong(Me(dt760_072.RettFiscRFColumn), dt760_072.RettFiscRFColumn.ColumnName, True)
+        Return GetFieldlong(Me(dt760_072.RettFiscRFColumn), dt760_072.RettFiscRFColumn.ColumnName, False)
       End Get
       Set(ByVal Value As Long)
         SetField(Me(dt760_072.RettFiscRFColumn), Value, dt760_072.RettFiscRFColumn.ColumnName)
@@ -142,7 +141,7 @@ Partial Public Class ds760_072
 
     Public Overloads Property PlusvSoprAtt() As Long
       Get
-        Return GetFieldlong(Me(dt760_072.PlusvSoprAttColumn), dt760_072.PlusvSoprAttColumn.ColumnName, True)
+        Return GetFieldlong(Me(dt760_072.PlusvSoprAttColumn), dt760_072.PlusvSoprAttColumn.ColumnName, False)
       End Get
       Set(ByVal Value As Long)
         SetField(Me(dt760_072.PlusvSoprAttColumn), Value, dt760_072.PlusvSoprAttColumn.ColumnName)
@@ -156,7 +155,7 @@ Partial Public Class ds760_072
 
     Public Overloads Property ProvSpeImm() As Long
       Get
-        Return GetFieldlong(Me(dt760_072.ProvSpeImmColumn), dt760_072.ProvSpeImmColumn.ColumnName, True)
+        Return GetFieldlong(Me(dt760_072.ProvSpeImmColumn), dt760_072.ProvSpeImmColumn.ColumnName, False)
       End Get
       Set(ByVal Value As Long)
         SetField(Me(dt760_072.ProvSpeImmColumn), Value, dt760_072.ProvSpeImmColumn.ColumnName)
@@ -170,7 +169,7 @@ Partial Public Class ds760_072
 
     Public Overloads Property CompAmm() As Long
       Get
-        Return GetFieldlong(Me(dt760_072.CompAmmColumn), dt760_072.CompAmmColumn.ColumnName, True)
+        Return GetFieldlong(Me(dt760_072.CompAmmColumn), dt760_072.CompAmmColumn.ColumnName, False)
       End Get
       Set(ByVal Value As Long)
         SetField(Me(dt760_072.CompAmmColumn), Value, dt760_072.CompAmmColumn.ColumnName)
@@ -184,7 +183,7 @@ Partial Public Class ds760_072
 
     Public Overloads Property OnFiscContr() As Long
       Get
-        Return GetFieldlong(Me(dt760_072.OnFiscContrColumn), dt760_072.OnFiscContrColumn.ColumnName, True)
+        Return GetFieldlong(Me(dt760_072.OnFiscContrColumn), dt760_072.OnFiscContrColumn.ColumnName, False)
       End Get
       Set(ByVal Value As Long)
         SetField(Me(dt760_072.OnFiscContrColumn), Value, dt760_072.OnFiscContrColumn.ColumnName)
@@ -198,7 +197,7 @@ Partial Public Class ds760_072
 
     Public Overloads Property OnUtSoc() As Long
       Get
-        Return GetFieldlong(Me(dt760_072.OnUtSocColumn), dt760_072.OnUtSocColumn.ColumnName, True)
+        Return GetFieldlong(Me(dt760_072.OnUtSocColumn), dt760_072.OnUtSocColumn.ColumnName, False)
       End Get
       Set(ByVal Value As Long)
         SetField(Me(dt760_072.OnUtSocColumn), Value, dt760_072.OnUtSocColumn.ColumnName)
@@ -212,7 +211,7 @@ Partial Public Class ds760_072
 
     Public Overloads Property SpeseUltPer() As Long
       Get
-        Return GetFieldlong(Me(dt760_072.SpeseUltPerColumn), dt760_072.SpeseUltPerColumn.ColumnName, True)
+        Return GetFieldlong(Me(dt760_072.SpeseUltPerColumn), dt760_072.SpeseUltPerColumn.ColumnName, False)
       End Get
       Set(ByVal Value As Long)
         SetField(Me(dt760_072.SpeseUltPerColumn), Value, dt760_072.SpeseUltPerColumn.ColumnName)
@@ -226,7 +225,7 @@ Partial Public Class ds760_072
 
     Public Overloads Property VarRim() As Long
       Get
-        Return GetFieldlong(Me(dt760_072.VarRimColumn), dt760_072.VarRimColumn.ColumnName, True)
+        Return GetFieldlong(Me(dt760_072.VarRimColumn), dt760_072.VarRimColumn.ColumnName, False)
       End Get
       Set(ByVal Value As Long)
         SetField(Me(dt760_072.VarRimColumn), Value, dt760_072.VarRimColumn.ColumnName)
@@ -240,7 +239,7 @@ Partial Public Class ds760_072
 
     Public Overloads Property SpeMan() As Long
       Get
-        Return GetFieldlong(Me(dt760_072.SpeManColumn), dt760_072.SpeManColumn.ColumnName, True)
+        Return GetFieldlong(Me(dt760_072.SpeManColumn), dt760_072.SpeManColumn.ColumnName, False)
       End Get
       Set(ByVal Value As Long)
         SetField(Me(dt760_072.SpeManColumn), Value, dt760_072.SpeManColumn.ColumnName)
@@ -254,7 +253,7 @@ Partial Public Class ds760_072
 
     Public Overloads Property SvalAccMin() As Long
       Get
-        Return GetFieldlong(Me(dt760_072.SvalAccMinColumn), dt760_072.SvalAccMinColumn.ColumnName, True)
+        Return GetFieldlong(Me(dt760_072.SvalAccMinColumn), dt760_072.SvalAccMinColumn.ColumnName, False)
       End Get
       Set(ByVal Value As Long)
         SetField(Me(dt760_072.SvalAccMinColumn), Value, dt760_072.SvalAccMinColumn.ColumnName)
@@ -268,7 +267,7 @@ Partial Public Class ds760_072
 
     Public Overloads Property RegForfSocAgr() As Long
       Get
-        Return GetFieldlong(Me(dt760_072.RegForfSocAgrColumn), dt760_072.RegForfSocAgrColumn.ColumnName, True)
+        Return GetFieldlong(Me(dt760_072.RegForfSocAgrColumn), dt760_072.RegForfSocAgrColumn.ColumnName, False)
       End Get
       Set(ByVal Value As Long)
         SetField(Me(dt760_072.RegForfSocAgrColumn), Value, dt760_072.RegForfSocAgrColumn.ColumnName)
@@ -282,7 +281,7 @@ Partial Public Class ds760_072
 
     Public Overloads Property SpeseMezziTrasp() As Long
       Get
-        Return GetFieldlong(Me(dt760_072.SpeseMezziTraspColumn), dt760_072.SpeseMezziTraspColumn.ColumnName, True)
+        Return GetFieldlong(Me(dt760_072.SpeseMezziTraspColumn), dt760_072.SpeseMezziTraspColumn.ColumnName, False)
       End Get
       Set(ByVal Value As Long)
         SetField(Me(dt760_072.SpeseMezziTraspColumn), Value, dt760_072.SpeseMezziTraspColumn.ColumnName)
