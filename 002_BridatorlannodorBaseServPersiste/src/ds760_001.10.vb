@@ -191,10 +191,10 @@ Inherits DataSetBase
                 Return GetFieldString(Me(Me.dt760_001.SessoInc5Column), Me.dt760_001.SessoInc5Column.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' This works like the TipoSoggInc4 check but with a text list: the space, M and F
+                ' This works like the TipoSoggInc4 check but with a whole-entry text list: the space, M and F
                 ' entries mirror the combo choices. The message names the column and table, so it
                 ' must be edited along with the list if the combo changes.
-                If Not " |M|F".Contains(CType(value, String).ToString) Then
+                If value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(CType(value, String).ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoInc5 della tabella 760_001", CType(value, String).ToString))
                     Exit Property
                 End If
