@@ -190,9 +190,9 @@ Partial Public Class _760_001Row
             Return GetFieldString(Me(Me.dt760_001.SessoInc2Column), Me.dt760_001.SessoInc2Column.ColumnName)
         End Get
         Set(ByVal value As String)
-            ' This is a case-sensitive substring test against the combo list. "M", "F" and a
+            ' This is a case-sensitive whole-entry test against the combo list. "M", "F" and a
             ' single space pass, while "m" is refused and leaves the stored value unchanged.
-            If Not " |M|F".Contains(value.ToString) Then
+            If value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(value.ToString) Then
                 MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoInc2 della tabella 760_001", value.ToString))
             Else
                 SetField(Me(Me.dt760_001.SessoInc2Column), value, Me.dt760_001.SessoInc2Column.ColumnName)
