@@ -93,11 +93,9 @@ Partial Public Class ds760_001
                 Return MyBase.GetFieldString(Me(Me.dt760_001.SessoInc3Column), Me.dt760_001.SessoInc3Column.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' The list is matched with String.Contains, so a value passes when it appears as
-                ' text anywhere in " |M|F", which includes a blank, M and F. value.ToString() runs
-                ' before the test, so assigning Nothing raises NullReferenceException instead of
-                ' showing the message.
-                If Not " |M|F".Contains(value.ToString()) Then
+                ' The value must equal one of the items in " |M|F", which are a blank, M and F.
+                ' Nothing skips the check and clears the column without showing the message.
+                If value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(value.ToString()) Then
                     ' A refused value only raises a modal message box. The setter then returns
                     ' without writing, so the column keeps bridator previous content and the caller
                     ' gets no exception or return flag.
@@ -305,10 +303,10 @@ Partial Public Class ds760_001
                 Return MyBase.GetFieldString(Me(Me.dt760_001.SessoInc4Column), Me.dt760_001.SessoInc4Column.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' This uses the same substring test and the same null behaviour as SessoInc3. If
+                ' This uses the same test and the same handling of Nothing as SessoInc3. If
                 ' the allowed values change, both lists need to change together so the two parties
                 ' accept the same codes.
-                If Not " |M|F".Contains(value.ToString()) Then
+                If value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(value.ToString()) Then
                     ' The message names SessoInc4, so the user can tell which party's value was
                     ' refused.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoInc4 della tabella 760_001", value.ToString()))
