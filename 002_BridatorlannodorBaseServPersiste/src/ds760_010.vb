@@ -697,11 +697,10 @@ Public Class ds760_010
                 Return GetFieldString(Me(dt760_010.QualificaColumn), dt760_010.QualificaColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' The check is a substring search in " |A|B|C", not a lookup in a list. A single
-                ' space, A, B or C passes, and so does the empty string, because every string
-                ' contains it. A Nothing value throws NullReferenceException at Value.ToString
-                ' before any check runs.
-                If Not (" |A|B|C".Contains(Value.ToString)) Then
+                ' The check looks Value up among the entries of " |A|B|C". Only a single
+                ' space, A, B or C passes. A Nothing value skips the check and is written,
+                ' which clears the column.
+                If Value IsNot Nothing AndAlso Not (" |A|B|C".Split("|"c).Contains(Value.ToString)) Then
                     ' A rejected value only shows a modal message box and leaves the column as it
                     ' was. No exception reaches the caller, so code that sets this property cannot
                     ' tell from the call whether the value was stored.
@@ -798,10 +797,10 @@ Public Class ds760_010
                 Return GetFieldString(Me(dt760_010.SessoColumn), dt760_010.SessoColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' This uses the same substring test as Qualifica, against " |M|F". A space, M or F
-                ' passes, and the empty string passes too. Nothing throws at Value.ToString. On
+                ' This looks Value up among the entries of " |M|F". Only a space, M or F
+                ' passes. Nothing skips the check and clears the column. On
                 ' rejection the old value stays and only a message box is shown.
-                If Not (" |M|F".Contains(Value.ToString)) Then
+                If Value IsNot Nothing AndAlso Not (" |M|F".Split("|"c).Contains(Value.ToString)) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso della tabella 760_010", Value.ToString))
                     Return
                 End If
@@ -850,10 +849,10 @@ Public Class ds760_010
                 Return GetFieldString(Me(dt760_010.CaricaColumn), dt760_010.CaricaColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' This is a substring test against " |1|2|3|4|5|6|8|9". For example, "7" is not in
-                ' the list, so it is refused with a message box and the old value stays. "", " "
-                ' and "1" are accepted. Nothing throws at Value.ToString.
-                If Not (" |1|2|3|4|5|6|8|9".Contains(Value.ToString)) Then
+                ' This is a whole-entry test against " |1|2|3|4|5|6|8|9". For example, "7" is not in
+                ' the list, so it is refused with a message box and the old value stays. " "
+                ' and "1" are accepted, "" is refused. Nothing skips the check and clears the column.
+                If Value IsNot Nothing AndAlso Not (" |1|2|3|4|5|6|8|9".Split("|"c).Contains(Value.ToString)) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Carica della tabella 760_010", Value.ToString))
                     Return
                 End If
