@@ -475,7 +475,7 @@ Option Explicit On
                 Return GetFieldString(Me(Me.dt760_035.TipoFondoColumn), dt760_035.TipoFondoColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                If Not (" |A|B|C|D|E|F".Contains(Value.ToString)) Then
+                If Value IsNot Nothing AndAlso Not (" |A|B|C|D|E|F".Split("|"c).Contains(Value.ToString)) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoFondo della tabella 760_035", Value.ToString))
                     Return
                 End If
