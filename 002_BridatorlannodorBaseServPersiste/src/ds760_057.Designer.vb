@@ -730,7 +730,7 @@ Public Class ds760_057
             End Get
             Set(ByVal Value As String)
                 'Gestione combo
-                If Not " |A|B|C|D|E|F".Contains(value.ToString) Then
+                If value IsNot Nothing AndAlso Not " |A|B|C|D|E|F".Split("|"c).Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoFondo della tabella 760_057", value.ToString), 0, Nothing)
                     Exit Property
                 End If
