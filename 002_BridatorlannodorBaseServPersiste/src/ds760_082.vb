@@ -778,7 +778,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
       Set(ByVal Value As String)
         ' A rejected value shows a message box and leaves the field unchanged; no exception
         ' reaches the caller.
-        If Not " |M|F".Contains(Value.ToString) Then
+        If Value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(Value.ToString) Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso della tabella 760_082", Value.ToString))
         Else
           SetField(Me(dt760_082.SessoColumn), Value, dt760_082.SessoColumn.ColumnName)
