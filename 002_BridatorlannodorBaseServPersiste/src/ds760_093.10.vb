@@ -102,7 +102,7 @@ Partial Public Class ds760_093
             Set(ByVal value As String)
                 ' The first entry of the list is a single space, so a blank sub-class is accepted
                 ' alongside the letters A to M.
-                If (Not " |A|B|C|D|E|F|G|H|I|J|K|L|M".Contains(value.ToString)) Then
+                If value IsNot Nothing AndAlso (Not " |A|B|C|D|E|F|G|H|I|J|K|L|M".Split("|"c).Contains(value.ToString)) Then
                     ' As with U110c8, the refusal only shows a message and leaves the stored value
                     ' unchanged.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna U110c9 della tabella 760_093", value.ToString))
