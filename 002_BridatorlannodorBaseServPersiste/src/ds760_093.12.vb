@@ -175,11 +175,10 @@ Partial Public Class ds760_093
             End Get
             Set(ByVal value As String)
 
-				' The code list is a single string, and the test is String.Contains on that
-				' string. A value is therefore accepted whenever it appears anywhere in the
-				' string, and the single space is one of the listed codes. A value of Nothing
-				' makes value.ToString() throw NullReferenceException before the check runs.
-				If Not " |A|B|C|D|E|F|G|H|I|J|K|L|M|N".Contains(value.ToString()) Then
+				' The code list is a single string split on the separator, and the value must
+				' equal one of the listed codes exactly. The single space is one of the listed
+				' codes. A value of Nothing skips the check and clears the column.
+				If value IsNot Nothing AndAlso Not " |A|B|C|D|E|F|G|H|I|J|K|L|M|N".Split("|"c).Contains(value.ToString()) Then
 					' A rejected value leaves the stored field as it was and raises no exception,
 					' so the setter alone does not tell the caller that nothing was written.
 					' MsgBox is modal and holds the calling thread until the user dismisses it.
@@ -280,7 +279,7 @@ Partial Public Class ds760_093
 				' This column follows the same rule as U154c15 with a shorter list: a space and
 				' the codes A through G. A code such as H or N is accepted for U154c15 but
 				' rejected here.
-				If Not " |A|B|C|D|E|F|G".Contains(value.ToString()) Then
+				If value IsNot Nothing AndAlso Not " |A|B|C|D|E|F|G".Split("|"c).Contains(value.ToString()) Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna U154c23 della tabella 760_093", value.ToString()))
 				Else
 					SetField(Me(dt760_093.U154c23Column), value, dt760_093.U154c23Column.ColumnName)
