@@ -64,7 +64,7 @@ Partial Public Class ds760_093
                 Return GetFieldString(Me(Me.dt760_093.U101c23Column), Me.dt760_093.U101c23Column.ColumnName)
             End Get
             Set
-                If (" |A|B|C|D|E|F|G".Contains(value.ToString) = False) Then
+                If value IsNot Nothing AndAlso (" |A|B|C|D|E|F|G".Split("|"c).Contains(value.ToString) = False) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna U101c23 della tabella 760_093", value.ToString))
                 Else
                     Me.SetField(Me(Me.dt760_093.U101c23Column), value, Me.dt760_093.U101c23Column.ColumnName)
