@@ -226,10 +226,10 @@ Partial Public Class ds760_093
                 Return GetFieldString(Me(Me.dt760_093.U101c15Column), Me.dt760_093.U101c15Column.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' The check is a substring search in the pipe-separated list, so a single space or
-                ' any one letter from A to N passes. A Nothing value throws at value.ToString
-                ' before the check runs, so callers must pass a string.
-                If Not " |A|B|C|D|E|F|G|H|I|J|K|L|M|N".Contains(value.ToString) Then
+                ' The check compares against the entries of the pipe-separated list, so only a single
+                ' space or one letter from A to N passes. A Nothing value skips the check and
+                ' clears the column.
+                If value IsNot Nothing AndAlso Not " |A|B|C|D|E|F|G|H|I|J|K|L|M|N".Split("|"c).Contains(value.ToString) Then
                     ' A rejected value raises a modal message box from this data row, and the
                     ' caller gets no exception or return flag. Code running without a user
                     ' interface reaches this dialog as well.
