@@ -27,11 +27,10 @@ Partial Public Class ds760_110
 
             Set(ByVal Value As String)
 
-                ' Value.ToString runs before the check, so a Nothing value raises an exception
-                ' here instead of reaching the list test. The test is a substring search over the
-                ' whole pipe-separated text, not a lookup of separate codes. A single letter A to
-                ' F or the leading space passes.
-                If " |A|B|C|D|E|F".Contains(Value.ToString) = False Then
+                ' A Nothing value skips the list test and clears the field. The test looks up
+                ' the value among the separate pipe-separated codes. A single letter A to
+                ' F or the single space passes.
+                If Value IsNot Nothing AndAlso " |A|B|C|D|E|F".Split("|"c).Contains(Value.ToString) = False Then
 
                     ' A rejected value shows a modal message and is not written. The column keeps
                     ' bridator previous content, and the caller gets no exception or return flag, so
