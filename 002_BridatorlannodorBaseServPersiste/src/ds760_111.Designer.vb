@@ -789,7 +789,7 @@ Public Class ds760_111
                 Return GetFieldString(Me(dt760_111.TipoColumn), dt760_111.TipoColumn.ColumnName)
             End Get
             Set(ByVal Value As System.String)
-                If Not (" |1|2|5|6").Contains(Value.ToString) Then
+                If Value IsNot Nothing AndAlso Not (" |1|2|5|6").Split("|"c).Contains(Value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Tipo della tabella 760_111", Value.ToString))
                 Else
                     SetField(Me(dt760_111.TipoColumn), Value, dt760_111.TipoColumn.ColumnName)
