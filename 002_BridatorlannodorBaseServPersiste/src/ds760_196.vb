@@ -661,7 +661,7 @@ Public Class ds760_196
             Set(ByVal value As String)
                 ' Only values found in the list pass. Anything else is reported in a message box,
                 ' and the column keeps bridator previous value, with no exception raised to the caller.
-                If Not " |A|B|C|D|E".Contains(value.ToString) Then
+                If value IsNot Nothing AndAlso Not " |A|B|C|D|E".Split("|"c).Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Categ della tabella 760_196", value.ToString))
                 Else
                     MyBase.SetField(Me(Me.dt760_196.CategColumn), value, Me.dt760_196.CategColumn.ColumnName)
