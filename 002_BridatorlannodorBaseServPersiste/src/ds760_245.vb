@@ -541,7 +541,7 @@ Public Class ds760_245
                 ' Only the values 0, 1 and 2 are meant to be accepted. For any other value a
                 ' message box is shown, and the stored value stays as it was, with no exception
                 ' raised.
-                If "0|1|2".Contains(Value.ToString()) = False Then
+                If Value IsNot Nothing AndAlso "0|1|2".Split("|"c).Contains(Value.ToString()) = False Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Ordinam della tabella 760_245", Value.ToString()))
                     Exit Property
                 End If
