@@ -474,8 +474,8 @@ Imports Bridator.Framework.Base.Serv_DefBase
 			Set(ByVal Value As String)
 				' The value is tested against the pipe-separated list. A rejected value only shows
 				' a message box: the field keeps bridator old value and no exception reaches the
-				' caller. A Nothing value throws on ToString before the check.
-				If Not "0|1".Contains(Value.ToString) Then
+				' caller. A Nothing value skips the check and clears the column.
+				If Value IsNot Nothing AndAlso Not "0|1".Split("|"c).Contains(Value.ToString) Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoSoc della tabella 760_247", Value.ToString))
 				Else
 					SetField(Me.Item(dt760_247.TipoSocColumn), Value, dt760_247.TipoSocColumn.ColumnName)
@@ -499,7 +499,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 			Set(ByVal Value As String)
 				' Same rule as TipoSoc, but with three allowed codes. A rejected value leaves the
 				' field unchanged after the message box.
-				If Not "0|1|2".Contains(Value.ToString) Then
+				If Value IsNot Nothing AndAlso Not "0|1|2".Split("|"c).Contains(Value.ToString) Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Ordinam della tabella 760_247", Value.ToString))
 				Else
 					SetField(Me.Item(dt760_247.OrdinamColumn), Value, dt760_247.OrdinamColumn.ColumnName)
