@@ -429,7 +429,7 @@ Option Explicit On
 				Return GetFieldString(Me(Me.dt760_305.TipoSocColumn), Me.dt760_305.TipoSocColumn.ColumnName)
 			End Get
 			Set
-				If Not ("0|1".Contains(value.ToString)) Then
+				If value IsNot Nothing AndAlso Not ("0|1".Split("|"c).Contains(value.ToString)) Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoSoc della tabella 760_305", value.ToString))
 				Else
 					Me.SetField(Me(Me.dt760_305.TipoSocColumn), value, Me.dt760_305.TipoSocColumn.ColumnName)
@@ -451,7 +451,7 @@ Option Explicit On
 				Return GetFieldString(Me(Me.dt760_305.OrdinamColumn), Me.dt760_305.OrdinamColumn.ColumnName)
 			End Get
 			Set
-				If Not ("0|1|2".Contains(value.ToString)) Then
+				If value IsNot Nothing AndAlso Not ("0|1|2".Split("|"c).Contains(value.ToString)) Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Ordinam della tabella 760_305", value.ToString))
 				Else
 					Me.SetField(Me(Me.dt760_305.OrdinamColumn), value, Me.dt760_305.OrdinamColumn.ColumnName)
