@@ -477,7 +477,7 @@ Public Class ds760_324
                 Return GetFieldString(Me(dt760_324.CategColumn), dt760_324.CategColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                If Not (" |A|B|C|D|E").Contains(Value.ToString) Then
+                If Value IsNot Nothing AndAlso Not (" |A|B|C|D|E").Split("|"c).Contains(Value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Categ della tabella 760_324", Value.ToString))
                     Exit Property
                 End If
