@@ -548,7 +548,7 @@ Imports System.Data.SqlClient
             Set(ByVal value As String)
                 ' A value not found in the allowed list triggers the same message box and early
                 ' exit as Calc_M; the stored value is left untouched.
-                If Not " |A|B|C|D|E|F|G|H".Contains(value.ToString) Then
+                If value IsNot Nothing AndAlso Not " |A|B|C|D|E|F|G|H".Split("|"c).Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna M1c1 della tabella 760_343", value.ToString))
                     Exit Property
                 End If
