@@ -83,9 +83,9 @@ Partial Public Class ds760_Obbligatori
                 Return Me.GetFieldShort(Me(dt760_032.X46EsoneroGarColumn), dt760_032.X46EsoneroGarColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
-                ' Only a value whose decimal text occurs in the string "0|1|3|4" is written to
+                ' Only a value whose decimal text occurs in the string "0|1|2" is written to
                 ' the column. Any other value leaves the stored code unchanged.
-                If "0|1|3|4".Contains(Value.ToString) Then
+                If "0|1|2".Contains(Value.ToString) Then
                     Me.SetField(Me(dt760_032.X46EsoneroGarColumn), Value, dt760_032.X46EsoneroGarColumn.ColumnName)
                 Else
                     ' A rejected value is not raised as an exception. The setter shows a modal
