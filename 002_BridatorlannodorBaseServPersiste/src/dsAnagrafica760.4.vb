@@ -60,10 +60,9 @@ Partial Public Class dsAnagrafica760
                 Return Me.GetFieldString(Me(Me.dt760_001.SessoRColumn), Me.dt760_001.SessoRColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' The test is a substring search in the list text, not a match against bridator items,
-                ' so a blank, "M" and "F" pass. A Nothing value fails at ToString before the test
-                ' runs.
-                If Not " |M|F".Contains(value.ToString) Then
+                ' The test is a match against bridator items of the list text, so only a blank, "M"
+                ' and "F" pass. A Nothing value skips the test and clears the column.
+                If value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(value.ToString) Then
                     ' A rejected value only shows this message. The column keeps bridator previous
                     ' value and no exception reaches the caller, so code that sets this property
                     ' cannot tell that the write was dropped.
