@@ -63,11 +63,10 @@ Partial Public Class dsAnagrafica760
                 Return MyBase.GetFieldString(Me(Me.dt760_001.SessoInc4Column), dt760_001.SessoInc4Column.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' The allowed codes are held as one pipe-joined string and tested with
-                ' String.Contains, which is a substring test. " ", "M" and "F" pass, and so does
-                ' any other run of these characters, such as "M|F". A Nothing value throws on
-                ' ToString before the test runs.
-                If Not " |M|F".Contains(Value.ToString) Then
+                ' The allowed codes are held as one pipe-joined string, split into single codes
+                ' and matched whole. Only " ", "M" and "F" pass; a Nothing value skips the check
+                ' and clears the column.
+                If Value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(Value.ToString) Then
                     ' A rejected value only raises a message box. The field keeps bridator old value
                     ' and no exception reaches the caller, so code that sets this property cannot
                     ' tell that the write was dropped.
@@ -323,9 +322,9 @@ Partial Public Class dsAnagrafica760
                 Return MyBase.GetFieldString(Me(Me.dt760_001.SessoInc5Column), dt760_001.SessoInc5Column.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' This is the same substring check as SessoInc4. Editing one list without the
+                ' This is the same check as SessoInc4. Editing one list without the
                 ' other makes the two sets accept different codes.
-                If Not " |M|F".Contains(Value.ToString) Then
+                If Value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(Value.ToString) Then
                     ' A rejected value leaves SessoInc5 unchanged and only shows this message.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoInc5 della tabella 760_001", Value.ToString))
                 Else
