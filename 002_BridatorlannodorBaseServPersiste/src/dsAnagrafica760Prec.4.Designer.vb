@@ -104,7 +104,7 @@ Partial Public Class dsAnagrafica760Prec
                 Return Me.GetFieldString(Me(dt760_001.SessoRColumn), dt760_001.SessoRColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                If " |M|F".Contains(Value.ToString()) = False Then
+                If Value IsNot Nothing AndAlso " |M|F".Split("|"c).Contains(Value.ToString()) = False Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoR della tabella 760_001", Value.ToString))
                 Else
                     Me.SetField(Me(dt760_001.SessoRColumn), Value, dt760_001.SessoRColumn.ColumnName)
