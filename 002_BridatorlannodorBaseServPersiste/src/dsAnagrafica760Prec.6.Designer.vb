@@ -87,7 +87,7 @@ Partial Public Class dsAnagrafica760Prec
                 Return MyBase.GetFieldString(Me(Me.dt760_001.SessoInc5Column), dt760_001.SessoInc5Column.ColumnName)
             End Get
             Set(ByVal Value As String)
-                If Not (" |M|F").Contains(Value.ToString) Then
+                If Value IsNot Nothing AndAlso Not (" |M|F").Split("|"c).Contains(Value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoInc5 della tabella 760_001", Value.ToString))
                     Exit Property
                 End If
