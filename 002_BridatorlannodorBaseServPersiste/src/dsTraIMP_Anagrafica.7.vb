@@ -257,11 +257,10 @@ Partial Public Class dsTraIMP_Anagrafica
                 Return Me.GetFieldString(Me(Me.dtIMP_001.SituazColumn), Me.dtIMP_001.SituazColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' The check is a substring search on the pipe-separated list, not a lookup of
-                ' whole codes. A single digit 1 to 7 passes, while a code such as 8 or 0 is
-                ' rejected. A Nothing value makes the call to ToString throw a
-                ' NullReferenceException before any check runs.
-                If Not "6|1|2|3|4|5|7".Contains(value.ToString) Then
+                ' The check looks up whole codes in the pipe-separated list. A single digit
+                ' 1 to 7 passes, while a code such as 8 or 0 is rejected. A Nothing value
+                ' skips the check and clears the column.
+                If value IsNot Nothing AndAlso Not "6|1|2|3|4|5|7".Split("|"c).Contains(value.ToString) Then
                     ' MsgBox is modal, so the assignment blocks until the user closes the dialog.
                     ' It also needs an interactive session: a batch or service process that sets
                     ' an unlisted code will stop here.
