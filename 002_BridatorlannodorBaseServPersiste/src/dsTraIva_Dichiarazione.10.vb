@@ -14,9 +14,9 @@ Inherits DataSetBase
             Set(ByVal Value As String)
                 ' Only blank, M or F are meant to pass here. A refused value is not written. The
                 ' setter returns normally after the warning, so the caller gets no exception and
-                ' the column keeps bridator earlier value. Value must not be Nothing, since ToString is
-                ' called on it before the check.
-                If Not " |M|F".Contains(Value.ToString) Then
+                ' the column keeps bridator earlier value. A Nothing value skips the check and
+                ' clears the column.
+                If Value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(Value.ToString) Then
                     ' MsgBox is modal, so the assignment waits here until the user closes the
                     ' warning. Setting this property from a path with no user at the screen will
                     ' stop at this line.
@@ -222,8 +222,8 @@ Inherits DataSetBase
             End Get
             Set(ByVal Value As String)
                 ' Same rule as SessoInc4: blank, M or F are meant to pass. A refused value is
-                ' shown to the user and not stored. Value must not be Nothing.
-                If Not " |M|F".Contains(Value.ToString) Then
+                ' shown to the user and not stored. Nothing skips the check and clears the column.
+                If Value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(Value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoInc5 della tabella IVA_001", Value.ToString))
                     Return
                 End If
