@@ -143,11 +143,10 @@ Partial Public Class dsTraIva_Dichiarazione
                 Return Me.GetFieldString(Me(Me.dtIVA_001.SessoInc2Column), Me.dtIVA_001.SessoInc2Column.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' The check is String.Contains against the whole text " |M|F". A value passes
-                ' if it appears anywhere in that text, so "M", "F", a single space, "|", "M|F"
-                ' and an empty string are all accepted. A Nothing value raises before the
-                ' check, because ToString is called on it.
-                If Not (" |M|F".Contains(Value.ToString)) Then
+                ' The value must equal one of the codes in " |M|F" split on "|", so only
+                ' "M", "F" and a single space are accepted. A Nothing value skips the check and
+                ' clears the column.
+                If Value IsNot Nothing AndAlso Not (" |M|F".Split("|"c).Contains(Value.ToString)) Then
                     ' A refused value only shows a modal message box. No exception is raised
                     ' and the column keeps bridator previous value, so the caller cannot tell from
                     ' the setter whether the write happened.
