@@ -158,7 +158,7 @@ Partial Public Class ds760_032
                 Return Me.GetFieldShort(Me(Me.dt760_032.X46EsoneroGarColumn), Me.dt760_032.X46EsoneroGarColumn.ColumnName)
             End Get
             Set
-                If Not "0|1|3|4".Contains(value.ToString) Then
+                If Not "0|1|2".Contains(value.ToString) Then
                   MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna X46EsoneroGar della tabella 760_032", value.ToString))
                 Else
                   Me.SetField(Me(Me.dt760_032.X46EsoneroGarColumn), value, Me.dt760_032.X46EsoneroGarColumn.ColumnName)
