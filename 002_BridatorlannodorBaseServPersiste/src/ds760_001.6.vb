@@ -119,9 +119,9 @@ Partial Public Class ds760_001
             End Get
             Set(ByVal Value As String)
                 ' Situaz is a String, so Value.ToString is the value itself. A Nothing value
-                ' throws here before any message is shown. An empty string passes, because
-                ' String.Contains("") returns True.
-                If Not ("6|1|2|3|4|5|7".Contains(Value.ToString)) Then
+                ' skips the check and clears the column. An empty string is refused, because
+                ' it is not a whole entry of the list.
+                If Value IsNot Nothing AndAlso Not ("6|1|2|3|4|5|7".Split("|"c).Contains(Value.ToString)) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Situaz della tabella 760_001", Value.ToString))
                 Else
                     SetField(Me(dt760_001.SituazColumn), Value, dt760_001.SituazColumn.ColumnName)

@@ -45,9 +45,9 @@ Partial Public Class ds760_001
             End Get
             Set(ByVal Value As String)
                 ' Only the values in the list " |M|F" are meant to be stored: a blank, "M" or "F".
-                ' The check is a substring test on that text, and a Nothing value throws at
-                ' Value.ToString before any check.
-                If Not " |M|F".Contains(Value.ToString) Then
+                ' The check matches whole entries of that text, and a Nothing value skips the
+                ' check and clears the column.
+                If Value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(Value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoR della tabella 760_001", Value.ToString))
                     ' A rejected value only shows a modal message box. The setter then returns
                     ' without storing and without raising an error, so the previous value stays
@@ -276,8 +276,8 @@ Partial Public Class ds760_001
             End Get
             Set(ByVal Value As String)
                 ' This is the same rule as SessoR, applied to the second person: a blank, "M" or
-                ' "F", matched as a substring of " |M|F".
-                If Not " |M|F".Contains(Value.ToString) Then
+                ' "F", matched as a whole entry of " |M|F".
+                If Value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(Value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoInc della tabella 760_001", Value.ToString))
                     ' The set is dropped after the message, and the stored value is left
                     ' unchanged.

@@ -314,8 +314,8 @@ Partial Public Class ds760_021
 
                 ' The value must equal one entry of "  |60", compared ordinally and
                 ' case-sensitively. So "60" and two spaces pass, while "6", "0", "|" and an empty
-                ' string fail. A Nothing value fails at Value.ToString before the test runs.
-                If Not ("  |60".Split("|"c).Contains(Value.ToString)) Then
+                ' string fail. A Nothing value skips the test and clears the column.
+                If Value IsNot Nothing AndAlso Not ("  |60".Split("|"c).Contains(Value.ToString)) Then
                     ' A refused value only raises a modal message box and the setter returns. The
                     ' column keeps bridator previous value, no exception is thrown, and the caller
                     ' cannot tell that the write was dropped. MsgBox blocks until the user closes
@@ -340,10 +340,10 @@ Partial Public Class ds760_021
             End Get
             Set(ByVal Value As String)
 
-                ' This is the same substring test, against " |A|B|C|D|E|F". Each single code from
-                ' A to F passes, and so do fragments such as "A|B" or "|C". "AB" and lowercase "a"
-                ' fail. An empty string passes, and Nothing fails at ToString.
-                If Not (" |A|B|C|D|E|F".Contains(Value.ToString)) Then
+                ' This is the same whole-entry test, against " |A|B|C|D|E|F". Each single code from
+                ' A to F passes, while fragments such as "A|B" or "|C", "AB" and lowercase "a"
+                ' fail. An empty string fails, and Nothing skips the test and clears the column.
+                If Value IsNot Nothing AndAlso Not (" |A|B|C|D|E|F".Split("|"c).Contains(Value.ToString)) Then
                     ' As with S21c1, a refused value leaves the column unchanged and is reported
                     ' only through the message box.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna S21c2 della tabella 760_021", Value.ToString))

@@ -12,8 +12,8 @@ Partial Public Class ds760_021
             End Get
             Set(ByVal value As System.String)
                 ' The value must equal one entry of the literal "  |60"; anything else is
-                ' refused. A Nothing value makes value.ToString throw before the test runs.
-                If Not "  |60".Split("|"c).Contains(value.ToString) Then
+                ' refused. A Nothing value skips the test and clears the column.
+                If value IsNot Nothing AndAlso Not "  |60".Split("|"c).Contains(value.ToString) Then
                     ' A refused value only shows a modal message and leaves the stored field as it
                     ' was. No exception reaches the caller, so code setting this property cannot
                     ' tell that the write was dropped.
@@ -28,10 +28,10 @@ Partial Public Class ds760_021
                 Return Me.GetFieldString(Me.Item(dt760_021.S22c2Column), dt760_021.S22c2Column.ColumnName)
             End Get
             Set(ByVal value As System.String)
-                ' Same substring rule as S22c1, on " |A|B|C|D|E|F". A single letter from A to F or
-                ' a blank passes, but so do "A|B", "|" and an empty string. "G" or "AB" is
+                ' Same whole-entry rule as S22c1, on " |A|B|C|D|E|F". A single letter from A to F or
+                ' a blank passes, but "A|B", "|", an empty string, "G" or "AB" is
                 ' refused.
-                If Not " |A|B|C|D|E|F".Contains(value.ToString) Then
+                If value IsNot Nothing AndAlso Not " |A|B|C|D|E|F".Split("|"c).Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna S22c2 della tabella 760_021", value.ToString))
                     Exit Property
                 End If
@@ -90,7 +90,7 @@ Partial Public Class ds760_021
             Set(ByVal value As System.String)
                 ' Same allowed literal and rule as S22c1, so the two literals must
                 ' change together if the choices change.
-                If Not "  |60".Split("|"c).Contains(value.ToString) Then
+                If value IsNot Nothing AndAlso Not "  |60".Split("|"c).Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna S23c1 della tabella 760_021", value.ToString))
                     Exit Property
                 End If
@@ -102,9 +102,9 @@ Partial Public Class ds760_021
                 Return Me.GetFieldString(Me.Item(dt760_021.S23c2Column), dt760_021.S23c2Column.ColumnName)
             End Get
             Set(ByVal value As System.String)
-                ' Same allowed literal and substring rule as S22c2, so the two literals must
+                ' Same allowed literal and rule as S22c2, so the two literals must
                 ' change together if the choices change.
-                If Not " |A|B|C|D|E|F".Contains(value.ToString) Then
+                If value IsNot Nothing AndAlso Not " |A|B|C|D|E|F".Split("|"c).Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna S23c2 della tabella 760_021", value.ToString))
                     Exit Property
                 End If

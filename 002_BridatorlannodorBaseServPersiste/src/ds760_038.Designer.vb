@@ -494,7 +494,7 @@ Public Class ds760_038
                 Return GetFieldString(Me(dt760_038.TipoFondoColumn), dt760_038.TipoFondoColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                If Not " |A|B|C|D|E|F".Contains(value.ToString) Then
+                If value IsNot Nothing AndAlso Not " |A|B|C|D|E|F".Split("|"c).Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoFondo della tabella 760_038", value.ToString))
                 Else
                     SetField(Me(dt760_038.TipoFondoColumn), value, dt760_038.TipoFondoColumn.ColumnName)

@@ -233,9 +233,9 @@ Partial Public Class ds760_044
             End Get
             Set(ByVal value As String)
                 ' The value passes only when it equals one whole entry of the pipe-separated text.
-                ' A Nothing value throws NullReferenceException at ToString before any message is
+                ' A Nothing value skips the check and clears the column without any message being
                 ' shown.
-                If Not "  |60".Split("|"c).Contains(value.ToString()) Then
+                If value IsNot Nothing AndAlso Not "  |60".Split("|"c).Contains(value.ToString()) Then
                     ' A rejected value is never stored. The user gets a modal message box, the row
                     ' keeps bridator previous value and no exception reaches the caller. Code that sets
                     ' this property cannot tell from the call whether the write happened; it has
@@ -252,9 +252,9 @@ Partial Public Class ds760_044
                 Return GetFieldString(Me(dt760_044.AgevTerrStato_1Column), dt760_044.AgevTerrStato_1Column.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' This uses the same substring rule as AgevTerrTipo_1, against this list of codes.
+                ' This uses the same whole-entry rule as AgevTerrTipo_1, against this list of codes.
                 ' When the check fails the column is left unchanged.
-                If Not " |A|B|C|D|E|F".Contains(value.ToString()) Then
+                If value IsNot Nothing AndAlso Not " |A|B|C|D|E|F".Split("|"c).Contains(value.ToString()) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrStato_1 della tabella 760_044", value.ToString()))
                 Else
                     SetField(Me(dt760_044.AgevTerrStato_1Column), value, dt760_044.AgevTerrStato_1Column.ColumnName)

@@ -45,8 +45,8 @@ Partial Public Class ds760_044
         End Property
         
         ''' <summary>
-        ''' The setter calls Value.ToString before the check, so assigning Nothing raises
-        ''' NullReferenceException instead of showing the message.
+        ''' The setter skips the check when Value is Nothing, so assigning Nothing clears the
+        ''' column instead of showing the message.
         ''' </summary>
         Public Property AgevTerrTipo_2() As String
             Get
@@ -54,7 +54,7 @@ Partial Public Class ds760_044
             End Get
             Set
                 'Verifica della validita' di Value rispetto ai vincoli impostati per la colonna
-                If (Not ("  |60".Split("|"c).Contains(Value.ToString))) Then
+                If Value IsNot Nothing AndAlso (Not ("  |60".Split("|"c).Contains(Value.ToString))) Then
                     ' A rejected value raises no exception. The setter shows a modal message
                     ' box and returns, so the column keeps bridator previous value. Callers cannot
                     ' detect the rejection in code, and this path blocks until the box is
@@ -70,8 +70,8 @@ Partial Public Class ds760_044
         
         ''' <summary>
         ''' This follows the same pattern as AgevTerrTipo_2, with the list " |A|B|C|D|E|F".
-        ''' Nothing throws before the check, and a rejected code leaves the stored value
-        ''' unchanged.
+        ''' Nothing skips the check and clears the column, and a rejected code leaves the
+        ''' stored value unchanged.
         ''' </summary>
         Public Property AgevTerrStato_2() As String
             Get
@@ -79,7 +79,7 @@ Partial Public Class ds760_044
             End Get
             Set
                 'Verifica della validita' di Value rispetto ai vincoli impostati per la colonna
-                If (Not (" |A|B|C|D|E|F".Contains(Value.ToString))) Then
+                If Value IsNot Nothing AndAlso (Not (" |A|B|C|D|E|F".Split("|"c).Contains(Value.ToString))) Then
                     ' This shows a modal message, writes nothing and throws nothing, exactly
                     ' as in AgevTerrTipo_2.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrStato_2 della tabella 760_044", Value.ToString))
@@ -149,7 +149,7 @@ Partial Public Class ds760_044
             End Get
             Set
                 'Verifica della validita' di Value rispetto ai vincoli impostati per la colonna
-                If (Not ("  |60".Split("|"c).Contains(Value.ToString))) Then
+                If Value IsNot Nothing AndAlso (Not ("  |60".Split("|"c).Contains(Value.ToString))) Then
                     ' The rejected value is neither stored nor reported to the caller, only
                     ' shown to the user.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrTipo_3 della tabella 760_044", Value.ToString))
@@ -160,7 +160,8 @@ Partial Public Class ds760_044
         End Property
         
         ''' <summary>
-        ''' This uses the same allowed list as AgevTerrStato_2. Nothing throws before the check.
+        ''' This uses the same allowed list as AgevTerrStato_2. Nothing skips the check and
+        ''' clears the column.
         ''' </summary>
         Public Property AgevTerrStato_3() As String
             Get
@@ -168,7 +169,7 @@ Partial Public Class ds760_044
             End Get
             Set
                 'Verifica della validita' di Value rispetto ai vincoli impostati per la colonna
-                If (Not (" |A|B|C|D|E|F".Contains(Value.ToString))) Then
+                If Value IsNot Nothing AndAlso (Not (" |A|B|C|D|E|F".Split("|"c).Contains(Value.ToString))) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrStato_3 della tabella 760_044", Value.ToString))
                 Else
                     Me.SetField(Me(Me.dt760_044.AgevTerrStato_3Column), Value, Me.dt760_044.AgevTerrStato_3Column.ColumnName)

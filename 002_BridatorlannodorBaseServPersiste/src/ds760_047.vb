@@ -491,10 +491,10 @@ Public Class ds760_047
                 Return GetFieldString(Me(dt760_047.CausaleColumn), dt760_047.CausaleColumn.ColumnName)
             End Get
             Set(ByVal value As System.String)
-                ' The value is accepted when it occurs anywhere inside this string, which includes
+                ' The value is accepted when it equals a whole entry of this string, which includes
                 ' a leading space. Otherwise a message box is shown and the field keeps bridator old
-                ' value. The value must not be Nothing, since ToString is called on it first.
-                If Not (" |A|B|C|E|F|G".Contains(value.ToString) = True) Then
+                ' value. A Nothing value skips the check and clears the column.
+                If value IsNot Nothing AndAlso Not (" |A|B|C|E|F|G".Split("|"c).Contains(value.ToString) = True) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Causale della tabella 760_047", value.ToString))
                 Else
                     SetField(Me(dt760_047.CausaleColumn), value, dt760_047.CausaleColumn.ColumnName)

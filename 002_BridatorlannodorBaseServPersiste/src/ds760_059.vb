@@ -516,12 +516,12 @@ Public Class ds760_059
                 Return GetFieldString(Me(dt760_059.CausaleColumn), dt760_059.CausaleColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' The check is a substring test on " |A|B|C|D|E|F|G". A space or an uppercase A to
-                ' G passes, lowercase letters are refused, and an empty string or "|" also passes
-                ' because every string contains them. A Nothing value throws at ToString before
-                ' the test. A refused value leaves the column unchanged and only shows a modal
+                ' The check is a whole-entry test on " |A|B|C|D|E|F|G". A space or an uppercase A to
+                ' G passes, lowercase letters are refused, and an empty string or "|" is also refused
+                ' because neither is an entry of the list. A Nothing value skips the test and
+                ' clears the column. A refused value leaves the column unchanged and only shows a modal
                 ' message box.
-                If " |A|B|C|D|E|F|G".Contains(Value.ToString()) Then
+                If Value Is Nothing OrElse " |A|B|C|D|E|F|G".Split("|"c).Contains(Value.ToString()) Then
                     SetField(Me(dt760_059.CausaleColumn), Value, dt760_059.CausaleColumn.ColumnName)
                 Else
                     MsgBox($"Il valore {Value.ToString()} non e' un valore ammesso nel combo associato alla colonna Causale della tabella 760_059")

@@ -855,10 +855,10 @@ Public Class ds760_067
                 TipoFondo = MyBase.GetFieldString(dt760_067.TipoFondoColumn, dt760_067.TipoFondoColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' Contains is a substring test on the whole list. Besides a single space or one
-                ' letter from A to F, it also accepts an empty string and runs of the list such as
-                ' "A|B" or "|". A null Value throws on ToString before the check.
-                If Not " |A|B|C|D|E|F".Contains(Value.ToString) Then
+                ' The value must equal one whole entry of the list: a single space or one
+                ' letter from A to F. An empty string and runs of the list such as
+                ' "A|B" or "|" are refused. A null Value skips the check and clears the column.
+                If Value IsNot Nothing AndAlso Not " |A|B|C|D|E|F".Split("|"c).Contains(Value.ToString) Then
                     ' As with Calc_I, a refused value is reported only through the message box.
                     ' The setter returns normally and leaves the field unchanged.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoFondo della tabella 760_067", Value.ToString))

@@ -984,11 +984,11 @@ Public Class ds760_071
 				Return Me.GetFieldString(Me.Item(dt760_071.TraspColumn), dt760_071.TraspColumn.ColumnName)
 			End Get
 			Set(ByVal Value As String)
-				' The check is a substring test against " |1|2|3|4", so any value that occurs
-				' inside that text is accepted. A value of Nothing throws on Value.toString
-				' before the test runs. A rejected value shows a message, leaves the field as
+				' The check is a whole-entry test against " |1|2|3|4", so only a value that equals
+				' one entry of that text is accepted. A value of Nothing skips the test and clears
+				' the column. A rejected value shows a message, leaves the field as
 				' it was and raises no exception.
-				If " |1|2|3|4".Contains(Value.toString) = false then 
+				If Value IsNot Nothing AndAlso " |1|2|3|4".Split("|"c).Contains(Value.toString) = false then 
 					MsgBox(string.format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Trasp della tabella 760_071",Value.toString)) 
 					return
 				End If 

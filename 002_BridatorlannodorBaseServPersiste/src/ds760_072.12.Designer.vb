@@ -157,7 +157,7 @@ Partial Public Class ds760_072
                 Return GetFieldString(Me(dt760_072.AgevTerrTipo_1Column), dt760_072.AgevTerrTipo_1Column.ColumnName)
             End Get
             Set(ByVal value As String)
-                If Not "  |60".Split("|"c).Contains(value.ToString()) Then 
+                If value IsNot Nothing AndAlso Not "  |60".Split("|"c).Contains(value.ToString()) Then 
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrTipo_1 della tabella 760_072", value.ToString()))
                 Else
                     SetField(Me(dt760_072.AgevTerrTipo_1Column), value, dt760_072.AgevTerrTipo_1Column.ColumnName)
@@ -170,7 +170,7 @@ Partial Public Class ds760_072
                 Return GetFieldString(Me(dt760_072.AgevTerrStato_1Column), dt760_072.AgevTerrStato_1Column.ColumnName)
             End Get
             Set(ByVal value As String)
-                If Not " |A|B|C|D|E|F".Contains(value.ToString()) Then 
+                If value IsNot Nothing AndAlso Not " |A|B|C|D|E|F".Split("|"c).Contains(value.ToString()) Then 
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrStato_1 della tabella 760_072", value.ToString()))
                 Else
                     SetField(Me(dt760_072.AgevTerrStato_1Column), value, dt760_072.AgevTerrStato_1Column.ColumnName)
@@ -225,7 +225,7 @@ Partial Public Class ds760_072
                 Return GetFieldString(Me(dt760_072.AgevTerrTipo_2Column), dt760_072.AgevTerrTipo_2Column.ColumnName)
             End Get
             Set(ByVal value As String)
-                If Not "  |60".Split("|"c).Contains(value.ToString()) Then 
+                If value IsNot Nothing AndAlso Not "  |60".Split("|"c).Contains(value.ToString()) Then 
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrTipo_2 della tabella 760_072", value.ToString()))
                 Else
                     SetField(Me(dt760_072.AgevTerrTipo_2Column), value, dt760_072.AgevTerrTipo_2Column.ColumnName)
@@ -238,7 +238,7 @@ Partial Public Class ds760_072
                 Return GetFieldString(Me(dt760_072.AgevTerrStato_2Column), dt760_072.AgevTerrStato_2Column.ColumnName)
             End Get
             Set(ByVal value As String)
-                If Not " |A|B|C|D|E|F".Contains(value.ToString()) Then 
+                If value IsNot Nothing AndAlso Not " |A|B|C|D|E|F".Split("|"c).Contains(value.ToString()) Then 
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrStato_2 della tabella 760_072", value.ToString()))
                 Else
                     SetField(Me(dt760_072.AgevTerrStato_2Column), value, dt760_072.AgevTerrStato_2Column.ColumnName)

@@ -14,7 +14,7 @@ Partial Public Class ds760_072
                 Return Me.GetFieldString(Me(Me.dt760_072.AgevTerrTipo_3Column), Me.dt760_072.AgevTerrTipo_3Column.ColumnName)
             End Get
             Set
-                If ("  |60".Split("|"c).Contains(Value.ToString) = false) Then
+                If Value IsNot Nothing AndAlso ("  |60".Split("|"c).Contains(Value.ToString) = false) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrTipo_3 della tabella 760_072", Value.ToString))
                 Else
                     Me.SetField(Me(Me.dt760_072.AgevTerrTipo_3Column), Value, Me.dt760_072.AgevTerrTipo_3Column.ColumnName)
@@ -27,7 +27,7 @@ Partial Public Class ds760_072
                 Return Me.GetFieldString(Me(Me.dt760_072.AgevTerrStato_3Column), Me.dt760_072.AgevTerrStato_3Column.ColumnName)
             End Get
             Set
-                If (" |A|B|C|D|E|F".Contains(Value.ToString) = false) Then
+                If Value IsNot Nothing AndAlso (" |A|B|C|D|E|F".Split("|"c).Contains(Value.ToString) = false) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrStato_3 della tabella 760_072", Value.ToString))
                 Else
                     Me.SetField(Me(Me.dt760_072.AgevTerrStato_3Column), Value, Me.dt760_072.AgevTerrStato_3Column.ColumnName)

@@ -124,7 +124,7 @@ Partial Public Class ds760_093
                 Return GetFieldString(Me(Me.dt760_093.U156c9Column), Me.dt760_093.U156c9Column.ColumnName)
             End Get
             Set
-                If Not (" |A|B|C|D|E|F|G|H|I|J|K|L|M".Contains(value.ToString)) Then
+                If value IsNot Nothing AndAlso Not (" |A|B|C|D|E|F|G|H|I|J|K|L|M".Split("|"c).Contains(value.ToString)) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna U156c9 della tabella 760_093", value.ToString))
                 Else
                     SetField(Me(Me.dt760_093.U156c9Column), value, Me.dt760_093.U156c9Column.ColumnName)

@@ -1106,7 +1106,7 @@ Public Class ds760_105
         Return GetFieldString(Me(dt760_105.SessoColumn), dt760_105.SessoColumn.ColumnName)
       End Get
       Set(ByVal Value As String)
-        If (" |M|F".Contains(Value.ToString) = False) Then
+        If Value IsNot Nothing AndAlso (" |M|F".Split("|"c).Contains(Value.ToString) = False) Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso della tabella 760_105", Value.ToString))
         Else
           SetField(Me(dt760_105.SessoColumn), Value, dt760_105.SessoColumn.ColumnName)

@@ -141,8 +141,8 @@ Partial Public Class ds760_110
       End Get
       Set(ByVal value As String)
         ' The text "  |60" is split into its options, and only "  " and "60" pass. A Nothing value
-        ' throws at value.ToString before any check or message runs.
-        If Not (("  |60".Split("|"c)).Contains(value.ToString)) Then
+        ' skips the check and clears the column.
+        If value IsNot Nothing AndAlso Not (("  |60".Split("|"c)).Contains(value.ToString)) Then
           ' A rejected value only shows a modal message box. No exception reaches the caller, so
           ' code that sets this property cannot tell whether the write happened.
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrTipo_1 della tabella 760_110", value.ToString))
@@ -159,10 +159,10 @@ Partial Public Class ds760_110
         Return GetFieldString(Me(dt760_110.AgevTerrStato_1Column), dt760_110.AgevTerrStato_1Column.ColumnName)
       End Get
       Set(ByVal value As String)
-        ' Same substring test as the type code. Single letters A to F, a space, "|" and longer
-        ' pieces such as "A|B" all pass. Lowercase letters fail because Contains is
+        ' Same whole-entry test as the type code. Single letters A to F and a space pass; "|" and longer
+        ' pieces such as "A|B" fail. Lowercase letters fail because Contains is
         ' case-sensitive.
-        If Not ((" |A|B|C|D|E|F").Contains(value.ToString)) Then
+        If value IsNot Nothing AndAlso Not ((" |A|B|C|D|E|F").Split("|"c).Contains(value.ToString)) Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrStato_1 della tabella 760_110", value.ToString))
           ' On rejection the field keeps bridator previous value, as with the type code.
           Return
@@ -233,7 +233,7 @@ Partial Public Class ds760_110
       Set(ByVal value As String)
         ' Same check and message-box rejection as AgevTerrTipo_1. Keep the allowed text
         ' identical across the three entries.
-        If Not (("  |60".Split("|"c)).Contains(value.ToString)) Then
+        If value IsNot Nothing AndAlso Not (("  |60".Split("|"c)).Contains(value.ToString)) Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrTipo_2 della tabella 760_110", value.ToString))
           Return
         End If
@@ -247,7 +247,7 @@ Partial Public Class ds760_110
       End Get
       Set(ByVal value As String)
         ' Same rule as AgevTerrStato_1. A rejected value leaves the field unchanged.
-        If Not ((" |A|B|C|D|E|F").Contains(value.ToString)) Then
+        If value IsNot Nothing AndAlso Not ((" |A|B|C|D|E|F").Split("|"c).Contains(value.ToString)) Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrStato_2 della tabella 760_110", value.ToString))
           Return
         End If
@@ -302,7 +302,7 @@ Partial Public Class ds760_110
       End Get
       Set(ByVal value As String)
         ' Same check and message-box rejection as AgevTerrTipo_1.
-        If Not (("  |60".Split("|"c)).Contains(value.ToString)) Then
+        If value IsNot Nothing AndAlso Not (("  |60".Split("|"c)).Contains(value.ToString)) Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AgevTerrTipo_3 della tabella 760_110", value.ToString))
           Return
         End If

@@ -87,13 +87,13 @@ Partial Public Class ds760_125
 				Return Me.GetFieldString(Me.Item(Me.dt760_125.SessoColumn), Me.dt760_125.SessoColumn.ColumnName)
 			End Get
 			Set(ByVal Value As String)
-                ' The check is a substring test against " |M|F". A value is stored only if it
-                ' occurs somewhere within that string.
-                If Not " |M|F".Contains(Value.ToString()) Then
+                ' The check is a whole-entry test against " |M|F". A value is stored only if it
+                ' equals one of the entries of that string.
+                If Value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(Value.ToString()) Then
 					' A rejected value only shows a message box. No exception is thrown and the
 					' field keeps bridator previous value, so the caller gets no signal that the
-					' assignment was dropped. Value must not be Nothing, because ToString is
-					' called on it before the check.
+					' assignment was dropped. A Nothing value skips the check and clears the
+					' column.
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso della tabella 760_125", Value.ToString()))
 				Else
 					Me.SetField(Me.Item(Me.dt760_125.SessoColumn), Value, Me.dt760_125.SessoColumn.ColumnName)

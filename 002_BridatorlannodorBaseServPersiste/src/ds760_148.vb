@@ -1494,7 +1494,7 @@ Public Class ds760_148
                 ' TipoSog accepts only the codes in this pipe-separated list. For any other
                 ' value a message box is shown and the setter returns without writing. The
                 ' column keeps bridator previous value and the caller gets no exception.
-                If Not "10|11|12|13".Split("|"c).Contains(Value.ToString()) Then
+                If Value IsNot Nothing AndAlso Not "10|11|12|13".Split("|"c).Contains(Value.ToString()) Then
                     ' MsgBox opens a modal dialog from the data layer. The assignment does not
                     ' return until the user closes it.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoSog della tabella 760_148", Value.ToString()))
@@ -1611,7 +1611,7 @@ Public Class ds760_148
                 ' The list starts with a single space, so a blank one-character value is
                 ' accepted alongside 0 and 1. A rejected value shows a message and leaves the
                 ' column unchanged.
-                If Not " |0|1".Contains(Value.ToString()) Then
+                If Value IsNot Nothing AndAlso Not " |0|1".Split("|"c).Contains(Value.ToString()) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoFor della tabella 760_148", Value.ToString()))
                 Else
                     Me.SetField(Me(dt760_148.SessoForColumn), Value, dt760_148.SessoForColumn.ColumnName)
@@ -1898,7 +1898,7 @@ Public Class ds760_148
 
                 ' Same rule as SessoFor: a single space, 0 or 1. A rejected value shows a
                 ' message and leaves the column unchanged.
-                If Not " |0|1".Contains(Value.ToString()) Then
+                If Value IsNot Nothing AndAlso Not " |0|1".Split("|"c).Contains(Value.ToString()) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoDir della tabella 760_148", Value.ToString()))
                 Else
                     Me.SetField(Me(dt760_148.SessoDirColumn), Value, dt760_148.SessoDirColumn.ColumnName)
@@ -2011,7 +2011,7 @@ Public Class ds760_148
 
                 ' Same rule as SessoFor: a single space, 0 or 1. A rejected value shows a
                 ' message and leaves the column unchanged.
-                If Not " |0|1".Contains(Value.ToString()) Then
+                If Value IsNot Nothing AndAlso Not " |0|1".Split("|"c).Contains(Value.ToString()) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoAss della tabella 760_148", Value.ToString()))
                 Else
                     Me.SetField(Me(dt760_148.SessoAssColumn), Value, dt760_148.SessoAssColumn.ColumnName)
@@ -2134,7 +2134,7 @@ Public Class ds760_148
 
                 ' Same rule as SessoFor: a single space, 0 or 1. A rejected value shows a
                 ' message and leaves the column unchanged.
-                If Not " |0|1".Contains(Value.ToString()) Then
+                If Value IsNot Nothing AndAlso Not " |0|1".Split("|"c).Contains(Value.ToString()) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoTrib della tabella 760_148", Value.ToString()))
                 Else
                     Me.SetField(Me(dt760_148.SessoTribColumn), Value, dt760_148.SessoTribColumn.ColumnName)

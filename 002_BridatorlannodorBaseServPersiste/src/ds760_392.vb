@@ -875,11 +875,11 @@ Public Class ds760_392
                 Return Me.GetFieldString(Me(Me.dt760_392.TipoColumn), Me.dt760_392.TipoColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' Tipo accepts a value only if it occurs somewhere in " |1|2|5|6", which is a
-                ' substring test. For this one-character column that lets through a space, 1, 2,
-                ' 5, 6 and "|". For example, "5" is stored and "3" is rejected. An empty string
-                ' also passes, because every string contains it.
-                If Not (" |1|2|5|6".Contains(Value.ToString)) Then
+                ' Tipo accepts a value only if it equals one whole entry of " |1|2|5|6", compared
+                ' ordinally. For this one-character column that lets through a space, 1, 2,
+                ' 5 and 6, but not "|". For example, "5" is stored and "3" is rejected. An empty
+                ' string is also rejected, because it is not an entry of the list.
+                If Value IsNot Nothing AndAlso Not (" |1|2|5|6".Split("|"c).Contains(Value.ToString)) Then
                     ' On a rejected value the setter shows a modal message box and returns without
                     ' throwing. The field keeps bridator previous value, so a caller can only detect
                     ' the refusal by reading the field back.

@@ -169,11 +169,11 @@ Partial Public Class dsAnagrafica760
             End Get
             Set(ByVal value As String)
                 ' Situaz is a String, so the match is exact text. "01", " 1" or "1 " are rejected
-                ' even though they read as 1, and a Nothing value throws NullReferenceException at
-                ' ToString before any check runs. Accepted values are "1" to "7"; the order here
+                ' even though they read as 1, and a Nothing value skips the check and clears the
+                ' column. Accepted values are "1" to "7"; the order here
                 ' has no effect.
                 Dim ammessi As String = "6|1|2|3|4|5|7"
-                If Not ammessi.Split("|"c).Contains(value.ToString()) Then
+                If value IsNot Nothing AndAlso Not ammessi.Split("|"c).Contains(value.ToString()) Then
                     ' As with Natura, the old value stays in the row after this message.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Situaz della tabella 760_001", value.ToString()), MsgBoxStyle.OkOnly)
                 Else

@@ -26,7 +26,7 @@ Partial Public Class dsAnagrafica760
                 Return Me.GetFieldString(Me(Me.dt760_001.SessoIncColumn), Me.dt760_001.SessoIncColumn.ColumnName)
             End Get
             Set
-                If (" |M|F".Contains(value.ToString) = False) Then
+                If value IsNot Nothing AndAlso (" |M|F".Split("|"c).Contains(value.ToString) = False) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoInc della tabella 760_001", value.ToString), MsgBoxStyle.OkOnly, Nothing)
                 Else
                     Me.SetField(Of String)(Me(Me.dt760_001.SessoIncColumn), value, Me.dt760_001.SessoIncColumn.ColumnName)
@@ -214,7 +214,7 @@ Partial Public Class dsAnagrafica760
                 Return Me.GetFieldString(Me(Me.dt760_001.SessoInc2Column), Me.dt760_001.SessoInc2Column.ColumnName)
             End Get
             Set
-                If (" |M|F".Contains(value.ToString) = False) Then
+                If value IsNot Nothing AndAlso (" |M|F".Split("|"c).Contains(value.ToString) = False) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoInc2 della tabella 760_001", value.ToString), MsgBoxStyle.OkOnly, Nothing)
                 Else
                     Me.SetField(Of String)(Me(Me.dt760_001.SessoInc2Column), value, Me.dt760_001.SessoInc2Column.ColumnName)

@@ -129,7 +129,7 @@ Partial Public Class dsAnagrafica760
                 Return CType(Me.GetFieldString(Me(dt760_001.SessoInc3Column), dt760_001.SessoInc3Column.ColumnName),String)
             End Get
             Set
-                If (Not (" |M|F".Contains(value.ToString()))) Then
+                If value IsNot Nothing AndAlso (Not (" |M|F".Split("|"c).Contains(value.ToString()))) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoInc3 della tabella 760_001", value.ToString))
                 Else
                     Me.SetField(Me(dt760_001.SessoInc3Column), value, dt760_001.SessoInc3Column.ColumnName)

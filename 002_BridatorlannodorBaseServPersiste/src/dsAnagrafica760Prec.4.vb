@@ -161,10 +161,10 @@ Partial Public Class dsAnagrafica760Prec
                 Return Me.GetFieldString(Me(Me.dt760_001.SituazColumn), Me.dt760_001.SituazColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' Situaz is a String, so assigning Nothing makes Value.ToString throw
-                ' NullReferenceException before the list check runs. Any other value not on
+                ' Situaz is a String. Assigning Nothing skips the list check and clears the
+                ' column without a message. Any other value not on
                 ' the list is dropped with a message, as for Natura.
-                If "6|1|2|3|4|5|7".Contains(Value.ToString) Then
+                If Value Is Nothing OrElse "6|1|2|3|4|5|7".Split("|"c).Contains(Value.ToString) Then
                     Me.SetField(Me(Me.dt760_001.SituazColumn), Value, Me.dt760_001.SituazColumn.ColumnName)
                 Else
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Situaz della tabella 760_001", Value.ToString))

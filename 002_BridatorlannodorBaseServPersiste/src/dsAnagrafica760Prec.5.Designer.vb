@@ -144,7 +144,7 @@ Partial Public Class dsAnagrafica760Prec
                 Return Me.GetFieldString(Me.Item(Me.dt760_001.SessoInc4Column), Me.dt760_001.SessoInc4Column.ColumnName)
             End Get
             Set
-                If Not " |M|F".Contains(value.ToString()) Then
+                If value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(value.ToString()) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoInc4 della tabella 760_001", value.ToString()))
                     Exit Property
                 End If

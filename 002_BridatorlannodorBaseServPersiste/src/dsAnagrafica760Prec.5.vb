@@ -83,11 +83,11 @@ Partial Public Class dsAnagrafica760Prec
                 Return Me.GetFieldString(Me(dt760_001.SessoIncColumn), dt760_001.SessoIncColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' Membership is a substring test against " |M|F", so "M", "F" and a single space
+                ' Membership is a whole-entry test against " |M|F", so "M", "F" and a single space
                 ' are accepted. A rejected value only raises a message box. The field keeps bridator
                 ' previous value and no exception is thrown, so code that sets this property
                 ' cannot tell that the write was dropped.
-                If Not " |M|F".Contains(value.ToString) Then
+                If value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoInc della tabella 760_001", value.ToString))
                 Else
                     Me.SetField(Me(dt760_001.SessoIncColumn), value, dt760_001.SessoIncColumn.ColumnName)

@@ -20,8 +20,8 @@ Partial Public Class dsAnagrafica760Prec
 
                 ' The accepted codes are blank, M and F. A rejected value only shows a message
                 ' box: the column keeps bridator previous content and no exception reaches the caller.
-                ' A Nothing value throws on ToString before the check runs.
-                If Not " |M|F".Contains(Value.ToString) Then
+                ' A Nothing value skips the check and clears the column.
+                If Value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(Value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoInc2 della tabella 760_001", Value.ToString))
                 Else
                     Me.SetField(Me(Me.dt760_001.SessoInc2Column), Value, dt760_001.SessoInc2Column.ColumnName())
@@ -249,7 +249,7 @@ Partial Public Class dsAnagrafica760Prec
 
                 ' Same accepted codes and behaviour as SessoInc2: blank, M or F are stored.
                 ' Anything rejected leaves the column unchanged and only raises a message box.
-                If Not " |M|F".Contains(Value.ToString) Then
+                If Value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(Value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoInc3 della tabella 760_001", Value.ToString))
                 Else
                     Me.SetField(Me(Me.dt760_001.SessoInc3Column), Value, dt760_001.SessoInc3Column.ColumnName())

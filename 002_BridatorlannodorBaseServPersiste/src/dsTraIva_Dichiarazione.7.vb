@@ -162,10 +162,10 @@ Partial Public Class _IVA_001Row
             Return GetFieldString(Me(dtIVA_001.SessoIncColumn), dtIVA_001.SessoIncColumn.ColumnName)
         End Get
         Set(ByVal value As String)
-            ' The check is a substring test on " |M|F", not a split on the pipes. "M" and "F"
-            ' pass, and so do a single space and an empty string. A value of Nothing fails at
-            ' ToString with a NullReferenceException before any test runs.
-            If " |M|F".Contains(value.ToString) Then
+            ' The check splits " |M|F" on the pipes and matches whole entries. "M" and "F"
+            ' pass, and so does a single space, but an empty string is refused. A value of Nothing
+            ' skips the check and clears the column.
+            If value Is Nothing OrElse " |M|F".Split("|"c).Contains(value.ToString) Then
                 SetField(Me(dtIVA_001.SessoIncColumn), value, dtIVA_001.SessoIncColumn.ColumnName)
             Else
                 ' A rejected value leaves the column as it was. The setter shows a modal message

@@ -89,11 +89,10 @@ Partial Public Class dsTraIva_Dichiarazione
 			End Get
 			Set(value As String)
 
-				' The check is a substring test on the list string, so a value passes if it
-				' occurs anywhere in " |M|F": "M", "F" and " " are accepted, while "X" is
-				' rejected. The value must not be Nothing, because ToString is called on it
-				' before the test.
-				If Not " |M|F".Contains(value.ToString()) Then
+				' The check is a whole-entry test on the list string, so a value passes if it
+				' equals one entry of " |M|F": "M", "F" and " " are accepted, while "X" is
+				' rejected. A Nothing value skips the test and clears the column.
+				If value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(value.ToString()) Then
 					' A rejected value is only reported: the setter returns normally and the
 					' field keeps bridator previous contents. Callers can tell it was rejected only
 					' by reading the property back.
