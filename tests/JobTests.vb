@@ -97,7 +97,16 @@ Public Class JobTests
         Dim fondo = fondi._760_035.New_760_035Row()
         Assert.Equal(0, MessageBoxes.CloseShown(Sub() fondo.TipoFondo = "B"))
         Assert.Equal(1, MessageBoxes.CloseShown(Sub() fondo.TipoFondo = "Z"))
+        Assert.Equal(1, MessageBoxes.CloseShown(Sub() fondo.TipoFondo = ""))
         Assert.Equal("B", fondo.TipoFondo)
+        Assert.Equal(0, MessageBoxes.CloseShown(Sub() fondo.TipoFondo = Nothing))
+        Assert.Equal("", fondo.TipoFondo)
+
+        ' The combo offers 0, 1 and 2 for X46EsoneroGar.
+        Dim obbligatori As New ds760_Obbligatori()
+        Dim garanzia = obbligatori._760_032.New_760_032Row()
+        Assert.Equal(0, MessageBoxes.CloseShown(Sub() garanzia.X46EsoneroGar = 2))
+        Assert.Equal(2S, garanzia.X46EsoneroGar)
     End Sub
 
     <Fact>
