@@ -53,12 +53,12 @@ Inherits DataSetBase
                 ' The allowed values are a pipe-joined string searched with Contains, so the check
                 ' is a substring test on the value's decimal text. 0 through 4 pass, while 5, 10
                 ' or -1 are not found and are rejected.
-                If Not "0|1|2|3|4".Contains(CType(value, String).ToString) Then
+                If Not "0|1|2|3|4".Contains(value.ToString) Then
                     ' A rejected value only shows a message box and leaves the property without
                     ' writing. No exception reaches the caller and the column keeps bridator previous
                     ' value, so a caller can only detect the rejection by reading the property
                     ' back.
-                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoSoggInc4 della tabella 760_001", CType(value, String).ToString))
+                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoSoggInc4 della tabella 760_001", value.ToString))
                     Exit Property
                 End If
                 ' This write is reached only after the value has passed the allowed-list check.
@@ -194,8 +194,8 @@ Inherits DataSetBase
                 ' This works like the TipoSoggInc4 check but with a whole-entry text list: the space, M and F
                 ' entries mirror the combo choices. The message names the column and table, so it
                 ' must be edited along with the list if the combo changes.
-                If value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(CType(value, String).ToString) Then
-                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoInc5 della tabella 760_001", CType(value, String).ToString))
+                If value IsNot Nothing AndAlso Not " |M|F".Split("|"c).Contains(value.ToString) Then
+                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoInc5 della tabella 760_001", value.ToString))
                     Exit Property
                 End If
                 ' As with TipoSogg, the column is written only for values found in the list, and
@@ -242,8 +242,8 @@ Inherits DataSetBase
             Set(ByVal value As Short)
                 ' This uses the same list and substring test as TipoSoggInc4, so 0 through 4 pass
                 ' and anything else is refused with a message.
-                If Not "0|1|2|3|4".Contains(CType(value, String).ToString) Then
-                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoSoggInc5 della tabella 760_001", CType(value, String).ToString))
+                If Not "0|1|2|3|4".Contains(value.ToString) Then
+                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoSoggInc5 della tabella 760_001", value.ToString))
                     Exit Property
                 End If
                 SetField(Me(Me.dt760_001.TipoSoggInc5Column), value, Me.dt760_001.TipoSoggInc5Column.ColumnName)

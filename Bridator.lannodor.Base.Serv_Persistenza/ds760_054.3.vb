@@ -43,7 +43,7 @@ Partial Public Class ds760_054
                 Return Me.GetFieldString(Me(dt760_054.FLAGColumn), dt760_054.FLAGColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                Me.SetField(Me(dt760_054.FLAGColumn), CType(value, String), dt760_054.FLAGColumn.ColumnName)
+                Me.SetField(Me(dt760_054.FLAGColumn), value, dt760_054.FLAGColumn.ColumnName)
             End Set
         End Property
         ''' <summary>
@@ -55,7 +55,7 @@ Partial Public Class ds760_054
                 Return Me.GetFieldString(Me(dt760_054.DatVarColumn), dt760_054.DatVarColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                Me.SetField(Me(dt760_054.DatVarColumn), CType(value, String), dt760_054.DatVarColumn.ColumnName)
+                Me.SetField(Me(dt760_054.DatVarColumn), value, dt760_054.DatVarColumn.ColumnName)
             End Set
         End Property
         ''' <summary>
@@ -67,7 +67,7 @@ Partial Public Class ds760_054
                 Return Me.GetFieldString(Me(dt760_054.OraVarColumn), dt760_054.OraVarColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                Me.SetField(Me(dt760_054.OraVarColumn), CType(value, String), dt760_054.OraVarColumn.ColumnName)
+                Me.SetField(Me(dt760_054.OraVarColumn), value, dt760_054.OraVarColumn.ColumnName)
             End Set
         End Property
         Public Property FlagEdit() As String
@@ -75,7 +75,7 @@ Partial Public Class ds760_054
                 Return Me.GetFieldString(Me(dt760_054.FlagEditColumn), dt760_054.FlagEditColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                Me.SetField(Me(dt760_054.FlagEditColumn), CType(value, String), dt760_054.FlagEditColumn.ColumnName)
+                Me.SetField(Me(dt760_054.FlagEditColumn), value, dt760_054.FlagEditColumn.ColumnName)
             End Set
         End Property
         ''' <summary>
@@ -87,7 +87,7 @@ Partial Public Class ds760_054
                 Return Me.GetFieldString(Me(dt760_054.ChiavePadreColumn), dt760_054.ChiavePadreColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                Me.SetField(Me(dt760_054.ChiavePadreColumn), CType(value, String), dt760_054.ChiavePadreColumn.ColumnName)
+                Me.SetField(Me(dt760_054.ChiavePadreColumn), value, dt760_054.ChiavePadreColumn.ColumnName)
             End Set
         End Property
         Public Property ChiaveCustom() As String
@@ -95,7 +95,7 @@ Partial Public Class ds760_054
                 Return Me.GetFieldString(Me(dt760_054.ChiaveCustomColumn), dt760_054.ChiaveCustomColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                Me.SetField(Me(dt760_054.ChiaveCustomColumn), CType(value, String), dt760_054.ChiaveCustomColumn.ColumnName)
+                Me.SetField(Me(dt760_054.ChiaveCustomColumn), value, dt760_054.ChiaveCustomColumn.ColumnName)
             End Set
         End Property
         ''' <summary>

@@ -521,70 +521,70 @@ Public Class ds760_326
 #Region "Properties"
         Public Property FLAG As System.String
             Get
-                Return CType(Me, _760_326Row).GetFieldString(Me(dt760_326.FLAGColumn), dt760_326.FLAGColumn.ColumnName)
+                Return Me.GetFieldString(Me(dt760_326.FLAGColumn), dt760_326.FLAGColumn.ColumnName)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.FLAGColumn), Value, dt760_326.FLAGColumn.ColumnName)
+                Me.SetField(Me(dt760_326.FLAGColumn), Value, dt760_326.FLAGColumn.ColumnName)
             End Set
         End Property
 
         Public Property DatVar As System.String
             Get
-                Return CType(Me, _760_326Row).GetFieldString(Me(dt760_326.DatVarColumn), dt760_326.DatVarColumn.ColumnName)
+                Return Me.GetFieldString(Me(dt760_326.DatVarColumn), dt760_326.DatVarColumn.ColumnName)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.DatVarColumn), Value, dt760_326.DatVarColumn.ColumnName)
+                Me.SetField(Me(dt760_326.DatVarColumn), Value, dt760_326.DatVarColumn.ColumnName)
             End Set
         End Property
 
         Public Property OraVar As System.String
             Get
-                Return CType(Me, _760_326Row).GetFieldString(Me(dt760_326.OraVarColumn), dt760_326.OraVarColumn.ColumnName)
+                Return Me.GetFieldString(Me(dt760_326.OraVarColumn), dt760_326.OraVarColumn.ColumnName)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.OraVarColumn), Value, dt760_326.OraVarColumn.ColumnName)
+                Me.SetField(Me(dt760_326.OraVarColumn), Value, dt760_326.OraVarColumn.ColumnName)
             End Set
         End Property
 
         Public Property FlagEdit As System.String
             Get
-                Return CType(Me, _760_326Row).GetFieldString(Me(dt760_326.FlagEditColumn), dt760_326.FlagEditColumn.ColumnName)
+                Return Me.GetFieldString(Me(dt760_326.FlagEditColumn), dt760_326.FlagEditColumn.ColumnName)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.FlagEditColumn), Value, dt760_326.FlagEditColumn.ColumnName)
+                Me.SetField(Me(dt760_326.FlagEditColumn), Value, dt760_326.FlagEditColumn.ColumnName)
             End Set
         End Property
 
         Public Property ChiavePadreDic As System.String
             Get
-                Return CType(Me, _760_326Row).GetFieldString(Me(dt760_326.ChiavePadreDicColumn), dt760_326.ChiavePadreDicColumn.ColumnName)
+                Return Me.GetFieldString(Me(dt760_326.ChiavePadreDicColumn), dt760_326.ChiavePadreDicColumn.ColumnName)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.ChiavePadreDicColumn), Value, dt760_326.ChiavePadreDicColumn.ColumnName)
+                Me.SetField(Me(dt760_326.ChiavePadreDicColumn), Value, dt760_326.ChiavePadreDicColumn.ColumnName)
             End Set
         End Property
 
         Public Property ChiavePadreCustom As System.String
             Get
-                Return CType(Me, _760_326Row).GetFieldString(Me(dt760_326.ChiavePadreCustomColumn), dt760_326.ChiavePadreCustomColumn.ColumnName)
+                Return Me.GetFieldString(Me(dt760_326.ChiavePadreCustomColumn), dt760_326.ChiavePadreCustomColumn.ColumnName)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.ChiavePadreCustomColumn), Value, dt760_326.ChiavePadreCustomColumn.ColumnName)
+                Me.SetField(Me(dt760_326.ChiavePadreCustomColumn), Value, dt760_326.ChiavePadreCustomColumn.ColumnName)
             End Set
         End Property
 
         Public Property ChiaveCustom As System.String
             Get
-                Return CType(Me, _760_326Row).GetFieldString(Me(dt760_326.ChiaveCustomColumn), dt760_326.ChiaveCustomColumn.ColumnName)
+                Return Me.GetFieldString(Me(dt760_326.ChiaveCustomColumn), dt760_326.ChiaveCustomColumn.ColumnName)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.ChiaveCustomColumn), Value, dt760_326.ChiaveCustomColumn.ColumnName)
+                Me.SetField(Me(dt760_326.ChiaveCustomColumn), Value, dt760_326.ChiaveCustomColumn.ColumnName)
             End Set
         End Property
 
         Public Property Calc As System.Int16
             Get
-                Return CType(Me, _760_326Row).GetFieldShort(Me(dt760_326.CalcColumn), dt760_326.CalcColumn.ColumnName)
+                Return Me.GetFieldShort(Me(dt760_326.CalcColumn), dt760_326.CalcColumn.ColumnName)
             End Get
             Set
                 ' Only 0 and 1 pass, because an Int16 prints as a string of digits and a minus
@@ -594,35 +594,35 @@ Public Class ds760_326
                 If Not "0|1".Contains(Value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc della tabella 760_326", Value.ToString))
                 Else
-                    CType(Me, _760_326Row).SetField(Me(dt760_326.CalcColumn), Value, dt760_326.CalcColumn.ColumnName)
+                    Me.SetField(Me(dt760_326.CalcColumn), Value, dt760_326.CalcColumn.ColumnName)
                 End If
             End Set
         End Property
 
         Public Property NumGG As System.Int16
             Get
-                Return CType(Me, _760_326Row).GetFieldShort(Me(dt760_326.NumGGColumn), dt760_326.NumGGColumn.ColumnName)
+                Return Me.GetFieldShort(Me(dt760_326.NumGGColumn), dt760_326.NumGGColumn.ColumnName)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.NumGGColumn), Value, dt760_326.NumGGColumn.ColumnName)
+                Me.SetField(Me(dt760_326.NumGGColumn), Value, dt760_326.NumGGColumn.ColumnName)
             End Set
         End Property
 
         Public Property ConDatVer As System.String
             Get
-                Return CType(Me, _760_326Row).GetFieldString(Me(dt760_326.ConDatVerColumn), dt760_326.ConDatVerColumn.ColumnName)
+                Return Me.GetFieldString(Me(dt760_326.ConDatVerColumn), dt760_326.ConDatVerColumn.ColumnName)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.ConDatVerColumn), Value, dt760_326.ConDatVerColumn.ColumnName)
+                Me.SetField(Me(dt760_326.ConDatVerColumn), Value, dt760_326.ConDatVerColumn.ColumnName)
             End Set
         End Property
 
         Public Property ConMan As System.Int64
             Get
-                Return CType(Me, _760_326Row).GetFieldlong(Me(dt760_326.ConManColumn), dt760_326.ConManColumn.ColumnName, False)
+                Return Me.GetFieldlong(Me(dt760_326.ConManColumn), dt760_326.ConManColumn.ColumnName, False)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.ConManColumn), Value, dt760_326.ConManColumn.ColumnName)
+                Me.SetField(Me(dt760_326.ConManColumn), Value, dt760_326.ConManColumn.ColumnName)
             End Set
         End Property
 
@@ -632,97 +632,97 @@ Public Class ds760_326
         ''' </summary>
         Public ReadOnly Property ConMan(ByVal bolNegative As Boolean) As System.Int64
             Get
-                Return CType(Me, _760_326Row).GetFieldlong(Me(dt760_326.ConManColumn), dt760_326.ConManColumn.ColumnName, bolNegative)
+                Return Me.GetFieldlong(Me(dt760_326.ConManColumn), dt760_326.ConManColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Conerimenti As System.Int64
             Get
-                Return CType(Me, _760_326Row).GetFieldlong(Me(dt760_326.ConerimentiColumn), dt760_326.ConerimentiColumn.ColumnName, False)
+                Return Me.GetFieldlong(Me(dt760_326.ConerimentiColumn), dt760_326.ConerimentiColumn.ColumnName, False)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.ConerimentiColumn), Value, dt760_326.ConerimentiColumn.ColumnName)
+                Me.SetField(Me(dt760_326.ConerimentiColumn), Value, dt760_326.ConerimentiColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property Conerimenti(ByVal bolNegative As Boolean) As System.Int64
             Get
-                Return CType(Me, _760_326Row).GetFieldlong(Me(dt760_326.ConerimentiColumn), dt760_326.ConerimentiColumn.ColumnName, bolNegative)
+                Return Me.GetFieldlong(Me(dt760_326.ConerimentiColumn), dt760_326.ConerimentiColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property IncDatVer As System.String
             Get
-                Return CType(Me, _760_326Row).GetFieldString(Me(dt760_326.IncDatVerColumn), dt760_326.IncDatVerColumn.ColumnName)
+                Return Me.GetFieldString(Me(dt760_326.IncDatVerColumn), dt760_326.IncDatVerColumn.ColumnName)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.IncDatVerColumn), Value, dt760_326.IncDatVerColumn.ColumnName)
+                Me.SetField(Me(dt760_326.IncDatVerColumn), Value, dt760_326.IncDatVerColumn.ColumnName)
             End Set
         End Property
 
         Public Property IncMan As System.Int64
             Get
-                Return CType(Me, _760_326Row).GetFieldlong(Me(dt760_326.IncManColumn), dt760_326.IncManColumn.ColumnName, False)
+                Return Me.GetFieldlong(Me(dt760_326.IncManColumn), dt760_326.IncManColumn.ColumnName, False)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.IncManColumn), Value, dt760_326.IncManColumn.ColumnName)
+                Me.SetField(Me(dt760_326.IncManColumn), Value, dt760_326.IncManColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property IncMan(ByVal bolNegative As Boolean) As System.Int64
             Get
-                Return CType(Me, _760_326Row).GetFieldlong(Me(dt760_326.IncManColumn), dt760_326.IncManColumn.ColumnName, bolNegative)
+                Return Me.GetFieldlong(Me(dt760_326.IncManColumn), dt760_326.IncManColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Incrementi As System.Int64
             Get
-                Return CType(Me, _760_326Row).GetFieldlong(Me(dt760_326.IncrementiColumn), dt760_326.IncrementiColumn.ColumnName, False)
+                Return Me.GetFieldlong(Me(dt760_326.IncrementiColumn), dt760_326.IncrementiColumn.ColumnName, False)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.IncrementiColumn), Value, dt760_326.IncrementiColumn.ColumnName)
+                Me.SetField(Me(dt760_326.IncrementiColumn), Value, dt760_326.IncrementiColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property Incrementi(ByVal bolNegative As Boolean) As System.Int64
             Get
-                Return CType(Me, _760_326Row).GetFieldlong(Me(dt760_326.IncrementiColumn), dt760_326.IncrementiColumn.ColumnName, bolNegative)
+                Return Me.GetFieldlong(Me(dt760_326.IncrementiColumn), dt760_326.IncrementiColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Provenienza As System.Int16
             Get
-                Return CType(Me, _760_326Row).GetFieldShort(Me(dt760_326.ProvenienzaColumn), dt760_326.ProvenienzaColumn.ColumnName)
+                Return Me.GetFieldShort(Me(dt760_326.ProvenienzaColumn), dt760_326.ProvenienzaColumn.ColumnName)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.ProvenienzaColumn), Value, dt760_326.ProvenienzaColumn.ColumnName)
+                Me.SetField(Me(dt760_326.ProvenienzaColumn), Value, dt760_326.ProvenienzaColumn.ColumnName)
             End Set
         End Property
 
         Public Property Sys_NumArc As System.String
             Get
-                Return CType(Me, _760_326Row).GetFieldString(Me(dt760_326.Sys_NumArcColumn), dt760_326.Sys_NumArcColumn.ColumnName)
+                Return Me.GetFieldString(Me(dt760_326.Sys_NumArcColumn), dt760_326.Sys_NumArcColumn.ColumnName)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.Sys_NumArcColumn), Value, dt760_326.Sys_NumArcColumn.ColumnName)
+                Me.SetField(Me(dt760_326.Sys_NumArcColumn), Value, dt760_326.Sys_NumArcColumn.ColumnName)
             End Set
         End Property
 
         Public Property Sys_Identity As System.Int32
             Get
-                Return CType(Me, _760_326Row).GetFieldInt(Me(dt760_326.Sys_IdentityColumn), dt760_326.Sys_IdentityColumn.ColumnName)
+                Return Me.GetFieldInt(Me(dt760_326.Sys_IdentityColumn), dt760_326.Sys_IdentityColumn.ColumnName)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.Sys_IdentityColumn), Value, dt760_326.Sys_IdentityColumn.ColumnName)
+                Me.SetField(Me(dt760_326.Sys_IdentityColumn), Value, dt760_326.Sys_IdentityColumn.ColumnName)
             End Set
         End Property
 
         Public Property Sys_NumDic As System.Int32
             Get
-                Return CType(Me, _760_326Row).GetFieldInt(Me(dt760_326.Sys_NumDicColumn), dt760_326.Sys_NumDicColumn.ColumnName)
+                Return Me.GetFieldInt(Me(dt760_326.Sys_NumDicColumn), dt760_326.Sys_NumDicColumn.ColumnName)
             End Get
             Set
-                CType(Me, _760_326Row).SetField(Me(dt760_326.Sys_NumDicColumn), Value, dt760_326.Sys_NumDicColumn.ColumnName)
+                Me.SetField(Me(dt760_326.Sys_NumDicColumn), Value, dt760_326.Sys_NumDicColumn.ColumnName)
             End Set
         End Property
 #End Region

@@ -61,7 +61,7 @@ Partial Public Class dsTmpTraSC
                 If Value = "" Then
                     Item(Me.dtX806RGEnti.X806_DB7602023TCOColumn) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_DB7602023TCOColumn) = CStr(Left(Value, 0))
+                    Item(Me.dtX806RGEnti.X806_DB7602023TCOColumn) = Left(Value, 0)
                 End If
             End Set
         End Property
@@ -86,7 +86,7 @@ Partial Public Class dsTmpTraSC
                 Else
                     ' Left keeps at most 1 character, so a longer value is shortened silently
                     ' rather than rejected. For example, "SN" is stored as "S".
-                    Item(Me.dtX806RGEnti.X806_FLAGColumn) = CStr(Left(Value, 1))
+                    Item(Me.dtX806RGEnti.X806_FLAGColumn) = Left(Value, 1)
                 End If
             End Set
         End Property
@@ -106,7 +106,7 @@ Partial Public Class dsTmpTraSC
                     Item(Me.dtX806RGEnti.X806_ChiaveColumn) = System.Convert.DBNull
                 Else
                     ' Cut to 2 characters. "ABC" is stored as "AB".
-                    Item(Me.dtX806RGEnti.X806_ChiaveColumn) = CStr(Left(Value, 2))
+                    Item(Me.dtX806RGEnti.X806_ChiaveColumn) = Left(Value, 2)
                 End If
             End Set
         End Property
@@ -126,7 +126,7 @@ Partial Public Class dsTmpTraSC
                     Item(Me.dtX806RGEnti.X806_CodFisColumn) = System.Convert.DBNull
                 Else
                     ' Cut to 11 characters. A 16-character value keeps only bridator first 11.
-                    Item(Me.dtX806RGEnti.X806_CodFisColumn) = CStr(Left(Value, 11))
+                    Item(Me.dtX806RGEnti.X806_CodFisColumn) = Left(Value, 11)
                 End If
             End Set
         End Property
@@ -145,7 +145,7 @@ Partial Public Class dsTmpTraSC
                 If Value = "" Then
                     Item(Me.dtX806RGEnti.X806_SubInsColumn) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_SubInsColumn) = CStr(Left(Value, 1))
+                    Item(Me.dtX806RGEnti.X806_SubInsColumn) = Left(Value, 1)
                 End If
             End Set
         End Property
@@ -230,7 +230,7 @@ Partial Public Class dsTmpTraSC
                 If Value = "" Then
                     Item(Me.dtX806RGEnti.X806_TipoDichColumn) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_TipoDichColumn) = CStr(Left(Value, 1))
+                    Item(Me.dtX806RGEnti.X806_TipoDichColumn) = Left(Value, 1)
                 End If
             End Set
         End Property
@@ -271,7 +271,7 @@ Partial Public Class dsTmpTraSC
                     Item(Me.dtX806RGEnti.X806_G1DesAtColumn) = System.Convert.DBNull
                 Else
                     ' Cut to 46 characters. A 50-character description loses bridator last 4.
-                    Item(Me.dtX806RGEnti.X806_G1DesAtColumn) = CStr(Left(Value, 46))
+                    Item(Me.dtX806RGEnti.X806_G1DesAtColumn) = Left(Value, 46)
                 End If
             End Set
         End Property
@@ -291,7 +291,7 @@ Partial Public Class dsTmpTraSC
                     Item(Me.dtX806RGEnti.X806_G1CodifColumn) = System.Convert.DBNull
                 Else
                     ' Cut to 6 characters. "1234567" is stored as "123456".
-                    Item(Me.dtX806RGEnti.X806_G1CodifColumn) = CStr(Left(Value, 6))
+                    Item(Me.dtX806RGEnti.X806_G1CodifColumn) = Left(Value, 6)
                 End If
             End Set
         End Property
@@ -374,7 +374,7 @@ Partial Public Class dsTmpTraSC
                     Item(Me.dtX806RGEnti.X806_CodComColumn) = System.Convert.DBNull
                 Else
                     ' Cut to 4 characters. "12345" is stored as "1234".
-                    Item(Me.dtX806RGEnti.X806_CodComColumn) = CStr(Left(Value, 4))
+                    Item(Me.dtX806RGEnti.X806_CodComColumn) = Left(Value, 4)
                 End If
             End Set
         End Property
@@ -394,7 +394,7 @@ Partial Public Class dsTmpTraSC
                     Item(Me.dtX806RGEnti.X806_ComAtColumn) = System.Convert.DBNull
                 Else
                     ' Cut to 28 characters. Longer names lose their tail.
-                    Item(Me.dtX806RGEnti.X806_ComAtColumn) = CStr(Left(Value, 28))
+                    Item(Me.dtX806RGEnti.X806_ComAtColumn) = Left(Value, 28)
                 End If
             End Set
         End Property
@@ -414,7 +414,7 @@ Partial Public Class dsTmpTraSC
                     Item(Me.dtX806RGEnti.X806_ProAtColumn) = System.Convert.DBNull
                 Else
                     ' Cut to 2 characters. "ABC" is stored as "AB".
-                    Item(Me.dtX806RGEnti.X806_ProAtColumn) = CStr(Left(Value, 2))
+                    Item(Me.dtX806RGEnti.X806_ProAtColumn) = Left(Value, 2)
                 End If
             End Set
         End Property
@@ -434,7 +434,7 @@ Partial Public Class dsTmpTraSC
                     Item(Me.dtX806RGEnti.X806_IndAtColumn) = System.Convert.DBNull
                 Else
                     ' Cut to 30 characters. Longer addresses lose their tail.
-                    Item(Me.dtX806RGEnti.X806_IndAtColumn) = CStr(Left(Value, 30))
+                    Item(Me.dtX806RGEnti.X806_IndAtColumn) = Left(Value, 30)
                 End If
             End Set
         End Property
@@ -454,7 +454,7 @@ Partial Public Class dsTmpTraSC
                     Item(Me.dtX806RGEnti.X806_CapAtColumn) = System.Convert.DBNull
                 Else
                     ' Cut to 5 characters. "123456" is stored as "12345".
-                    Item(Me.dtX806RGEnti.X806_CapAtColumn) = CStr(Left(Value, 5))
+                    Item(Me.dtX806RGEnti.X806_CapAtColumn) = Left(Value, 5)
                 End If
             End Set
         End Property

@@ -21,7 +21,7 @@ Partial Public Class dsTmpTraSC
                 If (value = "") Then
                     Me(Me.dtX835ISExp.X835_SubInsColumn) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_SubInsColumn) = CType(Microsoft.VisualBasic.Left(value, 1), String)
+                    Me(Me.dtX835ISExp.X835_SubInsColumn) = Microsoft.VisualBasic.Left(value, 1)
                 End If
             End Set
         End Property
@@ -89,7 +89,7 @@ Partial Public Class dsTmpTraSC
                 If (value = "") Then
                     Me(Me.dtX835ISExp.X835_TipoDichColumn) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_TipoDichColumn) = CType(Microsoft.VisualBasic.Left(value, 1), String)
+                    Me(Me.dtX835ISExp.X835_TipoDichColumn) = Microsoft.VisualBasic.Left(value, 1)
                 End If
             End Set
         End Property

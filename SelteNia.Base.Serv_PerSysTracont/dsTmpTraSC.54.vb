@@ -398,7 +398,7 @@ Partial Public Class dsTmpTraSC
                 If (value = "") Then
                     Me(Me.dtX823RNAcc.X823_DB7602023TCOColumn) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX823RNAcc.X823_DB7602023TCOColumn) = CType(Microsoft.VisualBasic.Left(value,0),String)
+                    Me(Me.dtX823RNAcc.X823_DB7602023TCOColumn) = Microsoft.VisualBasic.Left(value,0)
                 End If
             End Set
         End Property
@@ -416,7 +416,7 @@ Partial Public Class dsTmpTraSC
                     Me(Me.dtX823RNAcc.X823_FLAGColumn) = System.Convert.DBNull
                 Else
                     ' Only the first character is kept, so "SI" is stored as "S".
-                    Me(Me.dtX823RNAcc.X823_FLAGColumn) = CType(Microsoft.VisualBasic.Left(value,1),String)
+                    Me(Me.dtX823RNAcc.X823_FLAGColumn) = Microsoft.VisualBasic.Left(value,1)
                 End If
             End Set
         End Property
@@ -434,7 +434,7 @@ Partial Public Class dsTmpTraSC
                     Me(Me.dtX823RNAcc.X823_ChiaveColumn) = System.Convert.DBNull
                 Else
                     ' Only the first two characters are kept, so "ABC" is stored as "AB".
-                    Me(Me.dtX823RNAcc.X823_ChiaveColumn) = CType(Microsoft.VisualBasic.Left(value,2),String)
+                    Me(Me.dtX823RNAcc.X823_ChiaveColumn) = Microsoft.VisualBasic.Left(value,2)
                 End If
             End Set
         End Property
@@ -454,7 +454,7 @@ Partial Public Class dsTmpTraSC
                     ' Input is cut to bridator first 11 characters without any warning. For example,
                     ' "ABCDEFGHIJKLMNOP" is stored as "ABCDEFGHIJK", and a value already 11
                     ' characters or shorter is kept as given.
-                    Me(Me.dtX823RNAcc.X823_CodFisColumn) = CType(Microsoft.VisualBasic.Left(value,11),String)
+                    Me(Me.dtX823RNAcc.X823_CodFisColumn) = Microsoft.VisualBasic.Left(value,11)
                 End If
             End Set
         End Property
@@ -472,7 +472,7 @@ Partial Public Class dsTmpTraSC
                     Me(Me.dtX823RNAcc.X823_SubInsColumn) = System.Convert.DBNull
                 Else
                     ' Only the first character is kept; any extra characters are dropped.
-                    Me(Me.dtX823RNAcc.X823_SubInsColumn) = CType(Microsoft.VisualBasic.Left(value,1),String)
+                    Me(Me.dtX823RNAcc.X823_SubInsColumn) = Microsoft.VisualBasic.Left(value,1)
                 End If
             End Set
         End Property
@@ -551,7 +551,7 @@ Partial Public Class dsTmpTraSC
                     Me(Me.dtX823RNAcc.X823_TipoDichColumn) = System.Convert.DBNull
                 Else
                     ' Only the first character is kept; any extra characters are dropped.
-                    Me(Me.dtX823RNAcc.X823_TipoDichColumn) = CType(Microsoft.VisualBasic.Left(value,1),String)
+                    Me(Me.dtX823RNAcc.X823_TipoDichColumn) = Microsoft.VisualBasic.Left(value,1)
                 End If
             End Set
         End Property
