@@ -62,7 +62,6 @@ Public Class ds760_257
   ''' XmlSchema entry in the serialization constructor.
   ''' </summary>
   Protected Overrides Function ShouldSerializeTables() As Boolean
-    'Metodo necessario a patch .net 1.0.2914: VS7#249799
     Return False
   End Function
 
@@ -70,7 +69,6 @@ Public Class ds760_257
   ''' Same as for Tables: relations are left out of the serialized content.
   ''' </summary>
   Protected Overrides Function ShouldSerializeRelations() As Boolean
-    'Metodo necessario a patch .net 1.0.2914: VS7#249799
     Return False
   End Function
 

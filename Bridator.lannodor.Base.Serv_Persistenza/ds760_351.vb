@@ -195,7 +195,7 @@ Inherits Serv_DefBase.DataSetBase
             ' These settings tie the table to the yearly database and set bridator update order. The
             ' same values are repeated in the other constructor, so a change must be made in both.
             NomeDatabase = "BNSTUDIO-2023"    ' Nome del DATABASE. Da valorizzare utilizzando il DataProviderManager, mediante un lettore esterno o in Debug manuale.
-            YearForDbUnico = "2023"   'ANOD VALIDO DELLA RICHIESTA DI MANUTENZIONES
+            YearForDbUnico = "2023"   'ANNO VALIDO DELLA RICHIESTA DI MANUTENZIONE
             Schema = ""
             OrdineAggiornamento = 0  ' Ordine di aggiornamento della tabella
             ProgramNs = "lannodor"
@@ -209,7 +209,7 @@ Inherits Serv_DefBase.DataSetBase
 
             MyBase.New(table.TableName)
             NomeDatabase = "BNSTUDIO-2023"    ' Nome del DATABASE. Da valorizzare utilizzando il DataProviderManager, mediante un lettore esterno o in Debug manuale.
-            YearForDbUnico = "2023"   'ANOD VALIDO DELLA RICHIESTA DI MANUTENZIONES
+            YearForDbUnico = "2023"   'ANNO VALIDO DELLA RICHIESTA DI MANUTENZIONE
             Schema = ""
             OrdineAggiornamento = 0  ' Ordine di aggiornamento della tabella
             ProgramNs = "lannodor"
