@@ -4,7 +4,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 Imports Bridator.lannodor.Base.Serv_Persistenza
 
 ''' <summary>
-''' One test a job of part 002 (NOTES.md, "The jobs" 1 to 7), each through the parts' own classes
+''' One test a job of part 002, each through the parts' own classes
 ''' as a caller uses them, each on at least two items of input.
 ''' </summary>
 Public Class JobTests

@@ -1,6 +1,6 @@
 Imports SelteNia.Base.Serv_PerSysTracont
 
-''' <summary>The transfer data set dsTmpTraSC of part 001 (NOTES.md, job 8).</summary>
+''' <summary>The transfer data set dsTmpTraSC of part 001.</summary>
 Public Class TransferTests
 
     <Fact>
