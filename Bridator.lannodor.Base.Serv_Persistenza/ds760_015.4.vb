@@ -12,9 +12,7 @@ Partial Public Class ds760_015
         ''' </summary>
         Public Property CodCom() As String
             Get
-                Dim ret As String = GetFieldString(Me(dt760_015.CodComColumn), dt760_015.CodComColumn.ColumnName)
-
-                Return ret
+                Return GetFieldString(Me(dt760_015.CodComColumn), dt760_015.CodComColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dt760_015.CodComColumn), value, dt760_015.CodComColumn.ColumnName)
@@ -23,9 +21,7 @@ Partial Public Class ds760_015
 
         Public Property ComAt() As String
             Get
-                Dim ret As String = GetFieldString(Me(dt760_015.ComAtColumn), dt760_015.ComAtColumn.ColumnName)
-
-                Return ret
+                Return GetFieldString(Me(dt760_015.ComAtColumn), dt760_015.ComAtColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dt760_015.ComAtColumn), value, dt760_015.ComAtColumn.ColumnName)
@@ -34,9 +30,7 @@ Partial Public Class ds760_015
 
         Public Property ProAt() As String
             Get
-                Dim ret As String = GetFieldString(Me(dt760_015.ProAtColumn), dt760_015.ProAtColumn.ColumnName)
-
-                Return ret
+                Return GetFieldString(Me(dt760_015.ProAtColumn), dt760_015.ProAtColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dt760_015.ProAtColumn), value, dt760_015.ProAtColumn.ColumnName)
@@ -45,9 +39,7 @@ Partial Public Class ds760_015
 
         Public Property IndAt() As String
             Get
-                Dim ret As String = GetFieldString(Me(dt760_015.IndAtColumn), dt760_015.IndAtColumn.ColumnName)
-
-                Return ret
+                Return GetFieldString(Me(dt760_015.IndAtColumn), dt760_015.IndAtColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dt760_015.IndAtColumn), value, dt760_015.IndAtColumn.ColumnName)
@@ -56,9 +48,7 @@ Partial Public Class ds760_015
 
         Public Property CapAt() As String
             Get
-                Dim ret As String = GetFieldString(Me(dt760_015.CapAtColumn), dt760_015.CapAtColumn.ColumnName)
-
-                Return ret
+                Return GetFieldString(Me(dt760_015.CapAtColumn), dt760_015.CapAtColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dt760_015.CapAtColumn), value, dt760_015.CapAtColumn.ColumnName)
@@ -67,9 +57,7 @@ Partial Public Class ds760_015
 
         Public Property CausaEsclStudi() As Short
             Get
-                Dim ret As Short = GetFieldShort(Me(dt760_015.CausaEsclStudiColumn), dt760_015.CausaEsclStudiColumn.ColumnName)
-
-                Return ret
+                Return GetFieldShort(Me(dt760_015.CausaEsclStudiColumn), dt760_015.CausaEsclStudiColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 ' The check is textual: the value's decimal text must occur somewhere in this
@@ -99,9 +87,7 @@ Partial Public Class ds760_015
         ''' </summary>
         Public Property AdegIva() As Short
             Get
-                Dim ret As Short = GetFieldShort(Me(dt760_015.AdegIvaColumn), dt760_015.AdegIvaColumn.ColumnName)
-
-                Return ret
+                Return GetFieldShort(Me(dt760_015.AdegIvaColumn), dt760_015.AdegIvaColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 SetField(Of Short)(Me(dt760_015.AdegIvaColumn), value, dt760_015.AdegIvaColumn.ColumnName)
@@ -115,9 +101,7 @@ Partial Public Class ds760_015
         ''' </summary>
         Public Property IvaStudi() As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.IvaStudiColumn), dt760_015.IvaStudiColumn.ColumnName)
-
-                Return ret
+                Return GetFieldlong(Me(dt760_015.IvaStudiColumn), dt760_015.IvaStudiColumn.ColumnName)
             End Get
             Set(ByVal Value As Long)
                 SetField(Of Long)(Me(dt760_015.IvaStudiColumn), value, dt760_015.IvaStudiColumn.ColumnName)
@@ -131,16 +115,13 @@ Partial Public Class ds760_015
         ''' </summary>
         Public ReadOnly Property IvaStudi(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.IvaStudiColumn), dt760_015.IvaStudiColumn.ColumnName, bolNegative)
-                Return ret
+                Return GetFieldlong(Me(dt760_015.IvaStudiColumn), dt760_015.IvaStudiColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property S83c1() As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.S83c1Column), dt760_015.S83c1Column.ColumnName)
-
-                Return ret
+                Return GetFieldlong(Me(dt760_015.S83c1Column), dt760_015.S83c1Column.ColumnName)
             End Get
             Set(ByVal Value As Long)
                 SetField(Of Long)(Me(dt760_015.S83c1Column), value, dt760_015.S83c1Column.ColumnName)
@@ -149,16 +130,13 @@ Partial Public Class ds760_015
 
         Public ReadOnly Property S83c1(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.S83c1Column), dt760_015.S83c1Column.ColumnName, bolNegative)
-                Return ret
+                Return GetFieldlong(Me(dt760_015.S83c1Column), dt760_015.S83c1Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property E2() As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E2Column), dt760_015.E2Column.ColumnName)
-
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E2Column), dt760_015.E2Column.ColumnName)
             End Get
             Set(ByVal Value As Long)
                 SetField(Of Long)(Me(dt760_015.E2Column), value, dt760_015.E2Column.ColumnName)
@@ -167,16 +145,13 @@ Partial Public Class ds760_015
 
         Public ReadOnly Property E2(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E2Column), dt760_015.E2Column.ColumnName, bolNegative)
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E2Column), dt760_015.E2Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property E3() As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E3Column), dt760_015.E3Column.ColumnName)
-
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E3Column), dt760_015.E3Column.ColumnName)
             End Get
             Set(ByVal Value As Long)
                 SetField(Of Long)(Me(dt760_015.E3Column), value, dt760_015.E3Column.ColumnName)
@@ -185,16 +160,13 @@ Partial Public Class ds760_015
 
         Public ReadOnly Property E3(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E3Column), dt760_015.E3Column.ColumnName, bolNegative)
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E3Column), dt760_015.E3Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property E4() As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E4Column), dt760_015.E4Column.ColumnName)
-
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E4Column), dt760_015.E4Column.ColumnName)
             End Get
             Set(ByVal Value As Long)
                 SetField(Of Long)(Me(dt760_015.E4Column), value, dt760_015.E4Column.ColumnName)
@@ -203,16 +175,13 @@ Partial Public Class ds760_015
 
         Public ReadOnly Property E4(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E4Column), dt760_015.E4Column.ColumnName, bolNegative)
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E4Column), dt760_015.E4Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property E5Perd() As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E5PerdColumn), dt760_015.E5PerdColumn.ColumnName)
-
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E5PerdColumn), dt760_015.E5PerdColumn.ColumnName)
             End Get
             Set(ByVal Value As Long)
                 SetField(Of Long)(Me(dt760_015.E5PerdColumn), value, dt760_015.E5PerdColumn.ColumnName)
@@ -221,16 +190,13 @@ Partial Public Class ds760_015
 
         Public ReadOnly Property E5Perd(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E5PerdColumn), dt760_015.E5PerdColumn.ColumnName, bolNegative)
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E5PerdColumn), dt760_015.E5PerdColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property E5DiCui() As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E5DiCuiColumn), dt760_015.E5DiCuiColumn.ColumnName)
-
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E5DiCuiColumn), dt760_015.E5DiCuiColumn.ColumnName)
             End Get
             Set(ByVal Value As Long)
                 SetField(Of Long)(Me(dt760_015.E5DiCuiColumn), value, dt760_015.E5DiCuiColumn.ColumnName)
@@ -239,16 +205,13 @@ Partial Public Class ds760_015
 
         Public ReadOnly Property E5DiCui(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E5DiCuiColumn), dt760_015.E5DiCuiColumn.ColumnName, bolNegative)
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E5DiCuiColumn), dt760_015.E5DiCuiColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property E5() As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E5Column), dt760_015.E5Column.ColumnName)
-
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E5Column), dt760_015.E5Column.ColumnName)
             End Get
             Set(ByVal Value As Long)
                 SetField(Of Long)(Me(dt760_015.E5Column), value, dt760_015.E5Column.ColumnName)
@@ -257,16 +220,13 @@ Partial Public Class ds760_015
 
         Public ReadOnly Property E5(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E5Column), dt760_015.E5Column.ColumnName, bolNegative)
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E5Column), dt760_015.E5Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property E6() As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E6Column), dt760_015.E6Column.ColumnName)
-
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E6Column), dt760_015.E6Column.ColumnName)
             End Get
             Set(ByVal Value As Long)
                 SetField(Of Long)(Me(dt760_015.E6Column), value, dt760_015.E6Column.ColumnName)
@@ -275,16 +235,13 @@ Partial Public Class ds760_015
 
         Public ReadOnly Property E6(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E6Column), dt760_015.E6Column.ColumnName, bolNegative)
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E6Column), dt760_015.E6Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property E7Quote() As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E7QuoteColumn), dt760_015.E7QuoteColumn.ColumnName)
-
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E7QuoteColumn), dt760_015.E7QuoteColumn.ColumnName)
             End Get
             Set(ByVal Value As Long)
                 SetField(Of Long)(Me(dt760_015.E7QuoteColumn), value, dt760_015.E7QuoteColumn.ColumnName)
@@ -293,16 +250,13 @@ Partial Public Class ds760_015
 
         Public ReadOnly Property E7Quote(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E7QuoteColumn), dt760_015.E7QuoteColumn.ColumnName, bolNegative)
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E7QuoteColumn), dt760_015.E7QuoteColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property E7Magg() As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E7MaggColumn), dt760_015.E7MaggColumn.ColumnName)
-
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E7MaggColumn), dt760_015.E7MaggColumn.ColumnName)
             End Get
             Set(ByVal Value As Long)
                 SetField(Of Long)(Me(dt760_015.E7MaggColumn), value, dt760_015.E7MaggColumn.ColumnName)
@@ -311,16 +265,13 @@ Partial Public Class ds760_015
 
         Public ReadOnly Property E7Magg(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E7MaggColumn), dt760_015.E7MaggColumn.ColumnName, bolNegative)
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E7MaggColumn), dt760_015.E7MaggColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property E7Magg_29() As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E7Magg_29Column), dt760_015.E7Magg_29Column.ColumnName)
-
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E7Magg_29Column), dt760_015.E7Magg_29Column.ColumnName)
             End Get
             Set(ByVal Value As Long)
                 SetField(Of Long)(Me(dt760_015.E7Magg_29Column), value, dt760_015.E7Magg_29Column.ColumnName)
@@ -329,16 +280,13 @@ Partial Public Class ds760_015
 
         Public ReadOnly Property E7Magg_29(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E7Magg_29Column), dt760_015.E7Magg_29Column.ColumnName, bolNegative)
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E7Magg_29Column), dt760_015.E7Magg_29Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property E7c1() As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E7c1Column), dt760_015.E7c1Column.ColumnName)
-
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E7c1Column), dt760_015.E7c1Column.ColumnName)
             End Get
             Set(ByVal Value As Long)
                 SetField(Of Long)(Me(dt760_015.E7c1Column), value, dt760_015.E7c1Column.ColumnName)
@@ -347,16 +295,13 @@ Partial Public Class ds760_015
 
         Public ReadOnly Property E7c1(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E7c1Column), dt760_015.E7c1Column.ColumnName, bolNegative)
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E7c1Column), dt760_015.E7c1Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property E7() As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E7Column), dt760_015.E7Column.ColumnName)
-
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E7Column), dt760_015.E7Column.ColumnName)
             End Get
             Set(ByVal Value As Long)
                 SetField(Of Long)(Me(dt760_015.E7Column), value, dt760_015.E7Column.ColumnName)
@@ -365,16 +310,13 @@ Partial Public Class ds760_015
 
         Public ReadOnly Property E7(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E7Column), dt760_015.E7Column.ColumnName, bolNegative)
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E7Column), dt760_015.E7Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property E8Oneri() As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E8OneriColumn), dt760_015.E8OneriColumn.ColumnName)
-
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E8OneriColumn), dt760_015.E8OneriColumn.ColumnName)
             End Get
             Set(ByVal Value As Long)
                 SetField(Of Long)(Me(dt760_015.E8OneriColumn), value, dt760_015.E8OneriColumn.ColumnName)
@@ -383,8 +325,7 @@ Partial Public Class ds760_015
 
         Public ReadOnly Property E8Oneri(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret As Long = GetFieldlong(Me(dt760_015.E8OneriColumn), dt760_015.E8OneriColumn.ColumnName, bolNegative)
-                Return ret
+                Return GetFieldlong(Me(dt760_015.E8OneriColumn), dt760_015.E8OneriColumn.ColumnName, bolNegative)
             End Get
         End Property
 
