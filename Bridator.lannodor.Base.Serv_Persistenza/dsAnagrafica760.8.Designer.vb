@@ -9,8 +9,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property TitoloInt_IRAP() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.TitoloInt_IRAPColumn),Me.dt760_001.TitoloInt_IRAPColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.TitoloInt_IRAPColumn),Me.dt760_001.TitoloInt_IRAPColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.TitoloInt_IRAPColumn), value, Me.dt760_001.TitoloInt_IRAPColumn.ColumnName)
@@ -19,8 +18,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property E_OldTR() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.E_OldTRColumn),Me.dt760_001.E_OldTRColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.E_OldTRColumn),Me.dt760_001.E_OldTRColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.E_OldTRColumn), value, Me.dt760_001.E_OldTRColumn.ColumnName)
@@ -29,8 +27,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property E_OldAcconti() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.E_OldAccontiColumn),Me.dt760_001.E_OldAccontiColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.E_OldAccontiColumn),Me.dt760_001.E_OldAccontiColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.E_OldAccontiColumn), value, Me.dt760_001.E_OldAccontiColumn.ColumnName)
@@ -39,8 +36,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property S_OldTR() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.S_OldTRColumn),Me.dt760_001.S_OldTRColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.S_OldTRColumn),Me.dt760_001.S_OldTRColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.S_OldTRColumn), value, Me.dt760_001.S_OldTRColumn.ColumnName)
@@ -49,8 +45,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property S_OldAcconti() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.S_OldAccontiColumn),Me.dt760_001.S_OldAccontiColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.S_OldAccontiColumn),Me.dt760_001.S_OldAccontiColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.S_OldAccontiColumn), value, Me.dt760_001.S_OldAccontiColumn.ColumnName)
@@ -59,8 +54,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property ModVersEP() As Short
             Get
-                Dim _nv As Short = Me.GetFieldShort(Me(Me.dt760_001.ModVersEPColumn),Me.dt760_001.ModVersEPColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldShort(Me(Me.dt760_001.ModVersEPColumn),Me.dt760_001.ModVersEPColumn.ColumnName)
             End Get
             Set
                 If Not "0|1|2".Contains(value.ToString) Then
@@ -73,8 +67,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property VarLeg() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.VarLegColumn),Me.dt760_001.VarLegColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.VarLegColumn),Me.dt760_001.VarLegColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.VarLegColumn), value, Me.dt760_001.VarLegColumn.ColumnName)
@@ -83,8 +76,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property VarFis() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.VarFisColumn),Me.dt760_001.VarFisColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.VarFisColumn),Me.dt760_001.VarFisColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.VarFisColumn), value, Me.dt760_001.VarFisColumn.ColumnName)
@@ -93,8 +85,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property S_OldI_2() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.S_OldI_2Column),Me.dt760_001.S_OldI_2Column.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.S_OldI_2Column),Me.dt760_001.S_OldI_2Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.S_OldI_2Column), value, Me.dt760_001.S_OldI_2Column.ColumnName)
@@ -103,8 +94,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property S_OldO_2() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.S_OldO_2Column),Me.dt760_001.S_OldO_2Column.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.S_OldO_2Column),Me.dt760_001.S_OldO_2Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.S_OldO_2Column), value, Me.dt760_001.S_OldO_2Column.ColumnName)
@@ -113,8 +103,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property S_OldV_2() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.S_OldV_2Column),Me.dt760_001.S_OldV_2Column.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.S_OldV_2Column),Me.dt760_001.S_OldV_2Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.S_OldV_2Column), value, Me.dt760_001.S_OldV_2Column.ColumnName)
@@ -123,8 +112,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property S_OldOP() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.S_OldOPColumn),Me.dt760_001.S_OldOPColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.S_OldOPColumn),Me.dt760_001.S_OldOPColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.S_OldOPColumn), value, Me.dt760_001.S_OldOPColumn.ColumnName)
@@ -133,8 +121,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property S_OldH() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.S_OldHColumn),Me.dt760_001.S_OldHColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.S_OldHColumn),Me.dt760_001.S_OldHColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.S_OldHColumn), value, Me.dt760_001.S_OldHColumn.ColumnName)
@@ -143,8 +130,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property S_OldL() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.S_OldLColumn),Me.dt760_001.S_OldLColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.S_OldLColumn),Me.dt760_001.S_OldLColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.S_OldLColumn), value, Me.dt760_001.S_OldLColumn.ColumnName)
@@ -153,8 +139,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property S_OldT() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.S_OldTColumn),Me.dt760_001.S_OldTColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.S_OldTColumn),Me.dt760_001.S_OldTColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.S_OldTColumn), value, Me.dt760_001.S_OldTColumn.ColumnName)
@@ -163,8 +148,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property S_OldRS() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.S_OldRSColumn),Me.dt760_001.S_OldRSColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.S_OldRSColumn),Me.dt760_001.S_OldRSColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.S_OldRSColumn), value, Me.dt760_001.S_OldRSColumn.ColumnName)
@@ -173,8 +157,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property S_OldVO() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.S_OldVOColumn),Me.dt760_001.S_OldVOColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.S_OldVOColumn),Me.dt760_001.S_OldVOColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.S_OldVOColumn), value, Me.dt760_001.S_OldVOColumn.ColumnName)
@@ -183,8 +166,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property S_OldDI() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.S_OldDIColumn),Me.dt760_001.S_OldDIColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.S_OldDIColumn),Me.dt760_001.S_OldDIColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.S_OldDIColumn), value, Me.dt760_001.S_OldDIColumn.ColumnName)
@@ -193,8 +175,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property AddIRES() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.AddIRESColumn),Me.dt760_001.AddIRESColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.AddIRESColumn),Me.dt760_001.AddIRESColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.AddIRESColumn), value, Me.dt760_001.AddIRESColumn.ColumnName)
@@ -203,8 +184,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property ImpresaSociale() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.ImpresaSocialeColumn),Me.dt760_001.ImpresaSocialeColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.ImpresaSocialeColumn),Me.dt760_001.ImpresaSocialeColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.ImpresaSocialeColumn), value, Me.dt760_001.ImpresaSocialeColumn.ColumnName)
@@ -213,8 +193,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property S_OldDirCam() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.S_OldDirCamColumn),Me.dt760_001.S_OldDirCamColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.S_OldDirCamColumn),Me.dt760_001.S_OldDirCamColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.S_OldDirCamColumn), value, Me.dt760_001.S_OldDirCamColumn.ColumnName)
@@ -223,8 +202,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property E_OldDirCam() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.E_OldDirCamColumn),Me.dt760_001.E_OldDirCamColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.E_OldDirCamColumn),Me.dt760_001.E_OldDirCamColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.E_OldDirCamColumn), value, Me.dt760_001.E_OldDirCamColumn.ColumnName)
@@ -233,8 +211,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property E_OldOP() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.E_OldOPColumn),Me.dt760_001.E_OldOPColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.E_OldOPColumn),Me.dt760_001.E_OldOPColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.E_OldOPColumn), value, Me.dt760_001.E_OldOPColumn.ColumnName)
@@ -243,8 +220,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property E_OldDI() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.E_OldDIColumn),Me.dt760_001.E_OldDIColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.E_OldDIColumn),Me.dt760_001.E_OldDIColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.E_OldDIColumn), value, Me.dt760_001.E_OldDIColumn.ColumnName)
@@ -253,8 +229,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property E_OldVO() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.E_OldVOColumn),Me.dt760_001.E_OldVOColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.E_OldVOColumn),Me.dt760_001.E_OldVOColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.E_OldVOColumn), value, Me.dt760_001.E_OldVOColumn.ColumnName)
@@ -263,8 +238,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property CodCafCassFisc() As String
             Get
-                Dim _nv As String = Me.GetFieldString(Me(Me.dt760_001.CodCafCassFiscColumn),Me.dt760_001.CodCafCassFiscColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldString(Me(Me.dt760_001.CodCafCassFiscColumn),Me.dt760_001.CodCafCassFiscColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.CodCafCassFiscColumn), value, Me.dt760_001.CodCafCassFiscColumn.ColumnName)
@@ -273,8 +247,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property StatoOTPImpTelRedd() As Short
             Get
-                Dim _nv As Short = Me.GetFieldShort(Me(Me.dt760_001.StatoOTPImpTelReddColumn),Me.dt760_001.StatoOTPImpTelReddColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldShort(Me(Me.dt760_001.StatoOTPImpTelReddColumn),Me.dt760_001.StatoOTPImpTelReddColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.StatoOTPImpTelReddColumn), value, Me.dt760_001.StatoOTPImpTelReddColumn.ColumnName)
@@ -283,8 +256,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property StatoOTPImpTelIrap() As Short
             Get
-                Dim _nv As Short = Me.GetFieldShort(Me(Me.dt760_001.StatoOTPImpTelIrapColumn),Me.dt760_001.StatoOTPImpTelIrapColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldShort(Me(Me.dt760_001.StatoOTPImpTelIrapColumn),Me.dt760_001.StatoOTPImpTelIrapColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.StatoOTPImpTelIrapColumn), value, Me.dt760_001.StatoOTPImpTelIrapColumn.ColumnName)
@@ -293,8 +265,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property StatoOTPImpTelCNM() As Short
             Get
-                Dim _nv As Short = Me.GetFieldShort(Me(Me.dt760_001.StatoOTPImpTelCNMColumn),Me.dt760_001.StatoOTPImpTelCNMColumn.ColumnName)
-                Return _nv
+                Return Me.GetFieldShort(Me(Me.dt760_001.StatoOTPImpTelCNMColumn),Me.dt760_001.StatoOTPImpTelCNMColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt760_001.StatoOTPImpTelCNMColumn), value, Me.dt760_001.StatoOTPImpTelCNMColumn.ColumnName)
