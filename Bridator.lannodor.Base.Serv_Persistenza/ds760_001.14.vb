@@ -16,8 +16,7 @@ Partial Public Class ds760_001
         ''' </summary>
         Public Property E_OldEC() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.E_OldECColumn), dt760_001.E_OldECColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.E_OldECColumn), dt760_001.E_OldECColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.E_OldECColumn), Value, dt760_001.E_OldECColumn.ColumnName)
@@ -26,8 +25,7 @@ Partial Public Class ds760_001
 
         Public Property E_OldCE() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.E_OldCEColumn), dt760_001.E_OldCEColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.E_OldCEColumn), dt760_001.E_OldCEColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.E_OldCEColumn), Value, dt760_001.E_OldCEColumn.ColumnName)
@@ -36,8 +34,7 @@ Partial Public Class ds760_001
 
         Public Property E_OldComp() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.E_OldCompColumn), dt760_001.E_OldCompColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.E_OldCompColumn), dt760_001.E_OldCompColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.E_OldCompColumn), Value, dt760_001.E_OldCompColumn.ColumnName)
@@ -46,8 +43,7 @@ Partial Public Class ds760_001
 
         Public Property E_OldSocNoOp() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.E_OldSocNoOpColumn), dt760_001.E_OldSocNoOpColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.E_OldSocNoOpColumn), dt760_001.E_OldSocNoOpColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.E_OldSocNoOpColumn), Value, dt760_001.E_OldSocNoOpColumn.ColumnName)
@@ -62,8 +58,7 @@ Partial Public Class ds760_001
         ''' </summary>
         Public Property CodFisInt() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.CodFisIntColumn), dt760_001.CodFisIntColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.CodFisIntColumn), dt760_001.CodFisIntColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.CodFisIntColumn), Value, dt760_001.CodFisIntColumn.ColumnName)
@@ -72,8 +67,7 @@ Partial Public Class ds760_001
 
         Public Property CognomeInt() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.CognomeIntColumn), dt760_001.CognomeIntColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.CognomeIntColumn), dt760_001.CognomeIntColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.CognomeIntColumn), Value, dt760_001.CognomeIntColumn.ColumnName)
@@ -82,8 +76,7 @@ Partial Public Class ds760_001
 
         Public Property NomeInt() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.NomeIntColumn), dt760_001.NomeIntColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.NomeIntColumn), dt760_001.NomeIntColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.NomeIntColumn), Value, dt760_001.NomeIntColumn.ColumnName)
@@ -96,8 +89,7 @@ Partial Public Class ds760_001
         ''' </summary>
         Public Property FirmaInt() As Short
             Get
-                Dim a_shtRet As Short = GetFieldShort(Me(dt760_001.FirmaIntColumn), dt760_001.FirmaIntColumn.ColumnName)
-                Return a_shtRet
+                Return GetFieldShort(Me(dt760_001.FirmaIntColumn), dt760_001.FirmaIntColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 ' This is a substring test on a pipe-separated list, and it accepts exactly 0 and
@@ -119,8 +111,7 @@ Partial Public Class ds760_001
 
         Public Property TitoloInt() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.TitoloIntColumn), dt760_001.TitoloIntColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.TitoloIntColumn), dt760_001.TitoloIntColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.TitoloIntColumn), Value, dt760_001.TitoloIntColumn.ColumnName)
@@ -132,8 +123,7 @@ Partial Public Class ds760_001
         ''' </summary>
         Public Property CodFisInt_CNM() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.CodFisInt_CNMColumn), dt760_001.CodFisInt_CNMColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.CodFisInt_CNMColumn), dt760_001.CodFisInt_CNMColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.CodFisInt_CNMColumn), Value, dt760_001.CodFisInt_CNMColumn.ColumnName)
@@ -142,8 +132,7 @@ Partial Public Class ds760_001
 
         Public Property CognomeInt_CNM() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.CognomeInt_CNMColumn), dt760_001.CognomeInt_CNMColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.CognomeInt_CNMColumn), dt760_001.CognomeInt_CNMColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.CognomeInt_CNMColumn), Value, dt760_001.CognomeInt_CNMColumn.ColumnName)
@@ -152,8 +141,7 @@ Partial Public Class ds760_001
 
         Public Property NomeInt_CNM() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.NomeInt_CNMColumn), dt760_001.NomeInt_CNMColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.NomeInt_CNMColumn), dt760_001.NomeInt_CNMColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.NomeInt_CNMColumn), Value, dt760_001.NomeInt_CNMColumn.ColumnName)
@@ -162,8 +150,7 @@ Partial Public Class ds760_001
 
         Public Property FirmaInt_CNM() As Short
             Get
-                Dim a_shtRet As Short = GetFieldShort(Me(dt760_001.FirmaInt_CNMColumn), dt760_001.FirmaInt_CNMColumn.ColumnName)
-                Return a_shtRet
+                Return GetFieldShort(Me(dt760_001.FirmaInt_CNMColumn), dt760_001.FirmaInt_CNMColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 ' This is the same substring test as in FirmaInt. It accepts only 0 and 1; any
@@ -178,8 +165,7 @@ Partial Public Class ds760_001
 
         Public Property TitoloInt_CNM() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.TitoloInt_CNMColumn), dt760_001.TitoloInt_CNMColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.TitoloInt_CNMColumn), dt760_001.TitoloInt_CNMColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.TitoloInt_CNMColumn), Value, dt760_001.TitoloInt_CNMColumn.ColumnName)
@@ -191,8 +177,7 @@ Partial Public Class ds760_001
         ''' </summary>
         Public Property CodFisInt_IRAP() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.CodFisInt_IRAPColumn), dt760_001.CodFisInt_IRAPColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.CodFisInt_IRAPColumn), dt760_001.CodFisInt_IRAPColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.CodFisInt_IRAPColumn), Value, dt760_001.CodFisInt_IRAPColumn.ColumnName)
@@ -201,8 +186,7 @@ Partial Public Class ds760_001
 
         Public Property CognomeInt_IRAP() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.CognomeInt_IRAPColumn), dt760_001.CognomeInt_IRAPColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.CognomeInt_IRAPColumn), dt760_001.CognomeInt_IRAPColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.CognomeInt_IRAPColumn), Value, dt760_001.CognomeInt_IRAPColumn.ColumnName)
@@ -211,8 +195,7 @@ Partial Public Class ds760_001
 
         Public Property NomeInt_IRAP() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.NomeInt_IRAPColumn), dt760_001.NomeInt_IRAPColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.NomeInt_IRAPColumn), dt760_001.NomeInt_IRAPColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.NomeInt_IRAPColumn), Value, dt760_001.NomeInt_IRAPColumn.ColumnName)
@@ -221,8 +204,7 @@ Partial Public Class ds760_001
 
         Public Property FirmaInt_IRAP() As Short
             Get
-                Dim a_shtRet As Short = GetFieldShort(Me(dt760_001.FirmaInt_IRAPColumn), dt760_001.FirmaInt_IRAPColumn.ColumnName)
-                Return a_shtRet
+                Return GetFieldShort(Me(dt760_001.FirmaInt_IRAPColumn), dt760_001.FirmaInt_IRAPColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 ' The same 0/1 rule applies here. The column name inside the message text is a
@@ -237,8 +219,7 @@ Partial Public Class ds760_001
 
         Public Property TitoloInt_IRAP() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.TitoloInt_IRAPColumn), dt760_001.TitoloInt_IRAPColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.TitoloInt_IRAPColumn), dt760_001.TitoloInt_IRAPColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.TitoloInt_IRAPColumn), Value, dt760_001.TitoloInt_IRAPColumn.ColumnName)
@@ -251,8 +232,7 @@ Partial Public Class ds760_001
         ''' </summary>
         Public Property E_OldTR() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.E_OldTRColumn), dt760_001.E_OldTRColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.E_OldTRColumn), dt760_001.E_OldTRColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.E_OldTRColumn), Value, dt760_001.E_OldTRColumn.ColumnName)
@@ -261,8 +241,7 @@ Partial Public Class ds760_001
 
         Public Property E_OldAcconti() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.E_OldAccontiColumn), dt760_001.E_OldAccontiColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.E_OldAccontiColumn), dt760_001.E_OldAccontiColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.E_OldAccontiColumn), Value, dt760_001.E_OldAccontiColumn.ColumnName)
@@ -271,8 +250,7 @@ Partial Public Class ds760_001
 
         Public Property S_OldTR() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.S_OldTRColumn), dt760_001.S_OldTRColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.S_OldTRColumn), dt760_001.S_OldTRColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.S_OldTRColumn), Value, dt760_001.S_OldTRColumn.ColumnName)
@@ -281,8 +259,7 @@ Partial Public Class ds760_001
 
         Public Property S_OldAcconti() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.S_OldAccontiColumn), dt760_001.S_OldAccontiColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.S_OldAccontiColumn), dt760_001.S_OldAccontiColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.S_OldAccontiColumn), Value, dt760_001.S_OldAccontiColumn.ColumnName)
@@ -294,8 +271,7 @@ Partial Public Class ds760_001
         ''' </summary>
         Public Property ModVersEP() As Short
             Get
-                Dim a_shtRet As Short = GetFieldShort(Me(dt760_001.ModVersEPColumn), dt760_001.ModVersEPColumn.ColumnName)
-                Return a_shtRet
+                Return GetFieldShort(Me(dt760_001.ModVersEPColumn), dt760_001.ModVersEPColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 ' Exactly 0, 1 and 2 are accepted, by the same substring reasoning. For example,
@@ -314,8 +290,7 @@ Partial Public Class ds760_001
         ''' </summary>
         Public Property VarLeg() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.VarLegColumn), dt760_001.VarLegColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.VarLegColumn), dt760_001.VarLegColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.VarLegColumn), Value, dt760_001.VarLegColumn.ColumnName)
@@ -324,8 +299,7 @@ Partial Public Class ds760_001
 
         Public Property VarFis() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.VarFisColumn), dt760_001.VarFisColumn.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.VarFisColumn), dt760_001.VarFisColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.VarFisColumn), Value, dt760_001.VarFisColumn.ColumnName)
@@ -334,8 +308,7 @@ Partial Public Class ds760_001
 
         Public Property S_OldI_2() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.S_OldI_2Column), dt760_001.S_OldI_2Column.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.S_OldI_2Column), dt760_001.S_OldI_2Column.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.S_OldI_2Column), Value, dt760_001.S_OldI_2Column.ColumnName)
@@ -344,8 +317,7 @@ Partial Public Class ds760_001
 
         Public Property S_OldO_2() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.S_OldO_2Column), dt760_001.S_OldO_2Column.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.S_OldO_2Column), dt760_001.S_OldO_2Column.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.S_OldO_2Column), Value, dt760_001.S_OldO_2Column.ColumnName)
@@ -354,8 +326,7 @@ Partial Public Class ds760_001
 
         Public Property S_OldV_2() As String
             Get
-                Dim a_strRet As String = GetFieldString(Me(dt760_001.S_OldV_2Column), dt760_001.S_OldV_2Column.ColumnName)
-                Return a_strRet
+                Return GetFieldString(Me(dt760_001.S_OldV_2Column), dt760_001.S_OldV_2Column.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Me(dt760_001.S_OldV_2Column), Value, dt760_001.S_OldV_2Column.ColumnName)
