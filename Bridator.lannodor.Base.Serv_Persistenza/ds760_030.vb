@@ -439,8 +439,7 @@ Public Class ds760_030
 
         Public Property FLAG() As System.String
             Get
-                Dim retset As String = GetFieldString(Me(dt760_030.FLAGColumn), dt760_030.FLAGColumn.ColumnName)
-                Return retset
+                Return GetFieldString(Me(dt760_030.FLAGColumn), dt760_030.FLAGColumn.ColumnName)
             End Get
             Set
                 SetField(Me(dt760_030.FLAGColumn), Value, dt760_030.FLAGColumn.ColumnName)
@@ -449,8 +448,7 @@ Public Class ds760_030
 
         Public Property DatVar() As System.String
             Get
-                Dim retset As String = GetFieldString(Me(dt760_030.DatVarColumn), dt760_030.DatVarColumn.ColumnName)
-                Return retset
+                Return GetFieldString(Me(dt760_030.DatVarColumn), dt760_030.DatVarColumn.ColumnName)
             End Get
             Set
                 SetField(Me(dt760_030.DatVarColumn), Value, dt760_030.DatVarColumn.ColumnName)
@@ -459,8 +457,7 @@ Public Class ds760_030
 
         Public Property OraVar() As System.String
             Get
-                Dim retset As String = GetFieldString(Me(dt760_030.OraVarColumn), dt760_030.OraVarColumn.ColumnName)
-                Return retset
+                Return GetFieldString(Me(dt760_030.OraVarColumn), dt760_030.OraVarColumn.ColumnName)
             End Get
             Set
                 SetField(Me(dt760_030.OraVarColumn), Value, dt760_030.OraVarColumn.ColumnName)
@@ -469,8 +466,7 @@ Public Class ds760_030
 
         Public Property FlagEdit() As System.String
             Get
-                Dim retset As String = GetFieldString(Me(dt760_030.FlagEditColumn), dt760_030.FlagEditColumn.ColumnName)
-                Return retset
+                Return GetFieldString(Me(dt760_030.FlagEditColumn), dt760_030.FlagEditColumn.ColumnName)
             End Get
             Set
                 SetField(Me(dt760_030.FlagEditColumn), Value, dt760_030.FlagEditColumn.ColumnName)
@@ -479,8 +475,7 @@ Public Class ds760_030
 
         Public Property ChiavePadreDic() As System.String
             Get
-                Dim retset As String = GetFieldString(Me(dt760_030.ChiavePadreDicColumn), dt760_030.ChiavePadreDicColumn.ColumnName)
-                Return retset
+                Return GetFieldString(Me(dt760_030.ChiavePadreDicColumn), dt760_030.ChiavePadreDicColumn.ColumnName)
             End Get
             Set
                 SetField(Me(dt760_030.ChiavePadreDicColumn), Value, dt760_030.ChiavePadreDicColumn.ColumnName)
@@ -489,8 +484,7 @@ Public Class ds760_030
 
         Public Property ChiavePadreCustom() As System.String
             Get
-                Dim retset As String = GetFieldString(Me(dt760_030.ChiavePadreCustomColumn), dt760_030.ChiavePadreCustomColumn.ColumnName)
-                Return retset
+                Return GetFieldString(Me(dt760_030.ChiavePadreCustomColumn), dt760_030.ChiavePadreCustomColumn.ColumnName)
             End Get
             Set
                 SetField(Me(dt760_030.ChiavePadreCustomColumn), Value, dt760_030.ChiavePadreCustomColumn.ColumnName)
@@ -499,8 +493,7 @@ Public Class ds760_030
 
         Public Property ChiaveCustom() As System.String
             Get
-                Dim retset As String = GetFieldString(Me(dt760_030.ChiaveCustomColumn), dt760_030.ChiaveCustomColumn.ColumnName)
-                Return retset
+                Return GetFieldString(Me(dt760_030.ChiaveCustomColumn), dt760_030.ChiaveCustomColumn.ColumnName)
             End Get
             Set
                 SetField(Me(dt760_030.ChiaveCustomColumn), Value, dt760_030.ChiaveCustomColumn.ColumnName)
@@ -509,8 +502,7 @@ Public Class ds760_030
 
         Public Property Calcolo() As System.Int16
             Get
-                Dim retset As Short = GetFieldshort(Me(dt760_030.CalcoloColumn), dt760_030.CalcoloColumn.ColumnName)
-                Return retset
+                Return GetFieldshort(Me(dt760_030.CalcoloColumn), dt760_030.CalcoloColumn.ColumnName)
             End Get
             Set
                 SetField(Me(dt760_030.CalcoloColumn), Value, dt760_030.CalcoloColumn.ColumnName)
@@ -519,8 +511,7 @@ Public Class ds760_030
 
         Public Property Provenienza() As System.Int16
             Get
-                Dim retset As Short = GetFieldshort(Me(dt760_030.ProvenienzaColumn), dt760_030.ProvenienzaColumn.ColumnName)
-                Return retset
+                Return GetFieldshort(Me(dt760_030.ProvenienzaColumn), dt760_030.ProvenienzaColumn.ColumnName)
             End Get
             Set(ByVal Value As System.Int16)
                 ' The check runs on the decimal text of the value, so only 0 and 1 pass. For
@@ -537,8 +528,7 @@ Public Class ds760_030
 
         Public Property Disapplicazione() As System.String
             Get
-                Dim retset As String = GetFieldString(Me(dt760_030.DisapplicazioneColumn), dt760_030.DisapplicazioneColumn.ColumnName)
-                Return retset
+                Return GetFieldString(Me(dt760_030.DisapplicazioneColumn), dt760_030.DisapplicazioneColumn.ColumnName)
             End Get
             Set
                 SetField(Me(dt760_030.DisapplicazioneColumn), Value, dt760_030.DisapplicazioneColumn.ColumnName)
@@ -547,8 +537,7 @@ Public Class ds760_030
 
         Public Property DataInizio() As System.String
             Get
-                Dim retset As String = GetFieldString(Me(dt760_030.DataInizioColumn), dt760_030.DataInizioColumn.ColumnName)
-                Return retset
+                Return GetFieldString(Me(dt760_030.DataInizioColumn), dt760_030.DataInizioColumn.ColumnName)
             End Get
             Set
                 SetField(Me(dt760_030.DataInizioColumn), Value, dt760_030.DataInizioColumn.ColumnName)
@@ -557,8 +546,7 @@ Public Class ds760_030
 
         Public Property DataFine() As System.String
             Get
-                Dim retset As String = GetFieldString(Me(dt760_030.DataFineColumn), dt760_030.DataFineColumn.ColumnName)
-                Return retset
+                Return GetFieldString(Me(dt760_030.DataFineColumn), dt760_030.DataFineColumn.ColumnName)
             End Get
             Set
                 SetField(Me(dt760_030.DataFineColumn), Value, dt760_030.DataFineColumn.ColumnName)
@@ -567,8 +555,7 @@ Public Class ds760_030
 
         Public Property RedditoDichiarato() As System.Int64
             Get
-                Dim retset As Long = GetFieldlong(Me(dt760_030.RedditoDichiaratoColumn), dt760_030.RedditoDichiaratoColumn.ColumnName, False)
-                Return retset
+                Return GetFieldlong(Me(dt760_030.RedditoDichiaratoColumn), dt760_030.RedditoDichiaratoColumn.ColumnName, False)
             End Get
             Set
                 SetField(Me(dt760_030.RedditoDichiaratoColumn), Value, dt760_030.RedditoDichiaratoColumn.ColumnName)
@@ -581,15 +568,13 @@ Public Class ds760_030
         ''' </summary>
         Public ReadOnly Property RedditoDichiarato(bolNegative As Boolean) As System.Int64
             Get
-                Dim retset As Long = GetFieldlong(Me(dt760_030.RedditoDichiaratoColumn), dt760_030.RedditoDichiaratoColumn.ColumnName, bolNegative)
-                Return retset
+                Return GetFieldlong(Me(dt760_030.RedditoDichiaratoColumn), dt760_030.RedditoDichiaratoColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property RedditoMinimo() As System.Int64
             Get
-                Dim retset As Long = GetFieldlong(Me(dt760_030.RedditoMinimoColumn), dt760_030.RedditoMinimoColumn.ColumnName, False)
-                Return retset
+                Return GetFieldlong(Me(dt760_030.RedditoMinimoColumn), dt760_030.RedditoMinimoColumn.ColumnName, False)
             End Get
             Set
                 SetField(Me(dt760_030.RedditoMinimoColumn), Value, dt760_030.RedditoMinimoColumn.ColumnName)
@@ -602,15 +587,13 @@ Public Class ds760_030
         ''' </summary>
         Public ReadOnly Property RedditoMinimo(bolNegative As Boolean) As System.Int64
             Get
-                Dim retset As Long = GetFieldlong(Me(dt760_030.RedditoMinimoColumn), dt760_030.RedditoMinimoColumn.ColumnName, bolNegative)
-                Return retset
+                Return GetFieldlong(Me(dt760_030.RedditoMinimoColumn), dt760_030.RedditoMinimoColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Sys_NumArc() As System.String
             Get
-                Dim retset As String = GetFieldString(Me(dt760_030.Sys_NumArcColumn), dt760_030.Sys_NumArcColumn.ColumnName)
-                Return retset
+                Return GetFieldString(Me(dt760_030.Sys_NumArcColumn), dt760_030.Sys_NumArcColumn.ColumnName)
             End Get
             Set
                 SetField(Me(dt760_030.Sys_NumArcColumn), Value, dt760_030.Sys_NumArcColumn.ColumnName)
@@ -619,8 +602,7 @@ Public Class ds760_030
 
         Public Property Sys_Identity() As System.Int32
             Get
-                Dim retset As Integer = GetFieldint(Me(dt760_030.Sys_IdentityColumn), dt760_030.Sys_IdentityColumn.ColumnName)
-                Return retset
+                Return GetFieldint(Me(dt760_030.Sys_IdentityColumn), dt760_030.Sys_IdentityColumn.ColumnName)
             End Get
             Set
                 SetField(Me(dt760_030.Sys_IdentityColumn), Value, dt760_030.Sys_IdentityColumn.ColumnName)
@@ -629,8 +611,7 @@ Public Class ds760_030
 
         Public Property Sys_NumDic() As System.Int32
             Get
-                Dim retset As Integer = GetFieldint(Me(dt760_030.Sys_NumDicColumn), dt760_030.Sys_NumDicColumn.ColumnName)
-                Return retset
+                Return GetFieldint(Me(dt760_030.Sys_NumDicColumn), dt760_030.Sys_NumDicColumn.ColumnName)
             End Get
             Set
                 SetField(Me(dt760_030.Sys_NumDicColumn), Value, dt760_030.Sys_NumDicColumn.ColumnName)
