@@ -1388,9 +1388,7 @@ Public Class ds760_244
         ''' </summary>
         Public Property FLAG() As String
             Get
-                Dim strReturnValue As String
-                strReturnValue = GetFieldString(Me(Me.dt760_244.FLAGColumn), Me.dt760_244.FLAGColumn.ColumnName)
-                Return strReturnValue
+                Return GetFieldString(Me(Me.dt760_244.FLAGColumn), Me.dt760_244.FLAGColumn.ColumnName)
             End Get
 
             Set(ByVal value As String)
@@ -1401,9 +1399,7 @@ Public Class ds760_244
 
         Public Property DatVar() As String
             Get
-                Dim strReturnValue As String
-                strReturnValue = GetFieldString(Me(Me.dt760_244.DatVarColumn), Me.dt760_244.DatVarColumn.ColumnName)
-                Return strReturnValue
+                Return GetFieldString(Me(Me.dt760_244.DatVarColumn), Me.dt760_244.DatVarColumn.ColumnName)
             End Get
 
             Set(ByVal value As String)
@@ -1414,9 +1410,7 @@ Public Class ds760_244
 
         Public Property OraVar() As String
             Get
-                Dim strReturnValue As String
-                strReturnValue = GetFieldString(Me(Me.dt760_244.OraVarColumn), Me.dt760_244.OraVarColumn.ColumnName)
-                Return strReturnValue
+                Return GetFieldString(Me(Me.dt760_244.OraVarColumn), Me.dt760_244.OraVarColumn.ColumnName)
             End Get
 
             Set(ByVal value As String)
@@ -1427,9 +1421,7 @@ Public Class ds760_244
 
         Public Property FlagEdit() As String
             Get
-                Dim strReturnValue As String
-                strReturnValue = GetFieldString(Me(Me.dt760_244.FlagEditColumn), Me.dt760_244.FlagEditColumn.ColumnName)
-                Return strReturnValue
+                Return GetFieldString(Me(Me.dt760_244.FlagEditColumn), Me.dt760_244.FlagEditColumn.ColumnName)
             End Get
 
             Set(ByVal value As String)
@@ -1444,9 +1436,7 @@ Public Class ds760_244
         ''' </summary>
         Public Property ChiavePadreDic() As String
             Get
-                Dim strReturnValue As String
-                strReturnValue = GetFieldString(Me(Me.dt760_244.ChiavePadreDicColumn), Me.dt760_244.ChiavePadreDicColumn.ColumnName)
-                Return strReturnValue
+                Return GetFieldString(Me(Me.dt760_244.ChiavePadreDicColumn), Me.dt760_244.ChiavePadreDicColumn.ColumnName)
             End Get
 
             Set(ByVal value As String)
@@ -1457,9 +1447,7 @@ Public Class ds760_244
 
         Public Property ChiavePadreCustom() As String
             Get
-                Dim strReturnValue As String
-                strReturnValue = GetFieldString(Me(Me.dt760_244.ChiavePadreCustomColumn), Me.dt760_244.ChiavePadreCustomColumn.ColumnName)
-                Return strReturnValue
+                Return GetFieldString(Me(Me.dt760_244.ChiavePadreCustomColumn), Me.dt760_244.ChiavePadreCustomColumn.ColumnName)
             End Get
 
             Set(ByVal value As String)
@@ -1470,9 +1458,7 @@ Public Class ds760_244
 
         Public Property ChiaveCustom() As String
             Get
-                Dim strReturnValue As String
-                strReturnValue = GetFieldString(Me(Me.dt760_244.ChiaveCustomColumn), Me.dt760_244.ChiaveCustomColumn.ColumnName)
-                Return strReturnValue
+                Return GetFieldString(Me(Me.dt760_244.ChiaveCustomColumn), Me.dt760_244.ChiaveCustomColumn.ColumnName)
             End Get
 
             Set(ByVal value As String)
@@ -1483,9 +1469,7 @@ Public Class ds760_244
 
         Public Property ForzaDati() As String
             Get
-                Dim strReturnValue As String
-                strReturnValue = GetFieldString(Me(Me.dt760_244.ForzaDatiColumn), Me.dt760_244.ForzaDatiColumn.ColumnName)
-                Return strReturnValue
+                Return GetFieldString(Me(Me.dt760_244.ForzaDatiColumn), Me.dt760_244.ForzaDatiColumn.ColumnName)
             End Get
 
             Set(ByVal value As String)
@@ -1500,9 +1484,7 @@ Public Class ds760_244
         ''' </summary>
         Public Property Ricavi_Tot() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.Ricavi_TotColumn), Me.dt760_244.Ricavi_TotColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.Ricavi_TotColumn), Me.dt760_244.Ricavi_TotColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1513,9 +1495,7 @@ Public Class ds760_244
 
         Public ReadOnly Property Ricavi_Tot(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.Ricavi_TotColumn), Me.dt760_244.Ricavi_TotColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.Ricavi_TotColumn), Me.dt760_244.Ricavi_TotColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1523,9 +1503,7 @@ Public Class ds760_244
 
         Public Property Aggi() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AggiColumn), Me.dt760_244.AggiColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AggiColumn), Me.dt760_244.AggiColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1536,9 +1514,7 @@ Public Class ds760_244
 
         Public ReadOnly Property Aggi(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AggiColumn), Me.dt760_244.AggiColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AggiColumn), Me.dt760_244.AggiColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1546,9 +1522,7 @@ Public Class ds760_244
 
         Public Property Ricavi() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.RicaviColumn), Me.dt760_244.RicaviColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.RicaviColumn), Me.dt760_244.RicaviColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1559,9 +1533,7 @@ Public Class ds760_244
 
         Public ReadOnly Property Ricavi(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.RicaviColumn), Me.dt760_244.RicaviColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.RicaviColumn), Me.dt760_244.RicaviColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1569,9 +1541,7 @@ Public Class ds760_244
 
         Public Property AltriProv_DiCui() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriProv_DiCuiColumn), Me.dt760_244.AltriProv_DiCuiColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriProv_DiCuiColumn), Me.dt760_244.AltriProv_DiCuiColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1582,9 +1552,7 @@ Public Class ds760_244
 
         Public ReadOnly Property AltriProv_DiCui(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriProv_DiCuiColumn), Me.dt760_244.AltriProv_DiCuiColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriProv_DiCuiColumn), Me.dt760_244.AltriProv_DiCuiColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1592,9 +1560,7 @@ Public Class ds760_244
 
         Public Property AltriProv_Ricavi() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriProv_RicaviColumn), Me.dt760_244.AltriProv_RicaviColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriProv_RicaviColumn), Me.dt760_244.AltriProv_RicaviColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1605,9 +1571,7 @@ Public Class ds760_244
 
         Public ReadOnly Property AltriProv_Ricavi(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriProv_RicaviColumn), Me.dt760_244.AltriProv_RicaviColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriProv_RicaviColumn), Me.dt760_244.AltriProv_RicaviColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1615,9 +1579,7 @@ Public Class ds760_244
 
         Public Property AltriProv() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriProvColumn), Me.dt760_244.AltriProvColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriProvColumn), Me.dt760_244.AltriProvColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1628,9 +1590,7 @@ Public Class ds760_244
 
         Public ReadOnly Property AltriProv(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriProvColumn), Me.dt760_244.AltriProvColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriProvColumn), Me.dt760_244.AltriProvColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1638,9 +1598,7 @@ Public Class ds760_244
 
         Public Property LavInterni() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.LavInterniColumn), Me.dt760_244.LavInterniColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.LavInterniColumn), Me.dt760_244.LavInterniColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1651,9 +1609,7 @@ Public Class ds760_244
 
         Public ReadOnly Property LavInterni(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.LavInterniColumn), Me.dt760_244.LavInterniColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.LavInterniColumn), Me.dt760_244.LavInterniColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1661,9 +1617,7 @@ Public Class ds760_244
 
         Public Property RecTreTer() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.RecTreTerColumn), Me.dt760_244.RecTreTerColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.RecTreTerColumn), Me.dt760_244.RecTreTerColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1674,9 +1628,7 @@ Public Class ds760_244
 
         Public ReadOnly Property RecTreTer(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.RecTreTerColumn), Me.dt760_244.RecTreTerColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.RecTreTerColumn), Me.dt760_244.RecTreTerColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1684,9 +1636,7 @@ Public Class ds760_244
 
         Public Property AltriProvPosFab() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriProvPosFabColumn), Me.dt760_244.AltriProvPosFabColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriProvPosFabColumn), Me.dt760_244.AltriProvPosFabColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1697,9 +1647,7 @@ Public Class ds760_244
 
         Public ReadOnly Property AltriProvPosFab(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriProvPosFabColumn), Me.dt760_244.AltriProvPosFabColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriProvPosFabColumn), Me.dt760_244.AltriProvPosFabColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1707,9 +1655,7 @@ Public Class ds760_244
 
         Public Property AltriProvPos() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriProvPosColumn), Me.dt760_244.AltriProvPosColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriProvPosColumn), Me.dt760_244.AltriProvPosColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1720,9 +1666,7 @@ Public Class ds760_244
 
         Public ReadOnly Property AltriProvPos(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriProvPosColumn), Me.dt760_244.AltriProvPosColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriProvPosColumn), Me.dt760_244.AltriProvPosColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1730,9 +1674,7 @@ Public Class ds760_244
 
         Public Property AltriProvPosTot() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriProvPosTotColumn), Me.dt760_244.AltriProvPosTotColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriProvPosTotColumn), Me.dt760_244.AltriProvPosTotColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1743,9 +1685,7 @@ Public Class ds760_244
 
         Public ReadOnly Property AltriProvPosTot(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriProvPosTotColumn), Me.dt760_244.AltriProvPosTotColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriProvPosTotColumn), Me.dt760_244.AltriProvPosTotColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1753,9 +1693,7 @@ Public Class ds760_244
 
         Public Property EsIniOpere() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.EsIniOpereColumn), Me.dt760_244.EsIniOpereColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.EsIniOpereColumn), Me.dt760_244.EsIniOpereColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1766,9 +1704,7 @@ Public Class ds760_244
 
         Public ReadOnly Property EsIniOpere(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.EsIniOpereColumn), Me.dt760_244.EsIniOpereColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.EsIniOpereColumn), Me.dt760_244.EsIniOpereColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1776,9 +1712,7 @@ Public Class ds760_244
 
         Public Property RimFinOpere() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.RimFinOpereColumn), Me.dt760_244.RimFinOpereColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.RimFinOpereColumn), Me.dt760_244.RimFinOpereColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1789,9 +1723,7 @@ Public Class ds760_244
 
         Public ReadOnly Property RimFinOpere(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.RimFinOpereColumn), Me.dt760_244.RimFinOpereColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.RimFinOpereColumn), Me.dt760_244.RimFinOpereColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1799,9 +1731,7 @@ Public Class ds760_244
 
         Public Property EsIniMerci_TotTot() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.EsIniMerci_TotTotColumn), Me.dt760_244.EsIniMerci_TotTotColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.EsIniMerci_TotTotColumn), Me.dt760_244.EsIniMerci_TotTotColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1812,9 +1742,7 @@ Public Class ds760_244
 
         Public ReadOnly Property EsIniMerci_TotTot(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.EsIniMerci_TotTotColumn), Me.dt760_244.EsIniMerci_TotTotColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.EsIniMerci_TotTotColumn), Me.dt760_244.EsIniMerci_TotTotColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1822,9 +1750,7 @@ Public Class ds760_244
 
         Public Property EsistenzeIniAggi() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.EsistenzeIniAggiColumn), Me.dt760_244.EsistenzeIniAggiColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.EsistenzeIniAggiColumn), Me.dt760_244.EsistenzeIniAggiColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1835,9 +1761,7 @@ Public Class ds760_244
 
         Public ReadOnly Property EsistenzeIniAggi(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.EsistenzeIniAggiColumn), Me.dt760_244.EsistenzeIniAggiColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.EsistenzeIniAggiColumn), Me.dt760_244.EsistenzeIniAggiColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1845,9 +1769,7 @@ Public Class ds760_244
 
         Public Property EsIniMerci_Tot() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.EsIniMerci_TotColumn), Me.dt760_244.EsIniMerci_TotColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.EsIniMerci_TotColumn), Me.dt760_244.EsIniMerci_TotColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1858,9 +1780,7 @@ Public Class ds760_244
 
         Public ReadOnly Property EsIniMerci_Tot(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.EsIniMerci_TotColumn), Me.dt760_244.EsIniMerci_TotColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.EsIniMerci_TotColumn), Me.dt760_244.EsIniMerci_TotColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1868,9 +1788,7 @@ Public Class ds760_244
 
         Public Property RimFinMerci_TotTot() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.RimFinMerci_TotTotColumn), Me.dt760_244.RimFinMerci_TotTotColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.RimFinMerci_TotTotColumn), Me.dt760_244.RimFinMerci_TotTotColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1881,9 +1799,7 @@ Public Class ds760_244
 
         Public ReadOnly Property RimFinMerci_TotTot(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.RimFinMerci_TotTotColumn), Me.dt760_244.RimFinMerci_TotTotColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.RimFinMerci_TotTotColumn), Me.dt760_244.RimFinMerci_TotTotColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1891,9 +1807,7 @@ Public Class ds760_244
 
         Public Property RimanenzeFinAggi() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.RimanenzeFinAggiColumn), Me.dt760_244.RimanenzeFinAggiColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.RimanenzeFinAggiColumn), Me.dt760_244.RimanenzeFinAggiColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1904,9 +1818,7 @@ Public Class ds760_244
 
         Public ReadOnly Property RimanenzeFinAggi(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.RimanenzeFinAggiColumn), Me.dt760_244.RimanenzeFinAggiColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.RimanenzeFinAggiColumn), Me.dt760_244.RimanenzeFinAggiColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1914,9 +1826,7 @@ Public Class ds760_244
 
         Public Property RimFinMerci_Tot() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.RimFinMerci_TotColumn), Me.dt760_244.RimFinMerci_TotColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.RimFinMerci_TotColumn), Me.dt760_244.RimFinMerci_TotColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1927,9 +1837,7 @@ Public Class ds760_244
 
         Public ReadOnly Property RimFinMerci_Tot(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.RimFinMerci_TotColumn), Me.dt760_244.RimFinMerci_TotColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.RimFinMerci_TotColumn), Me.dt760_244.RimFinMerci_TotColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1937,9 +1845,7 @@ Public Class ds760_244
 
         Public Property CostiMaterie() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CostiMaterieColumn), Me.dt760_244.CostiMaterieColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CostiMaterieColumn), Me.dt760_244.CostiMaterieColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1950,9 +1856,7 @@ Public Class ds760_244
 
         Public ReadOnly Property CostiMaterie(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CostiMaterieColumn), Me.dt760_244.CostiMaterieColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CostiMaterieColumn), Me.dt760_244.CostiMaterieColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1960,9 +1864,7 @@ Public Class ds760_244
 
         Public Property CostiAggi() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CostiAggiColumn), Me.dt760_244.CostiAggiColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CostiAggiColumn), Me.dt760_244.CostiAggiColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1973,9 +1875,7 @@ Public Class ds760_244
 
         Public ReadOnly Property CostiAggi(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CostiAggiColumn), Me.dt760_244.CostiAggiColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CostiAggiColumn), Me.dt760_244.CostiAggiColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1983,9 +1883,7 @@ Public Class ds760_244
 
         Public Property CostiMaterie_Tot() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CostiMaterie_TotColumn), Me.dt760_244.CostiMaterie_TotColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CostiMaterie_TotColumn), Me.dt760_244.CostiMaterie_TotColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -1996,9 +1894,7 @@ Public Class ds760_244
 
         Public ReadOnly Property CostiMaterie_Tot(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CostiMaterie_TotColumn), Me.dt760_244.CostiMaterie_TotColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CostiMaterie_TotColumn), Me.dt760_244.CostiMaterie_TotColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2006,9 +1902,7 @@ Public Class ds760_244
 
         Public Property CostiServizi_Tot() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CostiServizi_TotColumn), Me.dt760_244.CostiServizi_TotColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CostiServizi_TotColumn), Me.dt760_244.CostiServizi_TotColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2019,9 +1913,7 @@ Public Class ds760_244
 
         Public ReadOnly Property CostiServizi_Tot(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CostiServizi_TotColumn), Me.dt760_244.CostiServizi_TotColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CostiServizi_TotColumn), Me.dt760_244.CostiServizi_TotColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2029,9 +1921,7 @@ Public Class ds760_244
 
         Public Property BeniAggFissoDistr() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.BeniAggFissoDistrColumn), Me.dt760_244.BeniAggFissoDistrColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.BeniAggFissoDistrColumn), Me.dt760_244.BeniAggFissoDistrColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2042,9 +1932,7 @@ Public Class ds760_244
 
         Public ReadOnly Property BeniAggFissoDistr(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.BeniAggFissoDistrColumn), Me.dt760_244.BeniAggFissoDistrColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.BeniAggFissoDistrColumn), Me.dt760_244.BeniAggFissoDistrColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2052,9 +1940,7 @@ Public Class ds760_244
 
         Public Property CostiServizi() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CostiServiziColumn), Me.dt760_244.CostiServiziColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CostiServiziColumn), Me.dt760_244.CostiServiziColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2065,9 +1951,7 @@ Public Class ds760_244
 
         Public ReadOnly Property CostiServizi(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CostiServiziColumn), Me.dt760_244.CostiServiziColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CostiServiziColumn), Me.dt760_244.CostiServiziColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2075,9 +1959,7 @@ Public Class ds760_244
 
         Public Property SpeAcqMerciR2() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeAcqMerciR2Column), Me.dt760_244.SpeAcqMerciR2Column.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeAcqMerciR2Column), Me.dt760_244.SpeAcqMerciR2Column.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2088,9 +1970,7 @@ Public Class ds760_244
 
         Public ReadOnly Property SpeAcqMerciR2(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeAcqMerciR2Column), Me.dt760_244.SpeAcqMerciR2Column.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeAcqMerciR2Column), Me.dt760_244.SpeAcqMerciR2Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2098,9 +1978,7 @@ Public Class ds760_244
 
         Public Property SpeAcqServizi() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeAcqServiziColumn), Me.dt760_244.SpeAcqServiziColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeAcqServiziColumn), Me.dt760_244.SpeAcqServiziColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2111,9 +1989,7 @@ Public Class ds760_244
 
         Public ReadOnly Property SpeAcqServizi(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeAcqServiziColumn), Me.dt760_244.SpeAcqServiziColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeAcqServiziColumn), Me.dt760_244.SpeAcqServiziColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2121,9 +1997,7 @@ Public Class ds760_244
 
         Public Property SpeAcqServiziCalc() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeAcqServiziCalcColumn), Me.dt760_244.SpeAcqServiziCalcColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeAcqServiziCalcColumn), Me.dt760_244.SpeAcqServiziCalcColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2134,9 +2008,7 @@ Public Class ds760_244
 
         Public ReadOnly Property SpeAcqServiziCalc(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeAcqServiziCalcColumn), Me.dt760_244.SpeAcqServiziCalcColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeAcqServiziCalcColumn), Me.dt760_244.SpeAcqServiziCalcColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2144,9 +2016,7 @@ Public Class ds760_244
 
         Public Property AltriCostiServCalc() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriCostiServCalcColumn), Me.dt760_244.AltriCostiServCalcColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriCostiServCalcColumn), Me.dt760_244.AltriCostiServCalcColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2157,9 +2027,7 @@ Public Class ds760_244
 
         Public ReadOnly Property AltriCostiServCalc(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriCostiServCalcColumn), Me.dt760_244.AltriCostiServCalcColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriCostiServCalcColumn), Me.dt760_244.AltriCostiServCalcColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2167,9 +2035,7 @@ Public Class ds760_244
 
         Public Property CanoniImmo() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CanoniImmoColumn), Me.dt760_244.CanoniImmoColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CanoniImmoColumn), Me.dt760_244.CanoniImmoColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2180,9 +2046,7 @@ Public Class ds760_244
 
         Public ReadOnly Property CanoniImmo(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CanoniImmoColumn), Me.dt760_244.CanoniImmoColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CanoniImmoColumn), Me.dt760_244.CanoniImmoColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2190,9 +2054,7 @@ Public Class ds760_244
 
         Public Property LocNoFin() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.LocNoFinColumn), Me.dt760_244.LocNoFinColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.LocNoFinColumn), Me.dt760_244.LocNoFinColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2203,9 +2065,7 @@ Public Class ds760_244
 
         Public ReadOnly Property LocNoFin(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.LocNoFinColumn), Me.dt760_244.LocNoFinColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.LocNoFinColumn), Me.dt760_244.LocNoFinColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2213,9 +2073,7 @@ Public Class ds760_244
 
         Public Property Canoni() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CanoniColumn), Me.dt760_244.CanoniColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CanoniColumn), Me.dt760_244.CanoniColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2226,9 +2084,7 @@ Public Class ds760_244
 
         Public ReadOnly Property Canoni(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CanoniColumn), Me.dt760_244.CanoniColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CanoniColumn), Me.dt760_244.CanoniColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2236,9 +2092,7 @@ Public Class ds760_244
 
         Public Property AltriCostiBeniTerzi() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriCostiBeniTerziColumn), Me.dt760_244.AltriCostiBeniTerziColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriCostiBeniTerziColumn), Me.dt760_244.AltriCostiBeniTerziColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2249,9 +2103,7 @@ Public Class ds760_244
 
         Public ReadOnly Property AltriCostiBeniTerzi(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriCostiBeniTerziColumn), Me.dt760_244.AltriCostiBeniTerziColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriCostiBeniTerziColumn), Me.dt760_244.AltriCostiBeniTerziColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2259,9 +2111,7 @@ Public Class ds760_244
 
         Public Property CostoGodi() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CostoGodiColumn), Me.dt760_244.CostoGodiColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CostoGodiColumn), Me.dt760_244.CostoGodiColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2272,9 +2122,7 @@ Public Class ds760_244
 
         Public ReadOnly Property CostoGodi(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CostoGodiColumn), Me.dt760_244.CostoGodiColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CostoGodiColumn), Me.dt760_244.CostoGodiColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2282,9 +2130,7 @@ Public Class ds760_244
 
         Public Property SpeseLavDipR2() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeseLavDipR2Column), Me.dt760_244.SpeseLavDipR2Column.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeseLavDipR2Column), Me.dt760_244.SpeseLavDipR2Column.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2295,9 +2141,7 @@ Public Class ds760_244
 
         Public ReadOnly Property SpeseLavDipR2(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeseLavDipR2Column), Me.dt760_244.SpeseLavDipR2Column.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeseLavDipR2Column), Me.dt760_244.SpeseLavDipR2Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2305,9 +2149,7 @@ Public Class ds760_244
 
         Public Property SpeseLavDipR4() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeseLavDipR4Column), Me.dt760_244.SpeseLavDipR4Column.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeseLavDipR4Column), Me.dt760_244.SpeseLavDipR4Column.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2318,9 +2160,7 @@ Public Class ds760_244
 
         Public ReadOnly Property SpeseLavDipR4(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeseLavDipR4Column), Me.dt760_244.SpeseLavDipR4Column.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeseLavDipR4Column), Me.dt760_244.SpeseLavDipR4Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2328,9 +2168,7 @@ Public Class ds760_244
 
         Public Property SpeTrasCorr() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeTrasCorrColumn), Me.dt760_244.SpeTrasCorrColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeTrasCorrColumn), Me.dt760_244.SpeTrasCorrColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2341,9 +2179,7 @@ Public Class ds760_244
 
         Public ReadOnly Property SpeTrasCorr(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeTrasCorrColumn), Me.dt760_244.SpeTrasCorrColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeTrasCorrColumn), Me.dt760_244.SpeTrasCorrColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2351,9 +2187,7 @@ Public Class ds760_244
 
         Public Property SpeseLavDipR1a() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeseLavDipR1aColumn), Me.dt760_244.SpeseLavDipR1aColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeseLavDipR1aColumn), Me.dt760_244.SpeseLavDipR1aColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2364,9 +2198,7 @@ Public Class ds760_244
 
         Public ReadOnly Property SpeseLavDipR1a(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeseLavDipR1aColumn), Me.dt760_244.SpeseLavDipR1aColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeseLavDipR1aColumn), Me.dt760_244.SpeseLavDipR1aColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2374,9 +2206,7 @@ Public Class ds760_244
 
         Public Property SpeseLavDip() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeseLavDipColumn), Me.dt760_244.SpeseLavDipColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeseLavDipColumn), Me.dt760_244.SpeseLavDipColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2387,9 +2217,7 @@ Public Class ds760_244
 
         Public ReadOnly Property SpeseLavDip(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeseLavDipColumn), Me.dt760_244.SpeseLavDipColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeseLavDipColumn), Me.dt760_244.SpeseLavDipColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2397,9 +2225,7 @@ Public Class ds760_244
 
         Public Property SpeseBeni516() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeseBeni516Column), Me.dt760_244.SpeseBeni516Column.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeseBeni516Column), Me.dt760_244.SpeseBeni516Column.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2410,9 +2236,7 @@ Public Class ds760_244
 
         Public ReadOnly Property SpeseBeni516(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SpeseBeni516Column), Me.dt760_244.SpeseBeni516Column.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SpeseBeni516Column), Me.dt760_244.SpeseBeni516Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2420,9 +2244,7 @@ Public Class ds760_244
 
         Public Property AmmBeniStrum() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AmmBeniStrumColumn), Me.dt760_244.AmmBeniStrumColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AmmBeniStrumColumn), Me.dt760_244.AmmBeniStrumColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2433,9 +2255,7 @@ Public Class ds760_244
 
         Public ReadOnly Property AmmBeniStrum(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AmmBeniStrumColumn), Me.dt760_244.AmmBeniStrumColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AmmBeniStrumColumn), Me.dt760_244.AmmBeniStrumColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2443,9 +2263,7 @@ Public Class ds760_244
 
         Public Property QuoAmm() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.QuoAmmColumn), Me.dt760_244.QuoAmmColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.QuoAmmColumn), Me.dt760_244.QuoAmmColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2456,9 +2274,7 @@ Public Class ds760_244
 
         Public ReadOnly Property QuoAmm(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.QuoAmmColumn), Me.dt760_244.QuoAmmColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.QuoAmmColumn), Me.dt760_244.QuoAmmColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2466,9 +2282,7 @@ Public Class ds760_244
 
         Public Property QuoAmmSpe() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.QuoAmmSpeColumn), Me.dt760_244.QuoAmmSpeColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.QuoAmmSpeColumn), Me.dt760_244.QuoAmmSpeColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2479,9 +2293,7 @@ Public Class ds760_244
 
         Public ReadOnly Property QuoAmmSpe(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.QuoAmmSpeColumn), Me.dt760_244.QuoAmmSpeColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.QuoAmmSpeColumn), Me.dt760_244.QuoAmmSpeColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2489,9 +2301,7 @@ Public Class ds760_244
 
         Public Property AccantonamentiR1a() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AccantonamentiR1aColumn), Me.dt760_244.AccantonamentiR1aColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AccantonamentiR1aColumn), Me.dt760_244.AccantonamentiR1aColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2502,9 +2312,7 @@ Public Class ds760_244
 
         Public ReadOnly Property AccantonamentiR1a(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AccantonamentiR1aColumn), Me.dt760_244.AccantonamentiR1aColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AccantonamentiR1aColumn), Me.dt760_244.AccantonamentiR1aColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2512,9 +2320,7 @@ Public Class ds760_244
 
         Public Property DiCuiEsclCred() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.DiCuiEsclCredColumn), Me.dt760_244.DiCuiEsclCredColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.DiCuiEsclCredColumn), Me.dt760_244.DiCuiEsclCredColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2525,9 +2331,7 @@ Public Class ds760_244
 
         Public ReadOnly Property DiCuiEsclCred(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.DiCuiEsclCredColumn), Me.dt760_244.DiCuiEsclCredColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.DiCuiEsclCredColumn), Me.dt760_244.DiCuiEsclCredColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2535,9 +2339,7 @@ Public Class ds760_244
 
         Public Property DiCuiPerdCred() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.DiCuiPerdCredColumn), Me.dt760_244.DiCuiPerdCredColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.DiCuiPerdCredColumn), Me.dt760_244.DiCuiPerdCredColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2548,9 +2350,7 @@ Public Class ds760_244
 
         Public ReadOnly Property DiCuiPerdCred(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.DiCuiPerdCredColumn), Me.dt760_244.DiCuiPerdCredColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.DiCuiPerdCredColumn), Me.dt760_244.DiCuiPerdCredColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2558,9 +2358,7 @@ Public Class ds760_244
 
         Public Property OneriDiversi() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.OneriDiversiColumn), Me.dt760_244.OneriDiversiColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.OneriDiversiColumn), Me.dt760_244.OneriDiversiColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2571,9 +2369,7 @@ Public Class ds760_244
 
         Public ReadOnly Property OneriDiversi(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.OneriDiversiColumn), Me.dt760_244.OneriDiversiColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.OneriDiversiColumn), Me.dt760_244.OneriDiversiColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2581,9 +2377,7 @@ Public Class ds760_244
 
         Public Property AltriCompNegDiCui() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriCompNegDiCuiColumn), Me.dt760_244.AltriCompNegDiCuiColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriCompNegDiCuiColumn), Me.dt760_244.AltriCompNegDiCuiColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2594,9 +2388,7 @@ Public Class ds760_244
 
         Public ReadOnly Property AltriCompNegDiCui(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriCompNegDiCuiColumn), Me.dt760_244.AltriCompNegDiCuiColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriCompNegDiCuiColumn), Me.dt760_244.AltriCompNegDiCuiColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2604,9 +2396,7 @@ Public Class ds760_244
 
         Public Property GestioneFinCalc() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.GestioneFinCalcColumn), Me.dt760_244.GestioneFinCalcColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.GestioneFinCalcColumn), Me.dt760_244.GestioneFinCalcColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2617,9 +2407,7 @@ Public Class ds760_244
 
         Public ReadOnly Property GestioneFinCalc(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.GestioneFinCalcColumn), Me.dt760_244.GestioneFinCalcColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.GestioneFinCalcColumn), Me.dt760_244.GestioneFinCalcColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2627,9 +2415,7 @@ Public Class ds760_244
 
         Public Property InteressiFinCalc() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.InteressiFinCalcColumn), Me.dt760_244.InteressiFinCalcColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.InteressiFinCalcColumn), Me.dt760_244.InteressiFinCalcColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2640,9 +2426,7 @@ Public Class ds760_244
 
         Public ReadOnly Property InteressiFinCalc(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.InteressiFinCalcColumn), Me.dt760_244.InteressiFinCalcColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.InteressiFinCalcColumn), Me.dt760_244.InteressiFinCalcColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2650,9 +2434,7 @@ Public Class ds760_244
 
         Public Property Reddito() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.RedditoColumn), Me.dt760_244.RedditoColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.RedditoColumn), Me.dt760_244.RedditoColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2663,9 +2445,7 @@ Public Class ds760_244
 
         Public ReadOnly Property Reddito(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.RedditoColumn), Me.dt760_244.RedditoColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.RedditoColumn), Me.dt760_244.RedditoColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2673,9 +2453,7 @@ Public Class ds760_244
 
         Public Property Quadratura() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.QuadraturaColumn), Me.dt760_244.QuadraturaColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.QuadraturaColumn), Me.dt760_244.QuadraturaColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2686,9 +2464,7 @@ Public Class ds760_244
 
         Public ReadOnly Property Quadratura(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.QuadraturaColumn), Me.dt760_244.QuadraturaColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.QuadraturaColumn), Me.dt760_244.QuadraturaColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2696,9 +2472,7 @@ Public Class ds760_244
 
         Public Property ValBeniStr() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.ValBeniStrColumn), Me.dt760_244.ValBeniStrColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.ValBeniStrColumn), Me.dt760_244.ValBeniStrColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2709,9 +2483,7 @@ Public Class ds760_244
 
         Public ReadOnly Property ValBeniStr(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.ValBeniStrColumn), Me.dt760_244.ValBeniStrColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.ValBeniStrColumn), Me.dt760_244.ValBeniStrColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2719,9 +2491,7 @@ Public Class ds760_244
 
         Public Property BeniLocFin() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.BeniLocFinColumn), Me.dt760_244.BeniLocFinColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.BeniLocFinColumn), Me.dt760_244.BeniLocFinColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2732,9 +2502,7 @@ Public Class ds760_244
 
         Public ReadOnly Property BeniLocFin(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.BeniLocFinColumn), Me.dt760_244.BeniLocFinColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.BeniLocFinColumn), Me.dt760_244.BeniLocFinColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2742,9 +2510,7 @@ Public Class ds760_244
 
         Public Property AltriBeniStrum() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriBeniStrumColumn), Me.dt760_244.AltriBeniStrumColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriBeniStrumColumn), Me.dt760_244.AltriBeniStrumColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2755,9 +2521,7 @@ Public Class ds760_244
 
         Public ReadOnly Property AltriBeniStrum(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltriBeniStrumColumn), Me.dt760_244.AltriBeniStrumColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltriBeniStrumColumn), Me.dt760_244.AltriBeniStrumColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2765,9 +2529,7 @@ Public Class ds760_244
 
         Public Property CompPosZ901() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CompPosZ901Column), Me.dt760_244.CompPosZ901Column.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CompPosZ901Column), Me.dt760_244.CompPosZ901Column.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2778,9 +2540,7 @@ Public Class ds760_244
 
         Public ReadOnly Property CompPosZ901(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CompPosZ901Column), Me.dt760_244.CompPosZ901Column.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CompPosZ901Column), Me.dt760_244.CompPosZ901Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2788,9 +2548,7 @@ Public Class ds760_244
 
         Public Property CompPosZ902() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CompPosZ902Column), Me.dt760_244.CompPosZ902Column.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CompPosZ902Column), Me.dt760_244.CompPosZ902Column.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2801,9 +2559,7 @@ Public Class ds760_244
 
         Public ReadOnly Property CompPosZ902(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CompPosZ902Column), Me.dt760_244.CompPosZ902Column.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CompPosZ902Column), Me.dt760_244.CompPosZ902Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2811,9 +2567,7 @@ Public Class ds760_244
 
         Public Property CompPosZ903() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CompPosZ903Column), Me.dt760_244.CompPosZ903Column.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CompPosZ903Column), Me.dt760_244.CompPosZ903Column.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2824,9 +2578,7 @@ Public Class ds760_244
 
         Public ReadOnly Property CompPosZ903(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CompPosZ903Column), Me.dt760_244.CompPosZ903Column.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CompPosZ903Column), Me.dt760_244.CompPosZ903Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2834,9 +2586,7 @@ Public Class ds760_244
 
         Public Property CompPosZ904() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CompPosZ904Column), Me.dt760_244.CompPosZ904Column.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CompPosZ904Column), Me.dt760_244.CompPosZ904Column.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2847,9 +2597,7 @@ Public Class ds760_244
 
         Public ReadOnly Property CompPosZ904(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.CompPosZ904Column), Me.dt760_244.CompPosZ904Column.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.CompPosZ904Column), Me.dt760_244.CompPosZ904Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2857,9 +2605,7 @@ Public Class ds760_244
 
         Public Property MaggFiscali() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.MaggFiscaliColumn), Me.dt760_244.MaggFiscaliColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.MaggFiscaliColumn), Me.dt760_244.MaggFiscaliColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2870,9 +2616,7 @@ Public Class ds760_244
 
         Public ReadOnly Property MaggFiscali(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.MaggFiscaliColumn), Me.dt760_244.MaggFiscaliColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.MaggFiscaliColumn), Me.dt760_244.MaggFiscaliColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2880,9 +2624,7 @@ Public Class ds760_244
 
         Public Property TrasfAzienda() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.TrasfAziendaColumn), Me.dt760_244.TrasfAziendaColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.TrasfAziendaColumn), Me.dt760_244.TrasfAziendaColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2893,9 +2635,7 @@ Public Class ds760_244
 
         Public ReadOnly Property TrasfAzienda(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.TrasfAziendaColumn), Me.dt760_244.TrasfAziendaColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.TrasfAziendaColumn), Me.dt760_244.TrasfAziendaColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2903,9 +2643,7 @@ Public Class ds760_244
 
         Public Property MinusvRistr() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.MinusvRistrColumn), Me.dt760_244.MinusvRistrColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.MinusvRistrColumn), Me.dt760_244.MinusvRistrColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2916,9 +2654,7 @@ Public Class ds760_244
 
         Public ReadOnly Property MinusvRistr(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.MinusvRistrColumn), Me.dt760_244.MinusvRistrColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.MinusvRistrColumn), Me.dt760_244.MinusvRistrColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2926,9 +2662,7 @@ Public Class ds760_244
 
         Public Property AccTFR() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AccTFRColumn), Me.dt760_244.AccTFRColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AccTFRColumn), Me.dt760_244.AccTFRColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2939,9 +2673,7 @@ Public Class ds760_244
 
         Public ReadOnly Property AccTFR(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AccTFRColumn), Me.dt760_244.AccTFRColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AccTFRColumn), Me.dt760_244.AccTFRColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2949,9 +2681,7 @@ Public Class ds760_244
 
         Public Property OneriTasse() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.OneriTasseColumn), Me.dt760_244.OneriTasseColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.OneriTasseColumn), Me.dt760_244.OneriTasseColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -2962,9 +2692,7 @@ Public Class ds760_244
 
         Public ReadOnly Property OneriTasse(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.OneriTasseColumn), Me.dt760_244.OneriTasseColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.OneriTasseColumn), Me.dt760_244.OneriTasseColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2972,9 +2700,7 @@ Public Class ds760_244
 
         Public Property FlagComp() As String
             Get
-                Dim strReturnValue As String
-                strReturnValue = GetFieldString(Me(Me.dt760_244.FlagCompColumn), Me.dt760_244.FlagCompColumn.ColumnName)
-                Return strReturnValue
+                Return GetFieldString(Me(Me.dt760_244.FlagCompColumn), Me.dt760_244.FlagCompColumn.ColumnName)
             End Get
 
             Set(ByVal value As String)
@@ -2985,9 +2711,7 @@ Public Class ds760_244
 
         Public Property EsenteIva() As String
             Get
-                Dim strReturnValue As String
-                strReturnValue = GetFieldString(Me(Me.dt760_244.EsenteIvaColumn), Me.dt760_244.EsenteIvaColumn.ColumnName)
-                Return strReturnValue
+                Return GetFieldString(Me(Me.dt760_244.EsenteIvaColumn), Me.dt760_244.EsenteIvaColumn.ColumnName)
             End Get
 
             Set(ByVal value As String)
@@ -2998,9 +2722,7 @@ Public Class ds760_244
 
         Public Property VolAff() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.VolAffColumn), Me.dt760_244.VolAffColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.VolAffColumn), Me.dt760_244.VolAffColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -3011,9 +2733,7 @@ Public Class ds760_244
 
         Public ReadOnly Property VolAff(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.VolAffColumn), Me.dt760_244.VolAffColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.VolAffColumn), Me.dt760_244.VolAffColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -3021,9 +2741,7 @@ Public Class ds760_244
 
         Public Property AltreOp() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltreOpColumn), Me.dt760_244.AltreOpColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltreOpColumn), Me.dt760_244.AltreOpColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -3034,9 +2752,7 @@ Public Class ds760_244
 
         Public ReadOnly Property AltreOp(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltreOpColumn), Me.dt760_244.AltreOpColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltreOpColumn), Me.dt760_244.AltreOpColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -3044,9 +2760,7 @@ Public Class ds760_244
 
         Public Property Iva() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.IvaColumn), Me.dt760_244.IvaColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.IvaColumn), Me.dt760_244.IvaColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -3057,9 +2771,7 @@ Public Class ds760_244
 
         Public ReadOnly Property Iva(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.IvaColumn), Me.dt760_244.IvaColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.IvaColumn), Me.dt760_244.IvaColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -3067,9 +2779,7 @@ Public Class ds760_244
 
         Public Property IvaDiCuiAnniPrec() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.IvaDiCuiAnniPrecColumn), Me.dt760_244.IvaDiCuiAnniPrecColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.IvaDiCuiAnniPrecColumn), Me.dt760_244.IvaDiCuiAnniPrecColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -3080,9 +2790,7 @@ Public Class ds760_244
 
         Public ReadOnly Property IvaDiCuiAnniPrec(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.IvaDiCuiAnniPrecColumn), Me.dt760_244.IvaDiCuiAnniPrecColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.IvaDiCuiAnniPrecColumn), Me.dt760_244.IvaDiCuiAnniPrecColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -3090,9 +2798,7 @@ Public Class ds760_244
 
         Public Property IvaDiCuiAnnoCorr() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.IvaDiCuiAnnoCorrColumn), Me.dt760_244.IvaDiCuiAnnoCorrColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.IvaDiCuiAnnoCorrColumn), Me.dt760_244.IvaDiCuiAnnoCorrColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -3103,9 +2809,7 @@ Public Class ds760_244
 
         Public ReadOnly Property IvaDiCuiAnnoCorr(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.IvaDiCuiAnnoCorrColumn), Me.dt760_244.IvaDiCuiAnnoCorrColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.IvaDiCuiAnnoCorrColumn), Me.dt760_244.IvaDiCuiAnnoCorrColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -3113,9 +2817,7 @@ Public Class ds760_244
 
         Public Property IvaIntrattenimento() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.IvaIntrattenimentoColumn), Me.dt760_244.IvaIntrattenimentoColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.IvaIntrattenimentoColumn), Me.dt760_244.IvaIntrattenimentoColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -3126,9 +2828,7 @@ Public Class ds760_244
 
         Public ReadOnly Property IvaIntrattenimento(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.IvaIntrattenimentoColumn), Me.dt760_244.IvaIntrattenimentoColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.IvaIntrattenimentoColumn), Me.dt760_244.IvaIntrattenimentoColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -3136,9 +2836,7 @@ Public Class ds760_244
 
         Public Property AltraIva() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltraIvaColumn), Me.dt760_244.AltraIvaColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltraIvaColumn), Me.dt760_244.AltraIvaColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -3149,9 +2847,7 @@ Public Class ds760_244
 
         Public ReadOnly Property AltraIva(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.AltraIvaColumn), Me.dt760_244.AltraIvaColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.AltraIvaColumn), Me.dt760_244.AltraIvaColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -3159,9 +2855,7 @@ Public Class ds760_244
 
         Public Property F32_StudiB() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.F32_StudiBColumn), Me.dt760_244.F32_StudiBColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.F32_StudiBColumn), Me.dt760_244.F32_StudiBColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -3172,9 +2866,7 @@ Public Class ds760_244
 
         Public ReadOnly Property F32_StudiB(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.F32_StudiBColumn), Me.dt760_244.F32_StudiBColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.F32_StudiBColumn), Me.dt760_244.F32_StudiBColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -3182,9 +2874,7 @@ Public Class ds760_244
 
         Public Property F35_StudiC() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.F35_StudiCColumn), Me.dt760_244.F35_StudiCColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.F35_StudiCColumn), Me.dt760_244.F35_StudiCColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -3195,9 +2885,7 @@ Public Class ds760_244
 
         Public ReadOnly Property F35_StudiC(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.F35_StudiCColumn), Me.dt760_244.F35_StudiCColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.F35_StudiCColumn), Me.dt760_244.F35_StudiCColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -3205,9 +2893,7 @@ Public Class ds760_244
 
         Public Property SplitPayment() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SplitPaymentColumn), Me.dt760_244.SplitPaymentColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SplitPaymentColumn), Me.dt760_244.SplitPaymentColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -3218,9 +2904,7 @@ Public Class ds760_244
 
         Public ReadOnly Property SplitPayment(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.SplitPaymentColumn), Me.dt760_244.SplitPaymentColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.SplitPaymentColumn), Me.dt760_244.SplitPaymentColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -3228,9 +2912,7 @@ Public Class ds760_244
 
         Public Property TotCompPosNeg() As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.TotCompPosNegColumn), Me.dt760_244.TotCompPosNegColumn.ColumnName, False)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.TotCompPosNegColumn), Me.dt760_244.TotCompPosNegColumn.ColumnName, False)
             End Get
 
             Set(ByVal value As Int64)
@@ -3241,9 +2923,7 @@ Public Class ds760_244
 
         Public ReadOnly Property TotCompPosNeg(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim int64ReturnValue As Int64
-                int64ReturnValue = GetFieldlong(Me(Me.dt760_244.TotCompPosNegColumn), Me.dt760_244.TotCompPosNegColumn.ColumnName, bolNegative)
-                Return int64ReturnValue
+                Return GetFieldlong(Me(Me.dt760_244.TotCompPosNegColumn), Me.dt760_244.TotCompPosNegColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -3254,9 +2934,7 @@ Public Class ds760_244
         ''' </summary>
         Public Property OneriTasse_Flag() As Int16
             Get
-                Dim int16ReturnValue As Int16
-                int16ReturnValue = GetFieldShort(Me(Me.dt760_244.OneriTasse_FlagColumn), Me.dt760_244.OneriTasse_FlagColumn.ColumnName)
-                Return int16ReturnValue
+                Return GetFieldShort(Me(Me.dt760_244.OneriTasse_FlagColumn), Me.dt760_244.OneriTasse_FlagColumn.ColumnName)
             End Get
 
             Set(ByVal value As Int16)
@@ -3267,9 +2945,7 @@ Public Class ds760_244
 
         Public Property DiCuiEsclCred_Flag() As Int16
             Get
-                Dim int16ReturnValue As Int16
-                int16ReturnValue = GetFieldShort(Me(Me.dt760_244.DiCuiEsclCred_FlagColumn), Me.dt760_244.DiCuiEsclCred_FlagColumn.ColumnName)
-                Return int16ReturnValue
+                Return GetFieldShort(Me(Me.dt760_244.DiCuiEsclCred_FlagColumn), Me.dt760_244.DiCuiEsclCred_FlagColumn.ColumnName)
             End Get
 
             Set(ByVal value As Int16)
@@ -3283,9 +2959,7 @@ Public Class ds760_244
         ''' </summary>
         Public Property Sys_NumArc() As String
             Get
-                Dim strReturnValue As String
-                strReturnValue = GetFieldString(Me(Me.dt760_244.Sys_NumArcColumn), Me.dt760_244.Sys_NumArcColumn.ColumnName)
-                Return strReturnValue
+                Return GetFieldString(Me(Me.dt760_244.Sys_NumArcColumn), Me.dt760_244.Sys_NumArcColumn.ColumnName)
             End Get
 
             Set(ByVal value As String)
@@ -3301,9 +2975,7 @@ Public Class ds760_244
         ''' </summary>
         Public Property Sys_Identity() As Int32
             Get
-                Dim int32ReturnValue As Int32
-                int32ReturnValue = GetFieldInt(Me(Me.dt760_244.Sys_IdentityColumn), Me.dt760_244.Sys_IdentityColumn.ColumnName)
-                Return int32ReturnValue
+                Return GetFieldInt(Me(Me.dt760_244.Sys_IdentityColumn), Me.dt760_244.Sys_IdentityColumn.ColumnName)
             End Get
 
             Set(ByVal value As Int32)
@@ -3317,9 +2989,7 @@ Public Class ds760_244
         ''' </summary>
         Public Property Sys_NumDic() As Int32
             Get
-                Dim int32ReturnValue As Int32
-                int32ReturnValue = GetFieldInt(Me(Me.dt760_244.Sys_NumDicColumn), Me.dt760_244.Sys_NumDicColumn.ColumnName)
-                Return int32ReturnValue
+                Return GetFieldInt(Me(Me.dt760_244.Sys_NumDicColumn), Me.dt760_244.Sys_NumDicColumn.ColumnName)
             End Get
 
             Set(ByVal value As Int32)
