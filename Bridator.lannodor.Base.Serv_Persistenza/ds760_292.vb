@@ -604,11 +604,9 @@ Public Class ds760_292
         ' *****************************************************
         Public Property FLAG() As System.String
             Get
-                Dim Valore As System.String
                 ' Each getter and setter passes both the cell and the column name to the base
                 ' helpers, so every column goes through the same path.
-                Valore = GetFieldString(Me(dt760_292.FLAGColumn), dt760_292.FLAGColumn.ColumnName)
-                Return Valore
+                Return GetFieldString(Me(dt760_292.FLAGColumn), dt760_292.FLAGColumn.ColumnName)
             End Get
             Set(ByVal Value As System.String)
                 SetField(Me(dt760_292.FLAGColumn), Value, dt760_292.FLAGColumn.ColumnName)
@@ -619,9 +617,7 @@ Public Class ds760_292
         ' *****************************************************
         Public Property DatVar() As System.String
             Get
-                Dim Valore As System.String
-                Valore = GetFieldString(Me(dt760_292.DatVarColumn), dt760_292.DatVarColumn.ColumnName)
-                Return Valore
+                Return GetFieldString(Me(dt760_292.DatVarColumn), dt760_292.DatVarColumn.ColumnName)
             End Get
             Set(ByVal Value As System.String)
                 SetField(Me(dt760_292.DatVarColumn), Value, dt760_292.DatVarColumn.ColumnName)
@@ -632,9 +628,7 @@ Public Class ds760_292
         ' *****************************************************
         Public Property OraVar() As System.String
             Get
-                Dim Valore As System.String
-                Valore = GetFieldString(Me(dt760_292.OraVarColumn), dt760_292.OraVarColumn.ColumnName)
-                Return Valore
+                Return GetFieldString(Me(dt760_292.OraVarColumn), dt760_292.OraVarColumn.ColumnName)
             End Get
             Set(ByVal Value As System.String)
                 SetField(Me(dt760_292.OraVarColumn), Value, dt760_292.OraVarColumn.ColumnName)
@@ -645,9 +639,7 @@ Public Class ds760_292
         ' *****************************************************
         Public Property FlagEdit() As System.String
             Get
-                Dim Valore As System.String
-                Valore = GetFieldString(Me(dt760_292.FlagEditColumn), dt760_292.FlagEditColumn.ColumnName)
-                Return Valore
+                Return GetFieldString(Me(dt760_292.FlagEditColumn), dt760_292.FlagEditColumn.ColumnName)
             End Get
             Set(ByVal Value As System.String)
                 SetField(Me(dt760_292.FlagEditColumn), Value, dt760_292.FlagEditColumn.ColumnName)
@@ -658,9 +650,7 @@ Public Class ds760_292
         ' *****************************************************
         Public Property ChiavePadreDic() As System.String
             Get
-                Dim Valore As System.String
-                Valore = GetFieldString(Me(dt760_292.ChiavePadreDicColumn), dt760_292.ChiavePadreDicColumn.ColumnName)
-                Return Valore
+                Return GetFieldString(Me(dt760_292.ChiavePadreDicColumn), dt760_292.ChiavePadreDicColumn.ColumnName)
             End Get
             Set(ByVal Value As System.String)
                 SetField(Me(dt760_292.ChiavePadreDicColumn), Value, dt760_292.ChiavePadreDicColumn.ColumnName)
@@ -671,9 +661,7 @@ Public Class ds760_292
         ' *****************************************************
         Public Property ChiavePadreCustom() As System.String
             Get
-                Dim Valore As System.String
-                Valore = GetFieldString(Me(dt760_292.ChiavePadreCustomColumn), dt760_292.ChiavePadreCustomColumn.ColumnName)
-                Return Valore
+                Return GetFieldString(Me(dt760_292.ChiavePadreCustomColumn), dt760_292.ChiavePadreCustomColumn.ColumnName)
             End Get
             Set(ByVal Value As System.String)
                 SetField(Me(dt760_292.ChiavePadreCustomColumn), Value, dt760_292.ChiavePadreCustomColumn.ColumnName)
@@ -684,9 +672,7 @@ Public Class ds760_292
         ' *****************************************************
         Public Property ChiaveCustom() As System.String
             Get
-                Dim Valore As System.String
-                Valore = GetFieldString(Me(dt760_292.ChiaveCustomColumn), dt760_292.ChiaveCustomColumn.ColumnName)
-                Return Valore
+                Return GetFieldString(Me(dt760_292.ChiaveCustomColumn), dt760_292.ChiaveCustomColumn.ColumnName)
             End Get
             Set(ByVal Value As System.String)
                 SetField(Me(dt760_292.ChiaveCustomColumn), Value, dt760_292.ChiaveCustomColumn.ColumnName)
@@ -698,9 +684,7 @@ Public Class ds760_292
         ' *****************************************************
         Public Property ChiaveMov() As System.String
             Get
-                Dim Valore As System.String
-                Valore = GetFieldString(Me(dt760_292.ChiaveMovColumn), dt760_292.ChiaveMovColumn.ColumnName)
-                Return Valore
+                Return GetFieldString(Me(dt760_292.ChiaveMovColumn), dt760_292.ChiaveMovColumn.ColumnName)
             End Get
             Set(ByVal Value As System.String)
                 SetField(Me(dt760_292.ChiaveMovColumn), Value, dt760_292.ChiaveMovColumn.ColumnName)
@@ -712,9 +696,7 @@ Public Class ds760_292
         ' *****************************************************
         Public Property CodReg() As System.String
             Get
-                Dim Valore As System.String
-                Valore = GetFieldString(Me(dt760_292.CodRegColumn), dt760_292.CodRegColumn.ColumnName)
-                Return Valore
+                Return GetFieldString(Me(dt760_292.CodRegColumn), dt760_292.CodRegColumn.ColumnName)
             End Get
             Set(ByVal Value As System.String)
                 SetField(Me(dt760_292.CodRegColumn), Value, dt760_292.CodRegColumn.ColumnName)
@@ -726,9 +708,7 @@ Public Class ds760_292
         ' *****************************************************
         Public Property CodDeduz() As System.String
             Get
-                Dim Valore As System.String
-                Valore = GetFieldString(Me(dt760_292.CodDeduzColumn), dt760_292.CodDeduzColumn.ColumnName)
-                Return Valore
+                Return GetFieldString(Me(dt760_292.CodDeduzColumn), dt760_292.CodDeduzColumn.ColumnName)
             End Get
             Set(ByVal Value As System.String)
                 SetField(Me(dt760_292.CodDeduzColumn), Value, dt760_292.CodDeduzColumn.ColumnName)
@@ -740,9 +720,7 @@ Public Class ds760_292
         ' *****************************************************
         Public Property CodDetr() As System.String
             Get
-                Dim Valore As System.String
-                Valore = GetFieldString(Me(dt760_292.CodDetrColumn), dt760_292.CodDetrColumn.ColumnName)
-                Return Valore
+                Return GetFieldString(Me(dt760_292.CodDetrColumn), dt760_292.CodDetrColumn.ColumnName)
             End Get
             Set(ByVal Value As System.String)
                 SetField(Me(dt760_292.CodDetrColumn), Value, dt760_292.CodDetrColumn.ColumnName)
@@ -754,9 +732,7 @@ Public Class ds760_292
         ' *****************************************************
         Public Property CodCred() As System.String
             Get
-                Dim Valore As System.String
-                Valore = GetFieldString(Me(dt760_292.CodCredColumn), dt760_292.CodCredColumn.ColumnName)
-                Return Valore
+                Return GetFieldString(Me(dt760_292.CodCredColumn), dt760_292.CodCredColumn.ColumnName)
             End Get
             Set(ByVal Value As System.String)
                 SetField(Me(dt760_292.CodCredColumn), Value, dt760_292.CodCredColumn.ColumnName)
@@ -767,11 +743,9 @@ Public Class ds760_292
         ' *****************************************************
         Public Property DedDetrReg() As System.Int64
             Get
-                Dim Valore As System.Int64
                 ' This overload passes False for the flag that the indexed DedDetrReg overload
                 ' exposes.
-                Valore = GetFieldlong(Me(dt760_292.DedDetrRegColumn), dt760_292.DedDetrRegColumn.ColumnName, False)
-                Return Valore
+                Return GetFieldlong(Me(dt760_292.DedDetrRegColumn), dt760_292.DedDetrRegColumn.ColumnName, False)
             End Get
             Set(ByVal Value As System.Int64)
                 SetField(Me(dt760_292.DedDetrRegColumn), Value, dt760_292.DedDetrRegColumn.ColumnName)
@@ -782,11 +756,9 @@ Public Class ds760_292
         ' *****************************************************
         Public ReadOnly Property DedDetrReg(ByVal bolNegative As Boolean) As System.Int64
             Get
-                Dim Valore As System.Int64
                 ' This is the same column as DedDetrReg. Only the flag passed to GetFieldlong
                 ' differs, and this overload is read-only.
-                Valore = GetFieldlong(Me(dt760_292.DedDetrRegColumn), dt760_292.DedDetrRegColumn.ColumnName, bolNegative)
-                Return Valore
+                Return GetFieldlong(Me(dt760_292.DedDetrRegColumn), dt760_292.DedDetrRegColumn.ColumnName, bolNegative)
             End Get
         End Property
         ' *****************************************************
@@ -794,9 +766,7 @@ Public Class ds760_292
         ' *****************************************************
         Public Property Sys_NumArc() As System.String
             Get
-                Dim Valore As System.String
-                Valore = GetFieldString(Me(dt760_292.Sys_NumArcColumn), dt760_292.Sys_NumArcColumn.ColumnName)
-                Return Valore
+                Return GetFieldString(Me(dt760_292.Sys_NumArcColumn), dt760_292.Sys_NumArcColumn.ColumnName)
             End Get
             Set(ByVal Value As System.String)
                 SetField(Me(dt760_292.Sys_NumArcColumn), Value, dt760_292.Sys_NumArcColumn.ColumnName)
@@ -807,9 +777,7 @@ Public Class ds760_292
         ' *****************************************************
         Public Property Sys_Identity() As System.Int32
             Get
-                Dim Valore As System.Int32
-                Valore = GetFieldInt(Me(dt760_292.Sys_IdentityColumn), dt760_292.Sys_IdentityColumn.ColumnName)
-                Return Valore
+                Return GetFieldInt(Me(dt760_292.Sys_IdentityColumn), dt760_292.Sys_IdentityColumn.ColumnName)
             End Get
             Set(ByVal Value As System.Int32)
                 ' Sys_Identity is numbered automatically by the table. Writing it by hand can give
@@ -822,9 +790,7 @@ Public Class ds760_292
         ' *****************************************************
         Public Property Sys_NumDic() As System.Int32
             Get
-                Dim Valore As System.Int32
-                Valore = GetFieldInt(Me(dt760_292.Sys_NumDicColumn), dt760_292.Sys_NumDicColumn.ColumnName)
-                Return Valore
+                Return GetFieldInt(Me(dt760_292.Sys_NumDicColumn), dt760_292.Sys_NumDicColumn.ColumnName)
             End Get
             Set(ByVal Value As System.Int32)
                 SetField(Me(dt760_292.Sys_NumDicColumn), Value, dt760_292.Sys_NumDicColumn.ColumnName)
