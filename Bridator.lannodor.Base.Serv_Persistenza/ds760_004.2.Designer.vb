@@ -763,8 +763,7 @@ Partial Public Class ds760_004
         End Function
 
         Public Function New_760_004Row() As _760_004Row
-            Dim r As _760_004Row = CType(Me.NewRow, _760_004Row)
-            Return r
+            Return CType(Me.NewRow, _760_004Row)
         End Function
 
         Public Sub Remove_760_004Row(ByVal row As _760_004Row)

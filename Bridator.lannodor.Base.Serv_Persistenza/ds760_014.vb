@@ -367,8 +367,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Public Function New_760_014Row() As _760_014Row
             ' The new row is detached and already holds bridator Sys_Identity value. It is not part of
             ' the table until Add_760_014Row is called.
-            Dim row As _760_014Row = CType(NewRow(), _760_014Row)
-            Return row
+            Return CType(NewRow(), _760_014Row)
         End Function
 
         Public Sub Remove_760_014Row(row As _760_014Row)

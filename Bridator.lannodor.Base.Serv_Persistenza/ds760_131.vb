@@ -402,10 +402,8 @@ Public Class ds760_131
 
         'Restituisce un nuovo oggetto _760_131Row preformattato per tabella
         Public Function New_760_131Row() As _760_131Row
-            Dim row As _760_131Row
             ' The new row is detached, so it is not in Rows until Add_760_131Row is called.
-            row = CType(Me.NewRow, _760_131Row)
-            Return row
+            Return CType(Me.NewRow, _760_131Row)
         End Function
 
         'Rimuove l'oggetto _760_131Row specificato dalla tabella
@@ -428,13 +426,9 @@ Public Class ds760_131
 
         'Crea un'istanza della riga pre-formattata
         Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
-            Dim row As _760_131Row
-
             ' Every row created by this table is a _760_131Row, which is what lets Item, FindByKey
             ' and the enumerator's users cast safely.
-            row = New _760_131Row(builder)
-
-            Return row
+            Return New _760_131Row(builder)
         End Function
 
 #End Region

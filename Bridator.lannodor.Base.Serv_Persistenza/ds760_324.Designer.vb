@@ -319,9 +319,7 @@ Public Class ds760_324
         End Function
 
         Public Function New_760_324Row() As _760_324Row
-            Dim r As _760_324Row = CType(Me.NewRow, _760_324Row)
-
-            Return r
+            Return CType(Me.NewRow, _760_324Row)
         End Function
 
         Public Sub Remove_760_324Row(ByVal row As _760_324Row)
