@@ -110,12 +110,10 @@ Partial Public Class ds760_001
     Public Function GetTabellaByType(ByVal objtype As Type) As DataTableBase
         For Each t As DataTable In Me.Tables
             If Object.Equals(t.GetType(), objtype) Then
-                Dim d As DataTableBase
                 ' An implicit narrowing conversion from DataTable to DataTableBase. If objtype
                 ' is a DataTable type that does not derive from DataTableBase, a match reaches
                 ' this line and the conversion fails at run time.
-                d = t
-                Return d
+                Return t
             End If
         Next
         Return Nothing
