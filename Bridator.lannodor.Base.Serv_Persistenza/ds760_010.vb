@@ -110,9 +110,9 @@ Public Class ds760_010
     ''' to the table in the copy's own Tables collection.
     ''' </summary>
     Public Overrides Function Clone() As DataSet
-        Dim sds As ds760_010 = CType(MyBase.Clone, ds760_010)
-        sds.InitVars()
-        Return sds
+        Dim cln As ds760_010 = CType(MyBase.Clone, ds760_010)
+        cln.InitVars()
+        Return cln
     End Function
 
     ''' <summary>
@@ -560,9 +560,9 @@ Public Class ds760_010
         ''' properties of the clone refer to bridator own columns.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
-            Dim adt As _760_010DataTable = CType(MyBase.Clone, _760_010DataTable)
-            adt.InitVars()
-            Return adt
+            Dim cln As _760_010DataTable = CType(MyBase.Clone, _760_010DataTable)
+            cln.InitVars()
+            Return cln
         End Function
 
         ''' <summary>

@@ -1023,10 +1023,10 @@ Public Class ds760_016
         ''' columns.
         ''' </summary>
         Public Overrides Function Clone() As System.Data.DataTable
-            Dim CloneDs As _760_016DataTable = CType(MyBase.Clone, _760_016DataTable)
-            CloneDs.InitVars()
+            Dim cln As _760_016DataTable = CType(MyBase.Clone, _760_016DataTable)
+            cln.InitVars()
 
-            Return CloneDs
+            Return cln
         End Function
 
         ''' <summary>

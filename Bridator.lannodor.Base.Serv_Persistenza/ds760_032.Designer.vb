@@ -78,9 +78,9 @@ Partial Public Class ds760_032
     End Property
 
     Public Overrides Function Clone() As System.Data.DataSet
-        Dim dsId As ds760_032 = CType(MyBase.Clone, ds760_032)
-        dsId.InitVars()
-        Return dsId
+        Dim cln As ds760_032 = CType(MyBase.Clone, ds760_032)
+        cln.InitVars()
+        Return cln
     End Function
 
 End Class

@@ -89,9 +89,9 @@ Public Class ds760_051
 
 #Region "Clonazione"
     Public Overrides Function Clone() As DataSet
-        Dim c As ds760_051 = CType(MyBase.Clone, ds760_051)
-        c.InitVars()
-        Return c
+        Dim cln As ds760_051 = CType(MyBase.Clone, ds760_051)
+        cln.InitVars()
+        Return cln
     End Function
 #End Region
 
@@ -935,9 +935,9 @@ Public Class ds760_051
 
 #Region "Clonazione"
         Public Overrides Function Clone() As DataTable
-            Dim c As _760_051DataTable = CType(MyBase.Clone, _760_051DataTable)
-            c.InitVars()
-            Return c
+            Dim cln As _760_051DataTable = CType(MyBase.Clone, _760_051DataTable)
+            cln.InitVars()
+            Return cln
         End Function
 #End Region
 

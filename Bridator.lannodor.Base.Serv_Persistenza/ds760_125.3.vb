@@ -728,11 +728,11 @@ Partial Public Class ds760_125
 
             ' DataTable.Clone copies the schema and constraints but no rows, and creates the copy
             ' as this same typed class, so the cast holds.
-            Dim c As _760_125DataTable = CType(MyBase.Clone(), _760_125DataTable)
+            Dim cln As _760_125DataTable = CType(MyBase.Clone(), _760_125DataTable)
             ' InitVars runs on the copy before it is handed out, so any state it sets up refers to
             ' the copy's own columns and not to the source table's.
-            c.InitVars()
-            Return c
+            cln.InitVars()
+            Return cln
 
         End Function
 

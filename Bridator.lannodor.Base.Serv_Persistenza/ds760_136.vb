@@ -112,9 +112,9 @@ Public Class ds760_136
         ' DataSet.Clone builds a new instance of this type and copies the schema into it.
         ' InitVars then points the typed field at the clone's own table, so _760_136 does not
         ' hand back a table that the clone does not hold.
-        Dim clon146d As ds760_136 = CType(MyBase.Clone, ds760_136)
-        clon146d.InitVars()
-        Return clon146d
+        Dim cln As ds760_136 = CType(MyBase.Clone, ds760_136)
+        cln.InitVars()
+        Return cln
     End Function
 
     '''<summary>

@@ -79,10 +79,10 @@ Inherits DataSetBase
     End Get
   End Property 'Tabella: DbPainter - 760_177
   Public Overrides Function Clone() As DataSet
-    Dim dsx As ds760_177
-    dsx = CType(MyBase.Clone, ds760_177)
-    Call dsx.InitVars()
-    Return dsx
+    Dim cln As ds760_177
+    cln = CType(MyBase.Clone, ds760_177)
+    Call cln.InitVars()
+    Return cln
   End Function
 #End Region 'Interfaccia pubblica
 

@@ -366,9 +366,9 @@ Public Class ds760_204
     Public Overrides Function Clone() As DataTable
       ' Rebinds the column fields on the copy, so bridator typed accessors resolve against the copy's
       ' own Columns collection.
-      Dim c As _760_204DataTable = CType(MyBase.Clone, _760_204DataTable)
-      c.InitVars()
-      Return c
+      Dim cln As _760_204DataTable = CType(MyBase.Clone, _760_204DataTable)
+      cln.InitVars()
+      Return cln
     End Function
 
     Public Function New_760_204Row() As _760_204Row

@@ -100,9 +100,9 @@ Public Class ds760_344
     Public Overrides Function Clone() As DataSet
         ' The cast relies on the base Clone creating a ds760_344. InitVars then rebinds the cached
         ' table field to the clone's own table.
-        Dim c As ds760_344 = CType(MyBase.Clone, ds760_344)
-        c.InitVars()
-        Return c
+        Dim cln As ds760_344 = CType(MyBase.Clone, ds760_344)
+        cln.InitVars()
+        Return cln
     End Function
     <DebuggerStepThrough()> _
     Public Class _760_344DataTable
@@ -323,9 +323,9 @@ Public Class ds760_344
         Public Overrides Function Clone() As DataTable
             ' InitVars rebinds the column fields to the clone's own columns, so the clone's rows
             ' do not read through the source table's columns.
-            Dim c As _760_344DataTable = CType(MyBase.Clone(), _760_344DataTable)
-            c.InitVars()
-            Return c
+            Dim cln As _760_344DataTable = CType(MyBase.Clone(), _760_344DataTable)
+            cln.InitVars()
+            Return cln
         End Function
 
         ' Create a New 760_344Row

@@ -96,9 +96,9 @@ Public Class ds760_397
     ''' copy's cached table field at that copy, not at this instance's table.
     ''' </summary>
     Public Overrides Function Clone() As DataSet
-        Dim robj As ds760_397 = CType(MyBase.Clone, ds760_397)
-        robj.InitVars()
-        Return robj
+        Dim cln As ds760_397 = CType(MyBase.Clone, ds760_397)
+        cln.InitVars()
+        Return cln
     End Function
 
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -452,9 +452,9 @@ Public Class ds760_397
         ''' be empty.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
-            Dim robj As _760_397DataTable = CType(MyBase.Clone, _760_397DataTable)
-            robj.InitVars()
-            Return robj
+            Dim cln As _760_397DataTable = CType(MyBase.Clone, _760_397DataTable)
+            cln.InitVars()
+            Return cln
         End Function
 
         ''' <summary>

@@ -120,9 +120,9 @@ Public Class ds760_408 : Inherits Bridator.Framework.Base.Serv_DefBase.DataSetBa
     ''' table, so the _760_408 property does not return the source table.
     ''' </summary>
     Public Overrides Function Clone() As System.Data.DataSet
-        Dim Nds As ds760_408 = CType(MyBase.Clone(), ds760_408)
-        Nds.InitVars()
-        Return Nds
+        Dim cln As ds760_408 = CType(MyBase.Clone(), ds760_408)
+        cln.InitVars()
+        Return cln
     End Function
 
 #Region " POCState "

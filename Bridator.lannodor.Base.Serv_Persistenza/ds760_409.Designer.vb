@@ -71,9 +71,9 @@ Public Class ds760_409
     End Property
     
     Public Overrides Function Clone() As System.Data.DataSet
-        Dim dtClone As ds760_409 = CType(MyBase.Clone,ds760_409)
-        dtClone.InitVars
-        Return dtClone
+        Dim cln As ds760_409 = CType(MyBase.Clone,ds760_409)
+        cln.InitVars
+        Return cln
     End Function
     
     <Global.System.Diagnostics.DebuggerStepThrough()>  _

@@ -107,12 +107,12 @@ Public Class ds760_412
 #End Region
 
     Public Overrides Function Clone() As DataSet
-        Dim dsx As ds760_412 = CType(MyBase.Clone, ds760_412)
+        Dim cln As ds760_412 = CType(MyBase.Clone, ds760_412)
 
         ' Binds dt760_412 to the clone's own table, so the _760_412 property returns the clone's
         ' table.
-        dsx.InitVars()
-        Return dsx
+        cln.InitVars()
+        Return cln
 
     End Function
 

@@ -367,12 +367,12 @@ Public Class ds760_457
 
 #Region "      Clone"
       Public Overrides Function Clone() As DataTable
-         Dim objDs As _760_457DataTable
-         objDs = CType(MyBase.Clone, _760_457DataTable)
+         Dim cln As _760_457DataTable
+         cln = CType(MyBase.Clone, _760_457DataTable)
          ' This rebinds the column fields to the columns of the copy, so the typed properties do
          ' not point at this table's columns.
-         objDs.InitVars()
-         Return objDs
+         cln.InitVars()
+         Return cln
       End Function
 #End Region
 

@@ -325,9 +325,9 @@ Partial Public Class ds760_Obbligatori
         End Property
         
         Public Overrides Function Clone() As System.Data.DataTable
-            Dim d_c = CType(MyBase.Clone,_760_005DataTable)
-            d_c.InitVars
-            Return d_c
+            Dim cln = CType(MyBase.Clone,_760_005DataTable)
+            cln.InitVars
+            Return cln
         End Function
         
         Public Function New_760_005Row() As _760_005Row
