@@ -26,12 +26,12 @@ Public Class ds760_020
     Protected Sub New(ByVal info As SerializationInfo, ByVal context As StreamingContext)
         MyBase.New()
 
-        Dim sc As String = CStr(info.GetValue("XmlSchema", GetType(String)))
-        If Not sc Is Nothing Then
+        Dim strSchema As String = CStr(info.GetValue("XmlSchema", GetType(String)))
+        If Not strSchema Is Nothing Then
             Dim ds As DataSet = New DataSet()
             ' Reads only the schema here. Rows are loaded later by GetSerializationData, after
             ' the table structure exists.
-            ds.ReadXmlSchema(New Xml.XmlTextReader(New System.IO.StringReader(sc)))
+            ds.ReadXmlSchema(New Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
 
             ' The typed table must be in Tables before Merge runs. Otherwise Merge would add a
             ' plain DataTable and the cast in InitVars would fail. This constructor does not

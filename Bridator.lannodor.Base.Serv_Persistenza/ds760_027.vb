@@ -27,11 +27,11 @@ Partial Public Class ds760_027
     Protected Sub New(ByVal info As SerializationInfo, ByVal context As StreamingContext)
 
         'si ricostruisce a partire dal relativo XmlSchema
-        Dim ss As String = info.GetValue("XmlSchema", GetType(String))
+        Dim strSchema As String = info.GetValue("XmlSchema", GetType(String))
         ' With no schema in the stream, InitClass builds the default structure instead.
-        If Not ss Is Nothing Then
+        If Not strSchema Is Nothing Then
             Dim ds As New DataSet() 'DataSet di servizio
-            ds.ReadXmlSchema(New Xml.XmlTextReader(New IO.StringReader(ss)))
+            ds.ReadXmlSchema(New Xml.XmlTextReader(New IO.StringReader(strSchema)))
             'Se presente, la tabella viene aggiunta in forma tipizzata
             If Not ds.Tables("760_027") Is Nothing Then Me.tables.add(New _760_027DataTable(ds.Tables("760_027")))
             Me.DataSetName = ds.DataSetName

@@ -20,11 +20,11 @@ Partial Public Class ds760_034
     Protected Sub New(ByVal info As SerializationInfo, ByVal context As StreamingContext)
         ' GetValue throws if there is no "XmlSchema" entry at all. A stored Nothing takes the
         ' InitClass branch and builds the default table instead.
-        Dim reader As String = CStr(info.GetValue("XmlSchema", GetType(String)))
+        Dim strSchema As String = CStr(info.GetValue("XmlSchema", GetType(String)))
 
-        If reader IsNot Nothing Then
+        If strSchema IsNot Nothing Then
             Dim ds As New DataSet
-            ds.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(reader)))
+            ds.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(strSchema)))
             ' Only a stored schema that contains "760_034" gets the typed table. Otherwise no
             ' table of that name is added, and InitVars leaves the typed field at Nothing.
             If ds.Tables("760_034") IsNot Nothing Then Tables.Add(New _760_034DataTable(ds.Tables("760_034")))

@@ -27,12 +27,12 @@ Public Class ds760_062
     'Serialize DS
     Protected Sub New(ByVal info As System.Runtime.Serialization.SerializationInfo, ByVal context As System.Runtime.Serialization.StreamingContext)
         
-        Dim __strSchema As String = CStr(info.GetValue("XmlSchema", GetType(System.String)))
+        Dim strSchema As String = CStr(info.GetValue("XmlSchema", GetType(System.String)))
         ' A stored schema of Nothing falls back to InitClass, which builds the table and columns
         ' from the code definitions instead.
-        If (Not (__strSchema) Is Nothing) Then
+        If (Not (strSchema) Is Nothing) Then
             Dim ds As System.Data.DataSet = New DataSet()
-            Dim schemaReader As New System.Xml.XmlTextReader(New System.IO.StringReader(__strSchema))
+            Dim schemaReader As New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema))
             ' With DTD processing prohibited and no XmlResolver, reading the schema text cannot
             ' pull in external entities or documents.
             schemaReader.DtdProcessing = System.Xml.DtdProcessing.Prohibit

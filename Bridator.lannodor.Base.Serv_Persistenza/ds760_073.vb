@@ -34,10 +34,10 @@ Imports Microsoft.VisualBasic
     Protected Sub New(ByVal info As SerializationInfo, ByVal context As StreamingContext)
         ' CStr of a missing or null value gives Nothing, and the code then falls back to the
         ' default schema built by InitClass.
-        Dim s As String = CStr(info.GetValue("XmlSchema", GetType(String)))
-        If s IsNot Nothing Then
+        Dim strSchema As String = CStr(info.GetValue("XmlSchema", GetType(String)))
+        If strSchema IsNot Nothing Then
             Dim ds As New DataSet()
-            ds.ReadXmlSchema(New XmlTextReader(New StringReader(s)))
+            ds.ReadXmlSchema(New XmlTextReader(New StringReader(strSchema)))
             ' If the stored schema has no "760_073" table, no typed table is added and
             ' InitVars leaves dt760_073 as Nothing.
             If ds.Tables("760_073") IsNot Nothing Then

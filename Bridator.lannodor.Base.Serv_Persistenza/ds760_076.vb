@@ -25,11 +25,11 @@ Public Class ds760_076
     Protected Sub New(ByVal info As System.Runtime.Serialization.SerializationInfo, ByVal context As System.Runtime.Serialization.StreamingContext)
         ' SerializationInfo.GetValue throws when the entry is absent, so the Nothing test
         ' below only covers an entry stored as null.
-        Dim xxs As String = CType(info.GetValue("XmlSchema", GetType(System.String)), String)
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(System.String)), String)
 
-        If Not xxs Is Nothing Then
+        If Not strSchema Is Nothing Then
             Dim ds As New DataSet()
-            ds.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(xxs)))
+            ds.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(strSchema)))
             ' Only this table becomes a typed table. It is created from bridator name alone and
             ' gets bridator columns from the Merge below. It has to be added before the Merge so
             ' the merge fills this typed instance instead of adding a plain table of the same

@@ -19,10 +19,10 @@ Imports Bridator.Framework.Base.Serv_DefBase
 	Protected Sub New(ByVal info As Runtime.Serialization.SerializationInfo, ByVal context As Runtime.Serialization.StreamingContext)
 		' The schema travels as an XML string under the "XmlSchema" entry. When it is absent, the
 		' layout from InitClass is used instead.
-		Dim sstrSchema As String = CType(info.GetValue("XmlSchema", GetType(String)), String)
-		If (Not sstrSchema Is Nothing) Then
+		Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)), String)
+		If (Not strSchema Is Nothing) Then
 			Dim dsTmp As DataSet = New DataSet()
-			dsTmp.ReadXmlSchema(New Xml.XmlTextReader(New IO.StringReader(sstrSchema)))
+			dsTmp.ReadXmlSchema(New Xml.XmlTextReader(New IO.StringReader(strSchema)))
 			' The New(DataTable) constructor creates no columns. The empty typed table is
 			' registered first, so the Merge below finds it by the name "760_077" and adds the
 			' schema's columns into it.

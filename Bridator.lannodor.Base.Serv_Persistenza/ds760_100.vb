@@ -51,12 +51,12 @@ Partial Public Class ds760_100
     Protected Sub New(ByVal Info As SerializationInfo, ByVal Context As StreamingContext)
         ' SerializationInfo.GetValue throws if the "XmlSchema" entry is absent. CStr of a null
         ' value gives Nothing, which leads to the InitClass branch.
-        Dim s As String = CStr(Info.GetValue("XmlSchema", GetType(System.String)))
-      If (s IsNot Nothing) Then
+        Dim strSchema As String = CStr(Info.GetValue("XmlSchema", GetType(System.String)))
+      If (strSchema IsNot Nothing) Then
           Dim ds As DataSet = New DataSet
           ' ReadXmlSchema loads structure only, with no rows. The data is read later by
           ' GetSerializationData.
-          ds.ReadXmlSchema(New XmlTextReader(New StringReader(s)))
+          ds.ReadXmlSchema(New XmlTextReader(New StringReader(strSchema)))
 
           ' The typed table is added only when the schema contains "760_100". Otherwise InitVars
           ' leaves dt760_100 as Nothing, and the _760_100 property returns Nothing.

@@ -28,10 +28,10 @@ Public Class ds760_106
         
         ' GetValue throws a SerializationException when the info has no "XmlSchema" entry at
         ' all, so the Else branch is reached only when the stored value is Nothing.
-        Dim xsds As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
-        If (Not (xsds) Is Nothing) Then 
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Not (strSchema) Is Nothing) Then 
             Dim ds As System.Data.DataSet = New System.Data.DataSet
-            ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(xsds)))
+            ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
             ' A schema without a "760_106" table leaves the dataset without it. InitVars then
             ' leaves the field Nothing, and the _760_106 property returns Nothing.
             If (Not (ds.Tables("760_106")) Is Nothing) Then 

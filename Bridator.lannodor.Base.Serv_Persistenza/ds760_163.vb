@@ -26,10 +26,10 @@ Public Class ds760_163
 #Region "Serializzazione"
     Protected Sub New(info As SerializationInfo, _
                       context As StreamingContext)
-        Dim xs As String = info.GetValue("XmlSchema", GetType(String))
-        If Not xs Is Nothing Then
+        Dim strSchema As String = info.GetValue("XmlSchema", GetType(String))
+        If Not strSchema Is Nothing Then
             Dim ds As New DataSet()
-            ds.ReadXmlSchema(New XmlTextReader(New IO.StringReader(xs)))
+            ds.ReadXmlSchema(New XmlTextReader(New IO.StringReader(strSchema)))
             If Not ds.Tables("760_163") Is Nothing Then
                 Tables.Add(New _760_163DataTable(ds.Tables("760_163")))
             End If

@@ -18,12 +18,12 @@ Public Class ds760_257
   End Sub
 
   Protected Sub New(ByVal info As System.Runtime.Serialization.SerializationInfo, ByVal context As System.Runtime.Serialization.StreamingContext)
-    Dim XmlSChema As String = CStr(info.GetValue("XmlSchema", GetType(System.String)))
+    Dim strSchema As String = CStr(info.GetValue("XmlSchema", GetType(System.String)))
     ' When the stored schema is missing, the default columns and key are built instead.
-    If Not XmlSChema Is Nothing Then
+    If Not strSchema Is Nothing Then
       'Ricostruisce DataSet a partire dallo schema definito nella stringa
       Dim ds = New DataSet()
-      ds.ReadXmlSchema(New Xml.XmlTextReader(New IO.StringReader(XmlSChema)))
+      ds.ReadXmlSchema(New Xml.XmlTextReader(New IO.StringReader(strSchema)))
       'Copia gli elementi nel DataSet della classe
       If Not ds.Tables("760_257") Is Nothing Then
         ' The typed table is added only when the schema holds a table named "760_257"; otherwise

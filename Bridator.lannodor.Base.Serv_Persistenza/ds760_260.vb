@@ -27,11 +27,11 @@ Imports Bridator.Framework.Base.Serv_DefBase
 		InitClass()
 	End Sub
 	Protected Sub New(ByVal info As SerializationInfo, ByVal context As StreamingContext)
-		Dim xds As String = CStr(info.GetValue("XmlSchema", GetType(String)))
-		If Not xds Is Nothing Then
+		Dim strSchema As String = CStr(info.GetValue("XmlSchema", GetType(String)))
+		If Not strSchema Is Nothing Then
 			'read the schema into an empty dataset so we can apply the schema
 			Dim ds As New DataSet()
-			ds.ReadXmlSchema(New XmlTextReader(New StringReader(xds)))
+			ds.ReadXmlSchema(New XmlTextReader(New StringReader(strSchema)))
 			If Not ds.Tables("760_260") Is Nothing Then
 				' This constructor only sets the table name and builds no columns. The columns
 				' arrive through the Merge below, with MissingSchemaAction.Add.

@@ -16,10 +16,10 @@ Public Class ds760_290
     ''' </summary>
     Protected Sub New(ByVal info As System.Runtime.Serialization.SerializationInfo, ByVal context As System.Runtime.Serialization.StreamingContext)
         MyBase.New
-        Dim file As String = CType(info.GetValue("XmlSchema", GetType(System.String)),String)
-        If Not file Is Nothing Then
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(System.String)),String)
+        If Not strSchema Is Nothing Then
             Dim ds As DataSet = New DataSet
-            ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(file)))
+            ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
             If (Not ds.Tables("760_290") Is Nothing) Then
                 ' The typed table must be added before Merge. Merge then adds the schema's columns
                 ' into this typed table instead of creating a plain DataTable that the typed

@@ -19,10 +19,10 @@ Public Class ds760_324
     End Sub
     Protected Sub New(ByVal info As Runtime.Serialization.SerializationInfo, ByVal context As Runtime.Serialization.StreamingContext)
 
-        Dim s As String = CType(info.GetValue("XmlSchema", GetType(String)), String)
-        If Not (s Is Nothing) Then
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)), String)
+        If Not (strSchema Is Nothing) Then
             Dim ds As DataSet = New DataSet
-            ds.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(s)))
+            ds.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(strSchema)))
 
             If (Not (ds.Tables("760_324")) Is Nothing) Then
                 Tables.Add(New _760_324DataTable(ds.Tables("760_324")))

@@ -30,10 +30,10 @@ Public Class ds760_370
 
         ' SerializationInfo.GetValue throws when the entry is absent, so the Else branch runs only
         ' when the stored schema entry is Nothing.
-        Dim xsds As String = info.GetValue("XmlSchema", GetType(System.String))
-        If Not (xsds Is Nothing) Then
+        Dim strSchema As String = info.GetValue("XmlSchema", GetType(System.String))
+        If Not (strSchema Is Nothing) Then
             Dim ds As New DataSet
-            ds.ReadXmlSchema(New Xml.XmlTextReader(New System.IO.StringReader(xsds)))
+            ds.ReadXmlSchema(New Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
             If Not (ds.Tables("760_370") Is Nothing) Then
                 ' The typed table is added before Merge so that Merge fills this instance rather
                 ' than adding an untyped table named "760_370". The constructor used here copies
