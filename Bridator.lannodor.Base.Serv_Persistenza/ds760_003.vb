@@ -76,13 +76,13 @@ Partial Public Class ds760_003
 
     Public Function GetTabellaByType(ByVal objtype As Type) As DataTableBase
 
-        Dim mydat As Data.DataTable
+        Dim dt As Data.DataTable
 
-        For Each mydat In Me.Tables
+        For Each dt In Me.Tables
             ' Only an exact runtime type matches, not a subclass. The first match wins, and
             ' Nothing comes back if none match.
-            If mydat.GetType.Equals(objtype) Then
-                Return CType(mydat, DataTableBase)
+            If dt.GetType.Equals(objtype) Then
+                Return CType(dt, DataTableBase)
             End If
         Next
 

@@ -74,9 +74,9 @@ Public Class ds760_064
   ''' is no match. The cast throws if objtype is not a DataTableBase type.
   ''' </summary>
   Public Function GetTabellaByType(ByVal objtype As Type) As DataTableBase
-    For Each campo As DataTable In Tables
-      If (Equals(campo.GetType, objtype)) Then
-        Return CType(campo, DataTableBase)
+    For Each dt As DataTable In Tables
+      If (Equals(dt.GetType, objtype)) Then
+        Return CType(dt, DataTableBase)
       End If
     Next
     Return Nothing

@@ -110,9 +110,9 @@ Partial Public Class ds760_122
     ''' a matching plain DataTable cannot be converted to the return type and throws at run time.
     ''' </summary>
     Public Function GetTabellaByType(objtype As Type) As DataTableBase
-        For Each dtSheet As DataTable In Tables
-            If [Object].Equals(dtSheet.[GetType](), objtype) Then
-                Return dtSheet
+        For Each dt As DataTable In Tables
+            If [Object].Equals(dt.[GetType](), objtype) Then
+                Return dt
             End If
         Next
         Return Nothing

@@ -97,13 +97,13 @@ Public Class ds760_130
                   Bridator.Framework.Base.Serv_DefBase.DataTableBase
 
 
-      Dim rwTable As DataTable
-      For Each rwTable In Me.Tables
+      Dim dt As DataTable
+      For Each dt In Me.Tables
          ' Matches the exact runtime type only, not subclasses, and returns the first match.
          ' Returns Nothing when no table matches.
-         If Object.Equals(rwTable.GetType, objtype) Then
+         If Object.Equals(dt.GetType, objtype) Then
             ' objtype must name a DataTableBase type, or this cast fails on a match.
-            Return CType(rwTable, Bridator.Framework.Base.Serv_DefBase.DataTableBase)
+            Return CType(dt, Bridator.Framework.Base.Serv_DefBase.DataTableBase)
          End If
       Next
       Return Nothing

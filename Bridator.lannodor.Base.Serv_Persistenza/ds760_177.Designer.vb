@@ -65,10 +65,10 @@ Inherits DataSetBase
 
 #Region " Interfaccia pubblica "
   Public Function GetTabellaByType(ByVal objtype As Type) As DataTableBase
-    Dim x As DataTable
-    For Each x In Me.Tables()
-      If x.GetType.Equals(objtype) Then
-        Return x
+    Dim dt As DataTable
+    For Each dt In Me.Tables()
+      If dt.GetType.Equals(objtype) Then
+        Return dt
       End If
     Next
     Return Nothing

@@ -113,14 +113,14 @@ Partial Public Class ds760_180
     ''' </summary>
     Public Function GetTabellaByType(ByVal objtype As System.Type) As Bridator.Framework.Base.Serv_DefBase.DataTableBase
 
-        Dim ta As DataTable
+        Dim dt As DataTable
 
-        For Each ta In Me.Tables
+        For Each dt In Me.Tables
 
-            If Object.Equals(ta.GetType(), objtype) Then
+            If Object.Equals(dt.GetType(), objtype) Then
                 ' If objtype names a type that does not derive from DataTableBase and a table
                 ' of that exact type is present, this cast throws InvalidCastException.
-                Return CType(ta, Bridator.Framework.Base.Serv_DefBase.DataTableBase)
+                Return CType(dt, Bridator.Framework.Base.Serv_DefBase.DataTableBase)
             End If
 
         Next

@@ -151,13 +151,13 @@ Partial Public Class ds760_184
     ' Only an exact type match counts, because GetType is compared with Equals. A table of a
     ' subclass of objtype is not returned. The first matching table is returned, and Nothing is
     ' returned when no table matches.
-    Dim i As System.Data.DataTable
+    Dim dt As System.Data.DataTable
     ' Every table in the set is checked, including any added after construction.
-    For Each i In Me.Tables
-      If (System.Object.Equals(i.GetType(), objtype) = True) Then
+    For Each dt In Me.Tables
+      If (System.Object.Equals(dt.GetType(), objtype) = True) Then
         ' The cast succeeds only if objtype derives from DataTableBase. A match on any other
         ' DataTable type throws here.
-        Return CType(i, DataTableBase)
+        Return CType(dt, DataTableBase)
       End If
     Next
     

@@ -92,9 +92,9 @@ Imports System.Xml
   ''' matching table does not derive from DataTableBase.
   ''' </summary>
   Public Function GetTabellaByType(objtype As System.Type) As Bridator.Framework.Base.Serv_DefBase.DataTableBase
-    Dim dttPubb As DataTable
-    For Each dttPubb In Me.Tables
-      If [Object].Equals(dttPubb.GetType, objtype) Then Return DirectCast(dttPubb, Bridator.Framework.Base.Serv_DefBase.DataTableBase)
+    Dim dt As DataTable
+    For Each dt In Me.Tables
+      If [Object].Equals(dt.GetType, objtype) Then Return DirectCast(dt, Bridator.Framework.Base.Serv_DefBase.DataTableBase)
     Next
     Return Nothing
   End Function

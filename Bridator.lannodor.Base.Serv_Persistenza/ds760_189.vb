@@ -84,12 +84,12 @@ Public Class ds760_189
   ''' </summary>
   Public Function GetTabellaByType(ByVal objtype As System.Type) As Bridator.Framework.Base.Serv_DefBase.DataTableBase
     Dim obj As System.Type = Nothing
-    Dim oo As DataTable
+    Dim dt As DataTable
 
-    For Each oo In Tables
-      obj = oo.[GetType]
-      If Object.Equals(obj, objtype) Then Return oo
-    Next oo
+    For Each dt In Tables
+      obj = dt.[GetType]
+      If Object.Equals(obj, objtype) Then Return dt
+    Next dt
 
     Return Nothing
   End Function

@@ -101,13 +101,13 @@ Public Class ds760_259
 #Region "Override Funzionalita' Base"
 
     Public Function GetTabellaByType(ByVal objtype As System.Type) As DataTableBase
-        For Each result As DataTable In Me.Tables
+        For Each dt As DataTable In Me.Tables
             ' Only an exact type match is returned, never a subclass. When nothing matches the
             ' result is Nothing.
-            If Equals(result.GetType(), objtype) Then
-                Return CType(result, DataTableBase)
+            If Equals(dt.GetType(), objtype) Then
+                Return CType(dt, DataTableBase)
             End If
-        Next result
+        Next dt
         Return Nothing
     End Function
 

@@ -89,17 +89,17 @@ Partial Public Class ds760_280
     End Function
 
     Public Function GetTabellaByType(ByVal objtype As System.Type) As DataTableBase
-        Dim s As DataTable
-        For Each s In MyBase.Tables
+        Dim dt As DataTable
+        For Each dt In MyBase.Tables
             ' Only an exact type match counts, and a subclass of objtype is not returned. If no
             ' table matches, the result is Nothing.
-            If s.GetType.Equals(objtype) Then
+            If dt.GetType.Equals(objtype) Then
                 ' With Option Strict Off this converts implicitly to DataTableBase, so objtype
                 ' should be a type derived from DataTableBase. Otherwise the conversion fails at
                 ' runtime.
-                Return s
+                Return dt
             End If
-        Next s
+        Next dt
         Return Nothing
     End Function
 

@@ -107,11 +107,11 @@ Public Class ds760_348
     ''' objtype must be a DataTableBase type, because the match is cast to DataTableBase.
     ''' </summary>
     Public Function GetTabellaByType(objtype As Type) As DataTableBase
-        Dim x As System.Data.DataTable
-        For Each x In Tables
+        Dim dt As System.Data.DataTable
+        For Each dt In Tables
             ' Exact type match: a table of a derived type does not match bridator base type.
-            If objtype.Equals(x.GetType) Then
-                Return CType(x, DataTableBase)
+            If objtype.Equals(dt.GetType) Then
+                Return CType(dt, DataTableBase)
             End If
         Next
         Return Nothing

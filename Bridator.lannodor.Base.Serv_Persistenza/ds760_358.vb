@@ -98,9 +98,9 @@ Partial Public Class ds760_358
     ''' DataTableBase, the CType throws.
     ''' </summary>
     Public Function GetTabellaByType(ByVal objtype As System.Type) As DataTableBase
-        Dim res As DataTable
-        For Each res In Me.Tables
-            If Object.Equals(res.GetType, objtype) Then Return CType(res, DataTableBase)
+        Dim dt As DataTable
+        For Each dt In Me.Tables
+            If Object.Equals(dt.GetType, objtype) Then Return CType(dt, DataTableBase)
         Next
         Return Nothing
     End Function

@@ -102,10 +102,10 @@ Public Class ds760_396
     ''' from DataTableBase makes the cast throw InvalidCastException.
     ''' </summary>
     Public Function GetTabellaByType(ByVal objtype As Type) As Bridator.Framework.Base.Serv_DefBase.DataTableBase
-        Dim dtcoll As DataTable
-        For Each dtcoll In Me.Tables
-            If Object.Equals(dtcoll.GetType, objtype) Then
-                Return CType(dtcoll, Bridator.Framework.Base.Serv_DefBase.DataTableBase)
+        Dim dt As DataTable
+        For Each dt In Me.Tables
+            If Object.Equals(dt.GetType, objtype) Then
+                Return CType(dt, Bridator.Framework.Base.Serv_DefBase.DataTableBase)
             End If
         Next
         Return Nothing

@@ -98,9 +98,9 @@ Imports Bridator.Framework.Base.Serv_DefBase
     ''' Nothing when no table has that type.
     ''' </summary>
     Public Function GetTabellaByType(ByVal objtype As System.Type) As DataTableBase
-        Dim x As DataTable
-        For Each x In Tables
-            If Equals(x.GetType, objtype) Then Return CType(x, DataTableBase)
+        Dim dt As DataTable
+        For Each dt In Tables
+            If Equals(dt.GetType, objtype) Then Return CType(dt, DataTableBase)
         Next
         Return Nothing
     End Function

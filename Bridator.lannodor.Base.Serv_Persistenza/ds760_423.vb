@@ -111,9 +111,9 @@ Public Class ds760_423
 		Public Function GetTabellaByType(objtype As Type) As DataTableBase
 			Dim i As Integer
 			For i = 0 To Me.Tables.Count - 1
-				Dim ogTab As DataTable = Me.Tables(i)
-				If ogTab.GetType.Equals(objtype) Then
-					Return ogTab
+				Dim dt As DataTable = Me.Tables(i)
+				If dt.GetType.Equals(objtype) Then
+					Return dt
 				End If
 			Next i
 			Return Nothing

@@ -60,9 +60,9 @@ Public Class ds760_469
     End Function
 
     Public Function GetTabellaByType(ByVal objtype As System.Type) As DataTableBase
-        Dim d As DataTable
-        For Each d In Me.Tables
-            If Object.Equals(d.GetType(), objtype) Then Return d
+        Dim dt As DataTable
+        For Each dt In Me.Tables
+            If Object.Equals(dt.GetType(), objtype) Then Return dt
         Next
         Return Nothing
     End Function

@@ -78,14 +78,14 @@ Public Class dsDB_TabCodInvEst
 
 #Region "Business Methods"
     Public Function GetTabellaByType(ByVal objtype As System.Type) As DataTableBase
-        Dim objmetdatatable As DataTable
-        For Each objmetdatatable In Me.Tables
+        Dim dt As DataTable
+        For Each dt In Me.Tables
             ' Only the exact type matches; a derived table type does not. The first match is
             ' returned, and Nothing when none matches.
-            If Object.Equals(objmetdatatable.GetType, objtype) Then
-                Return objmetdatatable
+            If Object.Equals(dt.GetType, objtype) Then
+                Return dt
             End If
-        Next objmetdatatable
+        Next dt
         Return Nothing
     End Function
 #End Region

@@ -238,9 +238,9 @@ Imports Bridator.Framework.Base.Serv_DefBase
     ''' not match, and Nothing is returned when no table matches.
     ''' </summary>
     Public Function GetTabellaByType(ByVal objtype As System.Type) As DataTableBase
-        Dim i As System.Data.DataTable
-        For Each i In Me.Tables
-            If i.GetType().Equals(objtype) Then Return CType(i, DataTableBase)
+        Dim dt As System.Data.DataTable
+        For Each dt In Me.Tables
+            If dt.GetType().Equals(objtype) Then Return CType(dt, DataTableBase)
         Next
         Return Nothing
     End Function
