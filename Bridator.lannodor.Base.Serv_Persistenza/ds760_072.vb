@@ -28,17 +28,17 @@ Partial Public Class ds760_072
         Dim strSchema As String = CStr(info.GetValue("XmlSchema", GetType(System.String)))
         If Not (strSchema Is Nothing) Then
 
-            Dim dsADDS As New DataSet()
-            dsADDS.ReadXmlSchema(New Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
+            Dim ds As New DataSet()
+            ds.ReadXmlSchema(New Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
 
             ' If the schema has no "760_072" table, none is added and InitVars leaves the
             ' _760_072 property returning Nothing.
-            If (Not (dsADDS.Tables("760_072") Is Nothing)) Then _
-            Me.Tables.Add(New _760_072DataTable(dsADDS.Tables("760_072")))
+            If (Not (ds.Tables("760_072") Is Nothing)) Then _
+            Me.Tables.Add(New _760_072DataTable(ds.Tables("760_072")))
 
-            Me.DataSetName = dsADDS.DataSetName
-            Me.EnforceConstraints = dsADDS.EnforceConstraints
-            Me.Merge(dsADDS, False, System.Data.MissingSchemaAction.Add)
+            Me.DataSetName = ds.DataSetName
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' Merge does not set the field, so it must be rebound to the table added above.
             Me.InitVars()
 

@@ -39,19 +39,19 @@ Partial Public Class ds760_085
         If Not strSchema Is Nothing Then
             ' This is a plain DataSet used only to parse the schema. Bridator tables are never used
             ' directly; they serve as a template for the typed table and as the source for Merge.
-            Dim ds760_085 As New DataSet()
-            ds760_085.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(strSchema)))
+            Dim ds As New DataSet()
+            ds.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(strSchema)))
             ' The typed table is added empty, with only bridator name, before Merge runs. Merge matches
             ' tables by name, so the columns and rows go into this typed instance rather than into
             ' a new plain DataTable. If the schema has no "760_085" table, none is added, and the
             ' cached field stays Nothing after InitVars.
-            If Not (ds760_085.Tables("760_085") Is Nothing) Then Me.Tables.Add(New _760_085DataTable(ds760_085.Tables("760_085")))
-            Me.DataSetName = ds760_085.DataSetName
-            Me.EnforceConstraints = ds760_085.EnforceConstraints
+            If Not (ds.Tables("760_085") Is Nothing) Then Me.Tables.Add(New _760_085DataTable(ds.Tables("760_085")))
+            Me.DataSetName = ds.DataSetName
+            Me.EnforceConstraints = ds.EnforceConstraints
             ' MissingSchemaAction.Add copies over any table or column that the schema defines and
             ' this set lacks. That is how the empty typed table gets bridator columns. Passing False
             ' means incoming values are not protected from being overwritten by the schema copy.
-            Me.Merge(ds760_085, False, System.Data.MissingSchemaAction.Add)
+            Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' This must come after Merge. Before that, the typed table has no columns to bind to.
             InitVars()
 

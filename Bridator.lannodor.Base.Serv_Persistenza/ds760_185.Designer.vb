@@ -23,14 +23,14 @@ DebuggerStepThrough()> Public Class ds760_185
 
         If (xmlSchema IsNot Nothing) Then
 
-            Dim ds760_185 As New DataSet()
-            ds760_185.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(xmlSchema)))
+            Dim ds As New DataSet()
+            ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(xmlSchema)))
 
-            If Not ds760_185.Tables("760_185") Is Nothing Then _
-              tables.Add(New _760_185DataTable(ds760_185.Tables("760_185")))
-            Me.DataSetName = ds760_185.DataSetName
-            Me.EnforceConstraints = ds760_185.EnforceConstraints
-            Me.Merge(ds760_185, False, System.Data.MissingSchemaAction.Add)
+            If Not ds.Tables("760_185") Is Nothing Then _
+              tables.Add(New _760_185DataTable(ds.Tables("760_185")))
+            Me.DataSetName = ds.DataSetName
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
 
             InitVars()
 

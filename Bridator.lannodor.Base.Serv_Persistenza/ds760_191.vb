@@ -32,19 +32,19 @@ Partial Public Class ds760_191
     Protected Sub New(ByVal info As SerializationInfo, ByVal context As StreamingContext)
         Dim strSchema As String = CStr(info.GetValue("XmlSchema", GetType(System.String)))
         If Not (strSchema Is Nothing) Then
-            Dim ds760_191 As New DataSet()
-            ds760_191.ReadXmlSchema(New Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
+            Dim ds As New DataSet()
+            ds.ReadXmlSchema(New Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
             ' If the schema has no "760_191" table, no typed table is added. InitVars then
             ' leaves dt760_191 as Nothing, and the _760_191 property returns Nothing.
-            If Not (ds760_191.Tables("760_191") Is Nothing) Then Me.Tables.Add(New _760_191DataTable(ds760_191.Tables("760_191")))
-            Me.DataSetName = ds760_191.DataSetName
+            If Not (ds.Tables("760_191") Is Nothing) Then Me.Tables.Add(New _760_191DataTable(ds.Tables("760_191")))
+            Me.DataSetName = ds.DataSetName
             ' This is copied before Merge, so the merge runs under the sender's constraint
             ' setting rather than the True that InitClass would set.
-            Me.EnforceConstraints = ds760_191.EnforceConstraints
+            Me.EnforceConstraints = ds.EnforceConstraints
             ' MissingSchemaAction.Add brings in any other tables or columns from the schema as
             ' plain DataTable objects. The table named "760_191" merges into the typed
             ' instance added just above.
-            Me.Merge(ds760_191, False, Data.MissingSchemaAction.Add)
+            Me.Merge(ds, False, Data.MissingSchemaAction.Add)
             ' This must come after Merge, because only then do the typed table and bridator columns
             ' exist to be bound by name.
             InitVars()

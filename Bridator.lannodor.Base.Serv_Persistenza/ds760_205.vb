@@ -27,23 +27,23 @@ System.Diagnostics.DebuggerStepThrough()> Public Class ds760_205
         ' value is Nothing.
         Dim strSchema As String = CStr(info.GetValue("XmlSchema", GetType(System.String)))
         If strSchema IsNot Nothing Then
-            Dim set1 As DataSet = New DataSet()
+            Dim ds As DataSet = New DataSet()
             Dim objReader As XmlTextReader = New XmlTextReader(New System.IO.StringReader(strSchema))
             ' With no resolver, reading the schema text cannot make the reader fetch external
             ' documents or includes.
             objReader.XmlResolver = Nothing
-            set1.ReadXmlSchema(objReader)
+            ds.ReadXmlSchema(objReader)
             ' The typed table is added before Merge so that "760_205" is held as a
             ' _760_205DataTable. Merge then fills in bridator columns, constraints and rows instead of
             ' adding a plain DataTable.
-            If (Not (set1.Tables("760_205")) Is Nothing) Then
-                Me.Tables.Add(New _760_205DataTable(set1.Tables("760_205")))
+            If (Not (ds.Tables("760_205")) Is Nothing) Then
+                Me.Tables.Add(New _760_205DataTable(ds.Tables("760_205")))
             End If
-            Me.DataSetName = set1.DataSetName
-            Me.EnforceConstraints = set1.EnforceConstraints
+            Me.DataSetName = ds.DataSetName
+            Me.EnforceConstraints = ds.EnforceConstraints
             ' MissingSchemaAction.Add lets Merge create the columns on the empty typed table.
             ' Built through the DataTable constructor, that table has none of bridator own.
-            Me.Merge(set1, False, System.Data.MissingSchemaAction.Add)
+            Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' Must follow Merge, because InitVars looks columns up by name and they exist only
             ' after the merge.
             Me.InitVars()

@@ -34,17 +34,17 @@ Public Class ds760_283
 		Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)), String)
 
 		If Not strSchema Is Nothing Then
-			Dim cllDataSet As New DataSet
-			cllDataSet.ReadXmlSchema(New Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
+			Dim ds As New DataSet
+			ds.ReadXmlSchema(New Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
 			' The typed table is added before Merge so the merge fills it instead of adding a
 			' plain DataTable with the same name. The wrapped table copies only the name; bridator
 			' columns arrive through Merge with MissingSchemaAction.Add.
-			If Not (cllDataSet.Tables("760_283") Is Nothing) Then
-				Tables.Add(New _760_283DataTable(cllDataSet.Tables("760_283")))
+			If Not (ds.Tables("760_283") Is Nothing) Then
+				Tables.Add(New _760_283DataTable(ds.Tables("760_283")))
 			End If
-			DataSetName = cllDataSet.DataSetName
-			EnforceConstraints = cllDataSet.EnforceConstraints
-			Merge(cllDataSet, False, Data.MissingSchemaAction.Add)
+			DataSetName = ds.DataSetName
+			EnforceConstraints = ds.EnforceConstraints
+			Merge(ds, False, Data.MissingSchemaAction.Add)
 			' Must follow Merge, because the column fields are looked up by name and would be
 			' Nothing before the columns exist.
 			InitVars()

@@ -33,29 +33,29 @@ Serializable()> Public Class ds760_315
     MyBase.New()
 
     Dim XmlSchema As String = CType(info.GetValue("XmlSchema", GetType(System.String)), String)
-    Dim DataSetDefault As DataSet
+    Dim ds As DataSet
 
     If XmlSchema IsNot Nothing Then
 
-      DataSetDefault = New DataSet()
-      DataSetDefault.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(XmlSchema)))
+      ds = New DataSet()
+      ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(XmlSchema)))
 
       ' If the schema has no table of this name, no typed table is added, InitVars leaves the
       ' field Nothing and the _760_315 property returns Nothing.
-      If DataSetDefault.Tables("760_315") IsNot Nothing Then
+      If ds.Tables("760_315") IsNot Nothing Then
         ' The typed table takes only the name from the schema table. Bridator columns arrive through
         ' the Merge below.
-        Tables.Add(New _760_315DataTable(DataSetDefault.Tables("760_315")))
+        Tables.Add(New _760_315DataTable(ds.Tables("760_315")))
       End If
       
       ' Name and constraint enforcement are taken from the serialized schema, so the restored set
       ' behaves like the one that was saved.
-      DataSetName = DataSetDefault.DataSetName
-      EnforceConstraints = DataSetDefault.EnforceConstraints
+      DataSetName = ds.DataSetName
+      EnforceConstraints = ds.EnforceConstraints
 
       ' Runs after the typed table has been added, so the schema's columns and constraints go into
       ' that typed table (the names match) rather than into a new plain DataTable.
-      Merge(DataSetDefault, False, System.Data.MissingSchemaAction.Add)
+      Merge(ds, False, System.Data.MissingSchemaAction.Add)
 
       ' Must follow Merge: until then the typed table has no columns, and every column field would
       ' be bound to Nothing.

@@ -26,8 +26,8 @@ Public Class ds760_371
         Dim strSchema As String = CStr(info.GetValue("XmlSchema", GetType(String)))
         If Not strSchema Is Nothing Then
             Dim newds As New DataSet
-            Dim tbb As New XmlTextReader(New StringReader(strSchema))
-            newds.ReadXmlSchema(tbb)
+            Dim schemaReader As New XmlTextReader(New StringReader(strSchema))
+            newds.ReadXmlSchema(schemaReader)
 
 
             If Not newds.Tables("760_371") Is Nothing Then Me.Tables.Add(New _760_371DataTable(newds.Tables("760_371")))

@@ -23,18 +23,18 @@ Public Class ds760_412
         Dim XmlSchema As String = CType(info.GetValue("XmlSchema", GetType(String)), String)
         ' With no schema entry the data set is built empty, exactly as by the public constructor.
         If XmlSchema IsNot Nothing Then
-            Dim dsx As New DataSet
-            dsx.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(XmlSchema)))
+            Dim ds As New DataSet
+            ds.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(XmlSchema)))
             ' The typed table must be in Tables before Merge runs. Merge matches tables by name,
             ' so it fills this table instead of adding a plain DataTable, which the cast in
             ' InitVars would reject.
-            If dsx.Tables("760_412") IsNot Nothing Then
-                Tables.Add(New _760_412DataTable(dsx.Tables("760_412")))
+            If ds.Tables("760_412") IsNot Nothing Then
+                Tables.Add(New _760_412DataTable(ds.Tables("760_412")))
 
             End If
-            Me.DataSetName = dsx.DataSetName
-            Me.EnforceConstraints = dsx.EnforceConstraints
-            Me.Merge(dsx, False, MissingSchemaAction.Add)
+            Me.DataSetName = ds.DataSetName
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, False, MissingSchemaAction.Add)
             ' Runs after Merge because this constructor's table gets bridator columns only from the
             ' merged schema, and InitVars binds the column fields to them.
             InitVars()

@@ -24,18 +24,18 @@ Public Class ds760_413
     Dim xmlschema As String = info.GetValue("XmlSchema", GetType(String))
 
     If xmlschema IsNot Nothing Then
-      Dim sds As New DataSet
+      Dim ds As New DataSet
       Dim schemaReader As New XmlTextReader(New IO.StringReader(xmlschema))
       schemaReader.DtdProcessing = DtdProcessing.Prohibit
       schemaReader.XmlResolver = Nothing
-      sds.ReadXmlSchema(schemaReader)
+      ds.ReadXmlSchema(schemaReader)
 
-      If sds.Tables("760_413") IsNot Nothing Then
-        Me.Tables.Add(New _760_413DataTable(sds.Tables("760_413")))
+      If ds.Tables("760_413") IsNot Nothing Then
+        Me.Tables.Add(New _760_413DataTable(ds.Tables("760_413")))
       End If
-      Me.DataSetName = sds.DataSetName
-      Me.EnforceConstraints = sds.EnforceConstraints
-      Me.Merge(sds, False, System.Data.MissingSchemaAction.Add)
+      Me.DataSetName = ds.DataSetName
+      Me.EnforceConstraints = ds.EnforceConstraints
+      Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
       InitVars()
     Else
       InitClass()
