@@ -773,8 +773,8 @@ Public Class ds760_389
 				' pipe-joined list. Otherwise a message box is shown, nothing is thrown and the
 				' column keeps bridator previous value, so a caller can only detect a refusal by
 				' reading the property back. Here 24 is stored and 25 is refused.
-				Dim qq As String = "0|1|2|3|4|5|6|7|8|9|10|11|12|13|14|15|16|17|18|19|20|21|22|23|24"
-				If Not qq.Contains(value.ToString) Then
+				Dim ammessi As String = "0|1|2|3|4|5|6|7|8|9|10|11|12|13|14|15|16|17|18|19|20|21|22|23|24"
+				If Not ammessi.Contains(value.ToString) Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Quadro della tabella 760_389", value.ToString))
 				Else
 					MyBase.SetField(Me(dt760_389.QuadroColumn), value, dt760_389.QuadroColumn.ColumnName)
@@ -789,8 +789,8 @@ Public Class ds760_389
 			Set
 				' The list has a gap, so 4 is refused and 5 is stored. Any negative value and any
 				' value of two or more digits is refused.
-				Dim qq As String = "0|1|2|3|5"
-				If Not qq.Contains(value.ToString) Then
+				Dim ammessi As String = "0|1|2|3|5"
+				If Not ammessi.Contains(value.ToString) Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoNorma della tabella 760_389", value.ToString))
 				Else
 					MyBase.SetField(Me(dt760_389.TipoNormaColumn), value, dt760_389.TipoNormaColumn.ColumnName)
@@ -831,8 +831,8 @@ Public Class ds760_389
 			End Get
 			Set
 				' Accepts 0 through 31. For example 32 is refused and the previous value stays.
-				Dim qq As String = "0|1|2|3|4|5|6|7|8|9|10|11|12|13|14|15|16|17|18|19|20|21|22|23|24|25|26|27|28|29|30|31"
-				If Not qq.Contains(value.ToString) Then
+				Dim ammessi As String = "0|1|2|3|4|5|6|7|8|9|10|11|12|13|14|15|16|17|18|19|20|21|22|23|24|25|26|27|28|29|30|31"
+				If Not ammessi.Contains(value.ToString) Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Estensione della tabella 760_389", value.ToString))
 				Else
 					MyBase.SetField(Me(dt760_389.EstensioneColumn), value, dt760_389.EstensioneColumn.ColumnName)
@@ -855,8 +855,8 @@ Public Class ds760_389
 			End Get
 			Set
 				' Accepts 0 through 31, the same range as Estensione.
-				Dim qq As String = "0|1|2|3|4|5|6|7|8|9|10|11|12|13|14|15|16|17|18|19|20|21|22|23|24|25|26|27|28|29|30|31"
-				If Not qq.Contains(value.ToString) Then
+				Dim ammessi As String = "0|1|2|3|4|5|6|7|8|9|10|11|12|13|14|15|16|17|18|19|20|21|22|23|24|25|26|27|28|29|30|31"
+				If Not ammessi.Contains(value.ToString) Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Comma_Est della tabella 760_389", value.ToString))
 				Else
 					MyBase.SetField(Me(dt760_389.Comma_EstColumn), value, dt760_389.Comma_EstColumn.ColumnName)
@@ -897,8 +897,8 @@ Public Class ds760_389
 			End Get
 			Set
 				' Accepts 0 through 5. 6 is refused.
-				Dim qq As String = "0|1|2|3|4|5"
-				If Not qq.Contains(value.ToString) Then
+				Dim ammessi As String = "0|1|2|3|4|5"
+				If Not ammessi.Contains(value.ToString) Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Settore della tabella 760_389", value.ToString))
 				Else
 					MyBase.SetField(Me(dt760_389.SettoreColumn), value, dt760_389.SettoreColumn.ColumnName)
@@ -912,8 +912,8 @@ Public Class ds760_389
 			End Get
 			Set
 				' Accepts 0 through 13. 14 is refused.
-				Dim qq As String = "0|1|2|3|4|5|6|7|8|9|10|11|12|13"
-				If Not qq.Contains(value.ToString) Then
+				Dim ammessi As String = "0|1|2|3|4|5|6|7|8|9|10|11|12|13"
+				If Not ammessi.Contains(value.ToString) Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoSIEG della tabella 760_389", value.ToString))
 				Else
 					MyBase.SetField(Me(dt760_389.TipoSIEGColumn), value, dt760_389.TipoSIEGColumn.ColumnName)
@@ -963,8 +963,8 @@ Public Class ds760_389
 			End Get
 			Set
 				' Accepts 0 through 4. 5 is refused.
-				Dim qq As String = "0|1|2|3|4"
-				If Not qq.Contains(value.ToString) Then
+				Dim ammessi As String = "0|1|2|3|4"
+				If Not ammessi.Contains(value.ToString) Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Obbiettivo della tabella 760_389", value.ToString))
 				Else
 					MyBase.SetField(Me(dt760_389.ObbiettivoColumn), value, dt760_389.ObbiettivoColumn.ColumnName)
@@ -978,8 +978,8 @@ Public Class ds760_389
 			End Get
 			Set
 				' The list jumps from 20 to 31, so 21 through 30 are refused and 31 is stored.
-				Dim qq As String = "0|1|2|3|4|5|6|7|8|9|10|11|12|13|14|15|16|17|18|19|20|31"
-				If Not qq.Contains(value.ToString) Then
+				Dim ammessi As String = "0|1|2|3|4|5|6|7|8|9|10|11|12|13|14|15|16|17|18|19|20|31"
+				If Not ammessi.Contains(value.ToString) Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipologiaCosti della tabella 760_389", value.ToString))
 				Else
 					MyBase.SetField(Me(dt760_389.TipologiaCostiColumn), value, dt760_389.TipologiaCostiColumn.ColumnName)
