@@ -267,107 +267,107 @@ Partial Public Class ds760_032
 
         Public Property FLAG() As String
             Get
-                Dim a As Object = Me(dt760_032.FLAGColumn)
-                Dim ret As String = GetFieldString(a, dt760_032.FLAGColumn.ColumnName)
-                Me(dt760_032.FLAGColumn) = a
+                Dim cell As Object = Me(dt760_032.FLAGColumn)
+                Dim ret As String = GetFieldString(cell, dt760_032.FLAGColumn.ColumnName)
+                Me(dt760_032.FLAGColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As String)
-                Dim a As Object = Me(dt760_032.FLAGColumn)
-                SetField(a, Value, dt760_032.FLAGColumn.ColumnName)
-                Me(dt760_032.FLAGColumn) = a
+                Dim cell As Object = Me(dt760_032.FLAGColumn)
+                SetField(cell, Value, dt760_032.FLAGColumn.ColumnName)
+                Me(dt760_032.FLAGColumn) = cell
             End Set
         End Property
 
         Public Property DatVar() As String
             Get
-                Dim a As Object = Me(dt760_032.DatVarColumn)
-                Dim ret As String = GetFieldString(a, dt760_032.DatVarColumn.ColumnName)
-                Me(dt760_032.DatVarColumn) = a
+                Dim cell As Object = Me(dt760_032.DatVarColumn)
+                Dim ret As String = GetFieldString(cell, dt760_032.DatVarColumn.ColumnName)
+                Me(dt760_032.DatVarColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As String)
-                Dim a As Object = Me(dt760_032.DatVarColumn)
-                SetField(a, Value, dt760_032.DatVarColumn.ColumnName)
-                Me(dt760_032.DatVarColumn) = a
+                Dim cell As Object = Me(dt760_032.DatVarColumn)
+                SetField(cell, Value, dt760_032.DatVarColumn.ColumnName)
+                Me(dt760_032.DatVarColumn) = cell
             End Set
         End Property
 
         Public Property OraVar() As String
             Get
-                Dim a As Object = Me(dt760_032.OraVarColumn)
-                Dim ret As String = GetFieldString(a, dt760_032.OraVarColumn.ColumnName)
-                Me(dt760_032.OraVarColumn) = a
+                Dim cell As Object = Me(dt760_032.OraVarColumn)
+                Dim ret As String = GetFieldString(cell, dt760_032.OraVarColumn.ColumnName)
+                Me(dt760_032.OraVarColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As String)
-                Dim a As Object = Me(dt760_032.OraVarColumn)
-                SetField(a, Value, dt760_032.OraVarColumn.ColumnName)
-                Me(dt760_032.OraVarColumn) = a
+                Dim cell As Object = Me(dt760_032.OraVarColumn)
+                SetField(cell, Value, dt760_032.OraVarColumn.ColumnName)
+                Me(dt760_032.OraVarColumn) = cell
             End Set
         End Property
 
         Public Property FlagEdit() As String
             Get
-                Dim a As Object = Me(dt760_032.FlagEditColumn)
-                Dim ret As String = GetFieldString(a, dt760_032.FlagEditColumn.ColumnName)
-                Me(dt760_032.FlagEditColumn) = a
+                Dim cell As Object = Me(dt760_032.FlagEditColumn)
+                Dim ret As String = GetFieldString(cell, dt760_032.FlagEditColumn.ColumnName)
+                Me(dt760_032.FlagEditColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As String)
-                Dim a As Object = Me(dt760_032.FlagEditColumn)
-                SetField(a, Value, dt760_032.FlagEditColumn.ColumnName)
-                Me(dt760_032.FlagEditColumn) = a
+                Dim cell As Object = Me(dt760_032.FlagEditColumn)
+                SetField(cell, Value, dt760_032.FlagEditColumn.ColumnName)
+                Me(dt760_032.FlagEditColumn) = cell
             End Set
         End Property
 
         Public Property ChiavePadre() As String
             Get
-                Dim a As Object = Me(dt760_032.ChiavePadreColumn)
-                Dim ret As String = GetFieldString(a, dt760_032.ChiavePadreColumn.ColumnName)
-                Me(dt760_032.ChiavePadreColumn) = a
+                Dim cell As Object = Me(dt760_032.ChiavePadreColumn)
+                Dim ret As String = GetFieldString(cell, dt760_032.ChiavePadreColumn.ColumnName)
+                Me(dt760_032.ChiavePadreColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As String)
-                Dim a As Object = Me(dt760_032.ChiavePadreColumn)
-                SetField(a, Value, dt760_032.ChiavePadreColumn.ColumnName)
-                Me(dt760_032.ChiavePadreColumn) = a
+                Dim cell As Object = Me(dt760_032.ChiavePadreColumn)
+                SetField(cell, Value, dt760_032.ChiavePadreColumn.ColumnName)
+                Me(dt760_032.ChiavePadreColumn) = cell
             End Set
         End Property
 
         Public Property ChiaveCustom() As String
             Get
-                Dim a As Object = Me(dt760_032.ChiaveCustomColumn)
-                Dim ret As String = GetFieldString(a, dt760_032.ChiaveCustomColumn.ColumnName)
-                Me(dt760_032.ChiaveCustomColumn) = a
+                Dim cell As Object = Me(dt760_032.ChiaveCustomColumn)
+                Dim ret As String = GetFieldString(cell, dt760_032.ChiaveCustomColumn.ColumnName)
+                Me(dt760_032.ChiaveCustomColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As String)
-                Dim a As Object = Me(dt760_032.ChiaveCustomColumn)
-                SetField(a, Value, dt760_032.ChiaveCustomColumn.ColumnName)
-                Me(dt760_032.ChiaveCustomColumn) = a
+                Dim cell As Object = Me(dt760_032.ChiaveCustomColumn)
+                SetField(cell, Value, dt760_032.ChiaveCustomColumn.ColumnName)
+                Me(dt760_032.ChiaveCustomColumn) = cell
             End Set
         End Property
 
         Public Property ForzaDati() As String
             Get
-                Dim a As Object = Me(dt760_032.ForzaDatiColumn)
-                Dim ret As String = GetFieldString(a, dt760_032.ForzaDatiColumn.ColumnName)
-                Me(dt760_032.ForzaDatiColumn) = a
+                Dim cell As Object = Me(dt760_032.ForzaDatiColumn)
+                Dim ret As String = GetFieldString(cell, dt760_032.ForzaDatiColumn.ColumnName)
+                Me(dt760_032.ForzaDatiColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As String)
-                Dim a As Object = Me(dt760_032.ForzaDatiColumn)
-                SetField(a, Value, dt760_032.ForzaDatiColumn.ColumnName)
-                Me(dt760_032.ForzaDatiColumn) = a
+                Dim cell As Object = Me(dt760_032.ForzaDatiColumn)
+                SetField(cell, Value, dt760_032.ForzaDatiColumn.ColumnName)
+                Me(dt760_032.ForzaDatiColumn) = cell
             End Set
         End Property
 
         Public Property Calc_X() As Int16
             Get
-                Dim a As Object = Me(dt760_032.Calc_XColumn)
-                Dim ret As Int16 = GetFieldShort(a, dt760_032.Calc_XColumn.ColumnName)
-                Me(dt760_032.Calc_XColumn) = a
+                Dim cell As Object = Me(dt760_032.Calc_XColumn)
+                Dim ret As Int16 = GetFieldShort(cell, dt760_032.Calc_XColumn.ColumnName)
+                Me(dt760_032.Calc_XColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As Int16)
@@ -376,114 +376,114 @@ Partial Public Class ds760_032
                     Return
                 End If
 
-                Dim a As Object = Me(dt760_032.Calc_XColumn)
-                SetField(a, Value, dt760_032.Calc_XColumn.ColumnName)
-                Me(dt760_032.Calc_XColumn) = a
+                Dim cell As Object = Me(dt760_032.Calc_XColumn)
+                SetField(cell, Value, dt760_032.Calc_XColumn.ColumnName)
+                Me(dt760_032.Calc_XColumn) = cell
             End Set
         End Property
 
         Public Property PerIniAlt() As String
             Get
-                Dim a As Object = Me(dt760_032.PerIniAltColumn)
-                Dim ret As String = GetFieldString(a, dt760_032.PerIniAltColumn.ColumnName)
-                Me(dt760_032.PerIniAltColumn) = a
+                Dim cell As Object = Me(dt760_032.PerIniAltColumn)
+                Dim ret As String = GetFieldString(cell, dt760_032.PerIniAltColumn.ColumnName)
+                Me(dt760_032.PerIniAltColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As String)
-                Dim a As Object = Me(dt760_032.PerIniAltColumn)
-                SetField(a, Value, dt760_032.PerIniAltColumn.ColumnName)
-                Me(dt760_032.PerIniAltColumn) = a
+                Dim cell As Object = Me(dt760_032.PerIniAltColumn)
+                SetField(cell, Value, dt760_032.PerIniAltColumn.ColumnName)
+                Me(dt760_032.PerIniAltColumn) = cell
             End Set
         End Property
 
         Public Property Irpeg_Deb() As Long
             Get
-                Dim a As Object = Me(dt760_032.Irpeg_DebColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.Irpeg_DebColumn.ColumnName, False)
-                Me(dt760_032.Irpeg_DebColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_DebColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.Irpeg_DebColumn.ColumnName, False)
+                Me(dt760_032.Irpeg_DebColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As Long)
-                Dim a As Object = Me(dt760_032.Irpeg_DebColumn)
-                SetField(a, Value, dt760_032.Irpeg_DebColumn.ColumnName)
-                Me(dt760_032.Irpeg_DebColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_DebColumn)
+                SetField(cell, Value, dt760_032.Irpeg_DebColumn.ColumnName)
+                Me(dt760_032.Irpeg_DebColumn) = cell
             End Set
         End Property
 
         Public ReadOnly Property Irpeg_Deb(ByVal bolNegative As Boolean) As Long
             Get
-                Dim a As Object = Me(dt760_032.Irpeg_DebColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.Irpeg_DebColumn.ColumnName, bolNegative)
-                Me(dt760_032.Irpeg_DebColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_DebColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.Irpeg_DebColumn.ColumnName, bolNegative)
+                Me(dt760_032.Irpeg_DebColumn) = cell
                 Return ret
             End Get
         End Property
 
         Public Property Irpeg_DaZFU() As Long
             Get
-                Dim a As Object = Me(dt760_032.Irpeg_DaZFUColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.Irpeg_DaZFUColumn.ColumnName, False)
-                Me(dt760_032.Irpeg_DaZFUColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_DaZFUColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.Irpeg_DaZFUColumn.ColumnName, False)
+                Me(dt760_032.Irpeg_DaZFUColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As Long)
-                Dim a As Object = Me(dt760_032.Irpeg_DaZFUColumn)
-                SetField(a, Value, dt760_032.Irpeg_DaZFUColumn.ColumnName)
-                Me(dt760_032.Irpeg_DaZFUColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_DaZFUColumn)
+                SetField(cell, Value, dt760_032.Irpeg_DaZFUColumn.ColumnName)
+                Me(dt760_032.Irpeg_DaZFUColumn) = cell
             End Set
         End Property
 
         Public ReadOnly Property Irpeg_DaZFU(ByVal bolNegative As Boolean) As Long
             Get
-                Dim a As Object = Me(dt760_032.Irpeg_DaZFUColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.Irpeg_DaZFUColumn.ColumnName, bolNegative)
-                Me(dt760_032.Irpeg_DaZFUColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_DaZFUColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.Irpeg_DaZFUColumn.ColumnName, bolNegative)
+                Me(dt760_032.Irpeg_DaZFUColumn) = cell
                 Return ret
             End Get
         End Property
 
         Public Property Irpeg_AltreEcc() As Long
             Get
-                Dim a As Object = Me(dt760_032.Irpeg_AltreEccColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.Irpeg_AltreEccColumn.ColumnName, False)
-                Me(dt760_032.Irpeg_AltreEccColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_AltreEccColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.Irpeg_AltreEccColumn.ColumnName, False)
+                Me(dt760_032.Irpeg_AltreEccColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As Long)
-                Dim a As Object = Me(dt760_032.Irpeg_AltreEccColumn)
-                SetField(a, Value, dt760_032.Irpeg_AltreEccColumn.ColumnName)
-                Me(dt760_032.Irpeg_AltreEccColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_AltreEccColumn)
+                SetField(cell, Value, dt760_032.Irpeg_AltreEccColumn.ColumnName)
+                Me(dt760_032.Irpeg_AltreEccColumn) = cell
             End Set
         End Property
 
         Public ReadOnly Property Irpeg_AltreEcc(ByVal bolNegative As Boolean) As Long
             Get
-                Dim a As Object = Me(dt760_032.Irpeg_AltreEccColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.Irpeg_AltreEccColumn.ColumnName, bolNegative)
-                Me(dt760_032.Irpeg_AltreEccColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_AltreEccColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.Irpeg_AltreEccColumn.ColumnName, bolNegative)
+                Me(dt760_032.Irpeg_AltreEccColumn) = cell
                 Return ret
             End Get
         End Property
 
         Public Property Irpeg_Cred() As Long
             Get
-                Dim a As Object = Me(dt760_032.Irpeg_CredColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.Irpeg_CredColumn.ColumnName, False)
-                Me(dt760_032.Irpeg_CredColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_CredColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.Irpeg_CredColumn.ColumnName, False)
+                Me(dt760_032.Irpeg_CredColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As Long)
-                Dim a As Object = Me(dt760_032.Irpeg_CredColumn)
-                SetField(a, Value, dt760_032.Irpeg_CredColumn.ColumnName)
-                Me(dt760_032.Irpeg_CredColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_CredColumn)
+                SetField(cell, Value, dt760_032.Irpeg_CredColumn.ColumnName)
+                Me(dt760_032.Irpeg_CredColumn) = cell
             End Set
         End Property
 
         Public ReadOnly Property Irpeg_Cred(ByVal bolNegative As Boolean) As Long
             Get
-                Dim a As Object = Me(dt760_032.Irpeg_CredColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.Irpeg_CredColumn.ColumnName, bolNegative)
-                Me(dt760_032.Irpeg_CredColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_CredColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.Irpeg_CredColumn.ColumnName, bolNegative)
+                Me(dt760_032.Irpeg_CredColumn) = cell
                 Return ret
             End Get
         End Property
@@ -491,46 +491,46 @@ Partial Public Class ds760_032
 
         Public Property Irpeg_Rimb() As Long
             Get
-                Dim a As Object = Me(dt760_032.Irpeg_RimbColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.Irpeg_RimbColumn.ColumnName, False)
-                Me(dt760_032.Irpeg_RimbColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_RimbColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.Irpeg_RimbColumn.ColumnName, False)
+                Me(dt760_032.Irpeg_RimbColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As Long)
-                Dim a As Object = Me(dt760_032.Irpeg_RimbColumn)
-                SetField(a, Value, dt760_032.Irpeg_RimbColumn.ColumnName)
-                Me(dt760_032.Irpeg_RimbColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_RimbColumn)
+                SetField(cell, Value, dt760_032.Irpeg_RimbColumn.ColumnName)
+                Me(dt760_032.Irpeg_RimbColumn) = cell
             End Set
         End Property
 
         Public ReadOnly Property Irpeg_Rimb(ByVal bolNegative As Boolean) As Long
             Get
-                Dim a As Object = Me(dt760_032.Irpeg_RimbColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.Irpeg_RimbColumn.ColumnName, bolNegative)
-                Me(dt760_032.Irpeg_RimbColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_RimbColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.Irpeg_RimbColumn.ColumnName, bolNegative)
+                Me(dt760_032.Irpeg_RimbColumn) = cell
                 Return ret
             End Get
         End Property
 
         Public Property Irpeg_Comp() As Long
             Get
-                Dim a As Object = Me(dt760_032.Irpeg_CompColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.Irpeg_CompColumn.ColumnName, False)
-                Me(dt760_032.Irpeg_CompColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_CompColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.Irpeg_CompColumn.ColumnName, False)
+                Me(dt760_032.Irpeg_CompColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As Long)
-                Dim a As Object = Me(dt760_032.Irpeg_CompColumn)
-                SetField(a, Value, dt760_032.Irpeg_CompColumn.ColumnName)
-                Me(dt760_032.Irpeg_CompColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_CompColumn)
+                SetField(cell, Value, dt760_032.Irpeg_CompColumn.ColumnName)
+                Me(dt760_032.Irpeg_CompColumn) = cell
             End Set
         End Property
 
         Public ReadOnly Property Irpeg_Comp(ByVal bolNegative As Boolean) As Long
             Get
-                Dim a As Object = Me(dt760_032.Irpeg_CompColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.Irpeg_CompColumn.ColumnName, bolNegative)
-                Me(dt760_032.Irpeg_CompColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_CompColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.Irpeg_CompColumn.ColumnName, bolNegative)
+                Me(dt760_032.Irpeg_CompColumn) = cell
                 Return ret
             End Get
         End Property
@@ -538,23 +538,23 @@ Partial Public Class ds760_032
 
         Public Property Irpeg_Ecc() As Long
             Get
-                Dim a As Object = Me(dt760_032.Irpeg_EccColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.Irpeg_EccColumn.ColumnName, False)
-                Me(dt760_032.Irpeg_EccColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_EccColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.Irpeg_EccColumn.ColumnName, False)
+                Me(dt760_032.Irpeg_EccColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As Long)
-                Dim a As Object = Me(dt760_032.Irpeg_EccColumn)
-                SetField(a, Value, dt760_032.Irpeg_EccColumn.ColumnName)
-                Me(dt760_032.Irpeg_EccColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_EccColumn)
+                SetField(cell, Value, dt760_032.Irpeg_EccColumn.ColumnName)
+                Me(dt760_032.Irpeg_EccColumn) = cell
             End Set
         End Property
 
         Public ReadOnly Property Irpeg_Ecc(ByVal bolNegative As Boolean) As Long
             Get
-                Dim a As Object = Me(dt760_032.Irpeg_EccColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.Irpeg_EccColumn.ColumnName, bolNegative)
-                Me(dt760_032.Irpeg_EccColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_EccColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.Irpeg_EccColumn.ColumnName, bolNegative)
+                Me(dt760_032.Irpeg_EccColumn) = cell
                 Return ret
             End Get
         End Property
@@ -562,69 +562,69 @@ Partial Public Class ds760_032
 
         Public Property Irpeg_CredTra() As Long
             Get
-                Dim a As Object = Me(dt760_032.Irpeg_CredTraColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.Irpeg_CredTraColumn.ColumnName, False)
-                Me(dt760_032.Irpeg_CredTraColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_CredTraColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.Irpeg_CredTraColumn.ColumnName, False)
+                Me(dt760_032.Irpeg_CredTraColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As Long)
-                Dim a As Object = Me(dt760_032.Irpeg_CredTraColumn)
-                SetField(a, Value, dt760_032.Irpeg_CredTraColumn.ColumnName)
-                Me(dt760_032.Irpeg_CredTraColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_CredTraColumn)
+                SetField(cell, Value, dt760_032.Irpeg_CredTraColumn.ColumnName)
+                Me(dt760_032.Irpeg_CredTraColumn) = cell
             End Set
         End Property
 
         Public ReadOnly Property Irpeg_CredTra(ByVal bolNegative As Boolean) As Long
             Get
-                Dim a As Object = Me(dt760_032.Irpeg_CredTraColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.Irpeg_CredTraColumn.ColumnName, bolNegative)
-                Me(dt760_032.Irpeg_CredTraColumn) = a
+                Dim cell As Object = Me(dt760_032.Irpeg_CredTraColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.Irpeg_CredTraColumn.ColumnName, bolNegative)
+                Me(dt760_032.Irpeg_CredTraColumn) = cell
                 Return ret
             End Get
         End Property
 
         Public Property K_Deb() As Long
             Get
-                Dim a As Object = Me(dt760_032.K_DebColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.K_DebColumn.ColumnName, False)
-                Me(dt760_032.K_DebColumn) = a
+                Dim cell As Object = Me(dt760_032.K_DebColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.K_DebColumn.ColumnName, False)
+                Me(dt760_032.K_DebColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As Long)
-                Dim a As Object = Me(dt760_032.K_DebColumn)
-                SetField(a, Value, dt760_032.K_DebColumn.ColumnName)
-                Me(dt760_032.K_DebColumn) = a
+                Dim cell As Object = Me(dt760_032.K_DebColumn)
+                SetField(cell, Value, dt760_032.K_DebColumn.ColumnName)
+                Me(dt760_032.K_DebColumn) = cell
             End Set
         End Property
 
         Public ReadOnly Property K_Deb(ByVal bolNegative As Boolean) As Long
             Get
-                Dim a As Object = Me(dt760_032.K_DebColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.K_DebColumn.ColumnName, bolNegative)
-                Me(dt760_032.K_DebColumn) = a
+                Dim cell As Object = Me(dt760_032.K_DebColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.K_DebColumn.ColumnName, bolNegative)
+                Me(dt760_032.K_DebColumn) = cell
                 Return ret
             End Get
         End Property
 
         Public Property K_Cred() As Long
             Get
-                Dim a As Object = Me(dt760_032.K_CredColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.K_CredColumn.ColumnName, False)
-                Me(dt760_032.K_CredColumn) = a
+                Dim cell As Object = Me(dt760_032.K_CredColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.K_CredColumn.ColumnName, False)
+                Me(dt760_032.K_CredColumn) = cell
                 Return ret
             End Get
             Set(ByVal Value As Long)
-                Dim a As Object = Me(dt760_032.K_CredColumn)
-                SetField(a, Value, dt760_032.K_CredColumn.ColumnName)
-                Me(dt760_032.K_CredColumn) = a
+                Dim cell As Object = Me(dt760_032.K_CredColumn)
+                SetField(cell, Value, dt760_032.K_CredColumn.ColumnName)
+                Me(dt760_032.K_CredColumn) = cell
             End Set
         End Property
 
         Public ReadOnly Property K_Cred(ByVal bolNegative As Boolean) As Long
             Get
-                Dim a As Object = Me(dt760_032.K_CredColumn)
-                Dim ret As Long = GetFieldlong(a, dt760_032.K_CredColumn.ColumnName, bolNegative)
-                Me(dt760_032.K_CredColumn) = a
+                Dim cell As Object = Me(dt760_032.K_CredColumn)
+                Dim ret As Long = GetFieldlong(cell, dt760_032.K_CredColumn.ColumnName, bolNegative)
+                Me(dt760_032.K_CredColumn) = cell
                 Return ret
             End Get
         End Property

@@ -24,13 +24,13 @@ Partial Public Class ds760_093
         Return Me.GetFieldString(Me(Me.dt760_093.DatVarColumn), Me.dt760_093.DatVarColumn.ColumnName)
       End Get
       Set(ByVal value As String)
-        ' All setters follow this order. Read the current cell into z, pass z with the new value
-        ' and the column name to SetField, then store z back into the cell. The cell ends up
-        ' holding whatever z contains after SetField, not necessarily value itself. Any new setter
+        ' All setters follow this order. Read the current cell into cell, pass cell with the new value
+        ' and the column name to SetField, then store cell back into the cell. The cell ends up
+        ' holding whatever cell contains after SetField, not necessarily value itself. Any new setter
         ' should keep all three steps.
-        Dim z As Object = Me(Me.dt760_093.DatVarColumn)
-        SetField(z, value, Me.dt760_093.DatVarColumn.ColumnName)
-        Me(Me.dt760_093.DatVarColumn) = z
+        Dim cell As Object = Me(Me.dt760_093.DatVarColumn)
+        SetField(cell, value, Me.dt760_093.DatVarColumn.ColumnName)
+        Me(Me.dt760_093.DatVarColumn) = cell
       End Set
     End Property
 
@@ -39,9 +39,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldString(Me(Me.dt760_093.OraVarColumn), Me.dt760_093.OraVarColumn.ColumnName)
       End Get
       Set(ByVal value As String)
-        Dim z As Object = Me(Me.dt760_093.OraVarColumn)
-        SetField(z, value, Me.dt760_093.OraVarColumn.ColumnName)
-        Me(Me.dt760_093.OraVarColumn) = z
+        Dim cell As Object = Me(Me.dt760_093.OraVarColumn)
+        SetField(cell, value, Me.dt760_093.OraVarColumn.ColumnName)
+        Me(Me.dt760_093.OraVarColumn) = cell
       End Set
     End Property
 
@@ -50,9 +50,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldString(Me(Me.dt760_093.FlagEditColumn), Me.dt760_093.FlagEditColumn.ColumnName)
       End Get
       Set(ByVal value As String)
-        Dim z As Object = Me(Me.dt760_093.FlagEditColumn)
-        SetField(z, value, Me.dt760_093.FlagEditColumn.ColumnName)
-        Me(Me.dt760_093.FlagEditColumn) = z
+        Dim cell As Object = Me(Me.dt760_093.FlagEditColumn)
+        SetField(cell, value, Me.dt760_093.FlagEditColumn.ColumnName)
+        Me(Me.dt760_093.FlagEditColumn) = cell
       End Set
     End Property
 
@@ -61,9 +61,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldString(Me(Me.dt760_093.ChiavePadreColumn), Me.dt760_093.ChiavePadreColumn.ColumnName)
       End Get
       Set(ByVal value As String)
-        Dim z As Object = Me(Me.dt760_093.ChiavePadreColumn)
-        SetField(z, value, Me.dt760_093.ChiavePadreColumn.ColumnName)
-        Me(Me.dt760_093.ChiavePadreColumn) = z
+        Dim cell As Object = Me(Me.dt760_093.ChiavePadreColumn)
+        SetField(cell, value, Me.dt760_093.ChiavePadreColumn.ColumnName)
+        Me(Me.dt760_093.ChiavePadreColumn) = cell
       End Set
     End Property
 
@@ -72,9 +72,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldString(Me(Me.dt760_093.ChiaveCustomColumn), Me.dt760_093.ChiaveCustomColumn.ColumnName)
       End Get
       Set(ByVal value As String)
-        Dim z As Object = Me(Me.dt760_093.ChiaveCustomColumn)
-        SetField(z, value, Me.dt760_093.ChiaveCustomColumn.ColumnName)
-        Me(Me.dt760_093.ChiaveCustomColumn) = z
+        Dim cell As Object = Me(Me.dt760_093.ChiaveCustomColumn)
+        SetField(cell, value, Me.dt760_093.ChiaveCustomColumn.ColumnName)
+        Me(Me.dt760_093.ChiaveCustomColumn) = cell
       End Set
     End Property
 
@@ -83,9 +83,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldString(Me(Me.dt760_093.ForzaQuadroColumn), Me.dt760_093.ForzaQuadroColumn.ColumnName)
       End Get
       Set(ByVal value As String)
-        Dim z As Object = Me(Me.dt760_093.ForzaQuadroColumn)
-        SetField(z, value, Me.dt760_093.ForzaQuadroColumn.ColumnName)
-        Me(Me.dt760_093.ForzaQuadroColumn) = z
+        Dim cell As Object = Me(Me.dt760_093.ForzaQuadroColumn)
+        SetField(cell, value, Me.dt760_093.ForzaQuadroColumn.ColumnName)
+        Me(Me.dt760_093.ForzaQuadroColumn) = cell
       End Set
     End Property
 
@@ -105,9 +105,9 @@ Partial Public Class ds760_093
           ' skipped. MsgBox blocks until it is dismissed.
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_U della tabella 760_093", value.ToString()))
         Else
-          Dim z As Object = Me(Me.dt760_093.Calc_UColumn)
-          SetField(z, value, Me.dt760_093.Calc_UColumn.ColumnName)
-          Me(Me.dt760_093.Calc_UColumn) = z
+          Dim cell As Object = Me(Me.dt760_093.Calc_UColumn)
+          SetField(cell, value, Me.dt760_093.Calc_UColumn.ColumnName)
+          Me(Me.dt760_093.Calc_UColumn) = cell
         End If
       End Set
     End Property
@@ -123,9 +123,9 @@ Partial Public Class ds760_093
           ' As with Calc_U, the column stays unchanged and the caller gets no error.
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna UtiCredRes della tabella 760_093", value.ToString()))
         Else
-          Dim z As Object = Me(Me.dt760_093.UtiCredResColumn)
-          SetField(z, value, Me.dt760_093.UtiCredResColumn.ColumnName)
-          Me(Me.dt760_093.UtiCredResColumn) = z
+          Dim cell As Object = Me(Me.dt760_093.UtiCredResColumn)
+          SetField(cell, value, Me.dt760_093.UtiCredResColumn.ColumnName)
+          Me(Me.dt760_093.UtiCredResColumn) = cell
         End If
       End Set
     End Property
@@ -138,9 +138,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldlong(Me(Me.dt760_093.CreResSezIColumn), Me.dt760_093.CreResSezIColumn.ColumnName, False)
       End Get
       Set(ByVal value As Int64)
-        Dim z As Object = Me(Me.dt760_093.CreResSezIColumn)
-        SetField(z, value, Me.dt760_093.CreResSezIColumn.ColumnName)
-        Me(Me.dt760_093.CreResSezIColumn) = z
+        Dim cell As Object = Me(Me.dt760_093.CreResSezIColumn)
+        SetField(cell, value, Me.dt760_093.CreResSezIColumn.ColumnName)
+        Me(Me.dt760_093.CreResSezIColumn) = cell
       End Set
     End Property
 
@@ -160,9 +160,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldlong(Me(Me.dt760_093.CreRicSezIColumn), Me.dt760_093.CreRicSezIColumn.ColumnName, False)
       End Get
       Set(ByVal value As Int64)
-        Dim z As Object = Me(Me.dt760_093.CreRicSezIColumn)
-        SetField(z, value, Me.dt760_093.CreRicSezIColumn.ColumnName)
-        Me(Me.dt760_093.CreRicSezIColumn) = z
+        Dim cell As Object = Me(Me.dt760_093.CreRicSezIColumn)
+        SetField(cell, value, Me.dt760_093.CreRicSezIColumn.ColumnName)
+        Me(Me.dt760_093.CreRicSezIColumn) = cell
       End Set
     End Property
 
@@ -177,9 +177,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldlong(Me(Me.dt760_093.CreSpettc1PerdColumn), Me.dt760_093.CreSpettc1PerdColumn.ColumnName, False)
       End Get
       Set(ByVal value As Int64)
-        Dim z As Object = Me(Me.dt760_093.CreSpettc1PerdColumn)
-        SetField(z, value, Me.dt760_093.CreSpettc1PerdColumn.ColumnName)
-        Me(Me.dt760_093.CreSpettc1PerdColumn) = z
+        Dim cell As Object = Me(Me.dt760_093.CreSpettc1PerdColumn)
+        SetField(cell, value, Me.dt760_093.CreSpettc1PerdColumn.ColumnName)
+        Me(Me.dt760_093.CreSpettc1PerdColumn) = cell
       End Set
     End Property
 
@@ -194,9 +194,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldlong(Me(Me.dt760_093.CreSpettPerColumn), Me.dt760_093.CreSpettPerColumn.ColumnName, False)
       End Get
       Set(ByVal value As Int64)
-        Dim z As Object = Me(Me.dt760_093.CreSpettPerColumn)
-        SetField(z, value, Me.dt760_093.CreSpettPerColumn.ColumnName)
-        Me(Me.dt760_093.CreSpettPerColumn) = z
+        Dim cell As Object = Me(Me.dt760_093.CreSpettPerColumn)
+        SetField(cell, value, Me.dt760_093.CreSpettPerColumn.ColumnName)
+        Me(Me.dt760_093.CreSpettPerColumn) = cell
       End Set
     End Property
 
@@ -211,9 +211,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldlong(Me(Me.dt760_093.RitenColumn), Me.dt760_093.RitenColumn.ColumnName, False)
       End Get
       Set(ByVal value As Int64)
-        Dim z As Object = Me(Me.dt760_093.RitenColumn)
-        SetField(z, value, Me.dt760_093.RitenColumn.ColumnName)
-        Me(Me.dt760_093.RitenColumn) = z
+        Dim cell As Object = Me(Me.dt760_093.RitenColumn)
+        SetField(cell, value, Me.dt760_093.RitenColumn.ColumnName)
+        Me(Me.dt760_093.RitenColumn) = cell
       End Set
     End Property
 
@@ -228,9 +228,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldlong(Me(Me.dt760_093.RitIVAColumn), Me.dt760_093.RitIVAColumn.ColumnName, False)
       End Get
       Set(ByVal value As Int64)
-        Dim z As Object = Me(Me.dt760_093.RitIVAColumn)
-        SetField(z, value, Me.dt760_093.RitIVAColumn.ColumnName)
-        Me(Me.dt760_093.RitIVAColumn) = z
+        Dim cell As Object = Me(Me.dt760_093.RitIVAColumn)
+        SetField(cell, value, Me.dt760_093.RitIVAColumn.ColumnName)
+        Me(Me.dt760_093.RitIVAColumn) = cell
       End Set
     End Property
 
@@ -245,9 +245,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldlong(Me(Me.dt760_093.IVASaldoColumn), Me.dt760_093.IVASaldoColumn.ColumnName, False)
       End Get
       Set(ByVal value As Int64)
-        Dim z As Object = Me(Me.dt760_093.IVASaldoColumn)
-        SetField(z, value, Me.dt760_093.IVASaldoColumn.ColumnName)
-        Me(Me.dt760_093.IVASaldoColumn) = z
+        Dim cell As Object = Me(Me.dt760_093.IVASaldoColumn)
+        SetField(cell, value, Me.dt760_093.IVASaldoColumn.ColumnName)
+        Me(Me.dt760_093.IVASaldoColumn) = cell
       End Set
     End Property
 
@@ -262,9 +262,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldlong(Me(Me.dt760_093.IRESAcconti17Column), Me.dt760_093.IRESAcconti17Column.ColumnName, False)
       End Get
       Set(ByVal value As Int64)
-        Dim z As Object = Me(Me.dt760_093.IRESAcconti17Column)
-        SetField(z, value, Me.dt760_093.IRESAcconti17Column.ColumnName)
-        Me(Me.dt760_093.IRESAcconti17Column) = z
+        Dim cell As Object = Me(Me.dt760_093.IRESAcconti17Column)
+        SetField(cell, value, Me.dt760_093.IRESAcconti17Column.ColumnName)
+        Me(Me.dt760_093.IRESAcconti17Column) = cell
       End Set
     End Property
 
@@ -279,9 +279,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldlong(Me(Me.dt760_093.IRESAccontiColumn), Me.dt760_093.IRESAccontiColumn.ColumnName, False)
       End Get
       Set(ByVal value As Int64)
-        Dim z As Object = Me(Me.dt760_093.IRESAccontiColumn)
-        SetField(z, value, Me.dt760_093.IRESAccontiColumn.ColumnName)
-        Me(Me.dt760_093.IRESAccontiColumn) = z
+        Dim cell As Object = Me(Me.dt760_093.IRESAccontiColumn)
+        SetField(cell, value, Me.dt760_093.IRESAccontiColumn.ColumnName)
+        Me(Me.dt760_093.IRESAccontiColumn) = cell
       End Set
     End Property
 
@@ -296,9 +296,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldlong(Me(Me.dt760_093.IRESSaldo17Column), Me.dt760_093.IRESSaldo17Column.ColumnName, False)
       End Get
       Set(ByVal value As Int64)
-        Dim z As Object = Me(Me.dt760_093.IRESSaldo17Column)
-        SetField(z, value, Me.dt760_093.IRESSaldo17Column.ColumnName)
-        Me(Me.dt760_093.IRESSaldo17Column) = z
+        Dim cell As Object = Me(Me.dt760_093.IRESSaldo17Column)
+        SetField(cell, value, Me.dt760_093.IRESSaldo17Column.ColumnName)
+        Me(Me.dt760_093.IRESSaldo17Column) = cell
       End Set
     End Property
 
@@ -313,9 +313,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldlong(Me(Me.dt760_093.IRESSaldoColumn), Me.dt760_093.IRESSaldoColumn.ColumnName, False)
       End Get
       Set(ByVal value As Int64)
-        Dim z As Object = Me(Me.dt760_093.IRESSaldoColumn)
-        SetField(z, value, Me.dt760_093.IRESSaldoColumn.ColumnName)
-        Me(Me.dt760_093.IRESSaldoColumn) = z
+        Dim cell As Object = Me(Me.dt760_093.IRESSaldoColumn)
+        SetField(cell, value, Me.dt760_093.IRESSaldoColumn.ColumnName)
+        Me(Me.dt760_093.IRESSaldoColumn) = cell
       End Set
     End Property
 
@@ -330,9 +330,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldlong(Me(Me.dt760_093.ImpSost17Column), Me.dt760_093.ImpSost17Column.ColumnName, False)
       End Get
       Set(ByVal value As Int64)
-        Dim z As Object = Me(Me.dt760_093.ImpSost17Column)
-        SetField(z, value, Me.dt760_093.ImpSost17Column.ColumnName)
-        Me(Me.dt760_093.ImpSost17Column) = z
+        Dim cell As Object = Me(Me.dt760_093.ImpSost17Column)
+        SetField(cell, value, Me.dt760_093.ImpSost17Column.ColumnName)
+        Me(Me.dt760_093.ImpSost17Column) = cell
       End Set
     End Property
 
@@ -347,9 +347,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldlong(Me(Me.dt760_093.ImpSostColumn), Me.dt760_093.ImpSostColumn.ColumnName, False)
       End Get
       Set(ByVal value As Int64)
-        Dim z As Object = Me(Me.dt760_093.ImpSostColumn)
-        SetField(z, value, Me.dt760_093.ImpSostColumn.ColumnName)
-        Me(Me.dt760_093.ImpSostColumn) = z
+        Dim cell As Object = Me(Me.dt760_093.ImpSostColumn)
+        SetField(cell, value, Me.dt760_093.ImpSostColumn.ColumnName)
+        Me(Me.dt760_093.ImpSostColumn) = cell
       End Set
     End Property
 
@@ -368,9 +368,9 @@ Partial Public Class ds760_093
         Return Me.GetFieldlong(Me(Me.dt760_093.IRAPColumn), Me.dt760_093.IRAPColumn.ColumnName, False)
       End Get
       Set(ByVal value As Int64)
-        Dim z As Object = Me(Me.dt760_093.IRAPColumn)
-        SetField(z, value, Me.dt760_093.IRAPColumn.ColumnName)
-        Me(Me.dt760_093.IRAPColumn) = z
+        Dim cell As Object = Me(Me.dt760_093.IRAPColumn)
+        SetField(cell, value, Me.dt760_093.IRAPColumn.ColumnName)
+        Me(Me.dt760_093.IRAPColumn) = cell
       End Set
     End Property
 

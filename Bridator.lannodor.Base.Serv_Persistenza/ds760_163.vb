@@ -406,9 +406,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.String)
                 Dim dc As DataColumn = Me.dt760_163.FLAGColumn
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.FLAGColumn.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.FLAGColumn.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -418,9 +418,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.String)
                 Dim dc As DataColumn = Me.dt760_163.DatVarColumn
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.DatVarColumn.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.DatVarColumn.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -430,9 +430,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.String)
                 Dim dc As DataColumn = Me.dt760_163.OraVarColumn
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.OraVarColumn.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.OraVarColumn.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -442,9 +442,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.String)
                 Dim dc As DataColumn = Me.dt760_163.FlagEditColumn
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.FlagEditColumn.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.FlagEditColumn.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -454,9 +454,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.String)
                 Dim dc As DataColumn = Me.dt760_163.ChiavePadreDicColumn
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.ChiavePadreDicColumn.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.ChiavePadreDicColumn.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -466,9 +466,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.String)
                 Dim dc As DataColumn = Me.dt760_163.ChiavePadreCustomColumn
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.ChiavePadreCustomColumn.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.ChiavePadreCustomColumn.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -478,9 +478,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.String)
                 Dim dc As DataColumn = Me.dt760_163.ChiaveCustomColumn
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.ChiaveCustomColumn.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.ChiaveCustomColumn.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -493,9 +493,9 @@ Public Class ds760_163
                 MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calcolo della tabella 760_163", value.ToString))
             Else
                 Dim dc As DataColumn = Me.dt760_163.CalcoloColumn
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.CalcoloColumn.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.CalcoloColumn.ColumnName)
+                Me.Item(dc) = cell
             End If
             End Set
         End Property
@@ -506,9 +506,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.String)
                 Dim dc As DataColumn = Me.dt760_163.S91CodFisColumn
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.S91CodFisColumn.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.S91CodFisColumn.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -518,9 +518,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.String)
                 Dim dc As DataColumn = Me.dt760_163.S91_RHColumn
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.S91_RHColumn.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.S91_RHColumn.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -530,9 +530,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.Int64)
                 Dim dc As DataColumn = Me.dt760_163.S91_Per1Column
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.S91_Per1Column.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.S91_Per1Column.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -548,9 +548,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.Int64)
                 Dim dc As DataColumn = Me.dt760_163.S91_PerCorrColumn
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.S91_PerCorrColumn.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.S91_PerCorrColumn.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -566,9 +566,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.Int64)
                 Dim dc As DataColumn = Me.dt760_163.S92c1Column
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.S92c1Column.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.S92c1Column.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -584,9 +584,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.Int64)
                 Dim dc As DataColumn = Me.dt760_163.S92c2Column
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.S92c2Column.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.S92c2Column.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -602,9 +602,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.Int64)
                 Dim dc As DataColumn = Me.dt760_163.S93PerdPreAnnoPrecColumn
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.S93PerdPreAnnoPrecColumn.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.S93PerdPreAnnoPrecColumn.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -620,9 +620,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.Int64)
                 Dim dc As DataColumn = Me.dt760_163.S93PerdPreColumn
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.S93PerdPreColumn.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.S93PerdPreColumn.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -638,9 +638,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.Int64)
                 Dim dc As DataColumn = Me.dt760_163.S93Column
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.S93Column.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.S93Column.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -656,9 +656,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.String)
                 Dim dc As DataColumn = Me.dt760_163.Sys_NumArcColumn
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.Sys_NumArcColumn.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.Sys_NumArcColumn.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -668,9 +668,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.Int32)
                 Dim dc As DataColumn = Me.dt760_163.Sys_IdentityColumn
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.Sys_IdentityColumn.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.Sys_IdentityColumn.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
@@ -680,9 +680,9 @@ Public Class ds760_163
             End Get
             Set(ByVal Value As System.Int32)
                 Dim dc As DataColumn = Me.dt760_163.Sys_NumDicColumn
-                Dim col As object = Me.Item(dc)
-                Me.SetField(col, Value, Me.dt760_163.Sys_NumDicColumn.ColumnName)
-                Me.Item(dc) = col
+                Dim cell As object = Me.Item(dc)
+                Me.SetField(cell, Value, Me.dt760_163.Sys_NumDicColumn.ColumnName)
+                Me.Item(dc) = cell
             End Set
         End Property
 
