@@ -102,18 +102,18 @@ Public Class ds760_151
   <DebuggerStepThrough()> Public Class _760_151DataTable
     Inherits DataTableBase
     Implements IEnumerable
-    Dim NeFLAG As DataColumn
-    Dim NeDatVar As DataColumn
-    Dim NeOraVar As DataColumn
-    Dim NeFlagEdit As DataColumn
-    Dim NeChiavePadreDic As DataColumn
-    Dim NeChiavePadreCustom As DataColumn
-    Dim NeChiaveCustom As DataColumn
-    Dim NeCodFis As DataColumn
-    Dim NeEccedenza As DataColumn
-    Dim NeNumArc As DataColumn
-    Dim NeIdentity As DataColumn
-    Dim Sys_NumDic As DataColumn
+    Dim dcFLAG As DataColumn
+    Dim dcDatVar As DataColumn
+    Dim dcOraVar As DataColumn
+    Dim dcFlagEdit As DataColumn
+    Dim dcChiavePadreDic As DataColumn
+    Dim dcChiavePadreCustom As DataColumn
+    Dim dcChiaveCustom As DataColumn
+    Dim dcCodFis As DataColumn
+    Dim dcEccedenza As DataColumn
+    Dim dcSys_NumArc As DataColumn
+    Dim dcSys_Identity As DataColumn
+    Dim dcSys_NumDic As DataColumn
     Friend Sub New()
       MyBase.New("760_151")
       InitClass()
@@ -138,144 +138,143 @@ Public Class ds760_151
     End Sub
 
     Friend Sub InitVars()
-      ' Some fields have names that differ from their columns, for example NeNumArc reads
-      ' "Sys_NumArc". A missing column leaves bridator field Nothing.
-      NeFLAG = Columns("FLAG")
-      NeDatVar = Columns("DatVar")
-      NeOraVar = Columns("OraVar")
-      NeFlagEdit = Columns("FlagEdit")
-      NeChiavePadreDic = Columns("ChiavePadreDic")
-      NeChiavePadreCustom = Columns("ChiavePadreCustom")
-      NeChiaveCustom = Columns("ChiaveCustom")
-      NeCodFis = Columns("CodFis")
-      NeEccedenza = Columns("Eccedenza")
-      NeNumArc = Columns("Sys_NumArc")
-      NeIdentity = Columns("Sys_Identity")
-      Sys_NumDic = Columns("Sys_NumDic")
+      ' A missing column leaves bridator field Nothing.
+      dcFLAG = Columns("FLAG")
+      dcDatVar = Columns("DatVar")
+      dcOraVar = Columns("OraVar")
+      dcFlagEdit = Columns("FlagEdit")
+      dcChiavePadreDic = Columns("ChiavePadreDic")
+      dcChiavePadreCustom = Columns("ChiavePadreCustom")
+      dcChiaveCustom = Columns("ChiaveCustom")
+      dcCodFis = Columns("CodFis")
+      dcEccedenza = Columns("Eccedenza")
+      dcSys_NumArc = Columns("Sys_NumArc")
+      dcSys_Identity = Columns("Sys_Identity")
+      dcSys_NumDic = Columns("Sys_NumDic")
     End Sub
     Private Sub InitClass()
-      NeFLAG = New DataColumn("FLAG", GetType(String), Nothing, System.Data.MappingType.Element)
+      dcFLAG = New DataColumn("FLAG", GetType(String), Nothing, System.Data.MappingType.Element)
       ' Strings longer than MaxLength are rejected when they are set: here 1 character, DatVar 6,
       ' OraVar 4, CodFis 16.
-      NeFLAG.MaxLength = 1
-      Columns.Add(NeFLAG)
+      dcFLAG.MaxLength = 1
+      Columns.Add(dcFLAG)
 
-      NeDatVar = New DataColumn("DatVar", GetType(String), Nothing, System.Data.MappingType.Element)
-      NeDatVar.MaxLength = 6
-      Columns.Add(NeDatVar)
+      dcDatVar = New DataColumn("DatVar", GetType(String), Nothing, System.Data.MappingType.Element)
+      dcDatVar.MaxLength = 6
+      Columns.Add(dcDatVar)
 
-      NeOraVar = New DataColumn("OraVar", GetType(String), Nothing, System.Data.MappingType.Element)
-      NeOraVar.MaxLength = 4
-      Columns.Add(NeOraVar)
+      dcOraVar = New DataColumn("OraVar", GetType(String), Nothing, System.Data.MappingType.Element)
+      dcOraVar.MaxLength = 4
+      Columns.Add(dcOraVar)
 
-      NeFlagEdit = New DataColumn("FlagEdit", GetType(String), Nothing, System.Data.MappingType.Element)
-      NeFlagEdit.MaxLength = 1
-      Columns.Add(NeFlagEdit)
+      dcFlagEdit = New DataColumn("FlagEdit", GetType(String), Nothing, System.Data.MappingType.Element)
+      dcFlagEdit.MaxLength = 1
+      Columns.Add(dcFlagEdit)
 
-      NeChiavePadreDic = New DataColumn("ChiavePadreDic", GetType(String), Nothing, System.Data.MappingType.Element)
-      NeChiavePadreDic.MaxLength = 4
+      dcChiavePadreDic = New DataColumn("ChiavePadreDic", GetType(String), Nothing, System.Data.MappingType.Element)
+      dcChiavePadreDic.MaxLength = 4
       ' The "PK" mark is on only three columns, while the unique constraint below covers five.
-      NeChiavePadreDic.ExtendedProperties.Add("PK", True)
-      Columns.Add(NeChiavePadreDic)
+      dcChiavePadreDic.ExtendedProperties.Add("PK", True)
+      Columns.Add(dcChiavePadreDic)
 
-      NeChiavePadreCustom = New DataColumn("ChiavePadreCustom", GetType(String), Nothing, System.Data.MappingType.Element)
-      NeChiavePadreCustom.MaxLength = 3
-      NeChiavePadreCustom.ExtendedProperties.Add("PK", True)
-      Columns.Add(NeChiavePadreCustom)
+      dcChiavePadreCustom = New DataColumn("ChiavePadreCustom", GetType(String), Nothing, System.Data.MappingType.Element)
+      dcChiavePadreCustom.MaxLength = 3
+      dcChiavePadreCustom.ExtendedProperties.Add("PK", True)
+      Columns.Add(dcChiavePadreCustom)
 
-      NeChiaveCustom = New DataColumn("ChiaveCustom", GetType(String), Nothing, System.Data.MappingType.Element)
-      NeChiaveCustom.MaxLength = 3
-      NeChiaveCustom.ExtendedProperties.Add("PK", True)
-      Columns.Add(NeChiaveCustom)
+      dcChiaveCustom = New DataColumn("ChiaveCustom", GetType(String), Nothing, System.Data.MappingType.Element)
+      dcChiaveCustom.MaxLength = 3
+      dcChiaveCustom.ExtendedProperties.Add("PK", True)
+      Columns.Add(dcChiaveCustom)
 
-      NeCodFis = New DataColumn("CodFis", GetType(String), Nothing, System.Data.MappingType.Element)
-      NeCodFis.MaxLength = 16
-      Columns.Add(NeCodFis)
+      dcCodFis = New DataColumn("CodFis", GetType(String), Nothing, System.Data.MappingType.Element)
+      dcCodFis.MaxLength = 16
+      Columns.Add(dcCodFis)
 
-      NeEccedenza = New DataColumn("Eccedenza", GetType(Int64), Nothing, System.Data.MappingType.Element)
-      Columns.Add(NeEccedenza)
+      dcEccedenza = New DataColumn("Eccedenza", GetType(Int64), Nothing, System.Data.MappingType.Element)
+      Columns.Add(dcEccedenza)
 
-      NeNumArc = New DataColumn("Sys_NumArc", GetType(String), Nothing, System.Data.MappingType.Element)
-      NeNumArc.MaxLength = 3
-      Columns.Add(NeNumArc)
+      dcSys_NumArc = New DataColumn("Sys_NumArc", GetType(String), Nothing, System.Data.MappingType.Element)
+      dcSys_NumArc.MaxLength = 3
+      Columns.Add(dcSys_NumArc)
 
-      NeIdentity = New DataColumn("Sys_Identity", GetType(Int32), Nothing, System.Data.MappingType.Element)
+      dcSys_Identity = New DataColumn("Sys_Identity", GetType(Int32), Nothing, System.Data.MappingType.Element)
       ' This column needs no value from callers, because AutoIncrement fills it. Rows start at 1
       ' and go 1, 2, 3.
-      NeIdentity.AllowDBNull = False
-      NeIdentity.AutoIncrement = True
-      NeIdentity.AutoIncrementSeed = 1
-      NeIdentity.AutoIncrementStep = 1
-      Columns.Add(NeIdentity)
+      dcSys_Identity.AllowDBNull = False
+      dcSys_Identity.AutoIncrement = True
+      dcSys_Identity.AutoIncrementSeed = 1
+      dcSys_Identity.AutoIncrementStep = 1
+      Columns.Add(dcSys_Identity)
 
-      Sys_NumDic = New DataColumn("Sys_NumDic", GetType(Int32), Nothing, System.Data.MappingType.Element)
+      dcSys_NumDic = New DataColumn("Sys_NumDic", GetType(Int32), Nothing, System.Data.MappingType.Element)
       ' This column has no default and does not allow null, so every row must set Sys_NumDic
       ' before Rows.Add.
-      Sys_NumDic.AllowDBNull = False
-      Columns.Add(Sys_NumDic)
+      dcSys_NumDic.AllowDBNull = False
+      Columns.Add(dcSys_NumDic)
 
       ' The last argument True makes this the primary key, which Rows.Find in FindByKey relies on.
       ' Sys_Identity is part of the key, so keys stay unique unless identities are set by hand.
-      Constraints.Add(New UniqueConstraint("Uqc760_151", New DataColumn() {NeChiavePadreDic, NeChiavePadreCustom, NeChiaveCustom, NeNumArc, NeIdentity}, True))
+      Constraints.Add(New UniqueConstraint("Uqc760_151", New DataColumn() {dcChiavePadreDic, dcChiavePadreCustom, dcChiaveCustom, dcSys_NumArc, dcSys_Identity}, True))
     End Sub 'InitClass
     Public ReadOnly Property FLAGColumn() As DataColumn
       Get
-        Return NeFLAG
+        Return dcFLAG
       End Get
     End Property
     Public ReadOnly Property DatVarColumn() As DataColumn
       Get
-        Return NeDatVar
+        Return dcDatVar
       End Get
     End Property
     Public ReadOnly Property OraVarColumn() As DataColumn
       Get
-        Return NeOraVar
+        Return dcOraVar
       End Get
     End Property
     Public ReadOnly Property FlagEditColumn() As DataColumn
       Get
-        Return NeFlagEdit
+        Return dcFlagEdit
       End Get
     End Property
     Public ReadOnly Property ChiavePadreDicColumn() As DataColumn
       Get
-        Return NeChiavePadreDic
+        Return dcChiavePadreDic
       End Get
     End Property
     Public ReadOnly Property ChiavePadreCustomColumn() As DataColumn
       Get
-        Return NeChiavePadreCustom
+        Return dcChiavePadreCustom
       End Get
     End Property
     Public ReadOnly Property ChiaveCustomColumn() As DataColumn
       Get
-        Return NeChiaveCustom
+        Return dcChiaveCustom
       End Get
     End Property
     Public ReadOnly Property CodFisColumn() As DataColumn
       Get
-        Return NeCodFis
+        Return dcCodFis
       End Get
     End Property
     Public ReadOnly Property EccedenzaColumn() As DataColumn
       Get
-        Return NeEccedenza
+        Return dcEccedenza
       End Get
     End Property
     Public ReadOnly Property Sys_NumArcColumn() As DataColumn
       Get
-        Return NeNumArc
+        Return dcSys_NumArc
       End Get
     End Property
     Public ReadOnly Property Sys_IdentityColumn() As DataColumn
       Get
-        Return NeIdentity
+        Return dcSys_Identity
       End Get
     End Property
     Public ReadOnly Property Sys_NumDicColumn() As DataColumn
       Get
-        Return Sys_NumDic
+        Return dcSys_NumDic
       End Get
     End Property
     ''' <summary>

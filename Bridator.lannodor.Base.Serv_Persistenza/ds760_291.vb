@@ -41,19 +41,19 @@ Imports Bridator.Framework.Base.Serv_DefBase
     End Sub
 
     Friend Sub InitVars()
-        Me.vt760_291 = CType(Me.Tables("760_291"), _760_291DataTable)
+        Me.dt760_291 = CType(Me.Tables("760_291"), _760_291DataTable)
         ' Tables("760_291") gives Nothing when the schema had no such table. In that case this
         ' step is skipped and _760_291 returns Nothing.
-        If Not vt760_291 Is Nothing Then
-            vt760_291.InitVars()
+        If Not dt760_291 Is Nothing Then
+            dt760_291.InitVars()
         End If
     End Sub
 
     Private Sub InitClass()
         Me.DataSetName = "ds760_291"
         Me.EnforceConstraints = True
-        Me.vt760_291 = New _760_291DataTable
-        Me.Tables.Add(vt760_291)
+        Me.dt760_291 = New _760_291DataTable
+        Me.Tables.Add(dt760_291)
     End Sub
 #End Region
 
@@ -89,10 +89,10 @@ Imports Bridator.Framework.Base.Serv_DefBase
 #End Region
 
 #Region "Public Property Tabella"
-    Dim vt760_291 As _760_291DataTable
+    Dim dt760_291 As _760_291DataTable
     Public ReadOnly Property _760_291() As _760_291DataTable
         Get
-            Return Me.vt760_291
+            Return Me.dt760_291
         End Get
     End Property
 #End Region
@@ -100,7 +100,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 #Region "Clone"
     Public Overrides Function Clone() As DataSet
         Dim retObj As ds760_291 = CType(MyBase.Clone(), ds760_291)
-        ' Rebinds vt760_291 to the table found by name in the clone's own Tables collection.
+        ' Rebinds dt760_291 to the table found by name in the clone's own Tables collection.
         retObj.InitVars()
         Return retObj
     End Function
