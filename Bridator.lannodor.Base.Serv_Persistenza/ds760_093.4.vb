@@ -24,8 +24,8 @@ Partial Public Class ds760_093
         Return Me.GetFieldString(Me(Me.dt760_093.DatVarColumn), Me.dt760_093.DatVarColumn.ColumnName)
       End Get
       Set(ByVal value As String)
-        ' All setters follow this order. Read the current cell into cell, pass cell with the new value
-        ' and the column name to SetField, then store cell back into the cell. The cell ends up
+        ' All setters follow this order. Read the current cell into cell, pass it with the new value
+        ' and the column name to SetField, then store it back into the column. The column ends up
         ' holding whatever cell contains after SetField, not necessarily value itself. Any new setter
         ' should keep all three steps.
         Dim cell As Object = Me(Me.dt760_093.DatVarColumn)

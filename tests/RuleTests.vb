@@ -44,7 +44,7 @@ Public Class RuleTests
     <InlineData(GetType(ds760_215), "760_215", "Sys_NumDic", 7, 7, False)>             ' GetFieldInt(cell)
     <InlineData(GetType(ds760_215), "760_215", "Reddito", 1500L, 1500L, True)>         ' GetFieldlong(cell, flag)
     <InlineData(GetType(ds760_103), "760_103", "FC31", 1500L, 1500L, True)>            ' GetFieldlong/SetField(CType(cell, Object), …)
-    <InlineData(GetType(ds760_093), "760_093", "DatVar", "230101", "230101", False)>   ' SetField(z, value, name) on a local z
+    <InlineData(GetType(ds760_093), "760_093", "DatVar", "230101", "230101", False)>   ' SetField(cell, value, name) on a local cell
     Public Sub EachCallFormReadsEmptyThenGivesBackWhatIsWritten(ByVal dataSet As Type, ByVal table As String, ByVal field As String,
                                                                 ByVal written As Object, ByVal expected As Object, ByVal hasNegative As Boolean)
         Dim ds = CType(Activator.CreateInstance(dataSet), DataSet)
