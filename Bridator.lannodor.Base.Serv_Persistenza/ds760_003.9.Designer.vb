@@ -10,7 +10,7 @@ Partial Public Class ds760_003
 		
         Public Property AltroEsenteC5() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.AltroEsenteC5Column), Me.dt760_003.AltroEsenteC5Column.ColumnName, False), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.AltroEsenteC5Column), Me.dt760_003.AltroEsenteC5Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me(Me.dt760_003.AltroEsenteC5Column), value, Me.dt760_003.AltroEsenteC5Column.ColumnName)
@@ -18,13 +18,13 @@ Partial Public Class ds760_003
         End Property
         Public ReadOnly Property AltroEsenteC5(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.AltroEsenteC5Column), Me.dt760_003.AltroEsenteC5Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.AltroEsenteC5Column), Me.dt760_003.AltroEsenteC5Column.ColumnName, bolNegative)
             End Get
         End Property
 		
         Public Property AgevACE() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.AgevACEColumn), Me.dt760_003.AgevACEColumn.ColumnName, False), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.AgevACEColumn), Me.dt760_003.AgevACEColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me(Me.dt760_003.AgevACEColumn), value, Me.dt760_003.AgevACEColumn.ColumnName)
@@ -32,7 +32,7 @@ Partial Public Class ds760_003
         End Property
         Public ReadOnly Property AgevACE(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.AgevACEColumn), Me.dt760_003.AgevACEColumn.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.AgevACEColumn), Me.dt760_003.AgevACEColumn.ColumnName, bolNegative)
             End Get
         End Property
 		
@@ -47,7 +47,7 @@ Partial Public Class ds760_003
 		
         Public Property VarDimVal57() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal57Column), Me.dt760_003.VarDimVal57Column.ColumnName, False), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal57Column), Me.dt760_003.VarDimVal57Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me(Me.dt760_003.VarDimVal57Column), value, Me.dt760_003.VarDimVal57Column.ColumnName)
@@ -55,7 +55,7 @@ Partial Public Class ds760_003
         End Property
         Public ReadOnly Property VarDimVal57(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal57Column), Me.dt760_003.VarDimVal57Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal57Column), Me.dt760_003.VarDimVal57Column.ColumnName, bolNegative)
             End Get
         End Property
 		
@@ -70,7 +70,7 @@ Partial Public Class ds760_003
 		
         Public Property VarDimVal58() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal58Column), Me.dt760_003.VarDimVal58Column.ColumnName, False), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal58Column), Me.dt760_003.VarDimVal58Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me(Me.dt760_003.VarDimVal58Column), value, Me.dt760_003.VarDimVal58Column.ColumnName)
@@ -78,7 +78,7 @@ Partial Public Class ds760_003
         End Property
         Public ReadOnly Property VarDimVal58(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal58Column), Me.dt760_003.VarDimVal58Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal58Column), Me.dt760_003.VarDimVal58Column.ColumnName, bolNegative)
             End Get
         End Property
 		
@@ -93,7 +93,7 @@ Partial Public Class ds760_003
 		
         Public Property VarDimVal59() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal59Column), Me.dt760_003.VarDimVal59Column.ColumnName, False), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal59Column), Me.dt760_003.VarDimVal59Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me(Me.dt760_003.VarDimVal59Column), value, Me.dt760_003.VarDimVal59Column.ColumnName)
@@ -101,7 +101,7 @@ Partial Public Class ds760_003
         End Property
         Public ReadOnly Property VarDimVal59(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal59Column), Me.dt760_003.VarDimVal59Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal59Column), Me.dt760_003.VarDimVal59Column.ColumnName, bolNegative)
             End Get
         End Property
 		
@@ -116,7 +116,7 @@ Partial Public Class ds760_003
 		
         Public Property VarDimVal60() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal60Column), Me.dt760_003.VarDimVal60Column.ColumnName, False), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal60Column), Me.dt760_003.VarDimVal60Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me(Me.dt760_003.VarDimVal60Column), value, Me.dt760_003.VarDimVal60Column.ColumnName)
@@ -124,7 +124,7 @@ Partial Public Class ds760_003
         End Property
         Public ReadOnly Property VarDimVal60(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal60Column), Me.dt760_003.VarDimVal60Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal60Column), Me.dt760_003.VarDimVal60Column.ColumnName, bolNegative)
             End Get
         End Property
 		
@@ -139,7 +139,7 @@ Partial Public Class ds760_003
 		
         Public Property VarDimVal61() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal61Column), Me.dt760_003.VarDimVal61Column.ColumnName, False), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal61Column), Me.dt760_003.VarDimVal61Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me(Me.dt760_003.VarDimVal61Column), value, Me.dt760_003.VarDimVal61Column.ColumnName)
@@ -147,7 +147,7 @@ Partial Public Class ds760_003
         End Property
         Public ReadOnly Property VarDimVal61(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal61Column), Me.dt760_003.VarDimVal61Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal61Column), Me.dt760_003.VarDimVal61Column.ColumnName, bolNegative)
             End Get
         End Property
 		
@@ -162,7 +162,7 @@ Partial Public Class ds760_003
 		
         Public Property VarDimVal62() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal62Column), Me.dt760_003.VarDimVal62Column.ColumnName, False), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal62Column), Me.dt760_003.VarDimVal62Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me(Me.dt760_003.VarDimVal62Column), value, Me.dt760_003.VarDimVal62Column.ColumnName)
@@ -170,7 +170,7 @@ Partial Public Class ds760_003
         End Property
         Public ReadOnly Property VarDimVal62(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal62Column), Me.dt760_003.VarDimVal62Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal62Column), Me.dt760_003.VarDimVal62Column.ColumnName, bolNegative)
             End Get
         End Property
 		
@@ -185,7 +185,7 @@ Partial Public Class ds760_003
 		
         Public Property VarDimVal63() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal63Column), Me.dt760_003.VarDimVal63Column.ColumnName, False), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal63Column), Me.dt760_003.VarDimVal63Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me(Me.dt760_003.VarDimVal63Column), value, Me.dt760_003.VarDimVal63Column.ColumnName)
@@ -193,7 +193,7 @@ Partial Public Class ds760_003
         End Property
         Public ReadOnly Property VarDimVal63(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal63Column), Me.dt760_003.VarDimVal63Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal63Column), Me.dt760_003.VarDimVal63Column.ColumnName, bolNegative)
             End Get
         End Property
 		
@@ -208,7 +208,7 @@ Partial Public Class ds760_003
 		
         Public Property VarDimVal64() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal64Column), Me.dt760_003.VarDimVal64Column.ColumnName, False), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal64Column), Me.dt760_003.VarDimVal64Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me(Me.dt760_003.VarDimVal64Column), value, Me.dt760_003.VarDimVal64Column.ColumnName)
@@ -216,7 +216,7 @@ Partial Public Class ds760_003
         End Property
         Public ReadOnly Property VarDimVal64(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal64Column), Me.dt760_003.VarDimVal64Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal64Column), Me.dt760_003.VarDimVal64Column.ColumnName, bolNegative)
             End Get
         End Property
 		
@@ -231,7 +231,7 @@ Partial Public Class ds760_003
 		
         Public Property VarDimVal65() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal65Column), Me.dt760_003.VarDimVal65Column.ColumnName, False), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal65Column), Me.dt760_003.VarDimVal65Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me(Me.dt760_003.VarDimVal65Column), value, Me.dt760_003.VarDimVal65Column.ColumnName)
@@ -239,7 +239,7 @@ Partial Public Class ds760_003
         End Property
         Public ReadOnly Property VarDimVal65(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal65Column), Me.dt760_003.VarDimVal65Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal65Column), Me.dt760_003.VarDimVal65Column.ColumnName, bolNegative)
             End Get
         End Property
 		
@@ -254,7 +254,7 @@ Partial Public Class ds760_003
 		
         Public Property VarDimVal67() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal67Column), Me.dt760_003.VarDimVal67Column.ColumnName, False), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal67Column), Me.dt760_003.VarDimVal67Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me(Me.dt760_003.VarDimVal67Column), value, Me.dt760_003.VarDimVal67Column.ColumnName)
@@ -262,13 +262,13 @@ Partial Public Class ds760_003
         End Property
         Public ReadOnly Property VarDimVal67(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.VarDimVal67Column), Me.dt760_003.VarDimVal67Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.VarDimVal67Column), Me.dt760_003.VarDimVal67Column.ColumnName, bolNegative)
             End Get
         End Property
 		
         Public Property ReddImpCoop() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.ReddImpCoopColumn), Me.dt760_003.ReddImpCoopColumn.ColumnName, False), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.ReddImpCoopColumn), Me.dt760_003.ReddImpCoopColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me(Me.dt760_003.ReddImpCoopColumn), value, Me.dt760_003.ReddImpCoopColumn.ColumnName)
@@ -276,7 +276,7 @@ Partial Public Class ds760_003
         End Property
         Public ReadOnly Property ReddImpCoop(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_003.ReddImpCoopColumn), Me.dt760_003.ReddImpCoopColumn.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_003.ReddImpCoopColumn), Me.dt760_003.ReddImpCoopColumn.ColumnName, bolNegative)
             End Get
         End Property
 		

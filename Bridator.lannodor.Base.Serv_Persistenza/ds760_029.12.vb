@@ -18,7 +18,7 @@ Partial Public Class ds760_029
                 ' to GetFieldlong as is. On a Deleted row, reading the current version throws
                 ' DeletedRowInaccessibleException, so this getter and every one after it need a
                 ' row that is not Deleted.
-                Return CType(GetFieldlong(Me(Me.dt760_029.N15DaRSColumn), Me.dt760_029.N15DaRSColumn.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N15DaRSColumn), Me.dt760_029.N15DaRSColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 ' The setter also reads Me(column) first, so SetField gets the old cell value
@@ -35,7 +35,7 @@ Partial Public Class ds760_029
                 ' difference from the plain getter. VB chooses between the two forms by argument
                 ' count, so N15DaRS(True) can be read but never assigned. Writes always go through
                 ' the parameterless form.
-                Return CType(GetFieldlong(Me(Me.dt760_029.N15DaRSColumn), Me.dt760_029.N15DaRSColumn.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N15DaRSColumn), Me.dt760_029.N15DaRSColumn.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N15DaRS.get
@@ -44,7 +44,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 22>
         Public Property N15RitNonUt() As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N15RitNonUtColumn), Me.dt760_029.N15RitNonUtColumn.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N15RitNonUtColumn), Me.dt760_029.N15RitNonUtColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N15RitNonUtColumn), Value, Me.dt760_029.N15RitNonUtColumn.ColumnName)
@@ -53,7 +53,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N15RitNonUt.get
         Public ReadOnly Property N15RitNonUt(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N15RitNonUtColumn), Me.dt760_029.N15RitNonUtColumn.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N15RitNonUtColumn), Me.dt760_029.N15RitNonUtColumn.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N15RitNonUt.get
@@ -65,7 +65,7 @@ Partial Public Class ds760_029
                 ' N15 is declared without empty parentheses, unlike bridator neighbours. VB treats both
                 ' spellings the same, so N15(flag) still resolves to the read-only overload below,
                 ' and plain N15 to the read-write property.
-                Return CType(GetFieldlong(Me(Me.dt760_029.N15Column), Me.dt760_029.N15Column.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N15Column), Me.dt760_029.N15Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N15Column), Value, Me.dt760_029.N15Column.ColumnName)
@@ -74,7 +74,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N15.get
         Public ReadOnly Property N15(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N15Column), Me.dt760_029.N15Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N15Column), Me.dt760_029.N15Column.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N15.get
@@ -83,7 +83,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 10>
         Public Property N16() As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N16Column), Me.dt760_029.N16Column.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N16Column), Me.dt760_029.N16Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N16Column), Value, Me.dt760_029.N16Column.ColumnName)
@@ -92,7 +92,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N16.get
         Public ReadOnly Property N16(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N16Column), Me.dt760_029.N16Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N16Column), Me.dt760_029.N16Column.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N16.get
@@ -101,7 +101,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 10>
         Public Property N17() As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N17Column), Me.dt760_029.N17Column.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N17Column), Me.dt760_029.N17Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N17Column), Value, Me.dt760_029.N17Column.ColumnName)
@@ -110,7 +110,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N17.get
         Public ReadOnly Property N17(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N17Column), Me.dt760_029.N17Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N17Column), Me.dt760_029.N17Column.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N17.get
@@ -119,7 +119,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 10>
         Public Property N18Comp() As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N18CompColumn), Me.dt760_029.N18CompColumn.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N18CompColumn), Me.dt760_029.N18CompColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N18CompColumn), Value, Me.dt760_029.N18CompColumn.ColumnName)
@@ -128,7 +128,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N18Comp.get
         Public ReadOnly Property N18Comp(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N18CompColumn), Me.dt760_029.N18CompColumn.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N18CompColumn), Me.dt760_029.N18CompColumn.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N18Comp.get
@@ -137,7 +137,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 10>
         Public Property N18Trust() As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N18TrustColumn), Me.dt760_029.N18TrustColumn.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N18TrustColumn), Me.dt760_029.N18TrustColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N18TrustColumn), Value, Me.dt760_029.N18TrustColumn.ColumnName)
@@ -146,7 +146,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N18Trust.get
         Public ReadOnly Property N18Trust(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N18TrustColumn), Me.dt760_029.N18TrustColumn.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N18TrustColumn), Me.dt760_029.N18TrustColumn.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N18Trust.get
@@ -155,7 +155,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 15>
         Public Property N18() As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N18Column), Me.dt760_029.N18Column.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N18Column), Me.dt760_029.N18Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N18Column), Value, Me.dt760_029.N18Column.ColumnName)
@@ -164,7 +164,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N18.get
         Public ReadOnly Property N18(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N18Column), Me.dt760_029.N18Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N18Column), Me.dt760_029.N18Column.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N18.get
@@ -173,7 +173,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 20>
         Public Property N19_DaRH21() As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N19_DaRH21Column), Me.dt760_029.N19_DaRH21Column.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N19_DaRH21Column), Me.dt760_029.N19_DaRH21Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N19_DaRH21Column), Value, Me.dt760_029.N19_DaRH21Column.ColumnName)
@@ -182,7 +182,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N19DARH21.get
         Public ReadOnly Property N19_DaRH21(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N19_DaRH21Column), Me.dt760_029.N19_DaRH21Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N19_DaRH21Column), Me.dt760_029.N19_DaRH21Column.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N19DARH21.get
@@ -191,7 +191,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 20>
         Public Property N19_DaRL4() As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N19_DaRL4Column), Me.dt760_029.N19_DaRL4Column.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N19_DaRL4Column), Me.dt760_029.N19_DaRL4Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N19_DaRL4Column), Value, Me.dt760_029.N19_DaRL4Column.ColumnName)
@@ -200,7 +200,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N19DARL4.get
         Public ReadOnly Property N19_DaRL4(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N19_DaRL4Column), Me.dt760_029.N19_DaRL4Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N19_DaRL4Column), Me.dt760_029.N19_DaRL4Column.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N19DARL4.get
@@ -209,7 +209,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 25>
         Public Property N19Ecced() As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N19EccedColumn), Me.dt760_029.N19EccedColumn.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N19EccedColumn), Me.dt760_029.N19EccedColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N19EccedColumn), Value, Me.dt760_029.N19EccedColumn.ColumnName)
@@ -218,7 +218,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N19Ecced.get
         Public ReadOnly Property N19Ecced(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N19EccedColumn), Me.dt760_029.N19EccedColumn.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N19EccedColumn), Me.dt760_029.N19EccedColumn.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N19Ecced.get
@@ -227,7 +227,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 80>
         Public Property N19DaCNM() As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N19DaCNMColumn), Me.dt760_029.N19DaCNMColumn.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N19DaCNMColumn), Me.dt760_029.N19DaCNMColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N19DaCNMColumn), Value, Me.dt760_029.N19DaCNMColumn.ColumnName)
@@ -236,7 +236,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N19DACNM.get
         Public ReadOnly Property N19DaCNM(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N19DaCNMColumn), Me.dt760_029.N19DaCNMColumn.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N19DaCNMColumn), Me.dt760_029.N19DaCNMColumn.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N19DACNM.get
@@ -245,7 +245,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 81>
         Public Property N19DaRV() As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N19DaRVColumn), Me.dt760_029.N19DaRVColumn.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N19DaRVColumn), Me.dt760_029.N19DaRVColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N19DaRVColumn), Value, Me.dt760_029.N19DaRVColumn.ColumnName)
@@ -254,7 +254,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N19DARV.get
         Public ReadOnly Property N19DaRV(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N19DaRVColumn), Me.dt760_029.N19DaRVColumn.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N19DaRVColumn), Me.dt760_029.N19DaRVColumn.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N19DARV.get
@@ -263,7 +263,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 25>
         Public Property N19DiCui As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N19DiCuiColumn), Me.dt760_029.N19DiCuiColumn.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N19DiCuiColumn), Me.dt760_029.N19DiCuiColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N19DiCuiColumn), Value, Me.dt760_029.N19DiCuiColumn.ColumnName)
@@ -272,7 +272,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N19DICUI.get
         Public ReadOnly Property N19DiCui(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N19DiCuiColumn), Me.dt760_029.N19DiCuiColumn.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N19DiCuiColumn), Me.dt760_029.N19DiCuiColumn.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N19DICUI.get
@@ -281,7 +281,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 25>
         Public Property N19() As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N19Column), Me.dt760_029.N19Column.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N19Column), Me.dt760_029.N19Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N19Column), Value, Me.dt760_029.N19Column.ColumnName)
@@ -290,7 +290,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N19.get
         Public ReadOnly Property N19(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N19Column), Me.dt760_029.N19Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N19Column), Me.dt760_029.N19Column.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N19.get
@@ -299,7 +299,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 25>
         Public Property N20() As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N20Column), Me.dt760_029.N20Column.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N20Column), Me.dt760_029.N20Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N20Column), Value, Me.dt760_029.N20Column.ColumnName)
@@ -308,7 +308,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N20.get
         Public ReadOnly Property N20(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N20Column), Me.dt760_029.N20Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N20Column), Me.dt760_029.N20Column.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N20.get
@@ -317,7 +317,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 25>
         Public Property N21() As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N21Column), Me.dt760_029.N21Column.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N21Column), Me.dt760_029.N21Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N21Column), Value, Me.dt760_029.N21Column.ColumnName)
@@ -326,7 +326,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N21.get
         Public ReadOnly Property N21(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N21Column), Me.dt760_029.N21Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N21Column), Me.dt760_029.N21Column.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N21.get
@@ -335,7 +335,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 85>
         Public Property N22_DaRH22() As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N22_DaRH22Column), Me.dt760_029.N22_DaRH22Column.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N22_DaRH22Column), Me.dt760_029.N22_DaRH22Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N22_DaRH22Column), Value, Me.dt760_029.N22_DaRH22Column.ColumnName)
@@ -344,7 +344,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N22DARH22.get
         Public ReadOnly Property N22_DaRH22(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N22_DaRH22Column), Me.dt760_029.N22_DaRH22Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N22_DaRH22Column), Me.dt760_029.N22_DaRH22Column.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N22DARH22.get
@@ -353,7 +353,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 75>
         Public Property N22_DaRL4() As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N22_DaRL4Column), Me.dt760_029.N22_DaRL4Column.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N22_DaRL4Column), Me.dt760_029.N22_DaRL4Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N22_DaRL4Column), Value, Me.dt760_029.N22_DaRL4Column.ColumnName)
@@ -362,7 +362,7 @@ Partial Public Class ds760_029
         'SpuC:_760_029.N22DARL4.get
         Public ReadOnly Property N22_DaRL4(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N22_DaRL4Column), Me.dt760_029.N22_DaRL4Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N22_DaRL4Column), Me.dt760_029.N22_DaRL4Column.ColumnName, bolNegative)
             End Get
         End Property
         'SpuC:_760_029.N22DARL4.get
@@ -371,7 +371,7 @@ Partial Public Class ds760_029
         '<SpuDa : long, SpuA : 75>
         Public Property N22DaRK17() As Long
             Get
-                Return CType(GetFieldlong(Me(Me.dt760_029.N22DaRK17Column), Me.dt760_029.N22DaRK17Column.ColumnName, False), Long)
+                Return GetFieldlong(Me(Me.dt760_029.N22DaRK17Column), Me.dt760_029.N22DaRK17Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Me(Me.dt760_029.N22DaRK17Column), Value, Me.dt760_029.N22DaRK17Column.ColumnName)

@@ -119,8 +119,8 @@ Partial Public Class ds760_044
         ''' </summary>
         Public Property Sys_NumArc() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_044.Sys_NumArcColumn), _
-                    dt760_044.Sys_NumArcColumn.ColumnName), String)
+                Return Me.GetFieldString(Me(dt760_044.Sys_NumArcColumn), _
+                    dt760_044.Sys_NumArcColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 Me.SetField(Of String)(Me(dt760_044.Sys_NumArcColumn), _

@@ -24,7 +24,7 @@ Partial Public Class ds760_085
                 ' With bolNegative True the base helper can return the stored value as negative,
                 ' so a stored 1200 can come back as -1200. The flag is applied on every read and
                 ' is never saved in the row.
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V49Column), Me.dt760_085.V49Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V49Column), Me.dt760_085.V49Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 ' The setter ignores bolNegative and stores Value exactly as given, so V49(True) =
@@ -35,7 +35,7 @@ Partial Public Class ds760_085
 
         Public Property V50(Optional ByVal bolNegative As Boolean = False) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V50Column), Me.dt760_085.V50Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V50Column), Me.dt760_085.V50Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 ' Each setter hands the value to the shared SetField, so every column is written
@@ -46,7 +46,7 @@ Partial Public Class ds760_085
 
         Public Property V51(Optional ByVal bolNegative As Boolean = False) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V51Column), Me.dt760_085.V51Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V51Column), Me.dt760_085.V51Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V51Column), CType(Value, Long), Me.dt760_085.V51Column.ColumnName)
@@ -55,7 +55,7 @@ Partial Public Class ds760_085
 
         Public Property V52(Optional ByVal bolNegative As Boolean = False) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V52Column), Me.dt760_085.V52Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V52Column), Me.dt760_085.V52Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V52Column), CType(Value, Long), Me.dt760_085.V52Column.ColumnName)
@@ -64,7 +64,7 @@ Partial Public Class ds760_085
 
         Public Property V53(Optional ByVal bolNegative As Boolean = False) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V53Column), Me.dt760_085.V53Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V53Column), Me.dt760_085.V53Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V53Column), CType(Value, Long), Me.dt760_085.V53Column.ColumnName)
@@ -73,7 +73,7 @@ Partial Public Class ds760_085
 
         Public Property V54(Optional ByVal bolNegative As Boolean = False) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V54Column), Me.dt760_085.V54Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V54Column), Me.dt760_085.V54Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V54Column), CType(Value, Long), Me.dt760_085.V54Column.ColumnName)
@@ -87,7 +87,7 @@ Partial Public Class ds760_085
             Get
                 ' This is the only Decimal column in the row and is read through GetFieldDec.
                 ' Switching it to the Long helpers would drop any fractional part of the amount.
-                Return CType(Me.GetFieldDec(Me(Me.dt760_085.V56c1Column), Me.dt760_085.V56c1Column.ColumnName, bolNegative), Decimal)
+                Return Me.GetFieldDec(Me(Me.dt760_085.V56c1Column), Me.dt760_085.V56c1Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Decimal)
                 ' The value is written as a Decimal, so fractional amounts survive the round trip.
@@ -102,7 +102,7 @@ Partial Public Class ds760_085
             Get
                 ' This is a day count for the same months that V56c1 covers, so the two describe
                 ' one period and should be set together.
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V56c2Column), Me.dt760_085.V56c2Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V56c2Column), Me.dt760_085.V56c2Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V56c2Column), CType(Value, Long), Me.dt760_085.V56c2Column.ColumnName)
@@ -118,7 +118,7 @@ Partial Public Class ds760_085
                 ' This Long can hold a day count or a gross taxable amount. The column does not
                 ' record which, so the reader must already know the meaning before comparing or
                 ' summing it.
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V58_c1Column), Me.dt760_085.V58_c1Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V58_c1Column), Me.dt760_085.V58_c1Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V58_c1Column), CType(Value, Long), Me.dt760_085.V58_c1Column.ColumnName)
@@ -132,7 +132,7 @@ Partial Public Class ds760_085
             Get
                 ' Each c2 pairs with the c1 above it under the same number. Keep the two in step
                 ' when adding or renumbering a pair.
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V58_c2Column), Me.dt760_085.V58_c2Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V58_c2Column), Me.dt760_085.V58_c2Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V58_c2Column), CType(Value, Long), Me.dt760_085.V58_c2Column.ColumnName)
@@ -144,7 +144,7 @@ Partial Public Class ds760_085
         ''' </summary>
         Public Property V59_c1(Optional ByVal bolNegative As Boolean = False) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V59_c1Column), Me.dt760_085.V59_c1Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V59_c1Column), Me.dt760_085.V59_c1Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V59_c1Column), CType(Value, Long), Me.dt760_085.V59_c1Column.ColumnName)
@@ -156,7 +156,7 @@ Partial Public Class ds760_085
         ''' </summary>
         Public Property V59_c2(Optional ByVal bolNegative As Boolean = False) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V59_c2Column), Me.dt760_085.V59_c2Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V59_c2Column), Me.dt760_085.V59_c2Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V59_c2Column), CType(Value, Long), Me.dt760_085.V59_c2Column.ColumnName)
@@ -168,7 +168,7 @@ Partial Public Class ds760_085
         ''' </summary>
         Public Property V60_c1(Optional ByVal bolNegative As Boolean = False) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V60_c1Column), Me.dt760_085.V60_c1Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V60_c1Column), Me.dt760_085.V60_c1Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V60_c1Column), CType(Value, Long), Me.dt760_085.V60_c1Column.ColumnName)
@@ -180,7 +180,7 @@ Partial Public Class ds760_085
         ''' </summary>
         Public Property V60_c2(Optional ByVal bolNegative As Boolean = False) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V60_c2Column), Me.dt760_085.V60_c2Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V60_c2Column), Me.dt760_085.V60_c2Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V60_c2Column), CType(Value, Long), Me.dt760_085.V60_c2Column.ColumnName)
@@ -192,7 +192,7 @@ Partial Public Class ds760_085
         ''' </summary>
         Public Property V61_c1(Optional ByVal bolNegative As Boolean = False) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V61_c1Column), Me.dt760_085.V61_c1Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V61_c1Column), Me.dt760_085.V61_c1Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V61_c1Column), CType(Value, Long), Me.dt760_085.V61_c1Column.ColumnName)
@@ -204,7 +204,7 @@ Partial Public Class ds760_085
         ''' </summary>
         Public Property V61_c2(Optional ByVal bolNegative As Boolean = False) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V61_c2Column), Me.dt760_085.V61_c2Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V61_c2Column), Me.dt760_085.V61_c2Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V61_c2Column), CType(Value, Long), Me.dt760_085.V61_c2Column.ColumnName)
@@ -216,7 +216,7 @@ Partial Public Class ds760_085
         ''' </summary>
         Public Property V62_c1(Optional ByVal bolNegative As Boolean = False) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V62_c1Column), Me.dt760_085.V62_c1Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V62_c1Column), Me.dt760_085.V62_c1Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V62_c1Column), CType(Value, Long), Me.dt760_085.V62_c1Column.ColumnName)
@@ -228,7 +228,7 @@ Partial Public Class ds760_085
         ''' </summary>
         Public Property V62_c2(Optional ByVal bolNegative As Boolean = False) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V62_c2Column), Me.dt760_085.V62_c2Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V62_c2Column), Me.dt760_085.V62_c2Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V62_c2Column), CType(Value, Long), Me.dt760_085.V62_c2Column.ColumnName)
@@ -240,7 +240,7 @@ Partial Public Class ds760_085
         ''' </summary>
         Public Property V64_c1(Optional ByVal bolNegative As Boolean = False) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V64_c1Column), Me.dt760_085.V64_c1Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V64_c1Column), Me.dt760_085.V64_c1Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V64_c1Column), CType(Value, Long), Me.dt760_085.V64_c1Column.ColumnName)
@@ -252,7 +252,7 @@ Partial Public Class ds760_085
         ''' </summary>
         Public Property V64_c2(Optional ByVal bolNegative As Boolean = False) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V64_c2Column), Me.dt760_085.V64_c2Column.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V64_c2Column), Me.dt760_085.V64_c2Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V64_c2Column), CType(Value, Long), Me.dt760_085.V64_c2Column.ColumnName)
@@ -266,7 +266,7 @@ Partial Public Class ds760_085
             Get
                 ' The income figure is stored as a whole Long, unlike the Decimal V56c1, so any
                 ' fractional part must be dealt with before assignment.
-                Return CType(Me.GetFieldlong(Me(Me.dt760_085.V66IresColumn), Me.dt760_085.V66IresColumn.ColumnName, bolNegative), Long)
+                Return Me.GetFieldlong(Me(Me.dt760_085.V66IresColumn), Me.dt760_085.V66IresColumn.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(Me.dt760_085.V66IresColumn), CType(Value, Long), Me.dt760_085.V66IresColumn.ColumnName)

@@ -21,7 +21,7 @@ Partial Public Class ds760_110
                 ' Me(...) returns DBNull.Value for an empty cell without throwing, so what an
                 ' empty NumCapiN30 yields is decided by GetFieldlong, not here. Passing False
                 ' makes this getter return the same as NumCapiN30(False).
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN30Column), dt760_110.NumCapiN30Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN30Column), dt760_110.NumCapiN30Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 ' The current cell is read through Me(...) before SetField runs, so on a deleted
@@ -41,7 +41,7 @@ Partial Public Class ds760_110
                 ' With Option Strict Off, this CType compiles whatever GetFieldlong declares as
                 ' bridator return type, so a value that cannot become a Long fails only at run
                 ' time, not at build time.
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN30Column), dt760_110.NumCapiN30Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN30Column), dt760_110.NumCapiN30Column.ColumnName, bolNegative))
             End Get
         End Property
         ''' <summary>
@@ -50,7 +50,7 @@ Partial Public Class ds760_110
         ''' </summary>
         Public Property NumCapi8() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi8Column), dt760_110.NumCapi8Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi8Column), dt760_110.NumCapi8Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapi8Column), Value, dt760_110.NumCapi8Column.ColumnName)
@@ -58,12 +58,12 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapi8](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi8Column), dt760_110.NumCapi8Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi8Column), dt760_110.NumCapi8Column.ColumnName, bolNegative))
             End Get
         End Property
         Public Property NumCapiN8() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN8Column), dt760_110.NumCapiN8Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN8Column), dt760_110.NumCapiN8Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapiN8Column), Value, dt760_110.NumCapiN8Column.ColumnName)
@@ -71,12 +71,12 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapiN8](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN8Column), dt760_110.NumCapiN8Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN8Column), dt760_110.NumCapiN8Column.ColumnName, bolNegative))
             End Get
         End Property
         Public Property NumCapi31() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi31Column), dt760_110.NumCapi31Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi31Column), dt760_110.NumCapi31Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapi31Column), Value, dt760_110.NumCapi31Column.ColumnName)
@@ -84,12 +84,12 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapi31](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi31Column), dt760_110.NumCapi31Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi31Column), dt760_110.NumCapi31Column.ColumnName, bolNegative))
             End Get
         End Property
         Public Property NumCapiN31() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN31Column), dt760_110.NumCapiN31Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN31Column), dt760_110.NumCapiN31Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapiN31Column), Value, dt760_110.NumCapiN31Column.ColumnName)
@@ -97,12 +97,12 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapiN31](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN31Column), dt760_110.NumCapiN31Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN31Column), dt760_110.NumCapiN31Column.ColumnName, bolNegative))
             End Get
         End Property
         Public Property NumCapi9() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi9Column), dt760_110.NumCapi9Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi9Column), dt760_110.NumCapi9Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapi9Column), Value, dt760_110.NumCapi9Column.ColumnName)
@@ -110,12 +110,12 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapi9](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi9Column), dt760_110.NumCapi9Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi9Column), dt760_110.NumCapi9Column.ColumnName, bolNegative))
             End Get
         End Property
         Public Property NumCapiN9() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN9Column), dt760_110.NumCapiN9Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN9Column), dt760_110.NumCapiN9Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapiN9Column), Value, dt760_110.NumCapiN9Column.ColumnName)
@@ -123,12 +123,12 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapiN9](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN9Column), dt760_110.NumCapiN9Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN9Column), dt760_110.NumCapiN9Column.ColumnName, bolNegative))
             End Get
         End Property
         Public Property NumCapi32() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi32Column), dt760_110.NumCapi32Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi32Column), dt760_110.NumCapi32Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapi32Column), Value, dt760_110.NumCapi32Column.ColumnName)
@@ -136,12 +136,12 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapi32](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi32Column), dt760_110.NumCapi32Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi32Column), dt760_110.NumCapi32Column.ColumnName, bolNegative))
             End Get
         End Property
         Public Property NumCapiN32() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN32Column), dt760_110.NumCapiN32Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN32Column), dt760_110.NumCapiN32Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapiN32Column), Value, dt760_110.NumCapiN32Column.ColumnName)
@@ -149,12 +149,12 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapiN32](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN32Column), dt760_110.NumCapiN32Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN32Column), dt760_110.NumCapiN32Column.ColumnName, bolNegative))
             End Get
         End Property
         Public Property NumCapi10() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi10Column), dt760_110.NumCapi10Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi10Column), dt760_110.NumCapi10Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapi10Column), Value, dt760_110.NumCapi10Column.ColumnName)
@@ -162,12 +162,12 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapi10](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi10Column), dt760_110.NumCapi10Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi10Column), dt760_110.NumCapi10Column.ColumnName, bolNegative))
             End Get
         End Property
         Public Property NumCapiN10() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN10Column), dt760_110.NumCapiN10Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN10Column), dt760_110.NumCapiN10Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapiN10Column), Value, dt760_110.NumCapiN10Column.ColumnName)
@@ -175,12 +175,12 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapiN10](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN10Column), dt760_110.NumCapiN10Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN10Column), dt760_110.NumCapiN10Column.ColumnName, bolNegative))
             End Get
         End Property
         Public Property NumCapi33() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi33Column), dt760_110.NumCapi33Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi33Column), dt760_110.NumCapi33Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapi33Column), Value, dt760_110.NumCapi33Column.ColumnName)
@@ -188,12 +188,12 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapi33](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi33Column), dt760_110.NumCapi33Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi33Column), dt760_110.NumCapi33Column.ColumnName, bolNegative))
             End Get
         End Property
         Public Property NumCapiN33() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN33Column), dt760_110.NumCapiN33Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN33Column), dt760_110.NumCapiN33Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapiN33Column), Value, dt760_110.NumCapiN33Column.ColumnName)
@@ -201,12 +201,12 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapiN33](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN33Column), dt760_110.NumCapiN33Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN33Column), dt760_110.NumCapiN33Column.ColumnName, bolNegative))
             End Get
         End Property
         Public Property NumCapi11() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi11Column), dt760_110.NumCapi11Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi11Column), dt760_110.NumCapi11Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapi11Column), Value, dt760_110.NumCapi11Column.ColumnName)
@@ -214,12 +214,12 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapi11](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi11Column), dt760_110.NumCapi11Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi11Column), dt760_110.NumCapi11Column.ColumnName, bolNegative))
             End Get
         End Property
         Public Property NumCapiN11() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN11Column), dt760_110.NumCapiN11Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN11Column), dt760_110.NumCapiN11Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapiN11Column), Value, dt760_110.NumCapiN11Column.ColumnName)
@@ -227,12 +227,12 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapiN11](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN11Column), dt760_110.NumCapiN11Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN11Column), dt760_110.NumCapiN11Column.ColumnName, bolNegative))
             End Get
         End Property
         Public Property NumCapi34() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi34Column), dt760_110.NumCapi34Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi34Column), dt760_110.NumCapi34Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapi34Column), Value, dt760_110.NumCapi34Column.ColumnName)
@@ -240,12 +240,12 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapi34](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi34Column), dt760_110.NumCapi34Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi34Column), dt760_110.NumCapi34Column.ColumnName, bolNegative))
             End Get
         End Property
         Public Property NumCapiN34() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN34Column), dt760_110.NumCapiN34Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN34Column), dt760_110.NumCapiN34Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapiN34Column), Value, dt760_110.NumCapiN34Column.ColumnName)
@@ -253,12 +253,12 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapiN34](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN34Column), dt760_110.NumCapiN34Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN34Column), dt760_110.NumCapiN34Column.ColumnName, bolNegative))
             End Get
         End Property
         Public Property NumCapi12() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi12Column), dt760_110.NumCapi12Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi12Column), dt760_110.NumCapi12Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapi12Column), Value, dt760_110.NumCapi12Column.ColumnName)
@@ -266,12 +266,12 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapi12](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapi12Column), dt760_110.NumCapi12Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapi12Column), dt760_110.NumCapi12Column.ColumnName, bolNegative))
             End Get
         End Property
         Public Property NumCapiN12() As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN12Column), dt760_110.NumCapiN12Column.ColumnName, False), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN12Column), dt760_110.NumCapiN12Column.ColumnName, False))
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dt760_110.NumCapiN12Column), Value, dt760_110.NumCapiN12Column.ColumnName)
@@ -279,7 +279,7 @@ Partial Public Class ds760_110
         End Property
         Public ReadOnly Property [NumCapiN12](ByVal bolNegative As Boolean) As Long
             Get
-                Return (CType(Me.GetFieldlong(Me(dt760_110.NumCapiN12Column), dt760_110.NumCapiN12Column.ColumnName, bolNegative), Long))
+                Return (Me.GetFieldlong(Me(dt760_110.NumCapiN12Column), dt760_110.NumCapiN12Column.ColumnName, bolNegative))
             End Get
         End Property
     End Class

@@ -34,7 +34,7 @@ Partial Public Class ds760_168
                 ' is passed separately. When a block is copied for a new code, both must name
                 ' the same column, or one column's value is handled under another column's
                 ' name.
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod20Column), dt760_168.Tot_S1_Cod20Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod20Column), dt760_168.Tot_S1_Cod20Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 ' There is no sign flag on write. Whatever sign the caller holds goes straight
@@ -52,7 +52,7 @@ Partial Public Class ds760_168
                 ' from the parameterless getter. CType converts the result to Int64; a result
                 ' outside the Int64 range would raise an OverflowException here rather than
                 ' wrap.
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod20Column), dt760_168.Tot_S1_Cod20Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod20Column), dt760_168.Tot_S1_Cod20Column.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -62,7 +62,7 @@ Partial Public Class ds760_168
         ''' </summary>
         Public Property Tot_S1_Cod24() As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod24Column), dt760_168.Tot_S1_Cod24Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod24Column), dt760_168.Tot_S1_Cod24Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(dt760_168.Tot_S1_Cod24Column), value, dt760_168.Tot_S1_Cod24Column.ColumnName)
@@ -74,13 +74,13 @@ Partial Public Class ds760_168
         ''' </summary>
         Public ReadOnly Property Tot_S1_Cod24(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod24Column), dt760_168.Tot_S1_Cod24Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod24Column), dt760_168.Tot_S1_Cod24Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Tot_S1_Cod28() As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod28Column), dt760_168.Tot_S1_Cod28Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod28Column), dt760_168.Tot_S1_Cod28Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(dt760_168.Tot_S1_Cod28Column), value, dt760_168.Tot_S1_Cod28Column.ColumnName)
@@ -88,13 +88,13 @@ Partial Public Class ds760_168
         End Property
         Public ReadOnly Property Tot_S1_Cod28(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod28Column), dt760_168.Tot_S1_Cod28Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod28Column), dt760_168.Tot_S1_Cod28Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Tot_S1_Cod34() As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod34Column), dt760_168.Tot_S1_Cod34Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod34Column), dt760_168.Tot_S1_Cod34Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(dt760_168.Tot_S1_Cod34Column), value, dt760_168.Tot_S1_Cod34Column.ColumnName)
@@ -102,13 +102,13 @@ Partial Public Class ds760_168
         End Property
         Public ReadOnly Property Tot_S1_Cod34(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod34Column), dt760_168.Tot_S1_Cod34Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod34Column), dt760_168.Tot_S1_Cod34Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Tot_S1_Cod38() As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod38Column), dt760_168.Tot_S1_Cod38Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod38Column), dt760_168.Tot_S1_Cod38Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(dt760_168.Tot_S1_Cod38Column), value, dt760_168.Tot_S1_Cod38Column.ColumnName)
@@ -116,7 +116,7 @@ Partial Public Class ds760_168
         End Property
         Public ReadOnly Property Tot_S1_Cod38(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod38Column), dt760_168.Tot_S1_Cod38Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod38Column), dt760_168.Tot_S1_Cod38Column.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -126,7 +126,7 @@ Partial Public Class ds760_168
         ''' </summary>
         Public Property Tot_S1_Cod41() As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod41Column), dt760_168.Tot_S1_Cod41Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod41Column), dt760_168.Tot_S1_Cod41Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(dt760_168.Tot_S1_Cod41Column), value, dt760_168.Tot_S1_Cod41Column.ColumnName)
@@ -134,13 +134,13 @@ Partial Public Class ds760_168
         End Property
         Public ReadOnly Property Tot_S1_Cod41(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod41Column), dt760_168.Tot_S1_Cod41Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod41Column), dt760_168.Tot_S1_Cod41Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Tot_S1_Cod42() As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod42Column), dt760_168.Tot_S1_Cod42Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod42Column), dt760_168.Tot_S1_Cod42Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(dt760_168.Tot_S1_Cod42Column), value, dt760_168.Tot_S1_Cod42Column.ColumnName)
@@ -148,13 +148,13 @@ Partial Public Class ds760_168
         End Property
         Public ReadOnly Property Tot_S1_Cod42(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod42Column), dt760_168.Tot_S1_Cod42Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod42Column), dt760_168.Tot_S1_Cod42Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Tot_S1_Cod43() As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod43Column), dt760_168.Tot_S1_Cod43Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod43Column), dt760_168.Tot_S1_Cod43Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(dt760_168.Tot_S1_Cod43Column), value, dt760_168.Tot_S1_Cod43Column.ColumnName)
@@ -162,13 +162,13 @@ Partial Public Class ds760_168
         End Property
         Public ReadOnly Property Tot_S1_Cod43(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod43Column), dt760_168.Tot_S1_Cod43Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod43Column), dt760_168.Tot_S1_Cod43Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Tot_S1_Cod44() As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod44Column), dt760_168.Tot_S1_Cod44Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod44Column), dt760_168.Tot_S1_Cod44Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(dt760_168.Tot_S1_Cod44Column), value, dt760_168.Tot_S1_Cod44Column.ColumnName)
@@ -176,13 +176,13 @@ Partial Public Class ds760_168
         End Property
         Public ReadOnly Property Tot_S1_Cod44(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod44Column), dt760_168.Tot_S1_Cod44Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod44Column), dt760_168.Tot_S1_Cod44Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Tot_S1_Cod45() As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod45Column), dt760_168.Tot_S1_Cod45Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod45Column), dt760_168.Tot_S1_Cod45Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(dt760_168.Tot_S1_Cod45Column), value, dt760_168.Tot_S1_Cod45Column.ColumnName)
@@ -190,13 +190,13 @@ Partial Public Class ds760_168
         End Property
         Public ReadOnly Property Tot_S1_Cod45(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod45Column), dt760_168.Tot_S1_Cod45Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod45Column), dt760_168.Tot_S1_Cod45Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Tot_S1_Cod48() As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod48Column), dt760_168.Tot_S1_Cod48Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod48Column), dt760_168.Tot_S1_Cod48Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(dt760_168.Tot_S1_Cod48Column), value, dt760_168.Tot_S1_Cod48Column.ColumnName)
@@ -204,7 +204,7 @@ Partial Public Class ds760_168
         End Property
         Public ReadOnly Property Tot_S1_Cod48(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod48Column), dt760_168.Tot_S1_Cod48Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod48Column), dt760_168.Tot_S1_Cod48Column.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -213,7 +213,7 @@ Partial Public Class ds760_168
         ''' </summary>
         Public Property Tot_S1_Cod49() As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod49Column), dt760_168.Tot_S1_Cod49Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod49Column), dt760_168.Tot_S1_Cod49Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(dt760_168.Tot_S1_Cod49Column), value, dt760_168.Tot_S1_Cod49Column.ColumnName)
@@ -221,13 +221,13 @@ Partial Public Class ds760_168
         End Property
         Public ReadOnly Property Tot_S1_Cod49(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod49Column), dt760_168.Tot_S1_Cod49Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod49Column), dt760_168.Tot_S1_Cod49Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Tot_S1_Cod50() As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod50Column), dt760_168.Tot_S1_Cod50Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod50Column), dt760_168.Tot_S1_Cod50Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(dt760_168.Tot_S1_Cod50Column), value, dt760_168.Tot_S1_Cod50Column.ColumnName)
@@ -235,13 +235,13 @@ Partial Public Class ds760_168
         End Property
         Public ReadOnly Property Tot_S1_Cod50(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod50Column), dt760_168.Tot_S1_Cod50Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod50Column), dt760_168.Tot_S1_Cod50Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Tot_S1_Cod51() As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod51Column), dt760_168.Tot_S1_Cod51Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod51Column), dt760_168.Tot_S1_Cod51Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(dt760_168.Tot_S1_Cod51Column), value, dt760_168.Tot_S1_Cod51Column.ColumnName)
@@ -249,13 +249,13 @@ Partial Public Class ds760_168
         End Property
         Public ReadOnly Property Tot_S1_Cod51(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod51Column), dt760_168.Tot_S1_Cod51Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod51Column), dt760_168.Tot_S1_Cod51Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Tot_S1_Cod53() As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod53Column), dt760_168.Tot_S1_Cod53Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod53Column), dt760_168.Tot_S1_Cod53Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(dt760_168.Tot_S1_Cod53Column), value, dt760_168.Tot_S1_Cod53Column.ColumnName)
@@ -263,13 +263,13 @@ Partial Public Class ds760_168
         End Property
         Public ReadOnly Property Tot_S1_Cod53(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod53Column), dt760_168.Tot_S1_Cod53Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod53Column), dt760_168.Tot_S1_Cod53Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Tot_S1_Cod54() As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod54Column), dt760_168.Tot_S1_Cod54Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod54Column), dt760_168.Tot_S1_Cod54Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(dt760_168.Tot_S1_Cod54Column), value, dt760_168.Tot_S1_Cod54Column.ColumnName)
@@ -277,13 +277,13 @@ Partial Public Class ds760_168
         End Property
         Public ReadOnly Property Tot_S1_Cod54(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod54Column), dt760_168.Tot_S1_Cod54Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod54Column), dt760_168.Tot_S1_Cod54Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Tot_S1_Cod55() As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod55Column), dt760_168.Tot_S1_Cod55Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod55Column), dt760_168.Tot_S1_Cod55Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(dt760_168.Tot_S1_Cod55Column), value, dt760_168.Tot_S1_Cod55Column.ColumnName)
@@ -291,13 +291,13 @@ Partial Public Class ds760_168
         End Property
         Public ReadOnly Property Tot_S1_Cod55(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod55Column), dt760_168.Tot_S1_Cod55Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod55Column), dt760_168.Tot_S1_Cod55Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Tot_S1_Cod57() As Int64
             Get
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod57Column), dt760_168.Tot_S1_Cod57Column.ColumnName, False), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod57Column), dt760_168.Tot_S1_Cod57Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(dt760_168.Tot_S1_Cod57Column), value, dt760_168.Tot_S1_Cod57Column.ColumnName)
@@ -307,7 +307,7 @@ Partial Public Class ds760_168
             Get
                 ' Code 57 is the highest code in this row. Any higher code has no typed
                 ' accessor and would need bridator own column and pair of members.
-                Return CType(Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod57Column), dt760_168.Tot_S1_Cod57Column.ColumnName, bolNegative), Int64)
+                Return Me.GetFieldlong(Me(dt760_168.Tot_S1_Cod57Column), dt760_168.Tot_S1_Cod57Column.ColumnName, bolNegative)
             End Get
         End Property
 #End Region

@@ -16,7 +16,7 @@ Partial Public Class ds760_178
                 ' The same column object is used twice: as the indexer key that fetches the raw
                 ' cell value and, by bridator ColumnName, as the name passed to the helper. Both must
                 ' point at the same column, or the value read and the name reported will disagree.
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S502TotSpesaColumn), Me.dt760_178.S502TotSpesaColumn.ColumnName, bolNegative),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S502TotSpesaColumn), Me.dt760_178.S502TotSpesaColumn.ColumnName, bolNegative)
             End Get
         End Property
 		
@@ -27,7 +27,7 @@ Partial Public Class ds760_178
         ''' </summary>
         Public Property S502SpesaMan() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S502SpesaManColumn), Me.dt760_178.S502SpesaManColumn.ColumnName, False),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S502SpesaManColumn), Me.dt760_178.S502SpesaManColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 ' The value is written through SetField(Of Long), so the stored type stays Long.
@@ -44,13 +44,13 @@ Partial Public Class ds760_178
         ''' </summary>
         Public ReadOnly Property S502SpesaMan(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S502SpesaManColumn), Me.dt760_178.S502SpesaManColumn.ColumnName, bolNegative),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S502SpesaManColumn), Me.dt760_178.S502SpesaManColumn.ColumnName, bolNegative)
             End Get
         End Property
 		
         Public Property S502Detraz() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S502DetrazColumn), Me.dt760_178.S502DetrazColumn.ColumnName, False),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S502DetrazColumn), Me.dt760_178.S502DetrazColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Of Long)(Me(Me.dt760_178.S502DetrazColumn), value, Me.dt760_178.S502DetrazColumn.ColumnName)
@@ -59,7 +59,7 @@ Partial Public Class ds760_178
 		
         Public ReadOnly Property S502Detraz(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S502DetrazColumn), Me.dt760_178.S502DetrazColumn.ColumnName, bolNegative),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S502DetrazColumn), Me.dt760_178.S502DetrazColumn.ColumnName, bolNegative)
             End Get
         End Property
 		
@@ -70,7 +70,7 @@ Partial Public Class ds760_178
         ''' </summary>
         Public Property S502RateAnn() As Short
             Get
-                Return CType(Me.GetFieldShort(Me(Me.dt760_178.S502RateAnnColumn), Me.dt760_178.S502RateAnnColumn.ColumnName),Short)
+                Return Me.GetFieldShort(Me(Me.dt760_178.S502RateAnnColumn), Me.dt760_178.S502RateAnnColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 Me.SetField(Of Short)(Me(Me.dt760_178.S502RateAnnColumn), value, Me.dt760_178.S502RateAnnColumn.ColumnName)
@@ -79,7 +79,7 @@ Partial Public Class ds760_178
 		
         Public Property S502RataN() As Short
             Get
-                Return CType(Me.GetFieldShort(Me(Me.dt760_178.S502RataNColumn), Me.dt760_178.S502RataNColumn.ColumnName),Short)
+                Return Me.GetFieldShort(Me(Me.dt760_178.S502RataNColumn), Me.dt760_178.S502RataNColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 Me.SetField(Of Short)(Me(Me.dt760_178.S502RataNColumn), value, Me.dt760_178.S502RataNColumn.ColumnName)
@@ -93,7 +93,7 @@ Partial Public Class ds760_178
         ''' </summary>
         Public Property S502ImpRata() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S502ImpRataColumn), Me.dt760_178.S502ImpRataColumn.ColumnName, False),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S502ImpRataColumn), Me.dt760_178.S502ImpRataColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Of Long)(Me(Me.dt760_178.S502ImpRataColumn), value, Me.dt760_178.S502ImpRataColumn.ColumnName)
@@ -102,7 +102,7 @@ Partial Public Class ds760_178
 		
         Public ReadOnly Property S502ImpRata(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S502ImpRataColumn), Me.dt760_178.S502ImpRataColumn.ColumnName, bolNegative),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S502ImpRataColumn), Me.dt760_178.S502ImpRataColumn.ColumnName, bolNegative)
             End Get
         End Property
 		
@@ -112,7 +112,7 @@ Partial Public Class ds760_178
         ''' </summary>
         Public Property S503Anno() As String
             Get
-                Return CType(Me.GetFieldString(Me(Me.dt760_178.S503AnnoColumn), Me.dt760_178.S503AnnoColumn.ColumnName),String)
+                Return Me.GetFieldString(Me(Me.dt760_178.S503AnnoColumn), Me.dt760_178.S503AnnoColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 Me.SetField(Of String)(Me(Me.dt760_178.S503AnnoColumn), value, Me.dt760_178.S503AnnoColumn.ColumnName)
@@ -121,7 +121,7 @@ Partial Public Class ds760_178
 		
         Public Property S503Periodo() As Short
             Get
-                Return CType(Me.GetFieldShort(Me(Me.dt760_178.S503PeriodoColumn), Me.dt760_178.S503PeriodoColumn.ColumnName),Short)
+                Return Me.GetFieldShort(Me(Me.dt760_178.S503PeriodoColumn), Me.dt760_178.S503PeriodoColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 Me.SetField(Of Short)(Me(Me.dt760_178.S503PeriodoColumn), value, Me.dt760_178.S503PeriodoColumn.ColumnName)
@@ -135,7 +135,7 @@ Partial Public Class ds760_178
         ''' </summary>
         Public Property S503TotSpesa() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S503TotSpesaColumn), Me.dt760_178.S503TotSpesaColumn.ColumnName, False),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S503TotSpesaColumn), Me.dt760_178.S503TotSpesaColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Of Long)(Me(Me.dt760_178.S503TotSpesaColumn), value, Me.dt760_178.S503TotSpesaColumn.ColumnName)
@@ -144,13 +144,13 @@ Partial Public Class ds760_178
 		
         Public ReadOnly Property S503TotSpesa(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S503TotSpesaColumn), Me.dt760_178.S503TotSpesaColumn.ColumnName, bolNegative),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S503TotSpesaColumn), Me.dt760_178.S503TotSpesaColumn.ColumnName, bolNegative)
             End Get
         End Property
 		
         Public Property S503SpesaMan() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S503SpesaManColumn), Me.dt760_178.S503SpesaManColumn.ColumnName, False),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S503SpesaManColumn), Me.dt760_178.S503SpesaManColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Of Long)(Me(Me.dt760_178.S503SpesaManColumn), value, Me.dt760_178.S503SpesaManColumn.ColumnName)
@@ -159,13 +159,13 @@ Partial Public Class ds760_178
 		
         Public ReadOnly Property S503SpesaMan(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S503SpesaManColumn), Me.dt760_178.S503SpesaManColumn.ColumnName, bolNegative),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S503SpesaManColumn), Me.dt760_178.S503SpesaManColumn.ColumnName, bolNegative)
             End Get
         End Property
 		
         Public Property S503Detraz() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S503DetrazColumn), Me.dt760_178.S503DetrazColumn.ColumnName, False),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S503DetrazColumn), Me.dt760_178.S503DetrazColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Of Long)(Me(Me.dt760_178.S503DetrazColumn), value, Me.dt760_178.S503DetrazColumn.ColumnName)
@@ -174,13 +174,13 @@ Partial Public Class ds760_178
 		
         Public ReadOnly Property S503Detraz(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S503DetrazColumn), Me.dt760_178.S503DetrazColumn.ColumnName, bolNegative),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S503DetrazColumn), Me.dt760_178.S503DetrazColumn.ColumnName, bolNegative)
             End Get
         End Property
 		
         Public Property S503RateAnn() As Short
             Get
-                Return CType(Me.GetFieldShort(Me(Me.dt760_178.S503RateAnnColumn), Me.dt760_178.S503RateAnnColumn.ColumnName),Short)
+                Return Me.GetFieldShort(Me(Me.dt760_178.S503RateAnnColumn), Me.dt760_178.S503RateAnnColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 Me.SetField(Of Short)(Me(Me.dt760_178.S503RateAnnColumn), value, Me.dt760_178.S503RateAnnColumn.ColumnName)
@@ -189,7 +189,7 @@ Partial Public Class ds760_178
 		
         Public Property S503RataN() As Short
             Get
-                Return CType(Me.GetFieldShort(Me(Me.dt760_178.S503RataNColumn), Me.dt760_178.S503RataNColumn.ColumnName),Short)
+                Return Me.GetFieldShort(Me(Me.dt760_178.S503RataNColumn), Me.dt760_178.S503RataNColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 Me.SetField(Of Short)(Me(Me.dt760_178.S503RataNColumn), value, Me.dt760_178.S503RataNColumn.ColumnName)
@@ -198,7 +198,7 @@ Partial Public Class ds760_178
 		
         Public Property S503ImpRata() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S503ImpRataColumn), Me.dt760_178.S503ImpRataColumn.ColumnName, False),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S503ImpRataColumn), Me.dt760_178.S503ImpRataColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Of Long)(Me(Me.dt760_178.S503ImpRataColumn), value, Me.dt760_178.S503ImpRataColumn.ColumnName)
@@ -207,7 +207,7 @@ Partial Public Class ds760_178
 		
         Public ReadOnly Property S503ImpRata(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S503ImpRataColumn), Me.dt760_178.S503ImpRataColumn.ColumnName, bolNegative),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S503ImpRataColumn), Me.dt760_178.S503ImpRataColumn.ColumnName, bolNegative)
             End Get
         End Property
 		
@@ -218,7 +218,7 @@ Partial Public Class ds760_178
         ''' </summary>
         Public Property S504Anno() As String
             Get
-                Return CType(Me.GetFieldString(Me(Me.dt760_178.S504AnnoColumn), Me.dt760_178.S504AnnoColumn.ColumnName),String)
+                Return Me.GetFieldString(Me(Me.dt760_178.S504AnnoColumn), Me.dt760_178.S504AnnoColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 Me.SetField(Of String)(Me(Me.dt760_178.S504AnnoColumn), value, Me.dt760_178.S504AnnoColumn.ColumnName)
@@ -227,7 +227,7 @@ Partial Public Class ds760_178
 		
         Public Property S504Periodo() As Short
             Get
-                Return CType(Me.GetFieldShort(Me(Me.dt760_178.S504PeriodoColumn), Me.dt760_178.S504PeriodoColumn.ColumnName),Short)
+                Return Me.GetFieldShort(Me(Me.dt760_178.S504PeriodoColumn), Me.dt760_178.S504PeriodoColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 Me.SetField(Of Short)(Me(Me.dt760_178.S504PeriodoColumn), value, Me.dt760_178.S504PeriodoColumn.ColumnName)
@@ -236,7 +236,7 @@ Partial Public Class ds760_178
 		
         Public Property S504TotSpesa() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S504TotSpesaColumn), Me.dt760_178.S504TotSpesaColumn.ColumnName, False),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S504TotSpesaColumn), Me.dt760_178.S504TotSpesaColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Of Long)(Me(Me.dt760_178.S504TotSpesaColumn), value, Me.dt760_178.S504TotSpesaColumn.ColumnName)
@@ -245,13 +245,13 @@ Partial Public Class ds760_178
 		
         Public ReadOnly Property S504TotSpesa(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S504TotSpesaColumn), Me.dt760_178.S504TotSpesaColumn.ColumnName, bolNegative),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S504TotSpesaColumn), Me.dt760_178.S504TotSpesaColumn.ColumnName, bolNegative)
             End Get
         End Property
 		
         Public Property S504SpesaMan() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S504SpesaManColumn), Me.dt760_178.S504SpesaManColumn.ColumnName, False),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S504SpesaManColumn), Me.dt760_178.S504SpesaManColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Of Long)(Me(Me.dt760_178.S504SpesaManColumn), value, Me.dt760_178.S504SpesaManColumn.ColumnName)
@@ -260,13 +260,13 @@ Partial Public Class ds760_178
 		
         Public ReadOnly Property S504SpesaMan(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S504SpesaManColumn), Me.dt760_178.S504SpesaManColumn.ColumnName, bolNegative),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S504SpesaManColumn), Me.dt760_178.S504SpesaManColumn.ColumnName, bolNegative)
             End Get
         End Property
 		
         Public Property S504Detraz() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S504DetrazColumn), Me.dt760_178.S504DetrazColumn.ColumnName, False),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S504DetrazColumn), Me.dt760_178.S504DetrazColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Of Long)(Me(Me.dt760_178.S504DetrazColumn), value, Me.dt760_178.S504DetrazColumn.ColumnName)
@@ -275,13 +275,13 @@ Partial Public Class ds760_178
 		
         Public ReadOnly Property S504Detraz(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S504DetrazColumn), Me.dt760_178.S504DetrazColumn.ColumnName, bolNegative),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S504DetrazColumn), Me.dt760_178.S504DetrazColumn.ColumnName, bolNegative)
             End Get
         End Property
 		
         Public Property S504RateAnn() As Short
             Get
-                Return CType(Me.GetFieldShort(Me(Me.dt760_178.S504RateAnnColumn), Me.dt760_178.S504RateAnnColumn.ColumnName),Short)
+                Return Me.GetFieldShort(Me(Me.dt760_178.S504RateAnnColumn), Me.dt760_178.S504RateAnnColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 Me.SetField(Of Short)(Me(Me.dt760_178.S504RateAnnColumn), value, Me.dt760_178.S504RateAnnColumn.ColumnName)
@@ -290,7 +290,7 @@ Partial Public Class ds760_178
 		
         Public Property S504RataN() As Short
             Get
-                Return CType(Me.GetFieldShort(Me(Me.dt760_178.S504RataNColumn), Me.dt760_178.S504RataNColumn.ColumnName),Short)
+                Return Me.GetFieldShort(Me(Me.dt760_178.S504RataNColumn), Me.dt760_178.S504RataNColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 Me.SetField(Of Short)(Me(Me.dt760_178.S504RataNColumn), value, Me.dt760_178.S504RataNColumn.ColumnName)
@@ -299,7 +299,7 @@ Partial Public Class ds760_178
 		
         Public Property S504ImpRata() As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S504ImpRataColumn), Me.dt760_178.S504ImpRataColumn.ColumnName, False),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S504ImpRataColumn), Me.dt760_178.S504ImpRataColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Of Long)(Me(Me.dt760_178.S504ImpRataColumn), value, Me.dt760_178.S504ImpRataColumn.ColumnName)
@@ -308,7 +308,7 @@ Partial Public Class ds760_178
 		
         Public ReadOnly Property S504ImpRata(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me.GetFieldlong(Me(Me.dt760_178.S504ImpRataColumn), Me.dt760_178.S504ImpRataColumn.ColumnName, bolNegative),Long)
+                Return Me.GetFieldlong(Me(Me.dt760_178.S504ImpRataColumn), Me.dt760_178.S504ImpRataColumn.ColumnName, bolNegative)
             End Get
         End Property
 		
@@ -318,7 +318,7 @@ Partial Public Class ds760_178
         ''' </summary>
         Public Property S505Anno() As String
             Get
-                Return CType(Me.GetFieldString(Me(Me.dt760_178.S505AnnoColumn), Me.dt760_178.S505AnnoColumn.ColumnName),String)
+                Return Me.GetFieldString(Me(Me.dt760_178.S505AnnoColumn), Me.dt760_178.S505AnnoColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 Me.SetField(Of String)(Me(Me.dt760_178.S505AnnoColumn), value, Me.dt760_178.S505AnnoColumn.ColumnName)
@@ -327,7 +327,7 @@ Partial Public Class ds760_178
 		
         Public Property S505Periodo() As Short
             Get
-                Return CType(Me.GetFieldShort(Me(Me.dt760_178.S505PeriodoColumn), Me.dt760_178.S505PeriodoColumn.ColumnName),Short)
+                Return Me.GetFieldShort(Me(Me.dt760_178.S505PeriodoColumn), Me.dt760_178.S505PeriodoColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 Me.SetField(Of Short)(Me(Me.dt760_178.S505PeriodoColumn), value, Me.dt760_178.S505PeriodoColumn.ColumnName)

@@ -663,7 +663,7 @@ Public Class ds760_338
 
         Public Property Provenienza() As Int16
             Get
-                Return CType(GetFieldShort(Me(dt760_338.ProvenienzaColumn), dt760_338.ProvenienzaColumn.ColumnName), Int16)
+                Return GetFieldShort(Me(dt760_338.ProvenienzaColumn), dt760_338.ProvenienzaColumn.ColumnName)
             End Get
             Set(ByVal Value As Int16)
                 ' Value.ToString is looked for as a substring of the pipe-separated list, so 0, 1
@@ -680,7 +680,7 @@ Public Class ds760_338
 
         Public Property Calcolo() As Int16
             Get
-                Return CType(GetFieldShort(Me(dt760_338.CalcoloColumn), dt760_338.CalcoloColumn.ColumnName), Int16)
+                Return GetFieldShort(Me(dt760_338.CalcoloColumn), dt760_338.CalcoloColumn.ColumnName)
             End Get
             Set(ByVal Value As Int16)
                 ' Same substring test against "0|1". A value of 2, for example, raises the message
@@ -713,7 +713,7 @@ Public Class ds760_338
 
         Public Property Tipo() As Int16
             Get
-                Return CType(GetFieldShort(Me(dt760_338.TipoColumn), dt760_338.TipoColumn.ColumnName), Int16)
+                Return GetFieldShort(Me(dt760_338.TipoColumn), dt760_338.TipoColumn.ColumnName)
             End Get
             Set(ByVal Value As Int16)
                 ' Same substring test against "0|1|2|3". A value of 4 raises the message box, and
@@ -728,7 +728,7 @@ Public Class ds760_338
 
         Public Property TotaleSpesa() As Int64
             Get
-                Return CType(GetFieldlong(Me(dt760_338.TotaleSpesaColumn), dt760_338.TotaleSpesaColumn.ColumnName, False), Int64)
+                Return GetFieldlong(Me(dt760_338.TotaleSpesaColumn), dt760_338.TotaleSpesaColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 SetField(Me(dt760_338.TotaleSpesaColumn), Value, dt760_338.TotaleSpesaColumn.ColumnName)
@@ -740,13 +740,13 @@ Public Class ds760_338
         ''' </summary>
         Public ReadOnly Property TotaleSpesa(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(GetFieldlong(Me(dt760_338.TotaleSpesaColumn), dt760_338.TotaleSpesaColumn.ColumnName, bolNegative), Int64)
+                Return GetFieldlong(Me(dt760_338.TotaleSpesaColumn), dt760_338.TotaleSpesaColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property SpesaSostenuta() As Int64
             Get
-                Return CType(GetFieldlong(Me(dt760_338.SpesaSostenutaColumn), dt760_338.SpesaSostenutaColumn.ColumnName, False), Int64)
+                Return GetFieldlong(Me(dt760_338.SpesaSostenutaColumn), dt760_338.SpesaSostenutaColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 SetField(Me(dt760_338.SpesaSostenutaColumn), Value, dt760_338.SpesaSostenutaColumn.ColumnName)
@@ -758,13 +758,13 @@ Public Class ds760_338
         ''' </summary>
         Public ReadOnly Property SpesaSostenuta(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(GetFieldlong(Me(dt760_338.SpesaSostenutaColumn), dt760_338.SpesaSostenutaColumn.ColumnName, bolNegative), Int64)
+                Return GetFieldlong(Me(dt760_338.SpesaSostenutaColumn), dt760_338.SpesaSostenutaColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property Detrazione() As Int64
             Get
-                Return CType(GetFieldlong(Me(dt760_338.DetrazioneColumn), dt760_338.DetrazioneColumn.ColumnName, False), Int64)
+                Return GetFieldlong(Me(dt760_338.DetrazioneColumn), dt760_338.DetrazioneColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 SetField(Me(dt760_338.DetrazioneColumn), Value, dt760_338.DetrazioneColumn.ColumnName)
@@ -776,13 +776,13 @@ Public Class ds760_338
         ''' </summary>
         Public ReadOnly Property Detrazione(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(GetFieldlong(Me(dt760_338.DetrazioneColumn), dt760_338.DetrazioneColumn.ColumnName, bolNegative), Int64)
+                Return GetFieldlong(Me(dt760_338.DetrazioneColumn), dt760_338.DetrazioneColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property NumRata() As Int16
             Get
-                Return CType(GetFieldShort(Me(dt760_338.NumRataColumn), dt760_338.NumRataColumn.ColumnName), Int16)
+                Return GetFieldShort(Me(dt760_338.NumRataColumn), dt760_338.NumRataColumn.ColumnName)
             End Get
             Set(ByVal Value As Int16)
                 SetField(Me(dt760_338.NumRataColumn), Value, dt760_338.NumRataColumn.ColumnName)
@@ -791,7 +791,7 @@ Public Class ds760_338
 
         Public Property ImportoRata() As Int64
             Get
-                Return CType(GetFieldlong(Me(dt760_338.ImportoRataColumn), dt760_338.ImportoRataColumn.ColumnName, False), Int64)
+                Return GetFieldlong(Me(dt760_338.ImportoRataColumn), dt760_338.ImportoRataColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 SetField(Me(dt760_338.ImportoRataColumn), Value, dt760_338.ImportoRataColumn.ColumnName)
@@ -803,7 +803,7 @@ Public Class ds760_338
         ''' </summary>
         Public ReadOnly Property ImportoRata(ByVal bolNegative As Boolean) As Int64
             Get
-                Return CType(GetFieldlong(Me(dt760_338.ImportoRataColumn), dt760_338.ImportoRataColumn.ColumnName, bolNegative), Int64)
+                Return GetFieldlong(Me(dt760_338.ImportoRataColumn), dt760_338.ImportoRataColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -818,7 +818,7 @@ Public Class ds760_338
 
         Public Property Sys_Identity() As Int32
             Get
-                Return CType(GetFieldInt(Me(dt760_338.Sys_IdentityColumn), dt760_338.Sys_IdentityColumn.ColumnName), Int32)
+                Return GetFieldInt(Me(dt760_338.Sys_IdentityColumn), dt760_338.Sys_IdentityColumn.ColumnName)
             End Get
             Set(ByVal Value As Int32)
                 SetField(Me(dt760_338.Sys_IdentityColumn), Value, dt760_338.Sys_IdentityColumn.ColumnName)
@@ -827,7 +827,7 @@ Public Class ds760_338
 
         Public Property Sys_NumDic() As Int32
             Get
-                Return CType(GetFieldInt(Me(dt760_338.Sys_NumDicColumn), dt760_338.Sys_NumDicColumn.ColumnName), Int32)
+                Return GetFieldInt(Me(dt760_338.Sys_NumDicColumn), dt760_338.Sys_NumDicColumn.ColumnName)
             End Get
             Set(ByVal Value As Int32)
                 SetField(Me(dt760_338.Sys_NumDicColumn), Value, dt760_338.Sys_NumDicColumn.ColumnName)

@@ -401,7 +401,7 @@ Public Class ds760_413
 
     Public Property FLAG() As String
       Get
-        Return CType(GetFieldString(Me(dt760_413.FLAGColumn), dt760_413.FLAGColumn.ColumnName), String)
+        Return GetFieldString(Me(dt760_413.FLAGColumn), dt760_413.FLAGColumn.ColumnName)
       End Get
       Set(ByVal Value As String)
         SetField(Me(dt760_413.FLAGColumn), Value, dt760_413.FLAGColumn.ColumnName)
@@ -410,7 +410,7 @@ Public Class ds760_413
 
     Public Property DatVar() As String
       Get
-        Return CType(GetFieldString(Me(dt760_413.DatVarColumn), dt760_413.DatVarColumn.ColumnName), String)
+        Return GetFieldString(Me(dt760_413.DatVarColumn), dt760_413.DatVarColumn.ColumnName)
       End Get
       Set(ByVal Value As String)
         SetField(Me(dt760_413.DatVarColumn), Value, dt760_413.DatVarColumn.ColumnName)
@@ -419,7 +419,7 @@ Public Class ds760_413
 
     Public Property OraVar() As String
       Get
-        Return CType(GetFieldString(Me(dt760_413.OraVarColumn), dt760_413.OraVarColumn.ColumnName), String)
+        Return GetFieldString(Me(dt760_413.OraVarColumn), dt760_413.OraVarColumn.ColumnName)
       End Get
       Set(ByVal Value As String)
         SetField(Me(dt760_413.OraVarColumn), Value, dt760_413.OraVarColumn.ColumnName)
@@ -428,7 +428,7 @@ Public Class ds760_413
 
     Public Property FlagEdit() As String
       Get
-        Return CType(GetFieldString(Me(dt760_413.FlagEditColumn), dt760_413.FlagEditColumn.ColumnName), String)
+        Return GetFieldString(Me(dt760_413.FlagEditColumn), dt760_413.FlagEditColumn.ColumnName)
       End Get
       Set(ByVal Value As String)
         SetField(Me(dt760_413.FlagEditColumn), Value, dt760_413.FlagEditColumn.ColumnName)
@@ -437,7 +437,7 @@ Public Class ds760_413
 
     Public Property ChiavePadreDic() As String
       Get
-        Return CType(GetFieldString(Me(dt760_413.ChiavePadreDicColumn), dt760_413.ChiavePadreDicColumn.ColumnName), String)
+        Return GetFieldString(Me(dt760_413.ChiavePadreDicColumn), dt760_413.ChiavePadreDicColumn.ColumnName)
       End Get
       Set(ByVal Value As String)
         SetField(Me(dt760_413.ChiavePadreDicColumn), Value, dt760_413.ChiavePadreDicColumn.ColumnName)
@@ -446,7 +446,7 @@ Public Class ds760_413
 
     Public Property ChiavePadreCustom() As String
       Get
-        Return CType(GetFieldString(Me(dt760_413.ChiavePadreCustomColumn), dt760_413.ChiavePadreCustomColumn.ColumnName), String)
+        Return GetFieldString(Me(dt760_413.ChiavePadreCustomColumn), dt760_413.ChiavePadreCustomColumn.ColumnName)
       End Get
       Set(ByVal Value As String)
         SetField(Me(dt760_413.ChiavePadreCustomColumn), Value, dt760_413.ChiavePadreCustomColumn.ColumnName)
@@ -455,7 +455,7 @@ Public Class ds760_413
 
     Public Property ChiaveCustom() As String
       Get
-        Return CType(GetFieldString(Me(dt760_413.ChiaveCustomColumn), dt760_413.ChiaveCustomColumn.ColumnName), String)
+        Return GetFieldString(Me(dt760_413.ChiaveCustomColumn), dt760_413.ChiaveCustomColumn.ColumnName)
       End Get
       Set(ByVal Value As String)
         SetField(Me(dt760_413.ChiaveCustomColumn), Value, dt760_413.ChiaveCustomColumn.ColumnName)
@@ -464,7 +464,7 @@ Public Class ds760_413
 
     Public Property Anno() As String
       Get
-        Return CType(GetFieldString(Me(dt760_413.AnnoColumn), dt760_413.AnnoColumn.ColumnName), String)
+        Return GetFieldString(Me(dt760_413.AnnoColumn), dt760_413.AnnoColumn.ColumnName)
       End Get
       Set(ByVal Value As String)
         SetField(Me(dt760_413.AnnoColumn), Value, dt760_413.AnnoColumn.ColumnName)
@@ -473,7 +473,7 @@ Public Class ds760_413
 
     Public Property Tipo() As Short
       Get
-        Return CType(GetFieldShort(Me(dt760_413.TipoColumn), dt760_413.TipoColumn.ColumnName), Short)
+        Return GetFieldShort(Me(dt760_413.TipoColumn), dt760_413.TipoColumn.ColumnName)
       End Get
       Set(ByVal Value As Short)
         If Not "0|1|2|3|4|5".Contains(Value.ToString) Then
@@ -487,7 +487,7 @@ Public Class ds760_413
 
     Public Property Aliquota() As Short
       Get
-        Return CType(GetFieldShort(Me(dt760_413.AliquotaColumn), dt760_413.AliquotaColumn.ColumnName), Short)
+        Return GetFieldShort(Me(dt760_413.AliquotaColumn), dt760_413.AliquotaColumn.ColumnName)
       End Get
       Set(ByVal Value As Short)
         If Not "0|1|2|3".Contains(Value.ToString) Then
@@ -501,7 +501,7 @@ Public Class ds760_413
 
     Public Property SpesaSostMan() As Long
       Get
-        Return CType(GetFieldlong(Me(dt760_413.SpesaSostManColumn), dt760_413.SpesaSostManColumn.ColumnName, False), Long)
+        Return GetFieldlong(Me(dt760_413.SpesaSostManColumn), dt760_413.SpesaSostManColumn.ColumnName, False)
       End Get
       Set(ByVal Value As Long)
         SetField(Me(dt760_413.SpesaSostManColumn), Value, dt760_413.SpesaSostManColumn.ColumnName)
@@ -510,13 +510,13 @@ Public Class ds760_413
 
     Public ReadOnly Property SpesaSostMan(ByVal bolNegative As Boolean) As Long
       Get
-        Return CType(GetFieldlong(Me(dt760_413.SpesaSostManColumn), dt760_413.SpesaSostManColumn.ColumnName, bolNegative), Long)
+        Return GetFieldlong(Me(dt760_413.SpesaSostManColumn), dt760_413.SpesaSostManColumn.ColumnName, bolNegative)
       End Get
     End Property
 
     Public Property SpesaSost() As Long
       Get
-        Return CType(GetFieldlong(Me(dt760_413.SpesaSostColumn), dt760_413.SpesaSostColumn.ColumnName, False), Long)
+        Return GetFieldlong(Me(dt760_413.SpesaSostColumn), dt760_413.SpesaSostColumn.ColumnName, False)
       End Get
       Set(ByVal Value As Long)
         SetField(Me(dt760_413.SpesaSostColumn), Value, dt760_413.SpesaSostColumn.ColumnName)
@@ -525,13 +525,13 @@ Public Class ds760_413
 
     Public ReadOnly Property SpesaSost(ByVal bolNegative As Boolean) As Long
       Get
-        Return CType(GetFieldlong(Me(dt760_413.SpesaSostColumn), dt760_413.SpesaSostColumn.ColumnName, bolNegative), Long)
+        Return GetFieldlong(Me(dt760_413.SpesaSostColumn), dt760_413.SpesaSostColumn.ColumnName, bolNegative)
       End Get
     End Property
 
     Public Property Detrazione() As Long
       Get
-        Return CType(GetFieldlong(Me(dt760_413.DetrazioneColumn), dt760_413.DetrazioneColumn.ColumnName, False), Long)
+        Return GetFieldlong(Me(dt760_413.DetrazioneColumn), dt760_413.DetrazioneColumn.ColumnName, False)
       End Get
       Set(ByVal Value As Long)
         SetField(Me(dt760_413.DetrazioneColumn), Value, dt760_413.DetrazioneColumn.ColumnName)
@@ -540,13 +540,13 @@ Public Class ds760_413
 
     Public ReadOnly Property Detrazione(ByVal bolNegative As Boolean) As Long
       Get
-        Return CType(GetFieldlong(Me(dt760_413.DetrazioneColumn), dt760_413.DetrazioneColumn.ColumnName, bolNegative), Long)
+        Return GetFieldlong(Me(dt760_413.DetrazioneColumn), dt760_413.DetrazioneColumn.ColumnName, bolNegative)
       End Get
     End Property
 
     Public Property NumRata() As Short
       Get
-        Return CType(GetFieldShort(Me(dt760_413.NumRataColumn), dt760_413.NumRataColumn.ColumnName), Short)
+        Return GetFieldShort(Me(dt760_413.NumRataColumn), dt760_413.NumRataColumn.ColumnName)
       End Get
       Set(ByVal Value As Short)
         SetField(Me(dt760_413.NumRataColumn), Value, dt760_413.NumRataColumn.ColumnName)
@@ -555,7 +555,7 @@ Public Class ds760_413
 
     Public Property ImpRata() As Long
       Get
-        Return CType(GetFieldlong(Me(dt760_413.ImpRataColumn), dt760_413.ImpRataColumn.ColumnName, False), Long)
+        Return GetFieldlong(Me(dt760_413.ImpRataColumn), dt760_413.ImpRataColumn.ColumnName, False)
       End Get
       Set(ByVal Value As Long)
         SetField(Me(dt760_413.ImpRataColumn), Value, dt760_413.ImpRataColumn.ColumnName)
@@ -564,13 +564,13 @@ Public Class ds760_413
 
     Public ReadOnly Property ImpRata(ByVal bolNegative As Boolean) As Long
       Get
-        Return CType(GetFieldlong(Me(dt760_413.ImpRataColumn), dt760_413.ImpRataColumn.ColumnName, bolNegative), Long)
+        Return GetFieldlong(Me(dt760_413.ImpRataColumn), dt760_413.ImpRataColumn.ColumnName, bolNegative)
       End Get
     End Property
 
     Public Property Calcolo() As Short
       Get
-        Return CType(GetFieldShort(Me(dt760_413.CalcoloColumn), dt760_413.CalcoloColumn.ColumnName), Short)
+        Return GetFieldShort(Me(dt760_413.CalcoloColumn), dt760_413.CalcoloColumn.ColumnName)
       End Get
       Set(ByVal Value As Short)
         If Not "0|1".Contains(Value.ToString) Then
@@ -584,7 +584,7 @@ Public Class ds760_413
 
     Public Property NoConvRate() As String
       Get
-        Return CType(GetFieldString(Me(dt760_413.NoConvRateColumn), dt760_413.NoConvRateColumn.ColumnName), String)
+        Return GetFieldString(Me(dt760_413.NoConvRateColumn), dt760_413.NoConvRateColumn.ColumnName)
       End Get
       Set(ByVal Value As String)
         SetField(Me(dt760_413.NoConvRateColumn), Value, dt760_413.NoConvRateColumn.ColumnName)
@@ -593,7 +593,7 @@ Public Class ds760_413
 
     Public Property Sys_NumArc() As String
       Get
-        Return CType(GetFieldString(Me(dt760_413.Sys_NumArcColumn), dt760_413.Sys_NumArcColumn.ColumnName), String)
+        Return GetFieldString(Me(dt760_413.Sys_NumArcColumn), dt760_413.Sys_NumArcColumn.ColumnName)
       End Get
       Set(ByVal Value As String)
         SetField(Me(dt760_413.Sys_NumArcColumn), Value, dt760_413.Sys_NumArcColumn.ColumnName)
@@ -602,7 +602,7 @@ Public Class ds760_413
 
     Public Property Sys_Identity() As Integer
       Get
-        Return CType(GetFieldInt(Me(dt760_413.Sys_IdentityColumn), dt760_413.Sys_IdentityColumn.ColumnName), Integer)
+        Return GetFieldInt(Me(dt760_413.Sys_IdentityColumn), dt760_413.Sys_IdentityColumn.ColumnName)
       End Get
       Set(ByVal Value As Integer)
         SetField(Me(dt760_413.Sys_IdentityColumn), Value, dt760_413.Sys_IdentityColumn.ColumnName)
@@ -611,7 +611,7 @@ Public Class ds760_413
 
     Public Property Sys_NumDic() As Integer
       Get
-        Return CType(GetFieldInt(Me(dt760_413.Sys_NumDicColumn), dt760_413.Sys_NumDicColumn.ColumnName), Integer)
+        Return GetFieldInt(Me(dt760_413.Sys_NumDicColumn), dt760_413.Sys_NumDicColumn.ColumnName)
       End Get
       Set(ByVal Value As Integer)
         SetField(Me(dt760_413.Sys_NumDicColumn), Value, dt760_413.Sys_NumDicColumn.ColumnName)

@@ -9,7 +9,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property ComResInc2() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.ComResInc2Column), dt760_001.ComResInc2Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.ComResInc2Column), dt760_001.ComResInc2Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.ComResInc2Column), value, dt760_001.ComResInc2Column.ColumnName)
@@ -18,7 +18,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property ProResInc2() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.ProResInc2Column), dt760_001.ProResInc2Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.ProResInc2Column), dt760_001.ProResInc2Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.ProResInc2Column), value, dt760_001.ProResInc2Column.ColumnName)
@@ -27,7 +27,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property IndResInc2() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.IndResInc2Column), dt760_001.IndResInc2Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.IndResInc2Column), dt760_001.IndResInc2Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.IndResInc2Column), value, dt760_001.IndResInc2Column.ColumnName)
@@ -36,7 +36,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property CapResInc2() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.CapResInc2Column), dt760_001.CapResInc2Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.CapResInc2Column), dt760_001.CapResInc2Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.CapResInc2Column), value, dt760_001.CapResInc2Column.ColumnName)
@@ -45,7 +45,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property TelefonoInc2() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.TelefonoInc2Column), dt760_001.TelefonoInc2Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.TelefonoInc2Column), dt760_001.TelefonoInc2Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.TelefonoInc2Column), value, dt760_001.TelefonoInc2Column.ColumnName)
@@ -54,7 +54,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property CodAnaInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.CodAnaInc3Column), dt760_001.CodAnaInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.CodAnaInc3Column), dt760_001.CodAnaInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.CodAnaInc3Column), value, dt760_001.CodAnaInc3Column.ColumnName)
@@ -63,7 +63,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property DatVarCarInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.DatVarCarInc3Column), dt760_001.DatVarCarInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.DatVarCarInc3Column), dt760_001.DatVarCarInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.DatVarCarInc3Column), value, dt760_001.DatVarCarInc3Column.ColumnName)
@@ -72,7 +72,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property OraVarCarInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.OraVarCarInc3Column), dt760_001.OraVarCarInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.OraVarCarInc3Column), dt760_001.OraVarCarInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.OraVarCarInc3Column), value, dt760_001.OraVarCarInc3Column.ColumnName)
@@ -81,7 +81,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property DatVarAnaInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.DatVarAnaInc3Column), dt760_001.DatVarAnaInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.DatVarAnaInc3Column), dt760_001.DatVarAnaInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.DatVarAnaInc3Column), value, dt760_001.DatVarAnaInc3Column.ColumnName)
@@ -90,7 +90,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property OraVarAnaInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.OraVarAnaInc3Column), dt760_001.OraVarAnaInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.OraVarAnaInc3Column), dt760_001.OraVarAnaInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.OraVarAnaInc3Column), value, dt760_001.OraVarAnaInc3Column.ColumnName)
@@ -99,7 +99,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property CodFisInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.CodFisInc3Column), dt760_001.CodFisInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.CodFisInc3Column), dt760_001.CodFisInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.CodFisInc3Column), value, dt760_001.CodFisInc3Column.ColumnName)
@@ -108,7 +108,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property CognomeInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.CognomeInc3Column), dt760_001.CognomeInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.CognomeInc3Column), dt760_001.CognomeInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.CognomeInc3Column), value, dt760_001.CognomeInc3Column.ColumnName)
@@ -117,7 +117,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property NomeInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.NomeInc3Column), dt760_001.NomeInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.NomeInc3Column), dt760_001.NomeInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.NomeInc3Column), value, dt760_001.NomeInc3Column.ColumnName)
@@ -126,7 +126,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property SessoInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.SessoInc3Column), dt760_001.SessoInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.SessoInc3Column), dt760_001.SessoInc3Column.ColumnName)
             End Get
             Set
                 If value IsNot Nothing AndAlso (Not (" |M|F".Split("|"c).Contains(value.ToString()))) Then
@@ -139,7 +139,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property DatNasInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.DatNasInc3Column), dt760_001.DatNasInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.DatNasInc3Column), dt760_001.DatNasInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.DatNasInc3Column), value, dt760_001.DatNasInc3Column.ColumnName)
@@ -148,7 +148,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property CodComNasInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.CodComNasInc3Column), dt760_001.CodComNasInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.CodComNasInc3Column), dt760_001.CodComNasInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.CodComNasInc3Column), value, dt760_001.CodComNasInc3Column.ColumnName)
@@ -157,7 +157,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property ComNasInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.ComNasInc3Column), dt760_001.ComNasInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.ComNasInc3Column), dt760_001.ComNasInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.ComNasInc3Column), value, dt760_001.ComNasInc3Column.ColumnName)
@@ -166,7 +166,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property ProNasInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.ProNasInc3Column), dt760_001.ProNasInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.ProNasInc3Column), dt760_001.ProNasInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.ProNasInc3Column), value, dt760_001.ProNasInc3Column.ColumnName)
@@ -175,7 +175,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property TipoSoggInc3() As Short
             Get
-                Return CType(Me.GetFieldShort(Me(dt760_001.TipoSoggInc3Column), dt760_001.TipoSoggInc3Column.ColumnName),Short)
+                Return Me.GetFieldShort(Me(dt760_001.TipoSoggInc3Column), dt760_001.TipoSoggInc3Column.ColumnName)
             End Get
             Set
                 If (Not ("0|1|2|3|4".Contains(value.ToString()))) Then
@@ -188,7 +188,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property CodComResInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.CodComResInc3Column), dt760_001.CodComResInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.CodComResInc3Column), dt760_001.CodComResInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.CodComResInc3Column), value, dt760_001.CodComResInc3Column.ColumnName)
@@ -197,7 +197,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property ComResInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.ComResInc3Column), dt760_001.ComResInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.ComResInc3Column), dt760_001.ComResInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.ComResInc3Column), value, dt760_001.ComResInc3Column.ColumnName)
@@ -206,7 +206,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property ProResInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.ProResInc3Column), dt760_001.ProResInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.ProResInc3Column), dt760_001.ProResInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.ProResInc3Column), value, dt760_001.ProResInc3Column.ColumnName)
@@ -215,7 +215,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property IndResInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.IndResInc3Column), dt760_001.IndResInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.IndResInc3Column), dt760_001.IndResInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.IndResInc3Column), value, dt760_001.IndResInc3Column.ColumnName)
@@ -224,7 +224,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property CapResInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.CapResInc3Column), dt760_001.CapResInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.CapResInc3Column), dt760_001.CapResInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.CapResInc3Column), value, dt760_001.CapResInc3Column.ColumnName)
@@ -233,7 +233,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property TelefonoInc3() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.TelefonoInc3Column), dt760_001.TelefonoInc3Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.TelefonoInc3Column), dt760_001.TelefonoInc3Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.TelefonoInc3Column), value, dt760_001.TelefonoInc3Column.ColumnName)
@@ -242,7 +242,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property CodAnaInc4() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.CodAnaInc4Column), dt760_001.CodAnaInc4Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.CodAnaInc4Column), dt760_001.CodAnaInc4Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.CodAnaInc4Column), value, dt760_001.CodAnaInc4Column.ColumnName)
@@ -251,7 +251,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property DatVarCarInc4() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.DatVarCarInc4Column), dt760_001.DatVarCarInc4Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.DatVarCarInc4Column), dt760_001.DatVarCarInc4Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.DatVarCarInc4Column), value, dt760_001.DatVarCarInc4Column.ColumnName)
@@ -260,7 +260,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property OraVarCarInc4() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.OraVarCarInc4Column), dt760_001.OraVarCarInc4Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.OraVarCarInc4Column), dt760_001.OraVarCarInc4Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.OraVarCarInc4Column), value, dt760_001.OraVarCarInc4Column.ColumnName)
@@ -269,7 +269,7 @@ Partial Public Class dsAnagrafica760
         
         Public Property DatVarAnaInc4() As String
             Get
-                Return CType(Me.GetFieldString(Me(dt760_001.DatVarAnaInc4Column), dt760_001.DatVarAnaInc4Column.ColumnName),String)
+                Return Me.GetFieldString(Me(dt760_001.DatVarAnaInc4Column), dt760_001.DatVarAnaInc4Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(dt760_001.DatVarAnaInc4Column), value, dt760_001.DatVarAnaInc4Column.ColumnName)
