@@ -18,7 +18,7 @@ Partial Public Class ds760_072
                 ' The cell value and the column name given to the helper both come from
                 ' ImpScritContColumn. When copying this pattern, keep both arguments on the same
                 ' column, or the value and the name will refer to different fields.
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.ImpScritContColumn), Me.dt760_072.ImpScritContColumn.ColumnName,bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_072.ImpScritContColumn), Me.dt760_072.ImpScritContColumn.ColumnName,bolNegative)
             End Get
         End Property
         
@@ -28,30 +28,30 @@ Partial Public Class ds760_072
         ''' </summary>
         Public Property IAS() As String
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldString(DirectCast(Me,_760_072Row)(Me.dt760_072.IASColumn), Me.dt760_072.IASColumn.ColumnName)
+                Return Me.GetFieldString(Me(Me.dt760_072.IASColumn), Me.dt760_072.IASColumn.ColumnName)
             End Get
             Set
                 ' SetField receives the current cell, the new value and the column name. All three
                 ' must refer to the same column.
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.IASColumn), value, Me.dt760_072.IASColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.IASColumn), value, Me.dt760_072.IASColumn.ColumnName)
             End Set
         End Property
         
         Public Property Rim() As String
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldString(DirectCast(Me,_760_072Row)(Me.dt760_072.RimColumn), Me.dt760_072.RimColumn.ColumnName)
+                Return Me.GetFieldString(Me(Me.dt760_072.RimColumn), Me.dt760_072.RimColumn.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.RimColumn), value, Me.dt760_072.RimColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.RimColumn), value, Me.dt760_072.RimColumn.ColumnName)
             End Set
         End Property
         
         Public Property Ope() As String
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldString(DirectCast(Me,_760_072Row)(Me.dt760_072.OpeColumn), Me.dt760_072.OpeColumn.ColumnName)
+                Return Me.GetFieldString(Me(Me.dt760_072.OpeColumn), Me.dt760_072.OpeColumn.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.OpeColumn), value, Me.dt760_072.OpeColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.OpeColumn), value, Me.dt760_072.OpeColumn.ColumnName)
             End Set
         End Property
         
@@ -62,10 +62,10 @@ Partial Public Class ds760_072
         ''' </summary>
         Public Property NumModACE() As Short
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldShort(DirectCast(Me,_760_072Row)(Me.dt760_072.NumModACEColumn), Me.dt760_072.NumModACEColumn.ColumnName)
+                Return Me.GetFieldShort(Me(Me.dt760_072.NumModACEColumn), Me.dt760_072.NumModACEColumn.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.NumModACEColumn), value, Me.dt760_072.NumModACEColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.NumModACEColumn), value, Me.dt760_072.NumModACEColumn.ColumnName)
             End Set
         End Property
         
@@ -77,10 +77,10 @@ Partial Public Class ds760_072
         ''' </summary>
         Public Property UtileLordo() As Decimal
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldDec(DirectCast(Me,_760_072Row)(Me.dt760_072.UtileLordoColumn), Me.dt760_072.UtileLordoColumn.ColumnName)
+                Return Me.GetFieldDec(Me(Me.dt760_072.UtileLordoColumn), Me.dt760_072.UtileLordoColumn.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.UtileLordoColumn), value, Me.dt760_072.UtileLordoColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.UtileLordoColumn), value, Me.dt760_072.UtileLordoColumn.ColumnName)
             End Set
         End Property
         
@@ -92,7 +92,7 @@ Partial Public Class ds760_072
         ''' </summary>
         Public ReadOnly Property UtileLordo(ByVal bolNegative As Boolean) As Decimal
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldDec(DirectCast(Me,_760_072Row)(Me.dt760_072.UtileLordoColumn), Me.dt760_072.UtileLordoColumn.ColumnName,bolNegative)
+                Return Me.GetFieldDec(Me(Me.dt760_072.UtileLordoColumn), Me.dt760_072.UtileLordoColumn.ColumnName,bolNegative)
             End Get
         End Property
         
@@ -102,46 +102,46 @@ Partial Public Class ds760_072
         ''' </summary>
         Public Property UtileEserc() As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.UtileEsercColumn), Me.dt760_072.UtileEsercColumn.ColumnName)
+                Return Me.GetFieldlong(Me(Me.dt760_072.UtileEsercColumn), Me.dt760_072.UtileEsercColumn.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.UtileEsercColumn), value, Me.dt760_072.UtileEsercColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.UtileEsercColumn), value, Me.dt760_072.UtileEsercColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property UtileEserc(ByVal bolNegative As Boolean) As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.UtileEsercColumn), Me.dt760_072.UtileEsercColumn.ColumnName,bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_072.UtileEsercColumn), Me.dt760_072.UtileEsercColumn.ColumnName,bolNegative)
             End Get
         End Property
         
         Public Property PerditaLordo() As Decimal
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldDec(DirectCast(Me,_760_072Row)(Me.dt760_072.PerditaLordoColumn), Me.dt760_072.PerditaLordoColumn.ColumnName)
+                Return Me.GetFieldDec(Me(Me.dt760_072.PerditaLordoColumn), Me.dt760_072.PerditaLordoColumn.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.PerditaLordoColumn), value, Me.dt760_072.PerditaLordoColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.PerditaLordoColumn), value, Me.dt760_072.PerditaLordoColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property PerditaLordo(ByVal bolNegative As Boolean) As Decimal
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldDec(DirectCast(Me,_760_072Row)(Me.dt760_072.PerditaLordoColumn), Me.dt760_072.PerditaLordoColumn.ColumnName,bolNegative)
+                Return Me.GetFieldDec(Me(Me.dt760_072.PerditaLordoColumn), Me.dt760_072.PerditaLordoColumn.ColumnName,bolNegative)
             End Get
         End Property
         
         Public Property PerditaEserc() As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.PerditaEsercColumn), Me.dt760_072.PerditaEsercColumn.ColumnName)
+                Return Me.GetFieldlong(Me(Me.dt760_072.PerditaEsercColumn), Me.dt760_072.PerditaEsercColumn.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.PerditaEsercColumn), value, Me.dt760_072.PerditaEsercColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.PerditaEsercColumn), value, Me.dt760_072.PerditaEsercColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property PerditaEserc(ByVal bolNegative As Boolean) As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.PerditaEsercColumn), Me.dt760_072.PerditaEsercColumn.ColumnName,bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_072.PerditaEsercColumn), Me.dt760_072.PerditaEsercColumn.ColumnName,bolNegative)
             End Get
         End Property
         
@@ -152,136 +152,136 @@ Partial Public Class ds760_072
         ''' </summary>
         Public Property CompPos_AmmortUnico() As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.CompPos_AmmortUnicoColumn), Me.dt760_072.CompPos_AmmortUnicoColumn.ColumnName)
+                Return Me.GetFieldlong(Me(Me.dt760_072.CompPos_AmmortUnicoColumn), Me.dt760_072.CompPos_AmmortUnicoColumn.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.CompPos_AmmortUnicoColumn), value, Me.dt760_072.CompPos_AmmortUnicoColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.CompPos_AmmortUnicoColumn), value, Me.dt760_072.CompPos_AmmortUnicoColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property CompPos_AmmortUnico(ByVal bolNegative As Boolean) As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.CompPos_AmmortUnicoColumn), Me.dt760_072.CompPos_AmmortUnicoColumn.ColumnName,bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_072.CompPos_AmmortUnicoColumn), Me.dt760_072.CompPos_AmmortUnicoColumn.ColumnName,bolNegative)
             End Get
         End Property
         
         Public Property CompPos_RettifUnico() As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.CompPos_RettifUnicoColumn), Me.dt760_072.CompPos_RettifUnicoColumn.ColumnName)
+                Return Me.GetFieldlong(Me(Me.dt760_072.CompPos_RettifUnicoColumn), Me.dt760_072.CompPos_RettifUnicoColumn.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.CompPos_RettifUnicoColumn), value, Me.dt760_072.CompPos_RettifUnicoColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.CompPos_RettifUnicoColumn), value, Me.dt760_072.CompPos_RettifUnicoColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property CompPos_RettifUnico(ByVal bolNegative As Boolean) As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.CompPos_RettifUnicoColumn), Me.dt760_072.CompPos_RettifUnicoColumn.ColumnName,bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_072.CompPos_RettifUnicoColumn), Me.dt760_072.CompPos_RettifUnicoColumn.ColumnName,bolNegative)
             End Get
         End Property
         
         Public Property CompPos_AccantUnico() As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.CompPos_AccantUnicoColumn), Me.dt760_072.CompPos_AccantUnicoColumn.ColumnName)
+                Return Me.GetFieldlong(Me(Me.dt760_072.CompPos_AccantUnicoColumn), Me.dt760_072.CompPos_AccantUnicoColumn.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.CompPos_AccantUnicoColumn), value, Me.dt760_072.CompPos_AccantUnicoColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.CompPos_AccantUnicoColumn), value, Me.dt760_072.CompPos_AccantUnicoColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property CompPos_AccantUnico(ByVal bolNegative As Boolean) As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.CompPos_AccantUnicoColumn), Me.dt760_072.CompPos_AccantUnicoColumn.ColumnName,bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_072.CompPos_AccantUnicoColumn), Me.dt760_072.CompPos_AccantUnicoColumn.ColumnName,bolNegative)
             End Get
         End Property
         
         Public Property CompPos_TotUnico() As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.CompPos_TotUnicoColumn), Me.dt760_072.CompPos_TotUnicoColumn.ColumnName)
+                Return Me.GetFieldlong(Me(Me.dt760_072.CompPos_TotUnicoColumn), Me.dt760_072.CompPos_TotUnicoColumn.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.CompPos_TotUnicoColumn), value, Me.dt760_072.CompPos_TotUnicoColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.CompPos_TotUnicoColumn), value, Me.dt760_072.CompPos_TotUnicoColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property CompPos_TotUnico(ByVal bolNegative As Boolean) As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.CompPos_TotUnicoColumn), Me.dt760_072.CompPos_TotUnicoColumn.ColumnName,bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_072.CompPos_TotUnicoColumn), Me.dt760_072.CompPos_TotUnicoColumn.ColumnName,bolNegative)
             End Get
         End Property
         
         Public Property UtileBil() As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.UtileBilColumn), Me.dt760_072.UtileBilColumn.ColumnName)
+                Return Me.GetFieldlong(Me(Me.dt760_072.UtileBilColumn), Me.dt760_072.UtileBilColumn.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.UtileBilColumn), value, Me.dt760_072.UtileBilColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.UtileBilColumn), value, Me.dt760_072.UtileBilColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property UtileBil(ByVal bolNegative As Boolean) As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.UtileBilColumn), Me.dt760_072.UtileBilColumn.ColumnName,bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_072.UtileBilColumn), Me.dt760_072.UtileBilColumn.ColumnName,bolNegative)
             End Get
         End Property
         
         Public Property PerditaBil() As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.PerditaBilColumn), Me.dt760_072.PerditaBilColumn.ColumnName)
+                Return Me.GetFieldlong(Me(Me.dt760_072.PerditaBilColumn), Me.dt760_072.PerditaBilColumn.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.PerditaBilColumn), value, Me.dt760_072.PerditaBilColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.PerditaBilColumn), value, Me.dt760_072.PerditaBilColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property PerditaBil(ByVal bolNegative As Boolean) As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.PerditaBilColumn), Me.dt760_072.PerditaBilColumn.ColumnName,bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_072.PerditaBilColumn), Me.dt760_072.PerditaBilColumn.ColumnName,bolNegative)
             End Get
         End Property
         
         Public Property PlusvAut_c1() As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.PlusvAut_c1Column), Me.dt760_072.PlusvAut_c1Column.ColumnName)
+                Return Me.GetFieldlong(Me(Me.dt760_072.PlusvAut_c1Column), Me.dt760_072.PlusvAut_c1Column.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.PlusvAut_c1Column), value, Me.dt760_072.PlusvAut_c1Column.ColumnName)
+                Me.SetField(Me(Me.dt760_072.PlusvAut_c1Column), value, Me.dt760_072.PlusvAut_c1Column.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property PlusvAut_c1(ByVal bolNegative As Boolean) As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.PlusvAut_c1Column), Me.dt760_072.PlusvAut_c1Column.ColumnName,bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_072.PlusvAut_c1Column), Me.dt760_072.PlusvAut_c1Column.ColumnName,bolNegative)
             End Get
         End Property
         
         Public Property PlusvAut() As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.PlusvAutColumn), Me.dt760_072.PlusvAutColumn.ColumnName)
+                Return Me.GetFieldlong(Me(Me.dt760_072.PlusvAutColumn), Me.dt760_072.PlusvAutColumn.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.PlusvAutColumn), value, Me.dt760_072.PlusvAutColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.PlusvAutColumn), value, Me.dt760_072.PlusvAutColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property PlusvAut(ByVal bolNegative As Boolean) As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.PlusvAutColumn), Me.dt760_072.PlusvAutColumn.ColumnName,bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_072.PlusvAutColumn), Me.dt760_072.PlusvAutColumn.ColumnName,bolNegative)
             End Get
         End Property
         
         Public Property ContrAut() As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.ContrAutColumn), Me.dt760_072.ContrAutColumn.ColumnName)
+                Return Me.GetFieldlong(Me(Me.dt760_072.ContrAutColumn), Me.dt760_072.ContrAutColumn.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.ContrAutColumn), value, Me.dt760_072.ContrAutColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.ContrAutColumn), value, Me.dt760_072.ContrAutColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property ContrAut(ByVal bolNegative As Boolean) As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.ContrAutColumn), Me.dt760_072.ContrAutColumn.ColumnName,bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_072.ContrAutColumn), Me.dt760_072.ContrAutColumn.ColumnName,bolNegative)
             End Get
         End Property
         
@@ -291,40 +291,40 @@ Partial Public Class ds760_072
         ''' </summary>
         Public Property RJ15_flag() As Short
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldShort(DirectCast(Me,_760_072Row)(Me.dt760_072.RJ15_flagColumn), Me.dt760_072.RJ15_flagColumn.ColumnName)
+                Return Me.GetFieldShort(Me(Me.dt760_072.RJ15_flagColumn), Me.dt760_072.RJ15_flagColumn.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.RJ15_flagColumn), value, Me.dt760_072.RJ15_flagColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.RJ15_flagColumn), value, Me.dt760_072.RJ15_flagColumn.ColumnName)
             End Set
         End Property
         
         Public Property TonnageTax() As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.TonnageTaxColumn), Me.dt760_072.TonnageTaxColumn.ColumnName)
+                Return Me.GetFieldlong(Me(Me.dt760_072.TonnageTaxColumn), Me.dt760_072.TonnageTaxColumn.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.TonnageTaxColumn), value, Me.dt760_072.TonnageTaxColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_072.TonnageTaxColumn), value, Me.dt760_072.TonnageTaxColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property TonnageTax(ByVal bolNegative As Boolean) As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.TonnageTaxColumn), Me.dt760_072.TonnageTaxColumn.ColumnName,bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_072.TonnageTaxColumn), Me.dt760_072.TonnageTaxColumn.ColumnName,bolNegative)
             End Get
         End Property
         
         Public Property SocAgr1093() As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.SocAgr1093Column), Me.dt760_072.SocAgr1093Column.ColumnName)
+                Return Me.GetFieldlong(Me(Me.dt760_072.SocAgr1093Column), Me.dt760_072.SocAgr1093Column.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.SocAgr1093Column), value, Me.dt760_072.SocAgr1093Column.ColumnName)
+                Me.SetField(Me(Me.dt760_072.SocAgr1093Column), value, Me.dt760_072.SocAgr1093Column.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property SocAgr1093(ByVal bolNegative As Boolean) As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.SocAgr1093Column), Me.dt760_072.SocAgr1093Column.ColumnName,bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_072.SocAgr1093Column), Me.dt760_072.SocAgr1093Column.ColumnName,bolNegative)
             End Get
         End Property
         
@@ -334,10 +334,10 @@ Partial Public Class ds760_072
         ''' </summary>
         Public Property SocAgr1094() As Long
             Get
-                Return DirectCast(Me,_760_072Row).GetFieldlong(DirectCast(Me,_760_072Row)(Me.dt760_072.SocAgr1094Column), Me.dt760_072.SocAgr1094Column.ColumnName)
+                Return Me.GetFieldlong(Me(Me.dt760_072.SocAgr1094Column), Me.dt760_072.SocAgr1094Column.ColumnName)
             End Get
             Set
-                DirectCast(Me,_760_072Row).SetField(DirectCast(Me,_760_072Row)(Me.dt760_072.SocAgr1094Column), value, Me.dt760_072.SocAgr1094Column.ColumnName)
+                Me.SetField(Me(Me.dt760_072.SocAgr1094Column), value, Me.dt760_072.SocAgr1094Column.ColumnName)
             End Set
         End Property
         
