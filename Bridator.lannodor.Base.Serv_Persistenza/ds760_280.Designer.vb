@@ -551,172 +551,172 @@ Partial Public Class ds760_280
         
         Public Property FLAG() As String
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldString(Me(Me.dt760_280.FLAGColumn),Me.dt760_280.FLAGColumn.ColumnName)
+                Return Me.GetFieldString(Me(Me.dt760_280.FLAGColumn),Me.dt760_280.FLAGColumn.ColumnName)
             End Get
             Set
-                CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).SetField(Of String)(Me(Me.dt760_280.FLAGColumn),value,Me.dt760_280.FLAGColumn.ColumnName)
+                Me.SetField(Of String)(Me(Me.dt760_280.FLAGColumn),value,Me.dt760_280.FLAGColumn.ColumnName)
             End Set
         End Property
         
         Public Property DatVar() As String
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldString(Me(Me.dt760_280.DatVarColumn),Me.dt760_280.DatVarColumn.ColumnName)
+                Return Me.GetFieldString(Me(Me.dt760_280.DatVarColumn),Me.dt760_280.DatVarColumn.ColumnName)
             End Get
             Set
-                CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).SetField(Of String)(Me(Me.dt760_280.DatVarColumn),value,Me.dt760_280.DatVarColumn.ColumnName)
+                Me.SetField(Of String)(Me(Me.dt760_280.DatVarColumn),value,Me.dt760_280.DatVarColumn.ColumnName)
             End Set
         End Property
         
         Public Property OraVar() As String
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldString(Me(Me.dt760_280.OraVarColumn),Me.dt760_280.OraVarColumn.ColumnName)
+                Return Me.GetFieldString(Me(Me.dt760_280.OraVarColumn),Me.dt760_280.OraVarColumn.ColumnName)
             End Get
             Set
-                CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).SetField(Of String)(Me(Me.dt760_280.OraVarColumn),value,Me.dt760_280.OraVarColumn.ColumnName)
+                Me.SetField(Of String)(Me(Me.dt760_280.OraVarColumn),value,Me.dt760_280.OraVarColumn.ColumnName)
             End Set
         End Property
         
         Public Property FlagEdit() As String
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldString(Me(Me.dt760_280.FlagEditColumn),Me.dt760_280.FlagEditColumn.ColumnName)
+                Return Me.GetFieldString(Me(Me.dt760_280.FlagEditColumn),Me.dt760_280.FlagEditColumn.ColumnName)
             End Get
             Set
-                CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).SetField(Of String)(Me(Me.dt760_280.FlagEditColumn),value,Me.dt760_280.FlagEditColumn.ColumnName)
+                Me.SetField(Of String)(Me(Me.dt760_280.FlagEditColumn),value,Me.dt760_280.FlagEditColumn.ColumnName)
             End Set
         End Property
         
         Public Property ChiavePadreDic() As String
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldString(Me(Me.dt760_280.ChiavePadreDicColumn),Me.dt760_280.ChiavePadreDicColumn.ColumnName)
+                Return Me.GetFieldString(Me(Me.dt760_280.ChiavePadreDicColumn),Me.dt760_280.ChiavePadreDicColumn.ColumnName)
             End Get
             Set
-                CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).SetField(Of String)(Me(Me.dt760_280.ChiavePadreDicColumn),value,Me.dt760_280.ChiavePadreDicColumn.ColumnName)
+                Me.SetField(Of String)(Me(Me.dt760_280.ChiavePadreDicColumn),value,Me.dt760_280.ChiavePadreDicColumn.ColumnName)
             End Set
         End Property
         
         Public Property ChiavePadreCustom() As String
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldString(Me(Me.dt760_280.ChiavePadreCustomColumn),Me.dt760_280.ChiavePadreCustomColumn.ColumnName)
+                Return Me.GetFieldString(Me(Me.dt760_280.ChiavePadreCustomColumn),Me.dt760_280.ChiavePadreCustomColumn.ColumnName)
             End Get
             Set
-                CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).SetField(Of String)(Me(Me.dt760_280.ChiavePadreCustomColumn),value,Me.dt760_280.ChiavePadreCustomColumn.ColumnName)
+                Me.SetField(Of String)(Me(Me.dt760_280.ChiavePadreCustomColumn),value,Me.dt760_280.ChiavePadreCustomColumn.ColumnName)
             End Set
         End Property
         
         Public Property ChiaveCustom() As String
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldString(Me(Me.dt760_280.ChiaveCustomColumn),Me.dt760_280.ChiaveCustomColumn.ColumnName)
+                Return Me.GetFieldString(Me(Me.dt760_280.ChiaveCustomColumn),Me.dt760_280.ChiaveCustomColumn.ColumnName)
             End Get
             Set
-                CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).SetField(Of String)(Me(Me.dt760_280.ChiaveCustomColumn),value,Me.dt760_280.ChiaveCustomColumn.ColumnName)
+                Me.SetField(Of String)(Me(Me.dt760_280.ChiaveCustomColumn),value,Me.dt760_280.ChiaveCustomColumn.ColumnName)
             End Set
         End Property
         
         Public Property ForzaDati() As String
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldString(Me(Me.dt760_280.ForzaDatiColumn),Me.dt760_280.ForzaDatiColumn.ColumnName)
+                Return Me.GetFieldString(Me(Me.dt760_280.ForzaDatiColumn),Me.dt760_280.ForzaDatiColumn.ColumnName)
             End Get
             Set
-                CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).SetField(Of String)(Me(Me.dt760_280.ForzaDatiColumn),value,Me.dt760_280.ForzaDatiColumn.ColumnName)
+                Me.SetField(Of String)(Me(Me.dt760_280.ForzaDatiColumn),value,Me.dt760_280.ForzaDatiColumn.ColumnName)
             End Set
         End Property
         
         Public Property Plusv_Rateizz() As Long
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldlong(Me(Me.dt760_280.Plusv_RateizzColumn),Me.dt760_280.Plusv_RateizzColumn.ColumnName, false)
+                Return Me.GetFieldlong(Me(Me.dt760_280.Plusv_RateizzColumn),Me.dt760_280.Plusv_RateizzColumn.ColumnName, false)
             End Get
             Set
-                CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).SetField(Of Long)(Me(Me.dt760_280.Plusv_RateizzColumn),value,Me.dt760_280.Plusv_RateizzColumn.ColumnName)
+                Me.SetField(Of Long)(Me(Me.dt760_280.Plusv_RateizzColumn),value,Me.dt760_280.Plusv_RateizzColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property Plusv_Rateizz(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldlong(Me(Me.dt760_280.Plusv_RateizzColumn),Me.dt760_280.Plusv_RateizzColumn.ColumnName, bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_280.Plusv_RateizzColumn),Me.dt760_280.Plusv_RateizzColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property Plusv_NoRateizz() As Long
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldlong(Me(Me.dt760_280.Plusv_NoRateizzColumn),Me.dt760_280.Plusv_NoRateizzColumn.ColumnName, false)
+                Return Me.GetFieldlong(Me(Me.dt760_280.Plusv_NoRateizzColumn),Me.dt760_280.Plusv_NoRateizzColumn.ColumnName, false)
             End Get
             Set
-                CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).SetField(Of Long)(Me(Me.dt760_280.Plusv_NoRateizzColumn),value,Me.dt760_280.Plusv_NoRateizzColumn.ColumnName)
+                Me.SetField(Of Long)(Me(Me.dt760_280.Plusv_NoRateizzColumn),value,Me.dt760_280.Plusv_NoRateizzColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property Plusv_NoRateizz(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldlong(Me(Me.dt760_280.Plusv_NoRateizzColumn),Me.dt760_280.Plusv_NoRateizzColumn.ColumnName, bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_280.Plusv_NoRateizzColumn),Me.dt760_280.Plusv_NoRateizzColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property Comp95c5_Es() As Long
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldlong(Me(Me.dt760_280.Comp95c5_EsColumn),Me.dt760_280.Comp95c5_EsColumn.ColumnName, false)
+                Return Me.GetFieldlong(Me(Me.dt760_280.Comp95c5_EsColumn),Me.dt760_280.Comp95c5_EsColumn.ColumnName, false)
             End Get
             Set
-                CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).SetField(Of Long)(Me(Me.dt760_280.Comp95c5_EsColumn),value,Me.dt760_280.Comp95c5_EsColumn.ColumnName)
+                Me.SetField(Of Long)(Me(Me.dt760_280.Comp95c5_EsColumn),value,Me.dt760_280.Comp95c5_EsColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property Comp95c5_Es(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldlong(Me(Me.dt760_280.Comp95c5_EsColumn),Me.dt760_280.Comp95c5_EsColumn.ColumnName, bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_280.Comp95c5_EsColumn),Me.dt760_280.Comp95c5_EsColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property Comp95c5NoSoc_Es() As Long
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldlong(Me(Me.dt760_280.Comp95c5NoSoc_EsColumn),Me.dt760_280.Comp95c5NoSoc_EsColumn.ColumnName, false)
+                Return Me.GetFieldlong(Me(Me.dt760_280.Comp95c5NoSoc_EsColumn),Me.dt760_280.Comp95c5NoSoc_EsColumn.ColumnName, false)
             End Get
             Set
-                CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).SetField(Of Long)(Me(Me.dt760_280.Comp95c5NoSoc_EsColumn),value,Me.dt760_280.Comp95c5NoSoc_EsColumn.ColumnName)
+                Me.SetField(Of Long)(Me(Me.dt760_280.Comp95c5NoSoc_EsColumn),value,Me.dt760_280.Comp95c5NoSoc_EsColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property Comp95c5NoSoc_Es(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldlong(Me(Me.dt760_280.Comp95c5NoSoc_EsColumn),Me.dt760_280.Comp95c5NoSoc_EsColumn.ColumnName, bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_280.Comp95c5NoSoc_EsColumn),Me.dt760_280.Comp95c5NoSoc_EsColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property SpeseMan() As Long
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldlong(Me(Me.dt760_280.SpeseManColumn),Me.dt760_280.SpeseManColumn.ColumnName, false)
+                Return Me.GetFieldlong(Me(Me.dt760_280.SpeseManColumn),Me.dt760_280.SpeseManColumn.ColumnName, false)
             End Get
             Set
-                CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).SetField(Of Long)(Me(Me.dt760_280.SpeseManColumn),value,Me.dt760_280.SpeseManColumn.ColumnName)
+                Me.SetField(Of Long)(Me(Me.dt760_280.SpeseManColumn),value,Me.dt760_280.SpeseManColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property SpeseMan(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldlong(Me(Me.dt760_280.SpeseManColumn),Me.dt760_280.SpeseManColumn.ColumnName, bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_280.SpeseManColumn),Me.dt760_280.SpeseManColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property SpeseMan_Es() As Long
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldlong(Me(Me.dt760_280.SpeseMan_EsColumn),Me.dt760_280.SpeseMan_EsColumn.ColumnName, false)
+                Return Me.GetFieldlong(Me(Me.dt760_280.SpeseMan_EsColumn),Me.dt760_280.SpeseMan_EsColumn.ColumnName, false)
             End Get
             Set
-                CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).SetField(Of Long)(Me(Me.dt760_280.SpeseMan_EsColumn),value,Me.dt760_280.SpeseMan_EsColumn.ColumnName)
+                Me.SetField(Of Long)(Me(Me.dt760_280.SpeseMan_EsColumn),value,Me.dt760_280.SpeseMan_EsColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property SpeseMan_Es(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldlong(Me(Me.dt760_280.SpeseMan_EsColumn),Me.dt760_280.SpeseMan_EsColumn.ColumnName, bolNegative)
+                Return Me.GetFieldlong(Me(Me.dt760_280.SpeseMan_EsColumn),Me.dt760_280.SpeseMan_EsColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property Comp95c5Prof_Es() As Long
             Get
-                Return CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).GetFieldlong(Me(Me.dt760_280.Comp95c5Prof_EsColumn),Me.dt760_280.Comp95c5Prof_EsColumn.ColumnName, false)
+                Return Me.GetFieldlong(Me(Me.dt760_280.Comp95c5Prof_EsColumn),Me.dt760_280.Comp95c5Prof_EsColumn.ColumnName, false)
             End Get
             Set
-                CType(Me,Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase).SetField(Of Long)(Me(Me.dt760_280.Comp95c5Prof_EsColumn),value,Me.dt760_280.Comp95c5Prof_EsColumn.ColumnName)
+                Me.SetField(Of Long)(Me(Me.dt760_280.Comp95c5Prof_EsColumn),value,Me.dt760_280.Comp95c5Prof_EsColumn.ColumnName)
             End Set
         End Property
         
