@@ -117,7 +117,7 @@ Partial Public Class ds760_054
                     ' the assignment was dropped.
                     Exit Property
                 End If
-                Me.SetField(Me(dt760_054.Calc_HColumn), CType(value, Short), dt760_054.Calc_HColumn.ColumnName)
+                Me.SetField(Me(dt760_054.Calc_HColumn), value, dt760_054.Calc_HColumn.ColumnName)
             End Set
         End Property
         ''' <summary>

@@ -29,7 +29,7 @@ Partial Public Class ds760_085
             Set(ByVal Value As Long)
                 ' The setter ignores bolNegative and stores Value exactly as given, so V49(True) =
                 ' 1200 writes 1200. Only the getter acts on the flag.
-                Me.SetField(Me(Me.dt760_085.V49Column), CType(Value, Long), Me.dt760_085.V49Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V49Column), Value, Me.dt760_085.V49Column.ColumnName)
             End Set
         End Property
 
@@ -40,7 +40,7 @@ Partial Public Class ds760_085
             Set(ByVal Value As Long)
                 ' Each setter hands the value to the shared SetField, so every column is written
                 ' the same way. Changes belong in the base class rather than in this property.
-                Me.SetField(Me(Me.dt760_085.V50Column), CType(Value, Long), Me.dt760_085.V50Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V50Column), Value, Me.dt760_085.V50Column.ColumnName)
             End Set
         End Property
 
@@ -49,7 +49,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V51Column), Me.dt760_085.V51Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V51Column), CType(Value, Long), Me.dt760_085.V51Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V51Column), Value, Me.dt760_085.V51Column.ColumnName)
             End Set
         End Property
 
@@ -58,7 +58,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V52Column), Me.dt760_085.V52Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V52Column), CType(Value, Long), Me.dt760_085.V52Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V52Column), Value, Me.dt760_085.V52Column.ColumnName)
             End Set
         End Property
 
@@ -67,7 +67,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V53Column), Me.dt760_085.V53Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V53Column), CType(Value, Long), Me.dt760_085.V53Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V53Column), Value, Me.dt760_085.V53Column.ColumnName)
             End Set
         End Property
 
@@ -76,7 +76,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V54Column), Me.dt760_085.V54Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V54Column), CType(Value, Long), Me.dt760_085.V54Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V54Column), Value, Me.dt760_085.V54Column.ColumnName)
             End Set
         End Property
 
@@ -91,7 +91,7 @@ Partial Public Class ds760_085
             End Get
             Set(ByVal Value As Decimal)
                 ' The value is written as a Decimal, so fractional amounts survive the round trip.
-                Me.SetField(Me(Me.dt760_085.V56c1Column), CType(Value, Decimal), Me.dt760_085.V56c1Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V56c1Column), Value, Me.dt760_085.V56c1Column.ColumnName)
             End Set
         End Property
 
@@ -105,7 +105,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V56c2Column), Me.dt760_085.V56c2Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V56c2Column), CType(Value, Long), Me.dt760_085.V56c2Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V56c2Column), Value, Me.dt760_085.V56c2Column.ColumnName)
             End Set
         End Property
 
@@ -121,7 +121,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V58_c1Column), Me.dt760_085.V58_c1Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V58_c1Column), CType(Value, Long), Me.dt760_085.V58_c1Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V58_c1Column), Value, Me.dt760_085.V58_c1Column.ColumnName)
             End Set
         End Property
 
@@ -135,7 +135,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V58_c2Column), Me.dt760_085.V58_c2Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V58_c2Column), CType(Value, Long), Me.dt760_085.V58_c2Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V58_c2Column), Value, Me.dt760_085.V58_c2Column.ColumnName)
             End Set
         End Property
 
@@ -147,7 +147,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V59_c1Column), Me.dt760_085.V59_c1Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V59_c1Column), CType(Value, Long), Me.dt760_085.V59_c1Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V59_c1Column), Value, Me.dt760_085.V59_c1Column.ColumnName)
             End Set
         End Property
 
@@ -159,7 +159,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V59_c2Column), Me.dt760_085.V59_c2Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V59_c2Column), CType(Value, Long), Me.dt760_085.V59_c2Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V59_c2Column), Value, Me.dt760_085.V59_c2Column.ColumnName)
             End Set
         End Property
 
@@ -171,7 +171,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V60_c1Column), Me.dt760_085.V60_c1Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V60_c1Column), CType(Value, Long), Me.dt760_085.V60_c1Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V60_c1Column), Value, Me.dt760_085.V60_c1Column.ColumnName)
             End Set
         End Property
 
@@ -183,7 +183,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V60_c2Column), Me.dt760_085.V60_c2Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V60_c2Column), CType(Value, Long), Me.dt760_085.V60_c2Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V60_c2Column), Value, Me.dt760_085.V60_c2Column.ColumnName)
             End Set
         End Property
 
@@ -195,7 +195,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V61_c1Column), Me.dt760_085.V61_c1Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V61_c1Column), CType(Value, Long), Me.dt760_085.V61_c1Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V61_c1Column), Value, Me.dt760_085.V61_c1Column.ColumnName)
             End Set
         End Property
 
@@ -207,7 +207,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V61_c2Column), Me.dt760_085.V61_c2Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V61_c2Column), CType(Value, Long), Me.dt760_085.V61_c2Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V61_c2Column), Value, Me.dt760_085.V61_c2Column.ColumnName)
             End Set
         End Property
 
@@ -219,7 +219,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V62_c1Column), Me.dt760_085.V62_c1Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V62_c1Column), CType(Value, Long), Me.dt760_085.V62_c1Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V62_c1Column), Value, Me.dt760_085.V62_c1Column.ColumnName)
             End Set
         End Property
 
@@ -231,7 +231,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V62_c2Column), Me.dt760_085.V62_c2Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V62_c2Column), CType(Value, Long), Me.dt760_085.V62_c2Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V62_c2Column), Value, Me.dt760_085.V62_c2Column.ColumnName)
             End Set
         End Property
 
@@ -243,7 +243,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V64_c1Column), Me.dt760_085.V64_c1Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V64_c1Column), CType(Value, Long), Me.dt760_085.V64_c1Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V64_c1Column), Value, Me.dt760_085.V64_c1Column.ColumnName)
             End Set
         End Property
 
@@ -255,7 +255,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V64_c2Column), Me.dt760_085.V64_c2Column.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V64_c2Column), CType(Value, Long), Me.dt760_085.V64_c2Column.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V64_c2Column), Value, Me.dt760_085.V64_c2Column.ColumnName)
             End Set
         End Property
 
@@ -269,7 +269,7 @@ Partial Public Class ds760_085
                 Return Me.GetFieldlong(Me(Me.dt760_085.V66IresColumn), Me.dt760_085.V66IresColumn.ColumnName, bolNegative)
             End Get
             Set(ByVal Value As Long)
-                Me.SetField(Me(Me.dt760_085.V66IresColumn), CType(Value, Long), Me.dt760_085.V66IresColumn.ColumnName)
+                Me.SetField(Me(Me.dt760_085.V66IresColumn), Value, Me.dt760_085.V66IresColumn.ColumnName)
             End Set
         End Property
 

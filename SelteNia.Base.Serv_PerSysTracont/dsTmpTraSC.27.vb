@@ -168,7 +168,7 @@ Partial Public Class dsTmpTraSC
                 If Value = New Date Then
                     Item(Me.dtX806RGEnti.X806_IniPerColumn) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_IniPerColumn) = CDate(Value)
+                    Item(Me.dtX806RGEnti.X806_IniPerColumn) = Value
                 End If
             End Set
         End Property
@@ -188,7 +188,7 @@ Partial Public Class dsTmpTraSC
                 If Value = New Date Then
                     Item(Me.dtX806RGEnti.X806_FinPerColumn) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_FinPerColumn) = CDate(Value)
+                    Item(Me.dtX806RGEnti.X806_FinPerColumn) = Value
                 End If
             End Set
         End Property
@@ -209,7 +209,7 @@ Partial Public Class dsTmpTraSC
                 ' Only True is ever written by this setter. False clears the cell to DBNull,
                 ' so the column holds either True or null.
                 If Value Then
-                    Item(Me.dtX806RGEnti.X806_SimulazioneColumn) = CBool(Value)
+                    Item(Me.dtX806RGEnti.X806_SimulazioneColumn) = Value
                 Else
                     Item(Me.dtX806RGEnti.X806_SimulazioneColumn) = System.Convert.DBNull
                 End If
@@ -249,7 +249,7 @@ Partial Public Class dsTmpTraSC
                 ' Same convention as X806_Simulazione: True is stored, and False becomes
                 ' DBNull.
                 If Value Then
-                    Item(Me.dtX806RGEnti.X806_RipCodifColumn) = CBool(Value)
+                    Item(Me.dtX806RGEnti.X806_RipCodifColumn) = Value
                 Else
                     Item(Me.dtX806RGEnti.X806_RipCodifColumn) = System.Convert.DBNull
                 End If
@@ -309,7 +309,7 @@ Partial Public Class dsTmpTraSC
 
                 ' True is stored, and False becomes DBNull.
                 If Value Then
-                    Item(Me.dtX806RGEnti.X806_TraStudiColumn) = CBool(Value)
+                    Item(Me.dtX806RGEnti.X806_TraStudiColumn) = Value
                 Else
                     Item(Me.dtX806RGEnti.X806_TraStudiColumn) = System.Convert.DBNull
                 End If
@@ -334,7 +334,7 @@ Partial Public Class dsTmpTraSC
                 If Value = Decimal.Zero Then
                     Item(Me.dtX806RGEnti.X806_CausaEsclStudiColumn) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_CausaEsclStudiColumn) = CDec(Value)
+                    Item(Me.dtX806RGEnti.X806_CausaEsclStudiColumn) = Value
                 End If
             End Set
         End Property
@@ -352,7 +352,7 @@ Partial Public Class dsTmpTraSC
 
                 ' True is stored, and False becomes DBNull.
                 If Value Then
-                    Item(Me.dtX806RGEnti.X806_VarAttColumn) = CBool(Value)
+                    Item(Me.dtX806RGEnti.X806_VarAttColumn) = Value
                 Else
                     Item(Me.dtX806RGEnti.X806_VarAttColumn) = System.Convert.DBNull
                 End If
@@ -475,7 +475,7 @@ Partial Public Class dsTmpTraSC
                 If Value = Decimal.Zero Then
                     Item(Me.dtX806RGEnti.X806_RicaviAggioColumn) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_RicaviAggioColumn) = CDec(Value)
+                    Item(Me.dtX806RGEnti.X806_RicaviAggioColumn) = Value
                 End If
             End Set
         End Property
@@ -496,7 +496,7 @@ Partial Public Class dsTmpTraSC
                 If Value = Decimal.Zero Then
                     Item(Me.dtX806RGEnti.X806_RicArt85_FlagDedColumn) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_RicArt85_FlagDedColumn) = CDec(Value)
+                    Item(Me.dtX806RGEnti.X806_RicArt85_FlagDedColumn) = Value
                 End If
             End Set
         End Property
@@ -516,7 +516,7 @@ Partial Public Class dsTmpTraSC
                 If Value = Decimal.Zero Then
                     Item(Me.dtX806RGEnti.X806_RicArt85_c1Column) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_RicArt85_c1Column) = CDec(Value)
+                    Item(Me.dtX806RGEnti.X806_RicArt85_c1Column) = Value
                 End If
             End Set
         End Property
@@ -536,7 +536,7 @@ Partial Public Class dsTmpTraSC
                 If Value = Decimal.Zero Then
                     Item(Me.dtX806RGEnti.X806_RicArt85_DedForfColumn) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_RicArt85_DedForfColumn) = CDec(Value)
+                    Item(Me.dtX806RGEnti.X806_RicArt85_DedForfColumn) = Value
                 End If
             End Set
         End Property
@@ -556,7 +556,7 @@ Partial Public Class dsTmpTraSC
                 If Value = Decimal.Zero Then
                     Item(Me.dtX806RGEnti.X806_RicAttSin_ForfColumn) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_RicAttSin_ForfColumn) = CDec(Value)
+                    Item(Me.dtX806RGEnti.X806_RicAttSin_ForfColumn) = Value
                 End If
             End Set
         End Property
@@ -576,7 +576,7 @@ Partial Public Class dsTmpTraSC
                 If Value = Decimal.Zero Then
                     Item(Me.dtX806RGEnti.X806_RicAltreAtt_ForfColumn) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_RicAltreAtt_ForfColumn) = CDec(Value)
+                    Item(Me.dtX806RGEnti.X806_RicAltreAtt_ForfColumn) = Value
                 End If
             End Set
         End Property
@@ -596,7 +596,7 @@ Partial Public Class dsTmpTraSC
                 If Value = Decimal.Zero Then
                     Item(Me.dtX806RGEnti.X806_RicFontiRinno_ForfColumn) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_RicFontiRinno_ForfColumn) = CDec(Value)
+                    Item(Me.dtX806RGEnti.X806_RicFontiRinno_ForfColumn) = Value
                 End If
             End Set
         End Property
@@ -616,7 +616,7 @@ Partial Public Class dsTmpTraSC
                 If Value = Decimal.Zero Then
                     Item(Me.dtX806RGEnti.X806_RicArt85_c2Column) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_RicArt85_c2Column) = CDec(Value)
+                    Item(Me.dtX806RGEnti.X806_RicArt85_c2Column) = Value
                 End If
             End Set
         End Property
@@ -636,7 +636,7 @@ Partial Public Class dsTmpTraSC
                 If Value = Decimal.Zero Then
                     Item(Me.dtX806RGEnti.X806_AltriRicaviColumn) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_AltriRicaviColumn) = CDec(Value)
+                    Item(Me.dtX806RGEnti.X806_AltriRicaviColumn) = Value
                 End If
             End Set
         End Property
@@ -656,7 +656,7 @@ Partial Public Class dsTmpTraSC
                 If Value = Decimal.Zero Then
                     Item(Me.dtX806RGEnti.X806_PlusvCessPartecipColumn) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_PlusvCessPartecipColumn) = CDec(Value)
+                    Item(Me.dtX806RGEnti.X806_PlusvCessPartecipColumn) = Value
                 End If
             End Set
         End Property
@@ -676,7 +676,7 @@ Partial Public Class dsTmpTraSC
                 If Value = Decimal.Zero Then
                     Item(Me.dtX806RGEnti.X806_AltriRicArt85c1Column) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_AltriRicArt85c1Column) = CDec(Value)
+                    Item(Me.dtX806RGEnti.X806_AltriRicArt85c1Column) = Value
                 End If
             End Set
         End Property
@@ -696,7 +696,7 @@ Partial Public Class dsTmpTraSC
                 If Value = Decimal.Zero Then
                     Item(Me.dtX806RGEnti.X806_RicArt145_FlagDedColumn) = System.Convert.DBNull
                 Else
-                    Item(Me.dtX806RGEnti.X806_RicArt145_FlagDedColumn) = CDec(Value)
+                    Item(Me.dtX806RGEnti.X806_RicArt145_FlagDedColumn) = Value
                 End If
             End Set
         End Property

@@ -36,7 +36,7 @@ Partial Public Class dsTmpTraSC
                 ' Decimal equality ignores scale and sign, so 0.00 and negative zero also count as
                 ' zero and clear the column. Worked example: assigning 0.00 stores DBNull, and the
                 ' getter then returns plain 0, so the two decimal places are not kept.
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     ' Zero is never written as a number. A row whose amount is zero therefore
                     ' looks the same as one that was never filled, and any code that tests this
                     ' column for DBNull sees zero as missing. The column must accept DBNull,
@@ -59,7 +59,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_RicAltroColumn) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_RicAltroColumn) = value
@@ -76,7 +76,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_PlusvRamoAz_c1Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_PlusvRamoAz_c1Column) = value
@@ -93,7 +93,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_IncrLavInterniColumn) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_IncrLavInterniColumn) = value
@@ -110,7 +110,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_UtPerdLeaseBackColumn) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_UtPerdLeaseBackColumn) = value
@@ -127,7 +127,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_PlusvPartImpColumn) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_PlusvPartImpColumn) = value
@@ -144,7 +144,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_AltriCompPosColumn) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_AltriCompPosColumn) = value
@@ -161,7 +161,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_VarAumVal01Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_VarAumVal01Column) = value
@@ -178,7 +178,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_VarAumVal04Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_VarAumVal04Column) = value
@@ -195,7 +195,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_Filler09Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_Filler09Column) = value
@@ -212,7 +212,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_VarAumVal06Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_VarAumVal06Column) = value
@@ -229,7 +229,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_RecRetiImpreseColumn) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_RecRetiImpreseColumn) = value
@@ -257,7 +257,7 @@ Partial Public Class dsTmpTraSC
                 ' False is stored as DBNull rather than as False, so this setter never leaves an
                 ' explicit False in the column. Reading it back still yields False, which makes
                 ' "not set" and "no" the same answer for every caller of this property.
-                If CType(value,Boolean) = False Then
+                If value = False Then
                     ' True is the only value this setter ever stores in the column.
                     Me(Me.dtX806RGEnti.X806_TraPlusvColumn) = System.Convert.DBNull
                 Else
@@ -275,7 +275,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_PlusvResidenzaEsteroColumn) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_PlusvResidenzaEsteroColumn) = value
@@ -292,7 +292,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_VarAumVal12Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_VarAumVal12Column) = value
@@ -309,7 +309,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_VarAumVal13Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_VarAumVal13Column) = value
@@ -326,7 +326,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_VarAumVal15Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_VarAumVal15Column) = value
@@ -343,7 +343,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_Filler18Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_Filler18Column) = value
@@ -360,7 +360,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_VarAumVal20Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_VarAumVal20Column) = value
@@ -377,7 +377,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_VarAumVal21Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_VarAumVal21Column) = value
@@ -394,7 +394,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_EsistInizialiArt92Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_EsistInizialiArt92Column) = value
@@ -411,7 +411,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_EsistInizialiArt93Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_EsistInizialiArt93Column) = value
@@ -428,7 +428,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_EsistInizialiArt94Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_EsistInizialiArt94Column) = value
@@ -445,7 +445,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_Filler03Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_Filler03Column) = value
@@ -462,7 +462,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_Filler04Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_Filler04Column) = value
@@ -479,7 +479,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_Filler01Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_Filler01Column) = value
@@ -496,7 +496,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_Filler05Column) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_Filler05Column) = value
@@ -518,7 +518,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_CostiMatPrimeColumn) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_CostiMatPrimeColumn) = value
@@ -535,7 +535,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_CostiAggFissoColumn) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_CostiAggFissoColumn) = value
@@ -552,7 +552,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_CostiAggDistrColumn) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_CostiAggDistrColumn) = value
@@ -569,7 +569,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_CostiDistrColumn) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_CostiDistrColumn) = value
@@ -586,7 +586,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_CompNoAffColumn) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_CompNoAffColumn) = value
@@ -603,7 +603,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_CompNoAffNoAmmColumn) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_CompNoAffNoAmmColumn) = value
@@ -620,7 +620,7 @@ Partial Public Class dsTmpTraSC
                 End Try
             End Get
             Set
-                If CType(value,Decimal) = 0 Then
+                If value = 0 Then
                     Me(Me.dtX806RGEnti.X806_FondiPrevColumn) = System.Convert.DBNull
                 Else
                     Me(Me.dtX806RGEnti.X806_FondiPrevColumn) = value

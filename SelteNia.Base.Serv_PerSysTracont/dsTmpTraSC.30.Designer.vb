@@ -38,7 +38,7 @@ Partial Public Class dsTmpTraSC
                 If (value = New Date(0)) Then
                     Me(Me.dtX835ISExp.X835_IniPerColumn) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_IniPerColumn) = CType(value, Date)
+                    Me(Me.dtX835ISExp.X835_IniPerColumn) = value
                 End If
             End Set
         End Property
@@ -55,7 +55,7 @@ Partial Public Class dsTmpTraSC
                 If (value = New Date(0)) Then
                     Me(Me.dtX835ISExp.X835_FinPerColumn) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_FinPerColumn) = CType(value, Date)
+                    Me(Me.dtX835ISExp.X835_FinPerColumn) = value
                 End If
             End Set
         End Property
@@ -72,7 +72,7 @@ Partial Public Class dsTmpTraSC
                 If (value) = False Then
                     Me(Me.dtX835ISExp.X835_SimulazioneColumn) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_SimulazioneColumn) = CType(value, Boolean)
+                    Me(Me.dtX835ISExp.X835_SimulazioneColumn) = value
                 End If
             End Set
         End Property
@@ -106,7 +106,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_Filler02Column) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_Filler02Column) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_Filler02Column) = value
                 End If
             End Set
         End Property
@@ -123,7 +123,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_IS1c2Column) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_IS1c2Column) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_IS1c2Column) = value
                 End If
             End Set
         End Property
@@ -140,7 +140,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_Filler03Column) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_Filler03Column) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_Filler03Column) = value
                 End If
             End Set
         End Property
@@ -157,7 +157,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_Filler01Column) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_Filler01Column) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_Filler01Column) = value
                 End If
             End Set
         End Property
@@ -174,7 +174,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_Filler04Column) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_Filler04Column) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_Filler04Column) = value
                 End If
             End Set
         End Property
@@ -191,7 +191,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_Filler05Column) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_Filler05Column) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_Filler05Column) = value
                 End If
             End Set
         End Property
@@ -208,7 +208,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_IS4DiCuiColumn) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_IS4DiCuiColumn) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_IS4DiCuiColumn) = value
                 End If
             End Set
         End Property
@@ -225,7 +225,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_Filler06Column) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_Filler06Column) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_Filler06Column) = value
                 End If
             End Set
         End Property
@@ -242,7 +242,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_IS4DiCuiAddColumn) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_IS4DiCuiAddColumn) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_IS4DiCuiAddColumn) = value
                 End If
             End Set
         End Property
@@ -259,7 +259,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_IS4c3Column) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_IS4c3Column) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_IS4c3Column) = value
                 End If
             End Set
         End Property
@@ -276,7 +276,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_IS5c2Column) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_IS5c2Column) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_IS5c2Column) = value
                 End If
             End Set
         End Property
@@ -293,7 +293,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_Filler07Column) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_Filler07Column) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_Filler07Column) = value
                 End If
             End Set
         End Property
@@ -310,7 +310,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_Filler08Column) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_Filler08Column) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_Filler08Column) = value
                 End If
             End Set
         End Property
@@ -327,7 +327,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_Filler09Column) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_Filler09Column) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_Filler09Column) = value
                 End If
             End Set
         End Property
@@ -344,7 +344,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_LavStagColumn) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_LavStagColumn) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_LavStagColumn) = value
                 End If
             End Set
         End Property
@@ -361,7 +361,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_DedCosResColumn) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_DedCosResColumn) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_DedCosResColumn) = value
                 End If
             End Set
         End Property
@@ -378,7 +378,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_IS9Column) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_IS9Column) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_IS9Column) = value
                 End If
             End Set
         End Property
@@ -395,7 +395,7 @@ Partial Public Class dsTmpTraSC
                 If (value = CType(0, Decimal)) Then
                     Me(Me.dtX835ISExp.X835_IS11c2Column) = System.Convert.DBNull
                 Else
-                    Me(Me.dtX835ISExp.X835_IS11c2Column) = CType(value, Decimal)
+                    Me(Me.dtX835ISExp.X835_IS11c2Column) = value
                 End If
             End Set
         End Property
