@@ -207,17 +207,17 @@ Public Class ds760_142
 			Me.dcChiavePadreDic.MaxLength = 4
 			' Only the three key columns carry the "PK" extended property. Sys_NumArc and
 			' Sys_Identity belong to the unique key without it.
-			Me.dcChiavePadreDic.ExtendedProperties.Add("PK", CType(TRUE, Boolean))
+			Me.dcChiavePadreDic.ExtendedProperties.Add("PK", TRUE)
 			MyBase.Columns.Add(Me.dcChiavePadreDic)
 
 			Me.dcChiavePadreCustom = New DataColumn("ChiavePadreCustom", GetType(System.String), Nothing, System.Data.MappingType.Element)
 			Me.dcChiavePadreCustom.MaxLength = 3
-			Me.dcChiavePadreCustom.ExtendedProperties.Add("PK", CType(TRUE, Boolean))
+			Me.dcChiavePadreCustom.ExtendedProperties.Add("PK", TRUE)
 			MyBase.Columns.Add(Me.dcChiavePadreCustom)
 
 			Me.dcChiaveCustom = New DataColumn("ChiaveCustom", GetType(System.String), Nothing, System.Data.MappingType.Element)
 			Me.dcChiaveCustom.MaxLength = 3
-			Me.dcChiaveCustom.ExtendedProperties.Add("PK", CType(TRUE, Boolean))
+			Me.dcChiaveCustom.ExtendedProperties.Add("PK", TRUE)
 			MyBase.Columns.Add(Me.dcChiaveCustom)
 
 			Me.dcCodEst = New DataColumn("CodEst", GetType(System.String), Nothing, System.Data.MappingType.Element)

@@ -202,15 +202,15 @@ Public Class ds760_175
 			dcChiavePadreDic.MaxLength = 4
 			' The "PK" extended property marks the key columns for code that reads
 			' ExtendedProperties. The DataTable key itself comes from the unique constraint.
-			dcChiavePadreDic.ExtendedProperties.Add("PK", CType(True, Boolean))
+			dcChiavePadreDic.ExtendedProperties.Add("PK", True)
 			Me.Columns.Add(dcChiavePadreDic)
 			dcChiavePadreCustom = New DataColumn("ChiavePadreCustom", GetType(System.String), Nothing, System.Data.MappingType.Element)
 			dcChiavePadreCustom.MaxLength = 3
-			dcChiavePadreCustom.ExtendedProperties.Add("PK", CType(True, Boolean))
+			dcChiavePadreCustom.ExtendedProperties.Add("PK", True)
 			Me.Columns.Add(dcChiavePadreCustom)
 			dcChiaveCustom = New DataColumn("ChiaveCustom", GetType(System.String), Nothing, System.Data.MappingType.Element)
 			dcChiaveCustom.MaxLength = 3
-			dcChiaveCustom.ExtendedProperties.Add("PK", CType(True, Boolean))
+			dcChiaveCustom.ExtendedProperties.Add("PK", True)
 			Me.Columns.Add(dcChiaveCustom)
 			dcCodEst = New DataColumn("CodEst", GetType(System.String), Nothing, System.Data.MappingType.Element)
 			dcCodEst.MaxLength = 3

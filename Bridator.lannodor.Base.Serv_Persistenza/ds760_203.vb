@@ -167,7 +167,7 @@ Public Class ds760_203
             NomeDatabase = "BNSTUDIO-2023"
             YearForDbUnico = "2023"
             Schema = ""
-            OrdineAggiornamento = CType(0, Integer)
+            OrdineAggiornamento = 0
 
             ProgramNs = "lannodor"
         End Sub
@@ -182,7 +182,7 @@ Public Class ds760_203
             NomeDatabase = "BNSTUDIO-2023"
             YearForDbUnico = "2023"
             Schema = ""
-            OrdineAggiornamento = CType(0, Integer)
+            OrdineAggiornamento = 0
 
             ProgramNs = "lannodor"
         End Sub

@@ -36,7 +36,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Else
             InitClass()
         End If
-        GetSerializationData(info, CType(context, System.Runtime.Serialization.StreamingContext))
+        GetSerializationData(info, context)
     End Sub
 
     Friend Sub InitVars()

@@ -102,7 +102,7 @@ Partial Public Class dsAnagrafica760
             Dim dt As Global.System.Data.DataTable
             Dim ColDt As Global.System.Data.DataTableCollection = .Tables
             For Each dt In ColDt
-                If Object.Equals(CType(dt.GetType(), System.Object), CType(objtype, System.Object)) Then
+                If Object.Equals(dt.GetType(), objtype) Then
                     Return CType(dt, Global.Bridator.Framework.Base.Serv_DefBase.DataTableBase)
                 End If
             Next

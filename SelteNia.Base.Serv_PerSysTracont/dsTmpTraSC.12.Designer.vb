@@ -442,7 +442,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX802RFSoc.X802_EsenteIvaColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set

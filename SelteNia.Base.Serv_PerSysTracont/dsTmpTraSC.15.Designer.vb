@@ -48,7 +48,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX804IQ2Soc.X804_RipAnnoPrec2Column),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -133,7 +133,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX804IQ2Soc.X804_RipIS11c2Column),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set

@@ -60,7 +60,7 @@ Partial Public Class dsTmpTraSC
             Me.dcX806_FinPer.ExtendedProperties.Add("ExtDescrizioneOrg", "DATA FINE ESERCIZIO (CHIAVE)")
             Me.Columns.Add(Me.dcX806_FinPer)
             Me.dcX806_Simulazione = New Global.System.Data.DataColumn("X806_Simulazione", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            Me.dcX806_Simulazione.DefaultValue = CType(false,Boolean)
+            Me.dcX806_Simulazione.DefaultValue = false
             Me.dcX806_Simulazione.ExtendedProperties.Add("ExtTipoCampoOrg", 4)
             Me.dcX806_Simulazione.ExtendedProperties.Add("ExtLenCampoOrg", 1)
             Me.dcX806_Simulazione.ExtendedProperties.Add("ExtLenDec", 2)
@@ -76,7 +76,7 @@ Partial Public Class dsTmpTraSC
             Me.dcX806_TipoDich.ExtendedProperties.Add("ExtDescrizioneOrg", "TIPO DICHIARAZIONE (CHIAVE)")
             Me.Columns.Add(Me.dcX806_TipoDich)
             Me.dcX806_RipCodif = New Global.System.Data.DataColumn("X806_RipCodif", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            Me.dcX806_RipCodif.DefaultValue = CType(false,Boolean)
+            Me.dcX806_RipCodif.DefaultValue = false
             Me.dcX806_RipCodif.ExtendedProperties.Add("ExtTipoCampoOrg", 4)
             Me.dcX806_RipCodif.ExtendedProperties.Add("ExtLenCampoOrg", 1)
             Me.dcX806_RipCodif.ExtendedProperties.Add("ExtLenDec", 2)
@@ -100,7 +100,7 @@ Partial Public Class dsTmpTraSC
             Me.dcX806_G1Codif.ExtendedProperties.Add("ExtDescrizioneOrg", "Codice attivita'")
             Me.Columns.Add(Me.dcX806_G1Codif)
             Me.dcX806_TraStudi = New Global.System.Data.DataColumn("X806_TraStudi", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            Me.dcX806_TraStudi.DefaultValue = CType(false,Boolean)
+            Me.dcX806_TraStudi.DefaultValue = false
             Me.dcX806_TraStudi.ExtendedProperties.Add("ExtTipoCampoOrg", 4)
             Me.dcX806_TraStudi.ExtendedProperties.Add("ExtLenCampoOrg", 1)
             Me.dcX806_TraStudi.ExtendedProperties.Add("ExtLenDec", 2)
@@ -115,7 +115,7 @@ Partial Public Class dsTmpTraSC
             Me.dcX806_CausaEsclStudi.ExtendedProperties.Add("ExtDescrizioneOrg", "Cause di esclusione ISA")
             Me.Columns.Add(Me.dcX806_CausaEsclStudi)
             Me.dcX806_VarAtt = New Global.System.Data.DataColumn("X806_VarAtt", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            Me.dcX806_VarAtt.DefaultValue = CType(false,Boolean)
+            Me.dcX806_VarAtt.DefaultValue = false
             Me.dcX806_VarAtt.ExtendedProperties.Add("ExtTipoCampoOrg", 4)
             Me.dcX806_VarAtt.ExtendedProperties.Add("ExtLenCampoOrg", 1)
             Me.dcX806_VarAtt.ExtendedProperties.Add("ExtLenDec", 2)
@@ -331,7 +331,7 @@ Partial Public Class dsTmpTraSC
             Me.dcX806_RecRetiImprese.ExtendedProperties.Add("ExtDescrizioneOrg", "RG10 Codice 10")
             Me.Columns.Add(Me.dcX806_RecRetiImprese)
             Me.dcX806_TraPlusv = New Global.System.Data.DataColumn("X806_TraPlusv", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            Me.dcX806_TraPlusv.DefaultValue = CType(false,Boolean)
+            Me.dcX806_TraPlusv.DefaultValue = false
             Me.dcX806_TraPlusv.ExtendedProperties.Add("ExtTipoCampoOrg", 4)
             Me.dcX806_TraPlusv.ExtendedProperties.Add("ExtLenCampoOrg", 1)
             Me.dcX806_TraPlusv.ExtendedProperties.Add("ExtLenDec", 2)
@@ -977,7 +977,7 @@ Partial Public Class dsTmpTraSC
             Me.dcX806_ProvEse_c1.ExtendedProperties.Add("ExtDescrizioneOrg", "RG30 Proventi esenti")
             Me.Columns.Add(Me.dcX806_ProvEse_c1)
             Me.dcX806_InsusRimanenze = New Global.System.Data.DataColumn("X806_InsusRimanenze", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            Me.dcX806_InsusRimanenze.DefaultValue = CType(false,Boolean)
+            Me.dcX806_InsusRimanenze.DefaultValue = false
             Me.dcX806_InsusRimanenze.ExtendedProperties.Add("ExtTipoCampoOrg", 4)
             Me.dcX806_InsusRimanenze.ExtendedProperties.Add("ExtLenCampoOrg", 1)
             Me.dcX806_InsusRimanenze.ExtendedProperties.Add("ExtLenDec", 2)
@@ -1192,7 +1192,7 @@ Partial Public Class dsTmpTraSC
             Me.dcX806_S143_c5Imp.ExtendedProperties.Add("ExtDescrizioneOrg", "RS143 Dividendi")
             Me.Columns.Add(Me.dcX806_S143_c5Imp)
             Me.dcX806_TraVariazione = New Global.System.Data.DataColumn("X806_TraVariazione", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            Me.dcX806_TraVariazione.DefaultValue = CType(false,Boolean)
+            Me.dcX806_TraVariazione.DefaultValue = false
             Me.dcX806_TraVariazione.ExtendedProperties.Add("ExtTipoCampoOrg", 4)
             Me.dcX806_TraVariazione.ExtendedProperties.Add("ExtLenCampoOrg", 1)
             Me.dcX806_TraVariazione.ExtendedProperties.Add("ExtLenDec", 2)
@@ -1306,7 +1306,7 @@ Partial Public Class dsTmpTraSC
             Me.dcX806_AltriBeniStrum.ExtendedProperties.Add("ExtDescrizioneOrg", "Valore relativo ad altri beni strum.")
             Me.Columns.Add(Me.dcX806_AltriBeniStrum)
             Me.dcX806_EsenteIva = New Global.System.Data.DataColumn("X806_EsenteIva", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            Me.dcX806_EsenteIva.DefaultValue = CType(false,Boolean)
+            Me.dcX806_EsenteIva.DefaultValue = false
             Me.dcX806_EsenteIva.ExtendedProperties.Add("ExtTipoCampoOrg", 4)
             Me.dcX806_EsenteIva.ExtendedProperties.Add("ExtLenCampoOrg", 1)
             Me.dcX806_EsenteIva.ExtendedProperties.Add("ExtLenDec", 2)
@@ -1400,7 +1400,7 @@ Partial Public Class dsTmpTraSC
             Me.dcX806_Filler14.ExtendedProperties.Add("ExtDescrizioneOrg", "FILLER")
             Me.Columns.Add(Me.dcX806_Filler14)
             Me.dcX806_FlagComp = New Global.System.Data.DataColumn("X806_FlagComp", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            Me.dcX806_FlagComp.DefaultValue = CType(false,Boolean)
+            Me.dcX806_FlagComp.DefaultValue = false
             Me.dcX806_FlagComp.ExtendedProperties.Add("ExtTipoCampoOrg", 4)
             Me.dcX806_FlagComp.ExtendedProperties.Add("ExtLenCampoOrg", 1)
             Me.dcX806_FlagComp.ExtendedProperties.Add("ExtLenDec", 2)

@@ -232,7 +232,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_VarResI2Column),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -521,7 +521,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_VarResI3Column),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set

@@ -63,7 +63,7 @@ Partial Public Class dsTmpTraSC
             Me.dcX808_FinPer.ExtendedProperties.Add("ExtDescrizioneOrg", "DATA FINE ESERCIZIO (CHIAVE)")
             MyBase.Columns.Add(Me.dcX808_FinPer)
             Me.dcX808_Simulazione = New Global.System.Data.DataColumn("X808_Simulazione", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            Me.dcX808_Simulazione.DefaultValue = CType(false,Boolean)
+            Me.dcX808_Simulazione.DefaultValue = false
             Me.dcX808_Simulazione.ExtendedProperties.Add("ExtTipoCampoOrg", 4)
             Me.dcX808_Simulazione.ExtendedProperties.Add("ExtLenCampoOrg", 1)
             Me.dcX808_Simulazione.ExtendedProperties.Add("ExtLenDec", 2)
@@ -100,7 +100,7 @@ Partial Public Class dsTmpTraSC
             Me.dcX808_ReddLavAutExArt67.ExtendedProperties.Add("ExtDescrizioneOrg", "IE3  Redditi lavoro autonomo")
             MyBase.Columns.Add(Me.dcX808_ReddLavAutExArt67)
             Me.dcX808_BarrSempl = New Global.System.Data.DataColumn("X808_BarrSempl", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            Me.dcX808_BarrSempl.DefaultValue = CType(false,Boolean)
+            Me.dcX808_BarrSempl.DefaultValue = false
             Me.dcX808_BarrSempl.ExtendedProperties.Add("ExtTipoCampoOrg", 4)
             Me.dcX808_BarrSempl.ExtendedProperties.Add("ExtLenCampoOrg", 1)
             Me.dcX808_BarrSempl.ExtendedProperties.Add("ExtLenDec", 2)
@@ -444,7 +444,7 @@ Partial Public Class dsTmpTraSC
             Me.dcX808_DeduzRicercatori.ExtendedProperties.Add("ExtDescrizioneOrg", "IE58 Deduzione per ricercatori")
             MyBase.Columns.Add(Me.dcX808_DeduzRicercatori)
             Me.dcX808_RipAnnoPrec1 = New Global.System.Data.DataColumn("X808_RipAnnoPrec1", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            Me.dcX808_RipAnnoPrec1.DefaultValue = CType(false,Boolean)
+            Me.dcX808_RipAnnoPrec1.DefaultValue = false
             Me.dcX808_RipAnnoPrec1.ExtendedProperties.Add("ExtTipoCampoOrg", 4)
             Me.dcX808_RipAnnoPrec1.ExtendedProperties.Add("ExtLenCampoOrg", 1)
             Me.dcX808_RipAnnoPrec1.ExtendedProperties.Add("ExtLenDec", 2)
@@ -466,7 +466,7 @@ Partial Public Class dsTmpTraSC
             Me.dcX808_CostiLavAssPrec.ExtendedProperties.Add("ExtDescrizioneOrg", "Ded.IRAP Costo lav. dip. e ass. corr.")
             MyBase.Columns.Add(Me.dcX808_CostiLavAssPrec)
             Me.dcX808_RipAnnoPrec2 = New Global.System.Data.DataColumn("X808_RipAnnoPrec2", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            Me.dcX808_RipAnnoPrec2.DefaultValue = CType(false,Boolean)
+            Me.dcX808_RipAnnoPrec2.DefaultValue = false
             Me.dcX808_RipAnnoPrec2.ExtendedProperties.Add("ExtTipoCampoOrg", 4)
             Me.dcX808_RipAnnoPrec2.ExtendedProperties.Add("ExtLenCampoOrg", 1)
             Me.dcX808_RipAnnoPrec2.ExtendedProperties.Add("ExtLenDec", 2)
@@ -502,7 +502,7 @@ Partial Public Class dsTmpTraSC
             Me.dcX808_IS11c1.ExtendedProperties.Add("ExtDescrizioneOrg", "IS11 Ammontare compl. retr. (Estero)")
             MyBase.Columns.Add(Me.dcX808_IS11c1)
             Me.dcX808_RipIS11c2 = New Global.System.Data.DataColumn("X808_RipIS11c2", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            Me.dcX808_RipIS11c2.DefaultValue = CType(false,Boolean)
+            Me.dcX808_RipIS11c2.DefaultValue = false
             Me.dcX808_RipIS11c2.ExtendedProperties.Add("ExtTipoCampoOrg", 4)
             Me.dcX808_RipIS11c2.ExtendedProperties.Add("ExtLenCampoOrg", 1)
             Me.dcX808_RipIS11c2.ExtendedProperties.Add("ExtLenDec", 2)

@@ -18,7 +18,7 @@ Partial Public Class dsTmpTraSC
                 Catch e As InvalidCastException
                     ' This False cannot be told apart from a stored False, because the setter
                     ' never stores False.
-                    Return CType(false,Boolean)
+                    Return false
                 End Try
             End Get
             Set
@@ -42,7 +42,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX803IQSoc.X803_TipoDichColumn),String)
                 Catch e As InvalidCastException
-                    Return CType("",String)
+                    Return ""
                 End Try
             End Get
             Set

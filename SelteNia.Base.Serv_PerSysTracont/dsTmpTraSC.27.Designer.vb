@@ -218,7 +218,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX813ECEnti.X813_EC8_BarColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -235,7 +235,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX813ECEnti.X813_EC9_BarColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -252,7 +252,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX813ECEnti.X813_EC10_BarColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -269,7 +269,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX813ECEnti.X813_EC11_BarColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -422,7 +422,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX813ECEnti.X813_EC13_BarColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -439,7 +439,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX813ECEnti.X813_EC14_BarColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -456,7 +456,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX813ECEnti.X813_EC15_BarColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -473,7 +473,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX813ECEnti.X813_EC16_BarColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -490,7 +490,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX813ECEnti.X813_EC17_BarColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -507,7 +507,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX813ECEnti.X813_EC18_BarColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set

@@ -52,7 +52,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CStr(Item(Me.dtX806RGEnti.X806_DB7602023TCOColumn))
                 Catch e As InvalidCastException
-                    Return CStr("")
+                    Return ""
                 End Try
 
             End Get
@@ -71,7 +71,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CStr(Item(Me.dtX806RGEnti.X806_FLAGColumn))
                 Catch e As InvalidCastException
-                    Return CStr("")
+                    Return ""
                 End Try
 
             End Get
@@ -96,7 +96,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CStr(Item(Me.dtX806RGEnti.X806_ChiaveColumn))
                 Catch e As InvalidCastException
-                    Return CStr("")
+                    Return ""
                 End Try
 
             End Get
@@ -116,7 +116,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CStr(Item(Me.dtX806RGEnti.X806_CodFisColumn))
                 Catch e As InvalidCastException
-                    Return CStr("")
+                    Return ""
                 End Try
 
             End Get
@@ -136,7 +136,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CStr(Item(Me.dtX806RGEnti.X806_SubInsColumn))
                 Catch e As InvalidCastException
-                    Return CStr("")
+                    Return ""
                 End Try
 
             End Get
@@ -157,7 +157,7 @@ Partial Public Class dsTmpTraSC
                     ' as New Date, which is midnight on 1 January 0001.
                     Return CDate(Item(Me.dtX806RGEnti.X806_IniPerColumn))
                 Catch e As InvalidCastException
-                    Return CDate(New Date)
+                    Return New Date
                 End Try
 
             End Get
@@ -179,7 +179,7 @@ Partial Public Class dsTmpTraSC
                     ' Same mapping as X806_IniPer: a null end date reads back as New Date.
                     Return CDate(Item(Me.dtX806RGEnti.X806_FinPerColumn))
                 Catch e As InvalidCastException
-                    Return CDate(New Date)
+                    Return New Date
                 End Try
 
             End Get
@@ -221,7 +221,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CStr(Item(Me.dtX806RGEnti.X806_TipoDichColumn))
                 Catch e As InvalidCastException
-                    Return CStr("")
+                    Return ""
                 End Try
 
             End Get
@@ -261,7 +261,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CStr(Item(Me.dtX806RGEnti.X806_G1DesAtColumn))
                 Catch e As InvalidCastException
-                    Return CStr("")
+                    Return ""
                 End Try
 
             End Get
@@ -281,7 +281,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CStr(Item(Me.dtX806RGEnti.X806_G1CodifColumn))
                 Catch e As InvalidCastException
-                    Return CStr("")
+                    Return ""
                 End Try
 
             End Get
@@ -364,7 +364,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CStr(Item(Me.dtX806RGEnti.X806_CodComColumn))
                 Catch e As InvalidCastException
-                    Return CStr("")
+                    Return ""
                 End Try
 
             End Get
@@ -384,7 +384,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CStr(Item(Me.dtX806RGEnti.X806_ComAtColumn))
                 Catch e As InvalidCastException
-                    Return CStr("")
+                    Return ""
                 End Try
 
             End Get
@@ -404,7 +404,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CStr(Item(Me.dtX806RGEnti.X806_ProAtColumn))
                 Catch e As InvalidCastException
-                    Return CStr("")
+                    Return ""
                 End Try
 
             End Get
@@ -424,7 +424,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CStr(Item(Me.dtX806RGEnti.X806_IndAtColumn))
                 Catch e As InvalidCastException
-                    Return CStr("")
+                    Return ""
                 End Try
 
             End Get
@@ -444,7 +444,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CStr(Item(Me.dtX806RGEnti.X806_CapAtColumn))
                 Catch e As InvalidCastException
-                    Return CStr("")
+                    Return ""
                 End Try
 
             End Get

@@ -400,7 +400,7 @@ Partial Public Class dsTmpTraSC
             Me.dcX831_FinPer.ExtendedProperties.Add("ExtDescrizioneOrg", "DATA FINE ESERCIZIO (CHIAVE)")
             MyBase.Columns.Add(Me.dcX831_FinPer)
             Me.dcX831_Simulazione = New Global.System.Data.DataColumn("X831_Simulazione", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            Me.dcX831_Simulazione.DefaultValue = CType(false,Boolean)
+            Me.dcX831_Simulazione.DefaultValue = false
             Me.dcX831_Simulazione.ExtendedProperties.Add("ExtTipoCampoOrg", 4)
             Me.dcX831_Simulazione.ExtendedProperties.Add("ExtLenCampoOrg", 1)
             Me.dcX831_Simulazione.ExtendedProperties.Add("ExtLenDec", 2)

@@ -250,7 +250,7 @@ Partial Public Class dsTmpTraSC
                     Return CType(Me(Me.dtX806RGEnti.X806_TraPlusvColumn),Boolean)
                 Catch e As InvalidCastException
                     ' Callers always get True or False from this property and never DBNull.
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set

@@ -69,7 +69,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CType(Me(Me.dtX801Anagra.X801_EntiPubbliciColumn), Boolean)
                 Catch e As InvalidCastException
-                    Return CType(False, Boolean)
+                    Return False
                 End Try
             End Get
             Set(ByVal value As Boolean)
@@ -538,7 +538,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CType(Me(Me.dtX801Anagra.X801_VarRisIrapColumn), Boolean)
                 Catch e As InvalidCastException
-                    Return CType(False, Boolean)
+                    Return False
                 End Try
             End Get
             Set(ByVal value As Boolean)

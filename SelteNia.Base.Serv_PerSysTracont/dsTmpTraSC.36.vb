@@ -168,7 +168,7 @@ Partial Public Class dsTmpTraSC
                 Catch e As InvalidCastException
                     ' A caller never receives DBNull from this getter: an unset code always reads
                     ' as "".
-                    Return CType("", String)
+                    Return ""
                 End Try
             End Get
             Set(value As String)
@@ -193,7 +193,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CType(Me(Me.dtX807REEnti.X807_C_GGPeriodo_18Column), String)
                 Catch e As InvalidCastException
-                    Return CType("", String)
+                    Return ""
                 End Try
             End Get
             Set(value As String)
@@ -210,7 +210,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CType(Me(Me.dtX807REEnti.X807_C_GGPeriodo_19Column), String)
                 Catch e As InvalidCastException
-                    Return CType("", String)
+                    Return ""
                 End Try
             End Get
             Set(value As String)
@@ -227,7 +227,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CType(Me(Me.dtX807REEnti.X807_C_GGPeriodo_20Column), String)
                 Catch e As InvalidCastException
-                    Return CType("", String)
+                    Return ""
                 End Try
             End Get
             Set(value As String)
@@ -244,7 +244,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CType(Me(Me.dtX807REEnti.X807_C_GGPeriodo_21Column), String)
                 Catch e As InvalidCastException
-                    Return CType("", String)
+                    Return ""
                 End Try
             End Get
             Set(value As String)
@@ -478,7 +478,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CType(Me(Me.dtX807REEnti.X807_S14_c1NumColumn), String)
                 Catch e As InvalidCastException
-                    Return CType("", String)
+                    Return ""
                 End Try
             End Get
             Set(value As String)
@@ -518,7 +518,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CType(Me(Me.dtX807REEnti.X807_S14_c3NumColumn), String)
                 Catch e As InvalidCastException
-                    Return CType("", String)
+                    Return ""
                 End Try
             End Get
             Set(value As String)
@@ -557,7 +557,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CType(Me(Me.dtX807REEnti.X807_S15_c1NumColumn), String)
                 Catch e As InvalidCastException
-                    Return CType("", String)
+                    Return ""
                 End Try
             End Get
             Set(value As String)
@@ -594,7 +594,7 @@ Partial Public Class dsTmpTraSC
                 Try
                     Return CType(Me(Me.dtX807REEnti.X807_S15_c3NumColumn), String)
                 Catch e As InvalidCastException
-                    Return CType("", String)
+                    Return ""
                 End Try
             End Get
             Set(value As String)

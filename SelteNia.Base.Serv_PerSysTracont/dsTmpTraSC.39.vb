@@ -274,7 +274,7 @@ Partial Public Class dsTmpTraSC
                     ' cell reads as False.
                     Return CType(Me(Me.dtX808IQEnti.X808_RipAnnoPrec1Column),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(false, Boolean)
+                    Return false
                 End Try
             End Get
             Set
@@ -336,7 +336,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX808IQEnti.X808_RipAnnoPrec2Column),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(false, Boolean)
+                    Return false
                 End Try
             End Get
             Set
@@ -438,7 +438,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX808IQEnti.X808_RipIS11c2Column),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(false, Boolean)
+                    Return false
                 End Try
             End Get
             Set

@@ -71,7 +71,7 @@ Partial Public Class dsTmpTraSC
                     ' Null reads as False, the same as the value this setter turns into null.
                     Return CType(Me(Me.dtX801Anagra.X801_EnteAssColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -128,7 +128,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_GrandiContrColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -147,7 +147,7 @@ Partial Public Class dsTmpTraSC
                     ' writing back keeps the column null.
                     Return CType(Me(Me.dtX801Anagra.X801_CodFisRColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Return CType("",String)
+                    Return ""
                 End Try
             End Get
             Set
@@ -168,7 +168,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_CognomeRColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Return CType("",String)
+                    Return ""
                 End Try
             End Get
             Set
@@ -187,7 +187,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_NomeRColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Return CType("",String)
+                    Return ""
                 End Try
             End Get
             Set
@@ -205,7 +205,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_SessoRColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Return CType("",String)
+                    Return ""
                 End Try
             End Get
             Set
@@ -243,7 +243,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_CodComNasRColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Return CType("",String)
+                    Return ""
                 End Try
             End Get
             Set
@@ -261,7 +261,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_ComNasRColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Return CType("",String)
+                    Return ""
                 End Try
             End Get
             Set
@@ -279,7 +279,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_ProNasRColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Return CType("",String)
+                    Return ""
                 End Try
             End Get
             Set
@@ -333,7 +333,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_VarResRColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -350,7 +350,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_Filler05Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Return CType("",String)
+                    Return ""
                 End Try
             End Get
             Set
@@ -369,7 +369,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_Filler06Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Return CType("",String)
+                    Return ""
                 End Try
             End Get
             Set
@@ -406,7 +406,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_RipDatiIrapColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -461,7 +461,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_NoTerm_IRAPColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -479,7 +479,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_VarStuParColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -547,7 +547,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_VarResIColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Return CType(False,Boolean)
+                    Return False
                 End Try
             End Get
             Set
@@ -564,7 +564,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_CodFisIncColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Return CType("",String)
+                    Return ""
                 End Try
             End Get
             Set
@@ -583,7 +583,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_CognomeIncColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Return CType("",String)
+                    Return ""
                 End Try
             End Get
             Set
@@ -601,7 +601,7 @@ Partial Public Class dsTmpTraSC
                 Try 
                     Return CType(Me(Me.dtX801Anagra.X801_NomeIncColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Return CType("",String)
+                    Return ""
                 End Try
             End Get
             Set

@@ -334,7 +334,7 @@ Partial Public Class dsTmpTraSC
             Me.dcX814_Simulazione = New Global.System.Data.DataColumn("X814_Simulazione", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             ' A freshly added row holds False here rather than DBNull, so the flag is never empty
             ' unless DBNull is assigned explicitly.
-            Me.dcX814_Simulazione.DefaultValue = CType(False, Boolean)
+            Me.dcX814_Simulazione.DefaultValue = False
             Me.dcX814_Simulazione.ExtendedProperties.Add("ExtTipoCampoOrg", 4)
             Me.dcX814_Simulazione.ExtendedProperties.Add("ExtLenCampoOrg", 1)
             Me.dcX814_Simulazione.ExtendedProperties.Add("ExtLenDec", 2)

@@ -186,7 +186,7 @@ Partial Public Class dsTmpTraSC
                     ' column reads back as "".
                     Return CType(Me(dtX827FOSoc.X827_A2022_GGColumn), String)
                 Catch e As InvalidCastException
-                    Return CType("", String)
+                    Return ""
                 End Try
             End Get
             Set(ByVal value As String)

@@ -255,7 +255,7 @@ Partial Public Class dsTmpTraSC
                Try 
                    Return CType(Me(Me.dtX812ECSoc.X812_EC8_BarColumn),Boolean)
                Catch e As InvalidCastException
-                   Return CType(False, Boolean)
+                   Return False
                End Try
            End Get
            Set
@@ -275,7 +275,7 @@ Partial Public Class dsTmpTraSC
                Try 
                    Return CType(Me(Me.dtX812ECSoc.X812_EC9_BarColumn),Boolean)
                Catch e As InvalidCastException
-                   Return CType(False, Boolean)
+                   Return False
                End Try
            End Get
            Set
@@ -295,7 +295,7 @@ Partial Public Class dsTmpTraSC
                Try 
                    Return CType(Me(Me.dtX812ECSoc.X812_EC10_BarColumn),Boolean)
                Catch e As InvalidCastException
-                   Return CType(False, Boolean)
+                   Return False
                End Try
            End Get
            Set
@@ -315,7 +315,7 @@ Partial Public Class dsTmpTraSC
                Try 
                    Return CType(Me(Me.dtX812ECSoc.X812_EC11_BarColumn),Boolean)
                Catch e As InvalidCastException
-                   Return CType(False, Boolean)
+                   Return False
                End Try
            End Get
            Set
@@ -495,7 +495,7 @@ Partial Public Class dsTmpTraSC
                Try 
                    Return CType(Me(Me.dtX812ECSoc.X812_EC13_BarColumn),Boolean)
                Catch e As InvalidCastException
-                   Return CType(False, Boolean)
+                   Return False
                End Try
            End Get
            Set
@@ -515,7 +515,7 @@ Partial Public Class dsTmpTraSC
                Try 
                    Return CType(Me(Me.dtX812ECSoc.X812_EC14_BarColumn),Boolean)
                Catch e As InvalidCastException
-                   Return CType(False, Boolean)
+                   Return False
                End Try
            End Get
            Set
@@ -535,7 +535,7 @@ Partial Public Class dsTmpTraSC
                Try 
                    Return CType(Me(Me.dtX812ECSoc.X812_EC15_BarColumn),Boolean)
                Catch e As InvalidCastException
-                   Return CType(False, Boolean)
+                   Return False
                End Try
            End Get
            Set
@@ -555,7 +555,7 @@ Partial Public Class dsTmpTraSC
                Try 
                    Return CType(Me(Me.dtX812ECSoc.X812_EC16_BarColumn),Boolean)
                Catch e As InvalidCastException
-                   Return CType(False, Boolean)
+                   Return False
                End Try
            End Get
            Set
@@ -575,7 +575,7 @@ Partial Public Class dsTmpTraSC
                Try 
                    Return CType(Me(Me.dtX812ECSoc.X812_EC17_BarColumn),Boolean)
                Catch e As InvalidCastException
-                   Return CType(False, Boolean)
+                   Return False
                End Try
            End Get
            Set
@@ -595,7 +595,7 @@ Partial Public Class dsTmpTraSC
                Try 
                    Return CType(Me(Me.dtX812ECSoc.X812_EC18_BarColumn),Boolean)
                Catch e As InvalidCastException
-                   Return CType(False, Boolean)
+                   Return False
                End Try
            End Get
            Set
