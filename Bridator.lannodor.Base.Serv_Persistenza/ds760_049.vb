@@ -565,7 +565,7 @@ Partial Public Class ds760_049
             Me.Schema = ""
             ' Both constructors set the same values for NomeDatabase, YearForDbUnico, Schema,
             ' OrdineAggiornamento and ProgramNs. Keep the two lists identical.
-            Me.OrdineAggiornamento = CType(0, Integer)
+            Me.OrdineAggiornamento = 0
             Me.ProgramNs = "lannodor"
         End Sub
 
@@ -578,7 +578,7 @@ Partial Public Class ds760_049
             Me.NomeDatabase = "TELROTRO-2023"
             Me.YearForDbUnico = "2023"
             Me.Schema = ""
-            Me.OrdineAggiornamento = CType(0, Integer)
+            Me.OrdineAggiornamento = 0
             Me.ProgramNs = "lannodor"
         End Sub
 

@@ -83,7 +83,7 @@ Partial Public Class ds760_358
         ''' </summary>
         Public ReadOnly Property G2_RicArt85_c1(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldLong(Me(Me.dt760_358.G2_RicArt85_c1Column), Me.dt760_358.G2_RicArt85_c1Column.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldLong(Me(Me.dt760_358.G2_RicArt85_c1Column), Me.dt760_358.G2_RicArt85_c1Column.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -98,7 +98,7 @@ Partial Public Class ds760_358
 
         Public ReadOnly Property G2_RicArt85_DedForf(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldLong(Me(Me.dt760_358.G2_RicArt85_DedForfColumn), Me.dt760_358.G2_RicArt85_DedForfColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldLong(Me(Me.dt760_358.G2_RicArt85_DedForfColumn), Me.dt760_358.G2_RicArt85_DedForfColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -113,7 +113,7 @@ Partial Public Class ds760_358
 
         Public ReadOnly Property G2_RicAttSin_Forf(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldLong(Me(Me.dt760_358.G2_RicAttSin_ForfColumn), Me.dt760_358.G2_RicAttSin_ForfColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldLong(Me(Me.dt760_358.G2_RicAttSin_ForfColumn), Me.dt760_358.G2_RicAttSin_ForfColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -128,7 +128,7 @@ Partial Public Class ds760_358
 
         Public ReadOnly Property G2_RicAltreAtt_Forf(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldLong(Me(Me.dt760_358.G2_RicAltreAtt_ForfColumn), Me.dt760_358.G2_RicAltreAtt_ForfColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldLong(Me(Me.dt760_358.G2_RicAltreAtt_ForfColumn), Me.dt760_358.G2_RicAltreAtt_ForfColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -143,7 +143,7 @@ Partial Public Class ds760_358
 
         Public ReadOnly Property G2_RicFontiRinno_For(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldLong(Me(Me.dt760_358.G2_RicFontiRinno_ForColumn), Me.dt760_358.G2_RicFontiRinno_ForColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldLong(Me(Me.dt760_358.G2_RicFontiRinno_ForColumn), Me.dt760_358.G2_RicFontiRinno_ForColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -158,7 +158,7 @@ Partial Public Class ds760_358
 
         Public ReadOnly Property G2_RicEno_Oleo(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldLong(Me(Me.dt760_358.G2_RicEno_OleoColumn), Me.dt760_358.G2_RicEno_OleoColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldLong(Me(Me.dt760_358.G2_RicEno_OleoColumn), Me.dt760_358.G2_RicEno_OleoColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -173,7 +173,7 @@ Partial Public Class ds760_358
 
         Public ReadOnly Property G2_RicArt85_c2(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldLong(Me(Me.dt760_358.G2_RicArt85_c2Column), Me.dt760_358.G2_RicArt85_c2Column.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldLong(Me(Me.dt760_358.G2_RicArt85_c2Column), Me.dt760_358.G2_RicArt85_c2Column.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -188,7 +188,7 @@ Partial Public Class ds760_358
 
         Public ReadOnly Property G3_AltriRicavi(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldLong(Me(Me.dt760_358.G3_AltriRicaviColumn), Me.dt760_358.G3_AltriRicaviColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldLong(Me(Me.dt760_358.G3_AltriRicaviColumn), Me.dt760_358.G3_AltriRicaviColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -216,7 +216,7 @@ Partial Public Class ds760_358
 
         Public ReadOnly Property G4_RicArt145(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldLong(Me(Me.dt760_358.G4_RicArt145Column), Me.dt760_358.G4_RicArt145Column.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldLong(Me(Me.dt760_358.G4_RicArt145Column), Me.dt760_358.G4_RicArt145Column.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -231,7 +231,7 @@ Partial Public Class ds760_358
 
         Public ReadOnly Property G5_AdegParStudi(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldLong(Me(Me.dt760_358.G5_AdegParStudiColumn), Me.dt760_358.G5_AdegParStudiColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldLong(Me(Me.dt760_358.G5_AdegParStudiColumn), Me.dt760_358.G5_AdegParStudiColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -246,7 +246,7 @@ Partial Public Class ds760_358
 
         Public ReadOnly Property G5_RicNoAnnotati(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldLong(Me(Me.dt760_358.G5_RicNoAnnotatiColumn), Me.dt760_358.G5_RicNoAnnotatiColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldLong(Me(Me.dt760_358.G5_RicNoAnnotatiColumn), Me.dt760_358.G5_RicNoAnnotatiColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -261,7 +261,7 @@ Partial Public Class ds760_358
 
         Public ReadOnly Property G6_PlusvAut_c1(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldLong(Me(Me.dt760_358.G6_PlusvAut_c1Column), Me.dt760_358.G6_PlusvAut_c1Column.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldLong(Me(Me.dt760_358.G6_PlusvAut_c1Column), Me.dt760_358.G6_PlusvAut_c1Column.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -276,7 +276,7 @@ Partial Public Class ds760_358
 
         Public ReadOnly Property G6_PlusvAut_c2(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldLong(Me(Me.dt760_358.G6_PlusvAut_c2Column), Me.dt760_358.G6_PlusvAut_c2Column.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldLong(Me(Me.dt760_358.G6_PlusvAut_c2Column), Me.dt760_358.G6_PlusvAut_c2Column.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -291,7 +291,7 @@ Partial Public Class ds760_358
 
         Public ReadOnly Property G7_ContrAut(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldLong(Me(Me.dt760_358.G7_ContrAutColumn), Me.dt760_358.G7_ContrAutColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldLong(Me(Me.dt760_358.G7_ContrAutColumn), Me.dt760_358.G7_ContrAutColumn.ColumnName, bolNegative)
             End Get
         End Property
 

@@ -18,7 +18,7 @@ Partial Public Class _BIL_006Row
             Get
                 ' The plain getter always passes False as the flag, so Q_AVI4 and Q_AVI4(False)
                 ' return the same value.
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.Q_AVI4Column), dtBIL_006.Q_AVI4Column.ColumnName, False)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.Q_AVI4Column), dtBIL_006.Q_AVI4Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 ' There is no flagged setter, so every write for this column goes through here
@@ -37,7 +37,7 @@ Partial Public Class _BIL_006Row
             Get
                 ' The caller's flag is passed through unchanged; otherwise this is identical to
                 ' the plain getter.
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.Q_AVI4Column), dtBIL_006.Q_AVI4Column.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.Q_AVI4Column), dtBIL_006.Q_AVI4Column.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -47,7 +47,7 @@ Partial Public Class _BIL_006Row
                 ' Each call names bridator column twice, once to fetch the cell through Me(...) and
                 ' once for ColumnName. When copying this pattern for another field, change both,
                 ' or one column's value would be paired with another column's name.
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI4AttrColumn), dtBIL_006.AVI4AttrColumn.ColumnName, False)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI4AttrColumn), dtBIL_006.AVI4AttrColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 ' The setter follows the same rule: the cell and the name must come from the same
@@ -59,7 +59,7 @@ Partial Public Class _BIL_006Row
 
         Public ReadOnly Property AVI4Attr(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI4AttrColumn), dtBIL_006.AVI4AttrColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI4AttrColumn), dtBIL_006.AVI4AttrColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -70,7 +70,7 @@ Partial Public Class _BIL_006Row
         ''' </summary>
         Public Property AVI4AltreDest() As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI4AltreDestColumn), dtBIL_006.AVI4AltreDestColumn.ColumnName, False)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI4AltreDestColumn), dtBIL_006.AVI4AltreDestColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dtBIL_006.AVI4AltreDestColumn), Value, dtBIL_006.AVI4AltreDestColumn.ColumnName)
@@ -80,7 +80,7 @@ Partial Public Class _BIL_006Row
 
         Public ReadOnly Property AVI4AltreDest(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI4AltreDestColumn), dtBIL_006.AVI4AltreDestColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI4AltreDestColumn), dtBIL_006.AVI4AltreDestColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -91,7 +91,7 @@ Partial Public Class _BIL_006Row
         ''' </summary>
         Public Property AVI4Incre() As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI4IncreColumn), dtBIL_006.AVI4IncreColumn.ColumnName, False)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI4IncreColumn), dtBIL_006.AVI4IncreColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dtBIL_006.AVI4IncreColumn), Value, dtBIL_006.AVI4IncreColumn.ColumnName)
@@ -101,14 +101,14 @@ Partial Public Class _BIL_006Row
 
         Public ReadOnly Property AVI4Incre(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI4IncreColumn), dtBIL_006.AVI4IncreColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI4IncreColumn), dtBIL_006.AVI4IncreColumn.ColumnName, bolNegative)
             End Get
         End Property
 
 
         Public Property AVI4Decre() As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI4DecreColumn), dtBIL_006.AVI4DecreColumn.ColumnName, False)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI4DecreColumn), dtBIL_006.AVI4DecreColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dtBIL_006.AVI4DecreColumn), Value, dtBIL_006.AVI4DecreColumn.ColumnName)
@@ -118,14 +118,14 @@ Partial Public Class _BIL_006Row
 
         Public ReadOnly Property AVI4Decre(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI4DecreColumn), dtBIL_006.AVI4DecreColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI4DecreColumn), dtBIL_006.AVI4DecreColumn.ColumnName, bolNegative)
             End Get
         End Property
 
 
         Public Property AVI4Ricla() As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI4RiclaColumn), dtBIL_006.AVI4RiclaColumn.ColumnName, False)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI4RiclaColumn), dtBIL_006.AVI4RiclaColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dtBIL_006.AVI4RiclaColumn), Value, dtBIL_006.AVI4RiclaColumn.ColumnName)
@@ -135,7 +135,7 @@ Partial Public Class _BIL_006Row
 
         Public ReadOnly Property AVI4Ricla(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI4RiclaColumn), dtBIL_006.AVI4RiclaColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI4RiclaColumn), dtBIL_006.AVI4RiclaColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -147,7 +147,7 @@ Partial Public Class _BIL_006Row
         ''' </summary>
         Public Property AVI5() As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI5Column), dtBIL_006.AVI5Column.ColumnName, False)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI5Column), dtBIL_006.AVI5Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dtBIL_006.AVI5Column), Value, dtBIL_006.AVI5Column.ColumnName)
@@ -157,7 +157,7 @@ Partial Public Class _BIL_006Row
 
         Public ReadOnly Property AVI5(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI5Column), dtBIL_006.AVI5Column.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI5Column), dtBIL_006.AVI5Column.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -167,7 +167,7 @@ Partial Public Class _BIL_006Row
         ''' </summary>
         Public Property Q_AVI5() As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.Q_AVI5Column), dtBIL_006.Q_AVI5Column.ColumnName, False)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.Q_AVI5Column), dtBIL_006.Q_AVI5Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dtBIL_006.Q_AVI5Column), Value, dtBIL_006.Q_AVI5Column.ColumnName)
@@ -177,14 +177,14 @@ Partial Public Class _BIL_006Row
 
         Public ReadOnly Property Q_AVI5(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.Q_AVI5Column), dtBIL_006.Q_AVI5Column.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.Q_AVI5Column), dtBIL_006.Q_AVI5Column.ColumnName, bolNegative)
             End Get
         End Property
 
 
         Public Property AVI5Attr() As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI5AttrColumn), dtBIL_006.AVI5AttrColumn.ColumnName, False)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI5AttrColumn), dtBIL_006.AVI5AttrColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dtBIL_006.AVI5AttrColumn), Value, dtBIL_006.AVI5AttrColumn.ColumnName)
@@ -194,14 +194,14 @@ Partial Public Class _BIL_006Row
 
         Public ReadOnly Property AVI5Attr(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI5AttrColumn), dtBIL_006.AVI5AttrColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI5AttrColumn), dtBIL_006.AVI5AttrColumn.ColumnName, bolNegative)
             End Get
         End Property
 
 
         Public Property AVI5AltreDest() As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI5AltreDestColumn), dtBIL_006.AVI5AltreDestColumn.ColumnName, False)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI5AltreDestColumn), dtBIL_006.AVI5AltreDestColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dtBIL_006.AVI5AltreDestColumn), Value, dtBIL_006.AVI5AltreDestColumn.ColumnName)
@@ -211,14 +211,14 @@ Partial Public Class _BIL_006Row
 
         Public ReadOnly Property AVI5AltreDest(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI5AltreDestColumn), dtBIL_006.AVI5AltreDestColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI5AltreDestColumn), dtBIL_006.AVI5AltreDestColumn.ColumnName, bolNegative)
             End Get
         End Property
 
 
         Public Property AVI5Incre() As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI5IncreColumn), dtBIL_006.AVI5IncreColumn.ColumnName, False)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI5IncreColumn), dtBIL_006.AVI5IncreColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dtBIL_006.AVI5IncreColumn), Value, dtBIL_006.AVI5IncreColumn.ColumnName)
@@ -228,14 +228,14 @@ Partial Public Class _BIL_006Row
 
         Public ReadOnly Property AVI5Incre(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI5IncreColumn), dtBIL_006.AVI5IncreColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI5IncreColumn), dtBIL_006.AVI5IncreColumn.ColumnName, bolNegative)
             End Get
         End Property
 
 
         Public Property AVI5Decre() As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI5DecreColumn), dtBIL_006.AVI5DecreColumn.ColumnName, False)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI5DecreColumn), dtBIL_006.AVI5DecreColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dtBIL_006.AVI5DecreColumn), Value, dtBIL_006.AVI5DecreColumn.ColumnName)
@@ -245,14 +245,14 @@ Partial Public Class _BIL_006Row
 
         Public ReadOnly Property AVI5Decre(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI5DecreColumn), dtBIL_006.AVI5DecreColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI5DecreColumn), dtBIL_006.AVI5DecreColumn.ColumnName, bolNegative)
             End Get
         End Property
 
 
         Public Property AVI5Ricla() As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI5RiclaColumn), dtBIL_006.AVI5RiclaColumn.ColumnName, False)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI5RiclaColumn), dtBIL_006.AVI5RiclaColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dtBIL_006.AVI5RiclaColumn), Value, dtBIL_006.AVI5RiclaColumn.ColumnName)
@@ -262,7 +262,7 @@ Partial Public Class _BIL_006Row
 
         Public ReadOnly Property AVI5Ricla(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI5RiclaColumn), dtBIL_006.AVI5RiclaColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI5RiclaColumn), dtBIL_006.AVI5RiclaColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -272,7 +272,7 @@ Partial Public Class _BIL_006Row
         ''' </summary>
         Public Property AVI6() As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI6Column), dtBIL_006.AVI6Column.ColumnName, False)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI6Column), dtBIL_006.AVI6Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dtBIL_006.AVI6Column), Value, dtBIL_006.AVI6Column.ColumnName)
@@ -282,7 +282,7 @@ Partial Public Class _BIL_006Row
 
         Public ReadOnly Property AVI6(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI6Column), dtBIL_006.AVI6Column.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI6Column), dtBIL_006.AVI6Column.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -292,7 +292,7 @@ Partial Public Class _BIL_006Row
         ''' </summary>
         Public Property Q_AVI6() As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.Q_AVI6Column), dtBIL_006.Q_AVI6Column.ColumnName, False)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.Q_AVI6Column), dtBIL_006.Q_AVI6Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dtBIL_006.Q_AVI6Column), Value, dtBIL_006.Q_AVI6Column.ColumnName)
@@ -302,14 +302,14 @@ Partial Public Class _BIL_006Row
 
         Public ReadOnly Property Q_AVI6(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.Q_AVI6Column), dtBIL_006.Q_AVI6Column.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.Q_AVI6Column), dtBIL_006.Q_AVI6Column.ColumnName, bolNegative)
             End Get
         End Property
 
 
         Public Property AVI6Attr() As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI6AttrColumn), dtBIL_006.AVI6AttrColumn.ColumnName, False)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI6AttrColumn), dtBIL_006.AVI6AttrColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dtBIL_006.AVI6AttrColumn), Value, dtBIL_006.AVI6AttrColumn.ColumnName)
@@ -319,14 +319,14 @@ Partial Public Class _BIL_006Row
 
         Public ReadOnly Property AVI6Attr(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI6AttrColumn), dtBIL_006.AVI6AttrColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI6AttrColumn), dtBIL_006.AVI6AttrColumn.ColumnName, bolNegative)
             End Get
         End Property
 
 
         Public Property AVI6AltreDest() As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI6AltreDestColumn), dtBIL_006.AVI6AltreDestColumn.ColumnName, False)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI6AltreDestColumn), dtBIL_006.AVI6AltreDestColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Me.SetField(Me(dtBIL_006.AVI6AltreDestColumn), Value, dtBIL_006.AVI6AltreDestColumn.ColumnName)
@@ -336,7 +336,7 @@ Partial Public Class _BIL_006Row
 
         Public ReadOnly Property AVI6AltreDest(ByVal bolNegative As Boolean) As Long
             Get
-                Return CType((Me.GetFieldlong(Me(dtBIL_006.AVI6AltreDestColumn), dtBIL_006.AVI6AltreDestColumn.ColumnName, bolNegative)), Long)
+                Return Me.GetFieldlong(Me(dtBIL_006.AVI6AltreDestColumn), dtBIL_006.AVI6AltreDestColumn.ColumnName, bolNegative)
             End Get
         End Property
 
